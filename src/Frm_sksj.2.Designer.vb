@@ -1,0 +1,49 @@
+Partial Class Frm_sksj
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents 增加商品 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator25 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 设置表格列名与显示顺序 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 保存当前列显示顺序 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator26 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 设置商品单价取值 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 设置规格是否参与运算 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 设置输金额求单价或数量 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator27 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 导出明细数据 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 隐藏当前列ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContextMenuStrip2 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator28 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator29 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 导出明细数据ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents ToolStripButton32 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Chk_center As System.Windows.Forms.CheckBox
+    Friend WithEvents 设置平方是否参加运ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 设置水电月度行表运算模式ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripButton33 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents 是否启用双击明细表头隐藏列ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 填充上月行数数据ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 是否启用送货单已付金额未付金额运算ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 设置规格系数的运算ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 系统默认ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 物业管理ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 医药行业ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 家具家私ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 珠宝加工ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 手机数码ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 纸类包装ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 钢铁ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 广告图绘ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 电脑销售ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 物料织造ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 安防消防ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 布料批发ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 物流ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class

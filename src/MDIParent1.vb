@@ -1,0 +1,166 @@
+Imports AxDSOFramer
+Imports System.Windows.Forms
+Imports System.Data.SQLite
+Imports System.Threading
+Imports NPOI.HSSF.UserModel
+Imports NPOI.SS.UserModel
+
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Public Class MDIParent1
+    Inherits System.Windows.Forms.Form
+
+    'Form 重写 Dispose，以清理组件列表。
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        ' Try/Finally makes the base Dispose run even if disposing the components throws, so the
+        ' form's own resources are still released.
+        Try
+            ' When disposing is False the call comes from the finalizer, so managed components
+            ' must not be touched; components may also be Nothing if the designer never created
+            ' the container.
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Windows 窗体设计器所必需的
+    Private components As System.ComponentModel.IContainer
+
+    ''' <summary>
+    ''' With WithEvents, Handles clauses attach on assignment, so assigning another control to one
+    ''' of these fields moves its handlers to the new control.
+    ''' </summary>
+    Friend WithEvents HelpToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents PrintPreviewToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolTip As System.Windows.Forms.ToolTip
+    Friend WithEvents ToolStripStatusLabel As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents StatusStrip As System.Windows.Forms.StatusStrip
+    Friend WithEvents PrintToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents NewToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStrip As System.Windows.Forms.ToolStrip
+    Friend WithEvents OpenToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents SaveToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MenuStrip As System.Windows.Forms.MenuStrip
+    Friend WithEvents TreeView1 As System.Windows.Forms.TreeView
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripButton6 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton4 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton19 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripLabel1 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolStripButton2 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton3 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents ToolStripButton5 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents 系统注册ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 关于软件ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 软件帮助ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 在线升级ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 系统配置ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 网络共享ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 数据库路径ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents 设置系统首页ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents 送货单明细打印SQL查询语句ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents 设置ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents 设置ToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents 设置是否显示快递单界面中的打印选项ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripStatusLabel1 As ToolStripStatusLabel
+    Friend WithEvents ImageList1 As ImageList
+    Friend WithEvents ToolStripStatusLabel2 As ToolStripStatusLabel
+    Friend WithEvents 数据升级ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents 淘宝店铺ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents 在线合作商家名称ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents Ts_help As ToolStripMenuItem
+    Friend WithEvents 设置总金额保留小数位数ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripStatusLabel3 As ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel4 As ToolStripStatusLabel
+    Friend WithEvents Sql语句执行ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents 设置送货单明细累计SQL查询语句ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents 设置是否显示送货单主界面明细行ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents 模板下载ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents 送货单模板ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents 快递单模板ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents 管理模板ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents 设置开票额度ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents 税收商品编码维护ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents 发票导入格式生成ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents SqlliteToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents PictureBox2 As PictureBox
+    Friend WithEvents ToolStripButton7 As ToolStripButton
+    Friend WithEvents ToolStripSeparator3 As ToolStripSeparator
+    Friend WithEvents Panel3 As Panel
+    Friend WithEvents Panel1 As Panel
+    Friend WithEvents Panel2 As Panel
+    ''' <summary>
+    ''' GroupBox2 is typed as Panel, so code that treats it as a GroupBox will not compile against
+    ''' this field.
+    ''' </summary>
+    Friend WithEvents GroupBox2 As Panel
+    Friend WithEvents Panel4 As Panel
+    Friend WithEvents PictureBox3 As PictureBox
+    Friend WithEvents Label2 As Label
+    Friend WithEvents PictureBox4 As PictureBox
+    Friend WithEvents Panel5 As Panel
+    Friend WithEvents Panel6 As Panel
+    Friend WithEvents Panel7 As Panel
+    Friend WithEvents PictureBox10 As PictureBox
+    Friend WithEvents Label4 As Label
+    Friend WithEvents ToolStrip1 As ToolStrip
+    Friend WithEvents ToolStripButton14 As ToolStripButton
+    Friend WithEvents ToolStripSeparator6 As ToolStripSeparator
+    Friend WithEvents ToolStripButton15 As ToolStripButton
+    Friend WithEvents ToolStripSeparator5 As ToolStripSeparator
+    Friend WithEvents ToolStripButton17 As ToolStripButton
+    Friend WithEvents ToolStripSeparator7 As ToolStripSeparator
+    Friend WithEvents ToolStripLabel2 As ToolStripLabel
+    Friend WithEvents 软件未授权ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents 增加系统配置项ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents 客户模板ToolStripMenuItem As ToolStripMenuItem
+
+    Dim db As New database
+    Dim bs As New basic
+    ''' <summary>
+    ''' objdb and db are two separate database instances, each created by its own New.
+    ''' </summary>
+    Dim objdb As New database
+    Dim objdbole As New databaseOle
+    ''' <summary>
+    ''' istreeview starts as False until something sets it.
+    ''' </summary>
+    Dim istreeview As Boolean
+    Private m_ChildFormNumber As Integer
+    ''' <summary>
+    ''' This is a VB Collection, so indexing starts at 1, and adding a key that already exists
+    ''' throws ArgumentException.
+    ''' </summary>
+    Dim dic As New Collection
+    ''' <summary>
+    ''' t1 is Nothing until a thread is assigned, so check it before calling Join or IsAlive.
+    ''' </summary>
+    Dim t1 As Thread
+    ''' <summary>
+    ''' drag starts as False; mousex and mousey start at 0 until they are set.
+    ''' </summary>
+    Dim drag As Boolean
+    Dim mousex As Integer
+    Dim mousey As Integer
+
+    ''' <summary>
+    ''' InitializeComponent must run before any control field is read, since every WithEvents field
+    ''' stays Nothing until it is assigned there.
+    ''' </summary>
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+End Class

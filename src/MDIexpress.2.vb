@@ -1,0 +1,786 @@
+Partial Public Class MDIexpress
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Opens the function chosen in TreeView1 by matching the selected node's text, so each Case
+    ''' label must match the node text exactly, backslashes included. A node must be selected,
+    ''' because SelectedNode is read with no check for Nothing.
+    ''' </summary>
+    Private Sub selectTree()
+        ' The status label changes before any permission or single-instance check, so it updates
+        ' even when the branch then exits without opening anything.
+        ToolStripLabel1.Text = "当前正在操作窗口—" + TreeView1.SelectedNode.Text
+        ' Top-level nodes have no Parent, so Parent.Text throws NullReferenceException. The empty
+        ' Catch absorbs that and lets those nodes fall through to the Select below.
+        Try
+            If TreeView1.SelectedNode.Parent.Text = "软件帮助视频" Then
+                Dim path1 As String = My.Application.Info.DirectoryPath
+                ' Each help node maps to an executable named after the node: node text "X" starts
+                ' DirectoryPath & "\help\X.exe". If Process.Start throws, the Exit Sub is skipped,
+                ' the Catch swallows the error, and the node text is then matched against the
+                ' Cases below.
+                System.Diagnostics.Process.Start(path1 & "\help\" & TreeView1.SelectedNode.Text & ".exe")
+                Exit Sub
+            End If
+        Catch ex As Exception
+
+        End Try
+        ' The branch is chosen by node text, not by Name or Tag. A node renamed in the tree
+        ' without renaming its Case falls into Case Else.
+        Select Case TreeView1.SelectedNode.Text
+            Case "顺丰"
+                ' This branch has no permission or single-instance check and does not set
+                ' MdiParent, so each click opens another separate top-level window.
+                Dim FRM11 = New frm_expressnew
+                FRM11.Show()
+            Case "用户权限"
+                ' The permission name is a fixed string, and a False result exits without opening
+                ' a form. Several branches below share one permission name or use a name that
+                ' differs from their node text.
+                Dim bool = objdbole.CheckPopedom(DataStr.username, "用户权限")
+                If bool Then
+                Else
+                    Exit Sub
+                End If
+                ' When GetContrlState returns True, the branch exits before a new instance is
+                ' created.
+                If GetContrlState("用户权限") Then
+                    Exit Sub
+                End If
+                If GetContrlState("用户权限") Then
+                    Exit Sub
+                End If
+                Dim frm = New 用户权限
+                ' Setting MdiParent makes the form a non-top-level child, which Controls.Add
+                ' requires of a Form; a top-level form added to a control collection throws
+                ' ArgumentException. The Add on the next line then moves the form into Panel2.
+                frm.MdiParent = Me
+                ' Without a border, the child looks like part of the panel rather than a floating
+                ' window.
+                frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
+                SplitContainer1.Panel2.Controls.Add(frm)
+
+                ' Centres the form in Panel2. "/" yields a Double, which is rounded to even when
+                ' assigned: a panel width of 1000 and a form width of 801 give 99.5, stored as
+                ' 100. A form wider than the panel gets a negative offset: (600 - 800) / 2 = -100,
+                ' so its left part lies outside the panel.
+                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
+                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                ' Left and Top are set before Show, so the form appears already centred.
+                frm.Show()
+                ' Panel2 keeps the children opened earlier, so BringToFront places the newest form
+                ' above them.
+                frm.BringToFront()
+            Case "系统日志"
+                Dim bool = objdbole.CheckPopedom(DataStr.username, "系统日志")
+                If bool Then
+                Else
+                    Exit Sub
+                End If
+                If GetContrlState("frm_log") Then
+                    Exit Sub
+                End If
+                If GetContrlState("frm_log") Then
+                    Exit Sub
+                End If
+                Dim frm = New Frm_log
+                frm.MdiParent = Me
+                frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
+                SplitContainer1.Panel2.Controls.Add(frm)
+
+                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
+                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Show()
+                frm.BringToFront()
+            Case "快递单"
+                Dim bool = objdbole.CheckPopedom(DataStr.username, "快递单")
+                If bool Then
+                Else
+                    Exit Sub
+                End If
+                If GetContrlState("frm_express") Then
+                    Exit Sub
+                End If
+                If GetContrlState("frm_express") Then
+                    Exit Sub
+                End If
+                Dim frm = New frm_express
+                frm.MdiParent = Me
+                frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
+                SplitContainer1.Panel2.Controls.Add(frm)
+
+                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
+                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Show()
+                frm.BringToFront()
+            Case "开快递单"
+                ' Opens the same frm_express as the "快递单" node, under the same permission and the
+                ' same GetContrlState key.
+                Dim bool = objdbole.CheckPopedom(DataStr.username, "快递单")
+                If bool Then
+                Else
+                    Exit Sub
+                End If
+                If GetContrlState("frm_express") Then
+                    Exit Sub
+                End If
+                If GetContrlState("frm_express") Then
+                    Exit Sub
+                End If
+                Dim frm = New frm_express
+                frm.MdiParent = Me
+                frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
+                SplitContainer1.Panel2.Controls.Add(frm)
+
+                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
+                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Show()
+                frm.BringToFront()
+            Case "快递单模板"
+                ' The waybill template is guarded by the "快递单" permission, not by a template
+                ' permission of its own.
+                Dim bool = objdbole.CheckPopedom(DataStr.username, "快递单")
+                If bool Then
+                Else
+                    Exit Sub
+                End If
+                If GetContrlState("Frm_kdmb") Then
+                    Exit Sub
+                End If
+                If GetContrlState("Frm_kdmb") Then
+                    Exit Sub
+                End If
+                Dim frm = New Frm_kdmb
+                frm.MdiParent = Me
+                frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
+                SplitContainer1.Panel2.Controls.Add(frm)
+
+                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
+                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Show()
+                frm.BringToFront()
+            Case "寄件人信息"
+                Dim bool = objdbole.CheckPopedom(DataStr.username, "寄件人信息")
+                If bool Then
+                Else
+                    Exit Sub
+                End If
+                If GetContrlState("Frm_jjrinfo") Then
+                    Exit Sub
+                End If
+                If GetContrlState("Frm_jjrinfo") Then
+                    Exit Sub
+                End If
+                Dim frm = New Frm_jjrinfo
+                frm.MdiParent = Me
+                frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
+                SplitContainer1.Panel2.Controls.Add(frm)
+
+                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
+                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Show()
+                frm.BringToFront()
+            Case "送货汇总"
+                ' The permission name "汇总查询打印" differs from the node text.
+                Dim bool = objdbole.CheckPopedom(DataStr.username, "汇总查询打印")
+                If bool Then
+                Else
+                    Exit Sub
+                End If
+
+                ' The result of GetContrlStateClose never ends this branch; whatever it returns, a
+                ' new Frm_shhz is created below. The report branches that follow use the same
+                ' pattern.
+                If GetContrlStateClose("frm_shhz") Then
+                Else
+                    If GetContrlStateClose("frm_shhz") Then
+                    End If
+                End If
+
+                Dim frm = New Frm_shhz
+                frm.MdiParent = Me
+                frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
+                SplitContainer1.Panel2.Controls.Add(frm)
+
+                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
+                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Show()
+                frm.BringToFront()
+            ' No permission check here; only GetContrlStateClose runs before the form is created.
+            Case "收款单"
+                If GetContrlStateClose("收款单") Then
+                Else
+                    If GetContrlStateClose("收款单") Then
+                    End If
+                End If
+
+                Dim frm = New 收款单
+                frm.MdiParent = Me
+                frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
+                SplitContainer1.Panel2.Controls.Add(frm)
+
+                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
+                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Show()
+                frm.BringToFront()
+            Case "库存查询"
+                ' The permission name "库存查询打印" differs from the node text.
+                Dim bool = objdbole.CheckPopedom(DataStr.username, "库存查询打印")
+                If bool Then
+                Else
+                    Exit Sub
+                End If
+                If GetContrlStateClose("Frm_kccc") Then
+                Else
+                    If GetContrlStateClose("Frm_kccc") Then
+                    End If
+                End If
+
+                Dim frm = New Frm_kccc
+                frm.MdiParent = Me
+                frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
+                SplitContainer1.Panel2.Controls.Add(frm)
+
+                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
+                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Show()
+                frm.BringToFront()
+            ' VB string literals have no escape sequences, so "\" is a literal backslash that must
+            ' also appear in the node text.
+            Case "查询收据\送货单"
+                Dim bool = objdbole.CheckPopedom(DataStr.username, "查询")
+                If bool Then
+                Else
+                    Exit Sub
+                End If
+
+                If GetContrlStateClose("Frm_selectSKbill") Then
+                Else
+                    If GetContrlStateClose("Frm_selectSKbill") Then
+                    End If
+                End If
+
+                Dim frm = New Frm_selectSKbill
+                frm.MdiParent = Me
+                frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
+                SplitContainer1.Panel2.Controls.Add(frm)
+
+                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
+                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Show()
+                frm.BringToFront()
+                ' Unlike the other branches, this form is maximized only after it has been shown
+                ' and centred, so the maximized bounds replace the centred position.
+                frm.WindowState = FormWindowState.Maximized
+            Case "送货明细\对帐单"
+                ' The permission name "对帐单查询打印" differs from the node text.
+                Dim bool = objdbole.CheckPopedom(DataStr.username, "对帐单查询打印")
+                If bool Then
+                Else
+                    Exit Sub
+                End If
+
+                If GetContrlStateClose("Frm_shmx") Then
+                Else
+                    If GetContrlStateClose("Frm_shmx") Then
+                    End If
+                End If
+
+                Dim frm = New Frm_shmx
+                frm.MdiParent = Me
+                frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
+                SplitContainer1.Panel2.Controls.Add(frm)
+
+                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
+                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Show()
+                frm.BringToFront()
+            Case "送货应收情况"
+                ' This report and the two after it open without a permission check.
+                If GetContrlStateClose("Frm_shysqk") Then
+                Else
+                    If GetContrlStateClose("Frm_shysqk") Then
+                    End If
+                End If
+
+                Dim frm = New Frm_shysqk
+                frm.MdiParent = Me
+                frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
+                SplitContainer1.Panel2.Controls.Add(frm)
+
+                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
+                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Show()
+                frm.BringToFront()
+            Case "客户往来帐务明细"
+                If GetContrlStateClose("Frm_kfwlzwmx") Then
+                Else
+                    If GetContrlStateClose("Frm_kfwlzwmx") Then
+                    End If
+                End If
+
+                Dim frm = New Frm_kfwlzwmx
+                frm.MdiParent = Me
+                frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
+                SplitContainer1.Panel2.Controls.Add(frm)
+
+                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
+                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Show()
+                frm.BringToFront()
+            Case "客户应收汇总"
+                If GetContrlStateClose("Frm_kfyshz") Then
+                Else
+                    If GetContrlStateClose("Frm_kfyshz") Then
+                    End If
+                End If
+
+                Dim frm = New Frm_kfyshz
+                frm.MdiParent = Me
+                frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
+                SplitContainer1.Panel2.Controls.Add(frm)
+
+
+                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
+                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Show()
+                frm.BringToFront()
+            Case "商品资料"
+                Dim bool = objdbole.CheckPopedom(DataStr.username, "商品资料")
+                If bool Then
+                Else
+                    Exit Sub
+                End If
+                If GetContrlState("Frm_showproduct") Then
+                    Exit Sub
+                End If
+                If GetContrlState("Frm_showproduct") Then
+                    Exit Sub
+                End If
+
+                Dim frm = New Frm_showproduct
+                frm.MdiParent = Me
+                frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
+                SplitContainer1.Panel2.Controls.Add(frm)
+
+                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
+                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Show()
+                frm.BringToFront()
+            Case "客户资料"
+                Dim bool = objdbole.CheckPopedom(DataStr.username, "客户资料")
+                If bool Then
+                Else
+                    Exit Sub
+                End If
+
+                If GetContrlState("Frm_sjrinfo") Then
+                    Exit Sub
+                End If
+                If GetContrlState("Frm_sjrinfo") Then
+                    Exit Sub
+                End If
+                Dim frm = New Frm_sjrinfo
+                frm.MdiParent = Me
+                frm.WindowState = FormWindowState.Maximized
+                frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
+                SplitContainer1.Panel2.Controls.Add(frm)
+
+                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
+                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Show()
+                frm.BringToFront()
+            Case "公司资料"
+                Dim bool = objdbole.CheckPopedom(DataStr.username, "公司资料")
+                If bool Then
+                Else
+                    Exit Sub
+                End If
+                If GetContrlState("Frm_Company") Then
+                    Exit Sub
+                End If
+                If GetContrlState("Frm_Company") Then
+                    Exit Sub
+                End If
+                Dim frm = New Frm_Company
+                frm.MdiParent = Me
+                frm.WindowState = FormWindowState.Maximized
+                frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
+                SplitContainer1.Panel2.Controls.Add(frm)
+
+                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
+                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Show()
+                frm.BringToFront()
+            Case "收据\送货单"
+                Dim bool = objdbole.CheckPopedom(DataStr.username, "收据\送货单")
+                If bool Then
+                Else
+                    Exit Sub
+                End If
+                If GetContrlState("Frm_sksj") Then
+                    Exit Sub
+                End If
+                If GetContrlState("Frm_sksj") Then
+                    Exit Sub
+                End If
+                Dim frm = New Frm_sksj
+                frm.MdiParent = Me
+                frm.WindowState = FormWindowState.Maximized
+                frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
+                SplitContainer1.Panel2.Controls.Add(frm)
+
+                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
+                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Show()
+                frm.BringToFront()
+            Case "收据\送货单\模板"
+                ' The receipt and delivery-note template is guarded by the generic "模板"
+                ' permission.
+                Dim bool = objdbole.CheckPopedom(DataStr.username, "模板")
+                If bool Then
+                Else
+                    Exit Sub
+                End If
+                If GetContrlState("Frm_mb_sksj") Then
+                    Exit Sub
+                End If
+                If GetContrlState("Frm_mb_sksj") Then
+                    Exit Sub
+                End If
+                Dim frm = New Frm_mb_sksj
+                frm.MdiParent = Me
+                frm.WindowState = FormWindowState.Maximized
+                frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
+                SplitContainer1.Panel2.Controls.Add(frm)
+
+                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
+                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Show()
+                frm.BringToFront()
+            Case "系统用户"
+                Dim bool = objdbole.CheckPopedom(DataStr.username, "系统用户")
+                If bool Then
+                Else
+                    Exit Sub
+                End If
+                If GetContrlState("Frm_systemUser") Then
+                    Exit Sub
+                End If
+                If GetContrlState("Frm_systemUser") Then
+                    Exit Sub
+                End If
+                Dim frm = New Frm_systemUser
+                frm.MdiParent = Me
+                frm.WindowState = FormWindowState.Maximized
+                frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
+                SplitContainer1.Panel2.Controls.Add(frm)
+
+                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
+                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Show()
+                frm.BringToFront()
+            Case "发货单模板"
+                ' The delivery-note template shares the "快递单" permission with the waybill
+                ' branches.
+                Dim bool = objdbole.CheckPopedom(DataStr.username, "快递单")
+                If bool Then
+                Else
+                    Exit Sub
+                End If
+                If GetContrlState("Frm_ffdmb") Then
+                    Exit Sub
+                End If
+                If GetContrlState("Frm_ffdmb") Then
+                    Exit Sub
+                End If
+                Dim frm = New Frm_ffdmb
+                frm.MdiParent = Me
+                frm.WindowState = FormWindowState.Maximized
+                frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
+                SplitContainer1.Panel2.Controls.Add(frm)
+
+                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
+                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Show()
+                frm.BringToFront()
+            Case "支票模板"
+                ' The cheque, deposit-slip and entrustment branches share the single "银行单据"
+                ' permission, so granting it opens all of them.
+                Dim bool = objdbole.CheckPopedom(DataStr.username, "银行单据")
+                If bool Then
+                Else
+                    Exit Sub
+                End If
+                If GetContrlState("Frm_mb_zp") Then
+                    Exit Sub
+                End If
+                If GetContrlState("Frm_mb_zp") Then
+                    Exit Sub
+                End If
+                Dim frm = New Frm_mb_zp
+                frm.MdiParent = Me
+                frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
+                SplitContainer1.Panel2.Controls.Add(frm)
+
+                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
+                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Show()
+                frm.BringToFront()
+            Case "支票"
+                Dim bool = objdbole.CheckPopedom(DataStr.username, "银行单据")
+                If bool Then
+                Else
+                    Exit Sub
+                End If
+                If GetContrlState("Frm_zp") Then
+                    Exit Sub
+                End If
+                If GetContrlState("Frm_zp") Then
+                    Exit Sub
+                End If
+                Dim frm = New Frm_zp
+                frm.MdiParent = Me
+                frm.WindowState = FormWindowState.Maximized
+                frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
+                SplitContainer1.Panel2.Controls.Add(frm)
+
+                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
+                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Show()
+                frm.BringToFront()
+            Case "进帐单"
+                Dim bool = objdbole.CheckPopedom(DataStr.username, "银行单据")
+                If bool Then
+                Else
+                    Exit Sub
+                End If
+                If GetContrlState("Frm_jzd") Then
+                    Exit Sub
+                End If
+                If GetContrlState("Frm_jzd") Then
+                    Exit Sub
+                End If
+                Dim frm = New Frm_jzd
+                frm.MdiParent = Me
+                frm.WindowState = FormWindowState.Maximized
+                frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
+                SplitContainer1.Panel2.Controls.Add(frm)
+
+                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
+                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Show()
+                frm.BringToFront()
+            Case "进帐单模板"
+                Dim bool = objdbole.CheckPopedom(DataStr.username, "银行单据")
+                If bool Then
+                Else
+                    Exit Sub
+                End If
+                If GetContrlState("Frm_mb_jzd") Then
+                    Exit Sub
+                End If
+                If GetContrlState("Frm_mb_jzd") Then
+                    Exit Sub
+                End If
+                Dim frm = New Frm_mb_jzd
+                frm.MdiParent = Me
+                frm.WindowState = FormWindowState.Maximized
+                frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
+                SplitContainer1.Panel2.Controls.Add(frm)
+
+                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
+                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Show()
+                frm.BringToFront()
+            Case "业务委托书"
+                Dim bool = objdbole.CheckPopedom(DataStr.username, "银行单据")
+                If bool Then
+                Else
+                    Exit Sub
+                End If
+                If GetContrlState("Frm_ywwts") Then
+                    Exit Sub
+                End If
+                If GetContrlState("Frm_ywwts") Then
+                    Exit Sub
+                End If
+                Dim frm = New Frm_ywwts
+                frm.MdiParent = Me
+                frm.WindowState = FormWindowState.Maximized
+                frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
+                SplitContainer1.Panel2.Controls.Add(frm)
+
+                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
+                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Show()
+                frm.BringToFront()
+            Case "业务委托书模板"
+                Dim bool = objdbole.CheckPopedom(DataStr.username, "银行单据")
+                If bool Then
+                Else
+                    Exit Sub
+                End If
+                If GetContrlState("Frm_mb_ywwts") Then
+                    Exit Sub
+                End If
+                If GetContrlState("Frm_mb_ywwts") Then
+                    Exit Sub
+                End If
+                Dim frm = New Frm_mb_ywwts
+                frm.MdiParent = Me
+                frm.WindowState = FormWindowState.Maximized
+                frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
+                SplitContainer1.Panel2.Controls.Add(frm)
+
+                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
+                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Show()
+                frm.BringToFront()
+            Case "电汇凭证模板"
+                ' The 电汇凭证 template and form open without any permission check, unlike the other
+                ' bank-slip branches.
+                If GetContrlState("Frm_mb_dhpz") Then
+                    Exit Sub
+                End If
+                If GetContrlState("Frm_mb_dhpz") Then
+                    Exit Sub
+                End If
+                Dim frm = New Frm_mb_dhpz
+                frm.MdiParent = Me
+                frm.WindowState = FormWindowState.Maximized
+                frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
+                SplitContainer1.Panel2.Controls.Add(frm)
+
+                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
+                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Show()
+                frm.BringToFront()
+            Case "电汇凭证"
+                If GetContrlState("Frm_dhpz") Then
+                    Exit Sub
+                End If
+                If GetContrlState("Frm_dhpz") Then
+                    Exit Sub
+                End If
+                Dim frm = New Frm_dhpz
+                frm.MdiParent = Me
+                frm.WindowState = FormWindowState.Maximized
+                frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
+                SplitContainer1.Panel2.Controls.Add(frm)
+
+                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
+                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Show()
+                frm.BringToFront()
+            Case "软件注册"
+                ' Registration opens without a permission check.
+                If GetContrlState("Frm_Regedit") Then
+                    Exit Sub
+                End If
+                If GetContrlState("Frm_Regedit") Then
+                    Exit Sub
+                End If
+                Dim frm = New Frm_Regedit
+                frm.MdiParent = Me
+                frm.WindowState = FormWindowState.Maximized
+                frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
+                SplitContainer1.Panel2.Controls.Add(frm)
+
+                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
+                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Show()
+                frm.BringToFront()
+            Case "商品资料"
+                Dim bool = objdbole.CheckPopedom(DataStr.username, "商品资料")
+                If bool Then
+                Else
+                    Exit Sub
+                End If
+                If GetContrlState("Frm_product") Then
+                    Exit Sub
+                End If
+                If GetContrlState("Frm_product") Then
+                    Exit Sub
+                End If
+                Dim frm = New Frm_product
+                frm.MdiParent = Me
+                frm.WindowState = FormWindowState.Maximized
+                frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
+                SplitContainer1.Panel2.Controls.Add(frm)
+
+                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
+                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Show()
+                frm.BringToFront()
+            Case "数据清空"
+                ' "数据清空" is checked against its own permission, which no other branch uses.
+                Dim bool = objdbole.CheckPopedom(DataStr.username, "数据清空")
+                If bool Then
+                Else
+                    Exit Sub
+                End If
+                If GetContrlState("数据清空") Then
+                    Exit Sub
+                End If
+                If GetContrlState("数据清空") Then
+                    Exit Sub
+                End If
+                Dim frm = New 数据清空
+                frm.MdiParent = Me
+                frm.WindowState = FormWindowState.Maximized
+                frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
+                SplitContainer1.Panel2.Controls.Add(frm)
+
+                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
+                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Show()
+                frm.BringToFront()
+            Case "类别"
+                ' 类别 opens without a permission check.
+                If GetContrlState("类别") Then
+                    Exit Sub
+                End If
+                If GetContrlState("类别") Then
+                    Exit Sub
+                End If
+                Dim frm = New 类别
+                frm.MdiParent = Me
+                frm.WindowState = FormWindowState.Maximized
+                frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
+                SplitContainer1.Panel2.Controls.Add(frm)
+
+                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
+                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Show()
+                frm.BringToFront()
+            Case "数据库备分、恢复"
+                ' The permission name "数据备分恢复" differs from the node text.
+                Dim bool = objdbole.CheckPopedom(DataStr.username, "数据备分恢复")
+                If bool Then
+                Else
+                    Exit Sub
+                End If
+                If GetContrlState("Frm_backup") Then
+                    Exit Sub
+                End If
+                If GetContrlState("Frm_backup") Then
+                    Exit Sub
+                End If
+                Dim frm = New Frm_backup
+                frm.MdiParent = Me
+                frm.WindowState = FormWindowState.Maximized
+                frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
+                SplitContainer1.Panel2.Controls.Add(frm)
+
+                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
+                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Show()
+                frm.BringToFront()
+            ' Nodes with no matching Case, such as group headings, open nothing. Only the status
+            ' label has changed.
+            Case Else
+                Exit Select
+        End Select
+    End Sub
+End Class
