@@ -163,4 +163,20 @@ Partial Public Class MDIParent1
         InitializeComponent()
     End Sub
 
+    Private Sub MDIParent1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        DataStr.username = "admin"
+        Label1.Text = "当前用户:" & DataStr.username
+        ToolStripStatusLabel1.Text = objdbole.objstr
+        软件未授权ToolStripMenuItem.Visible = Not System.IO.File.Exists("C:\WINDOWS\regblue.txt")
+    End Sub
+
+    Private Sub MDIParent1_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        If MsgBox("确定要退出系统吗？", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "提示") <> MsgBoxResult.Yes Then
+            e.Cancel = True
+            Return
+        End If
+        If t1 IsNot Nothing AndAlso t1.IsAlive Then t1.Abort()
+        End
+    End Sub
+
 End Class

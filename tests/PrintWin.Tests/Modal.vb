@@ -1,0 +1,46 @@
+Imports System.Reflection
+
+''' <summary>
+''' Answers the modal message boxes (and, through OnDialog, other modal forms) that the program opens
+''' while a test runs, so that no test hangs, and keeps their texts for the assertions.
+''' </summary>
+Public Class Modal
+    Implements IDisposable
+
+    Public ReadOnly Messages As New List(Of String)
+    Public OnDialog As Action(Of Form)
+    Private ReadOnly _answers As Queue(Of String)
+    Private ReadOnly _timer As New Timer With {.Interval = 100}
+    Private ReadOnly _seen As New HashSet(Of Form)
+
+    ''' <param name="answers">The button texts to press in turn ("Yes", "No", "OK"...); when they run
+    ''' out, the first button is pressed.</param>
+    Public Sub New(ParamArray answers As String())
+        _answers = New Queue(Of String)(answers)
+        AddHandler _timer.Tick, AddressOf Tick
+        _timer.Start()
+    End Sub
+
+    Private Sub Tick(sender As Object, e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If f.GetType().Name = "MessageBoxForm" Then
+                If Not f.Visible OrElse _seen.Contains(f) Then Continue For
+                _seen.Add(f)
+                Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+                Dim want As String = If(_answers.Count > 0, _answers.Dequeue(), Nothing)
+                Dim buttons = f.Controls.OfType(Of Button)().ToList()
+                Dim pick = buttons.FirstOrDefault(Function(b) want IsNot Nothing AndAlso b.Text.Replace("&", "") = want)
+                If pick Is Nothing Then pick = buttons.First()
+                pick.PerformClick()
+            ElseIf f.Modal AndAlso OnDialog IsNot Nothing AndAlso Not _seen.Contains(f) Then
+                _seen.Add(f)
+                OnDialog(f)
+            End If
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        _timer.Stop()
+        _timer.Dispose()
+    End Sub
+End Class
