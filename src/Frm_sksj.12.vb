@@ -126,7 +126,7 @@ Partial Public Class Frm_sksj
         End If
     End Sub
 
-    Private Sub DataGridView5_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub DataGridView5_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView5.CellEnter
         Try
             ' CellEnter also fires when the current cell is changed from code. This check limits
             ' the work to moves made while the grid has focus.

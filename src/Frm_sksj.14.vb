@@ -248,7 +248,7 @@ Partial Public Class Frm_sksj
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub txt_fkrmc_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txt_fkrmc_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_fkrmc.TextChanged
         Dim strSearch As String = "SELECT 客户编码, 单位名称, 姓名, 手机, 电话, 省份 + 县市 + 区镇 + 地址 AS 地址 FROM 客户资料 where 客户编码 like '%" & txt_fkrmc.Text.ToString.Replace("'", "''") & "%' or 单位名称 like '%" & txt_fkrmc.Text.ToString.Replace("'", "''") & "%' or 姓名 like '%" & txt_fkrmc.Text.ToString.Replace("'", "''") & "%' or 拼音编码 like '%" & txt_fkrmc.Text.ToString.Replace("'", "''") & "%'"
         DataGridView1.DataSource = (objdb.myds(strSearch)).Tables(0).DefaultView
         DataGridView1.Visible = True

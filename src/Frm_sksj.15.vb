@@ -29,7 +29,7 @@ Partial Public Class Frm_sksj
     ''' Picking a customer fills contact details and custom fields and hides the list again. With no
     ''' selected row the indexing throws, and the outer Catch leaves the form unchanged.
     ''' </summary>
-    Private Sub DataGridView1_Click(sender As Object, e As EventArgs)
+    Private Sub DataGridView1_Click(sender As Object, e As EventArgs) Handles DataGridView1.Click
         Try
             If DataGridView1.SelectedRows(0).Cells("单位名称").Value IsNot Nothing Then
                 txt_fkrmc.Text = DataGridView1.SelectedRows(0).Cells("单位名称").Value.ToString
@@ -82,7 +82,7 @@ Partial Public Class Frm_sksj
     End Sub
 
 
-    Private Sub DataGridView1_CellContentClick(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub DataGridView1_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
 
     End Sub
 

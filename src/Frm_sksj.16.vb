@@ -5,7 +5,7 @@ Partial Public Class Frm_sksj
     Inherits System.Windows.Forms.Form
 
     '商品快捷选择总额改变
-    Private Sub txt_je_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txt_je_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_je.TextChanged
         Try
             If txt_je.Text <> "" And IsNumeric(txt_je.Text.Trim) = True Then
                 txt_dx.Text = castU.Currency.ConvertToCapsString(txt_je.Text)
@@ -57,7 +57,7 @@ Partial Public Class Frm_sksj
 
     End Sub
 
-    Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton5.Click
         If Panel1.Visible = False Then
             ' The product list is reloaded each time the panel opens, so it reflects the current
             ' data.
@@ -87,7 +87,7 @@ Partial Public Class Frm_sksj
         End If
     End Sub
 
-    Private Sub txt_fkrmc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txt_fkrmc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_fkrmc.Click
         ' Quotes are doubled for the SQL literal. The typed text matches anywhere in code, company
         ' name, person name or pinyin code.
         Dim sql As String = "SELECT 客户编码, 单位名称, 姓名, 手机, 电话, 省份 + 县市 + 区镇 + 地址 AS 地址 FROM 客户资料 where 客户编码 like '%" + txt_fkrmc.Text.ToString.Replace("'", "''") + "%' or 单位名称 like '%" + txt_fkrmc.Text.ToString.Replace("'", "''") + "%' or 姓名 like '%" + txt_fkrmc.Text.ToString.Replace("'", "''") + "%' or 拼音编码 like '%" + txt_fkrmc.Text.ToString.Replace("'", "''") + "%'"
@@ -378,7 +378,7 @@ Partial Public Class Frm_sksj
         End Try
     End Function
 
-    Private Sub PictureBox5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox5.Click
         Dim fzdy As New Frm_zdy
         fzdy.tableStr = "送货单"
         ' Layout is reapplied only when the field editor returns OK.

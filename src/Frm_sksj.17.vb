@@ -20,7 +20,7 @@ Partial Public Class Frm_sksj
     Friend WithEvents Txt_jcname As System.Windows.Forms.TextBox
     Friend WithEvents Com_mb As System.Windows.Forms.ComboBox
 
-    Private Sub PictureBox2_Click(sender As Object, e As EventArgs)
+    Private Sub PictureBox2_Click(sender As Object, e As EventArgs) Handles PictureBox2.Click
         Dim frm As New Frm_systemconfig
         frm.objint = "1"
         If frm.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
@@ -108,7 +108,7 @@ Partial Public Class Frm_sksj
         End If
     End Sub
 
-    Private Sub Button9_Click(sender As Object, e As EventArgs)
+    Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
         Try
             ' Each layout setting lives in its own 系统配置 row (3, 4, 8, 9, 13, 14, 15). Quotes are
             ' doubled for the SQL literal. The updates run one by one, so if one throws, the
@@ -141,15 +141,15 @@ Partial Public Class Frm_sksj
         Com_mb.SelectedItem = objdb.ReturnValue("SELECT top 1 模板名称  FROM 收款收据模板 where 是否默认='1' and 是否显示='1'")
     End Sub
 
-    Private Sub Tst_jgdj_TextChanged(sender As Object, e As EventArgs)
+    Private Sub Tst_jgdj_TextChanged(sender As Object, e As EventArgs) Handles Tst_jgdj.TextChanged
         jxrow2()
     End Sub
 
-    Private Sub Tst_jgdj_Click(sender As Object, e As EventArgs)
+    Private Sub Tst_jgdj_Click(sender As Object, e As EventArgs) Handles Tst_jgdj.Click
 
     End Sub
 
-    Private Sub Tst_jgje_TextChanged(sender As Object, e As EventArgs)
+    Private Sub Tst_jgje_TextChanged(sender As Object, e As EventArgs) Handles Tst_jgje.TextChanged
         Try
             ' The unit processing price is worked back from the amount. A zero or empty quantity
             ' throws here, and then the tax, total and discount lines below are skipped.
@@ -167,7 +167,7 @@ Partial Public Class Frm_sksj
         End Try
     End Sub
 
-    Private Sub Tst_qthy_TextChanged(sender As Object, e As EventArgs)
+    Private Sub Tst_qthy_TextChanged(sender As Object, e As EventArgs) Handles Tst_qthy.TextChanged
         Try
             ' Both amounts are rebuilt from unit price times quantity before tax, so the tax and
             ' total always use current prices.
@@ -182,7 +182,7 @@ Partial Public Class Frm_sksj
 
     End Sub
 
-    Private Sub Tst_sl_TextChanged(sender As Object, e As EventArgs)
+    Private Sub Tst_sl_TextChanged(sender As Object, e As EventArgs) Handles Tst_sl.TextChanged
         Try
             Tst_je.Text = CDec(Tst_dj.Text) * CDec(Tst_sl1.Text)
             Tst_jgje.Text = CDec(Tst_jgdj.Text) * CDec(Tst_sl1.Text)
@@ -195,7 +195,7 @@ Partial Public Class Frm_sksj
 
     End Sub
 
-    Private Sub Tst_zk_TextChanged(sender As Object, e As EventArgs)
+    Private Sub Tst_zk_TextChanged(sender As Object, e As EventArgs) Handles Tst_zk.TextChanged
         Try
             ' Only the discount amount changes here. It uses whatever total is already shown.
             Tst_zkje.Text = Tst_zje.Text * Tst_zk.Text / 100
@@ -276,7 +276,7 @@ Partial Public Class Frm_sksj
         End If
     End Sub
 
-    Private Sub ToolStripButton1_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripButton1_Click(sender As Object, e As EventArgs) Handles ToolStripButton1.Click
         Dim frm As New Frm_systemconfig
         frm.objint = "10"
         If frm.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
@@ -290,11 +290,11 @@ Partial Public Class Frm_sksj
         End If
     End Sub
 
-    Private Sub ToolStripButton4_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripButton4_Click(sender As Object, e As EventArgs) Handles ToolStripButton4.Click
         objdb.DatagridViewToExcelOrderDisp(DataGridView5)
     End Sub
 
-    Private Sub ToolStripButton8_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripButton8_Click(sender As Object, e As EventArgs) Handles ToolStripButton8.Click
         Try
             For i As Integer = 0 To DataGridView5.RowCount - 1
                 ' Under VB comparison an empty first cell equals Nothing, so blank rows are not
@@ -308,7 +308,7 @@ Partial Public Class Frm_sksj
         End Try
     End Sub
 
-    Private Sub ToolStripButton7_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripButton7_Click(sender As Object, e As EventArgs) Handles ToolStripButton7.Click
         Dim frm As New Frm_zdy
         frm.tableStr = "送货单明细"
         frm.dgv = DataGridView5

@@ -75,7 +75,7 @@ Partial Public Class Frm_sksj
             rd.Close()
         End Try
     End Function
-    Private Sub Tst_je_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Tst_je_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Tst_je.Click
 
     End Sub
 
@@ -106,7 +106,7 @@ Partial Public Class Frm_sksj
     ''' and only then saving and printing in tranPrint. An early exit at any step leaves the receipt
     ''' unsaved.
     ''' </summary>
-    Private Sub ToolStripButton10_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton10_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton10.Click
         If checkRegedit() = False Then
             MessageBox.Show("试用时间已到！")
             Dim Regedit As New Frm_Regedit
@@ -309,7 +309,7 @@ Partial Public Class Frm_sksj
     ''' Save button. It runs the same trial limit and row validation as printing, but no permission
     ''' check happens before Button2_Click.
     ''' </summary>
-    Private Sub ToolStripButton9_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton9_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton9.Click
         If checkRegedit() = False Then
             MessageBox.Show("试用时间已到！")
             Dim Regedit As New Frm_Regedit
@@ -491,14 +491,14 @@ Partial Public Class Frm_sksj
         End Try
     End Function
 
-    Private Sub ToolStripButton14_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton14_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton14.Click
         Button1_Click(sender, e)
     End Sub
 
     ''' <summary>
     ''' The query screen opens only for users with the 查询 permission.
     ''' </summary>
-    Private Sub ToolStripButton6_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton6_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton6.Click
         If objdb.CheckPopedom(DataStr.username, "查询") = True Then
 
         Else
@@ -507,22 +507,22 @@ Partial Public Class Frm_sksj
         Button4_Click(sender, e)
     End Sub
 
-    Private Sub ToolStripButton11_Click_1(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton11_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton11.Click
         Button6_Click(sender, e)
         ' txt_sfje_TextChanged is called directly so the values it derives are recalculated after
         ' Button6_Click changes the form.
         txt_sfje_TextChanged(sender, e)
     End Sub
 
-    Private Sub ToolStripButton12_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton12_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton12.Click
         Me.Close()
     End Sub
 
-    Private Sub ToolStripButton15_Click_1(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton15_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton15.Click
         PictureBox1_Click()
     End Sub
 
-    Private Sub ToolStripButton17_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton17_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton17.Click
         If objdb.CheckPopedom(DataStr.username, "商品资料") = True Then
 
         Else
@@ -532,7 +532,7 @@ Partial Public Class Frm_sksj
         frmProduct.ShowDialog()
     End Sub
 
-    Private Sub ToolStripButton18_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton18_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton18.Click
         If objdb.CheckPopedom(DataStr.username, "客户资料") = True Then
 
         Else
@@ -542,7 +542,7 @@ Partial Public Class Frm_sksj
         frmClient.ShowDialog()
     End Sub
 
-    Private Sub ToolStripButton16_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton16_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton16.Click
         ' The help executable is located relative to the application directory, not the current
         ' working directory.
         Process.Start(My.Application.Info.DirectoryPath + "\help\送货单开单.exe")

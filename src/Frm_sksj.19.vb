@@ -12,7 +12,7 @@ Partial Public Class Frm_sksj
     Public EditCell As DataGridViewTextBoxEditingControl
     Private searcher As String
 
-    Private Sub ToolStripButton19_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripButton19_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton19.Click
         ' The user needs the 模板 permission to edit templates. Without it, the method does nothing.
         Dim p = objdb.CheckPopedom(DataStr.username, "模板")
         If p = False Then Exit Sub
@@ -37,11 +37,11 @@ Partial Public Class Frm_sksj
 
     End Sub
 
-    Private Sub DataGridView5_ColumnDisplayIndexChanged(sender As Object, e As System.Windows.Forms.DataGridViewColumnEventArgs)
+    Private Sub DataGridView5_ColumnDisplayIndexChanged(sender As Object, e As System.Windows.Forms.DataGridViewColumnEventArgs) Handles DataGridView5.ColumnDisplayIndexChanged
 
     End Sub
 
-    Private Sub ToolStripButton20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton20.Click
         Dim dlg As New Frm_systemconfig
         dlg.objint = "2"
         If dlg.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
@@ -198,7 +198,7 @@ Partial Public Class Frm_sksj
     Private m_EventAddpm As Boolean
     Private m_EventAddgg As Boolean
     Private m_EventAddsl As Boolean
-    Private Sub DataGridView5_EditingControlShowing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs)
+    Private Sub DataGridView5_EditingControlShowing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles DataGridView5.EditingControlShowing
         ' Starting any edit hides the suggestion list. The column handlers show it again once text
         ' is typed.
         ListBox1.Visible = False
@@ -490,7 +490,7 @@ Partial Public Class Frm_sksj
     End Sub
 
 
-    Private Sub ToolStripButton21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton21.Click
         Dim dlg As New Frm_systemconfig
         dlg.objint = "12"
         If dlg.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
@@ -503,11 +503,11 @@ Partial Public Class Frm_sksj
         End If
     End Sub
 
-    Private Sub DataGridView2_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DataGridView2_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView2.Leave
         Panel1.Visible = False
     End Sub
 
-    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
         Panel1.Visible = False
     End Sub
 

@@ -17,7 +17,7 @@ Partial Public Class Frm_sksj
     ''' columns below. Any error, including a click with no current cell, is swallowed and leaves
     ''' the pop-ups as set so far.
     ''' </summary>
-    Private Sub DataGridView5_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DataGridView5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView5.Click
 
         Try
             DataGridView1.Visible = False
@@ -157,11 +157,11 @@ Partial Public Class Frm_sksj
 
     End Sub
 
-    Private Sub DataGridView5_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub DataGridView5_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DataGridView5.KeyDown
 
     End Sub
 
-    Private Sub GroupBox3_PreviewKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs)
+    Private Sub GroupBox3_PreviewKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles GroupBox3.PreviewKeyDown
 
 
         If DataGridView1.Visible = True Then DataGridView1.Visible = False
@@ -169,7 +169,7 @@ Partial Public Class Frm_sksj
 
     End Sub
 
-    Private Sub GroupBox3_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub GroupBox3_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles GroupBox3.Enter
         Me.PictureBox4.Visible = False
 
     End Sub
@@ -178,7 +178,7 @@ Partial Public Class Frm_sksj
     ''' Double-clicking a header hides that column by marking it 是否显示='0' for 送货单明细. Config item 27
     ''' = "0" turns this off, but a failed read of that setting still lets the hide go ahead.
     ''' </summary>
-    Private Sub DataGridView5_ColumnHeaderMouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs)
+    Private Sub DataGridView5_ColumnHeaderMouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DataGridView5.ColumnHeaderMouseDoubleClick
         Dim mysql As String
         Try
             If objdb.ReturnValue("select 项值 from 系统配置 where 编号=27") = "0" Then
@@ -212,7 +212,7 @@ Partial Public Class Frm_sksj
     ''' Saves every column's DisplayIndex as 字段顺序 plus its width, sent together through backTrans2.
     ''' Rows are matched by the grid column Name, so it must equal 字段名.
     ''' </summary>
-    Private Sub ToolStripButton22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton22.Click
 
         Try
             Dim mylist As New ArrayList
@@ -230,7 +230,7 @@ Partial Public Class Frm_sksj
 
     End Sub
 
-    Private Sub Lab_yfje_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Lab_yfje_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Lab_yfje.TextChanged
 
         ' A change to the amount due runs the same handling as a change to the amount received.
         txt_sfje_TextChanged(sender, e)
@@ -244,7 +244,7 @@ Partial Public Class Frm_sksj
     ''' The logo is loaded whether the box is checked or cleared. A null or unreadable logo ends in
     ''' the Catch and leaves PictureBox3 unchanged.
     ''' </summary>
-    Private Sub Chk_logo_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Chk_logo_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Chk_logo.CheckedChanged
 
         Dim afterimage As Byte()
         Dim myrd As OleDbDataReader
@@ -262,7 +262,7 @@ Partial Public Class Frm_sksj
         myrd.Close()
     End Sub
 
-    Private Sub ToolStripButton23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton23.Click
 
         Dim fr As New Frm_systemconfig
         fr.objint = "16"
@@ -276,7 +276,7 @@ Partial Public Class Frm_sksj
         End If
     End Sub
 
-    Private Sub PictureBox3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox3.Click
 
         ' Opens the application's own folder.
         Process.Start(My.Application.Info.DirectoryPath)
@@ -284,17 +284,17 @@ Partial Public Class Frm_sksj
     End Sub
 
 
-    Private Sub Com_mb_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Com_mb_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Com_mb.MouseClick
         ' Only a mouse pick sets this flag. When Readbill or other code sets Com_mb.Text, the flag
         ' stays False and no preview image is loaded.
         objpic4show = True
     End Sub
 
-    Private Sub GroupBox1_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub GroupBox1_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles GroupBox1.Enter
         Me.PictureBox4.Visible = False
     End Sub
 
-    Private Sub Com_mb_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Com_mb_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Com_mb.SelectedValueChanged
         Dim myrd As OleDbDataReader
         Dim afterimage As Byte()
         If objpic4show = True Then
@@ -345,7 +345,7 @@ Partial Public Class Frm_sksj
         objpic4show = False
     End Sub
 
-    Private Sub PictureBox4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox4.Click
         PictureBox4.Visible = False
         objpic4show = False
 
@@ -446,7 +446,7 @@ Partial Public Class Frm_sksj
         End If
     End Sub
 
-    Private Sub ToolStripButton27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton27.Click
         Dim bill As String
         If objdb.CheckPopedom(DataStr.username, "查询") = False Then
             Exit Sub
@@ -461,7 +461,7 @@ Partial Public Class Frm_sksj
         End If
     End Sub
 
-    Private Sub ToolStripButton24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton24.Click
         Dim bill As String
         If objdb.CheckPopedom(DataStr.username, "查询") = False Then
             Exit Sub
@@ -474,7 +474,7 @@ Partial Public Class Frm_sksj
         End If
     End Sub
 
-    Private Sub ToolStripButton25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton25.Click
         Dim bill As String
         Try
             If objdb.CheckPopedom(DataStr.username, "查询") = False Then

@@ -60,7 +60,7 @@ Partial Public Class Frm_sksj
     ''' This repeats the menu handler's calculation on every edit and queries item 28 each time.
     ''' Unlike the menu path, it reports text that is not numeric.
     ''' </summary>
-    Private Sub Txt_zdy2_TextChanged(sender As Object, e As EventArgs)
+    Private Sub Txt_zdy2_TextChanged(sender As Object, e As EventArgs) Handles Txt_zdy2.TextChanged
         Try
             If objdb.ReturnValue("select 项值 from 系统配置 where 编号=28") = "1" Then
                 Try
@@ -245,7 +245,7 @@ Partial Public Class Frm_sksj
     ''' This is the tax-invoice preset. It reuses the delivery-note fields under invoice labels and,
     ''' like the defaults, ends by resetting the same configuration items.
     ''' </summary>
-    Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click
 
         Try
             objdb.mycmd("update 自定义字段对应表 set 转换后列名='金额',是否显示='1' where 表名='送货单' and 字段名='金额'")

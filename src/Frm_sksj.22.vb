@@ -106,7 +106,7 @@ Partial Public Class Frm_sksj
     ''' Exports the renamed, visible column mappings to two spreadsheets and opens each one: first
     ''' the 送货单明细 mappings, then the 送货单 mappings.
     ''' </summary>
-    Private Sub 导出数据库中列与自定义对应表ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 导出数据库中列与自定义对应表ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 导出数据库中列与自定义对应表ToolStripMenuItem.Click
         Dim RptPath As String = "c:\fileUrl.xls"
         ' The delete is kept in its own Try so that if it fails, the export is still attempted. If
         ' the old file is still open, the export call will probably fail and show its message.

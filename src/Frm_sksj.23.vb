@@ -4,7 +4,7 @@ Partial Public Class Frm_sksj
     ''' <summary>
     ''' Printing preset. Only the labels change; each value is still stored under its 字段名.
     ''' </summary>
-    Private Sub 图文印务ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 图文印务ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 图文印务ToolStripMenuItem.Click
         ' If any step throws, the empty Catch ends the handler at that step and reports nothing.
         ' Statements already sent stay applied, so the stored layout can end up partly switched.
         Try
@@ -97,7 +97,7 @@ Partial Public Class Frm_sksj
     ''' Training-fee preset. It shows the most header fields of the three, including all five custom
     ''' fields.
     ''' </summary>
-    Private Sub 培训教育收费ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 培训教育收费ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 培训教育收费ToolStripMenuItem.Click
 
         Try
             objdb.mycmd("update 自定义字段对应表 set 转换后列名='金额',是否显示='1' where 表名='送货单' and 字段名='金额'")

@@ -101,7 +101,7 @@ Partial Public Class Frm_sksj
     ''' but hides 记帐人, 出纳 and 会计 and keeps their own captions. The failure handling is the same: the
     ''' first exception skips all remaining updates, and there is no message.
     ''' </summary>
-    Private Sub 照明LED工业ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 照明LED工业ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 照明LED工业ToolStripMenuItem.Click
 
         Try
             objdb.mycmd("update 自定义字段对应表 set 转换后列名='金额',是否显示='1' where 表名='送货单' and 字段名='金额'")

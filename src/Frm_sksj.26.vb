@@ -10,7 +10,7 @@ Partial Public Class Frm_sksj
     ''' 系统配置 rows, then refreshes the grid, the header and the product fields. Because all 27 detail
     ''' rows and all header rows are written, switching from another preset overwrites every column.
     ''' </summary>
-    Private Sub 广告制作ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As EventArgs)
+    Private Sub 广告制作ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As EventArgs) Handles 广告制作ToolStripMenuItem.Click
         ' One Try covers every statement and its Catch discards the exception. The first failing
         ' update therefore skips all later updates and the refresh calls. Rows already written
         ' stay as they are, since no transaction is opened here.

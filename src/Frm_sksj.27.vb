@@ -15,7 +15,7 @@ Partial Public Class Frm_sksj
     Friend WithEvents txt_sfje As System.Windows.Forms.TextBox
 
 #Region "保存数据"
-    Private Sub ToolStripButton34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton34.Click
         ' AndAlso keeps CDbl from running on text that is not numeric, and an amount of zero or
         ' less is rejected.
         If IsNumeric(txt_sfje.Text) AndAlso CDbl(txt_sfje.Text) > 0 Then
@@ -160,7 +160,7 @@ Partial Public Class Frm_sksj
 
 #End Region
 #Region "datagridview序列"
-    Private Sub DataGridView5_RowPostPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs)
+    Private Sub DataGridView5_RowPostPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles DataGridView5.RowPostPaint
         Try
             ' The width is cut by 4 pixels, so the right-aligned row number stays off the header
             ' edge. Numbers start at 1.
@@ -174,7 +174,7 @@ Partial Public Class Frm_sksj
 
 #End Region
 #Region "设置默认"
-    Private Sub PictureBox6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox6.Click
         Try
             ' An empty template name changes nothing, but the picture below is still hidden.
             If Com_mb.Text.Trim = "" Then
@@ -212,7 +212,7 @@ Partial Public Class Frm_sksj
     End Sub
 #End Region
 #Region "系统用户管理"
-    Private Sub PictureBox9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox9.Click
         Dim frm As New Frm_systemUser
         If frm.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             ' All six user lists reload from 系统用户, so changes made in the dialog appear without
@@ -227,7 +227,7 @@ Partial Public Class Frm_sksj
     End Sub
 #End Region
 #Region "客户资料"
-    Private Sub PictureBox7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox7.Click
         ' Opening customer data needs the 客户资料 right.
         If objdb.CheckPopedom(DataStr.username, "客户资料") Then
         Else
@@ -238,7 +238,7 @@ Partial Public Class Frm_sksj
     End Sub
 #End Region
 #Region "添加明细产品"
-    Private Sub ToolStripButton36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton36.Click
         Dim frm As New Frm_selectpro
         If frm.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             ' Items are added in the order they were picked.

@@ -9,17 +9,17 @@ Partial Public Class Frm_sksj
     Private Sub Label18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         txt_je_Click(sender, e)
     End Sub
-    Private Sub txt_fkrmc_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt_fkrmc_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_fkrmc.DoubleClick
         txt_fkrmc.Text = ""
         txt_address.Text = ""
         Txt_phone.Text = ""
         Txt_lxr.Text = ""
     End Sub
-    Private Sub PictureBox10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox10.Click
 
         Panel2.Visible = False
     End Sub
-    Private Sub DataGridView3_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub DataGridView3_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView3.CellClick
         Try
             If Not DataGridView3.CurrentRow.Cells("单价").Value Is Nothing Then
                 DataGridView5.CurrentRow.Cells("单价").Value = DataGridView3.CurrentRow.Cells("单价").Value.ToString
@@ -33,7 +33,7 @@ Partial Public Class Frm_sksj
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub DataGridView5_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub DataGridView5_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DataGridView5.KeyUp
         Select Case e.KeyCode.ToString()
             Case "Return"
 
@@ -47,7 +47,7 @@ Partial Public Class Frm_sksj
         End Select
 
     End Sub
-    Private Sub DataGridView2_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub DataGridView2_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DataGridView2.KeyUp
         Select Case e.KeyCode.ToString()
             Case "F1"
                 txt_sfje_DoubleClick(sender, e)
@@ -58,10 +58,10 @@ Partial Public Class Frm_sksj
 
         End Select
     End Sub
-    Private Sub DataGridView5_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DataGridView5_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView5.DoubleClick
 
     End Sub
-    Private Sub DataGridView5_CellMouseLeave(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub DataGridView5_CellMouseLeave(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView5.CellMouseLeave
         If e.RowIndex > -1 Then
             If e.RowIndex Mod 2 = 0 Then
                 DataGridView5.Rows(e.RowIndex).DefaultCellStyle.BackColor = Color.FromArgb(235, 248, 255)
@@ -70,13 +70,13 @@ Partial Public Class Frm_sksj
             End If
         End If
     End Sub
-    Private Sub DataGridView5_CellMouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs)
+    Private Sub DataGridView5_CellMouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DataGridView5.CellMouseMove
         If e.RowIndex > -1 Then
             DataGridView5.Rows(e.RowIndex).DefaultCellStyle.BackColor = Color.FromArgb(235, 255, 255)
         End If
     End Sub
 
-    Private Sub DataGridView1_CellMouseLeave(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub DataGridView1_CellMouseLeave(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellMouseLeave
         If e.RowIndex > -1 Then
             If e.RowIndex Mod 2 = 0 Then
                 DataGridView1.Rows(e.RowIndex).DefaultCellStyle.BackColor = Color.FromArgb(235, 248, 255)
@@ -86,13 +86,13 @@ Partial Public Class Frm_sksj
         End If
     End Sub
 
-    Private Sub DataGridView1_CellMouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs)
+    Private Sub DataGridView1_CellMouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DataGridView1.CellMouseMove
         If e.RowIndex > -1 Then
             DataGridView1.Rows(e.RowIndex).DefaultCellStyle.BackColor = Color.FromArgb(235, 255, 255)
         End If
     End Sub
 
-    Private Sub DataGridView2_CellMouseLeave(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub DataGridView2_CellMouseLeave(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView2.CellMouseLeave
         If e.RowIndex > -1 Then
             If e.RowIndex Mod 2 = 0 Then
                 DataGridView2.Rows(e.RowIndex).DefaultCellStyle.BackColor = Color.FromArgb(235, 248, 255)
@@ -102,13 +102,13 @@ Partial Public Class Frm_sksj
         End If
     End Sub
 
-    Private Sub DataGridView2_CellMouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs)
+    Private Sub DataGridView2_CellMouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DataGridView2.CellMouseMove
         If e.RowIndex > -1 Then
             DataGridView2.Rows(e.RowIndex).DefaultCellStyle.BackColor = Color.FromArgb(235, 255, 255)
         End If
     End Sub
 
-    Private Sub DataGridView3_CellMouseLeave(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub DataGridView3_CellMouseLeave(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView3.CellMouseLeave
         If e.RowIndex > -1 Then
             If e.RowIndex Mod 2 = 0 Then
                 DataGridView3.Rows(e.RowIndex).DefaultCellStyle.BackColor = Color.FromArgb(235, 248, 255)
@@ -118,20 +118,20 @@ Partial Public Class Frm_sksj
         End If
     End Sub
 
-    Private Sub DataGridView3_CellMouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs)
+    Private Sub DataGridView3_CellMouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DataGridView3.CellMouseMove
         If e.RowIndex > -1 Then
             DataGridView3.Rows(e.RowIndex).DefaultCellStyle.BackColor = Color.FromArgb(235, 255, 255)
         End If
     End Sub
 
-    Private Sub ToolStripButton50_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton50_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton50.Click
         Dim frm As New Frm_KDimport
         frm.ShowDialog()
     End Sub
 
 #Region "系统设置"
 
-    Private Sub 塑料制品ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 塑料制品ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 塑料制品ToolStripMenuItem2.Click
         Try
             objdb.mycmd("update 自定义字段对应表 set 转换后列名='金额',是否显示='1' where 表名='送货单' and 字段名='金额'")
             objdb.mycmd("update 自定义字段对应表 set 转换后列名='单据号码',是否显示='1' where 表名='送货单' and 字段名='单据号码'")
@@ -220,7 +220,7 @@ Partial Public Class Frm_sksj
 
         End Try
     End Sub
-    Private Sub 单栏收据_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 单栏收据_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 单栏收据.Click
         Try
             objdb.mycmd("update 自定义字段对应表 set 转换后列名='金额',是否显示='1' where 表名='送货单' and 字段名='金额'")
             objdb.mycmd("update 自定义字段对应表 set 转换后列名='单据号码',是否显示='1' where 表名='送货单' and 字段名='单据号码'")
@@ -311,7 +311,7 @@ Partial Public Class Frm_sksj
 
         End Try
     End Sub
-    Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
         Try
             If ListBox1.Items.Count > 0 Then
                 If DataGridView5.CurrentCell.ColumnIndex = 1 Then
@@ -339,7 +339,7 @@ Partial Public Class Frm_sksj
             ListBox1.Visible = False
         End Try
     End Sub
-    Private Sub ListBox1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub ListBox1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ListBox1.KeyDown
         Dim key As Keys = e.KeyCode
         If key.ToString = "Return" Then
             ListBox1.Visible = True
@@ -371,11 +371,11 @@ Partial Public Class Frm_sksj
         Else
         End If
     End Sub
-    Private Sub ContextMenuStrip1_Opening(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub ContextMenuStrip1_Opening(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles ContextMenuStrip1.Opening
 
     End Sub
 
-    Private Sub ToolStripButton40_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton40_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton40.Click
         If Not txt_fkrmc.Text.Trim() = "" Then
             Dim tform As New Frm_fp
             tform.gfdw = txt_fkrmc.Text.Trim()

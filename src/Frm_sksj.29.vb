@@ -124,7 +124,7 @@ Partial Public Class Frm_sksj
                 ' archive copy below can be written.
                 System.IO.Directory.CreateDirectory(path)
             End If
-            Dim fileCre1 As DateTime = DateTime.Now
+            Dim fileCre1 As DateTime = Date.Now
             Dim fileName As String
             ' Example name: 20240305093015.xml for 09:30:15. "hh" is the 12-hour hour, so no AM/PM
             ' appears in the name.
@@ -305,7 +305,7 @@ Partial Public Class Frm_sksj
             If System.IO.Directory.Exists(path) = False Then
                 System.IO.Directory.CreateDirectory(path)
             End If
-            Dim fileCre1 As DateTime = DateTime.Now
+            Dim fileCre1 As DateTime = Date.Now
             Dim fileName As String
             fileName = fileCre1.ToString("yyyyMMddhhmmss") + ".xml"
             Dim stuff As New System.IO.FileInfo(path + "/" + fileName)
@@ -323,7 +323,7 @@ Partial Public Class Frm_sksj
     ''' The columns are reapplied only when the settings dialog returns OK. The order is the line
     ''' table first, then the header.
     ''' </summary>
-    Private Sub 读取文件自动设置列ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 读取文件自动设置列ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 读取文件自动设置列ToolStripMenuItem.Click
         Dim fresmsg As New Frm_SetTable
         If fresmsg.ShowDialog(Me) = DialogResult.OK Then
             ChangeColumn3("送货单明细")
@@ -333,7 +333,7 @@ Partial Public Class Frm_sksj
         End If
     End Sub
 
-    Private Sub ListBox1_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub ListBox1_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles ListBox1.MouseMove
         Dim s As ListViewItem
         Dim selectLb As ListViewItem = ListBox1.GetItemAt(e.X, e.Y)
         ' When the pointer is not over an item, the method returns early and the last highlight
@@ -350,13 +350,13 @@ Partial Public Class Frm_sksj
     ''' <summary>
     ''' Hovering the group box hides the pop-up list and its panel.
     ''' </summary>
-    Private Sub GroupBox3_MouseHover(sender As Object, e As System.EventArgs)
+    Private Sub GroupBox3_MouseHover(sender As Object, e As System.EventArgs) Handles GroupBox3.MouseHover
         ListBox1.Visible = False
         Panel1.Visible = False
 
     End Sub
 
-    Private Sub GroupBox2_MouseHover(sender As Object, e As System.EventArgs)
+    Private Sub GroupBox2_MouseHover(sender As Object, e As System.EventArgs) Handles GroupBox2.MouseHover
         DataGridView1.Visible = False
 
     End Sub
@@ -442,7 +442,7 @@ Partial Public Class Frm_sksj
         End Try
     End Sub
 
-    Private Sub 设置明细行小数点ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 设置明细行小数点ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 设置明细行小数点ToolStripMenuItem.Click
         Dim set_xiaos_ As New Frm_systemconfig
         ' Opens the config dialog on entry 37. Nothing else happens here whatever the dialog
         ' returns.
@@ -452,7 +452,7 @@ Partial Public Class Frm_sksj
         End If
     End Sub
 
-    Private Sub 插入空白行ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 插入空白行ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 插入空白行ToolStripMenuItem.Click
         Try
             Dim row As DataGridViewRow = New DataGridViewRow()
             ' Inserting at the current index puts the blank row above the current row. Any
@@ -462,13 +462,13 @@ Partial Public Class Frm_sksj
         End Try
     End Sub
 
-    Private Sub 复制当前行ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 复制当前行ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 复制当前行ToolStripMenuItem.Click
         ' Only the row reference is kept. Values are read at paste time, so edits made to this row
         ' after copying also show up in what is pasted.
         copyrow = DataGridView5.CurrentRow
     End Sub
 
-    Private Sub 粘贴行ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 粘贴行ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 粘贴行ToolStripMenuItem.Click
         Try
 
             ' Cells are copied by column index, so the source row must have at least as many
@@ -482,7 +482,7 @@ Partial Public Class Frm_sksj
         End Try
     End Sub
 
-    Private Sub 插入行将复制的行插入到当前行前面ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 插入行将复制的行插入到当前行前面ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 插入行将复制的行插入到当前行前面ToolStripMenuItem.Click
         Try
             Dim row As DataGridViewRow = New DataGridViewRow()
             DataGridView5.Rows.Insert(DataGridView5.CurrentRow.Index, row)
@@ -497,7 +497,7 @@ Partial Public Class Frm_sksj
         End Try
     End Sub
 
-    Private Sub 清空当前行数据ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 清空当前行数据ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 清空当前行数据ToolStripMenuItem.Click
         Try
 
             For j = 0 To DataGridView5.ColumnCount - 1
@@ -512,7 +512,7 @@ Partial Public Class Frm_sksj
 
     End Sub
 
-    Private Sub 剪切行ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 剪切行ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 剪切行ToolStripMenuItem.Click
 
         Try
             ' The reference is kept before Remove, so a later paste or insert reads values from
@@ -524,7 +524,7 @@ Partial Public Class Frm_sksj
         End Try
     End Sub
 
-    Private Sub ContextMenuStrip1_Opened(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ContextMenuStrip1_Opened(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContextMenuStrip1.Opened
         ' Opening the context menu hides the pop-up list.
         ListBox1.Visible = False
     End Sub

@@ -42,7 +42,7 @@ Partial Public Class Frm_sksj
     Friend WithEvents 重量 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
 
-    Private objdb As databaseOle
+    Private objdb As New databaseOle
     ''' <summary>
     ''' selectint holds the 货号 of the chosen product. An empty value means nothing is chosen.
     ''' </summary>
@@ -51,7 +51,7 @@ Partial Public Class Frm_sksj
     ''' When false, hovering over templates shows no preview.
     ''' </summary>
     Dim objpic4show As Boolean
-    Private Sub Com_mb_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs)
+    Private Sub Com_mb_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles Com_mb.DrawItem
         Dim wcom As ComboBox = TryCast(sender, ComboBox)
         Dim strText As String = wcom.Items(e.Index).ToString()
         Dim thisBrush As Brush = Brushes.Black
@@ -103,7 +103,7 @@ Partial Public Class Frm_sksj
 
     End Sub
 
-    Private Sub ToolStripComboBox4_TextChanged(sender As Object, e As EventArgs)
+    Private Sub ToolStripComboBox4_TextChanged(sender As Object, e As EventArgs) Handles ToolStripComboBox4.TextChanged
         Try
 
             ' Every text change runs a substring search over 货号, 条码, 拼音编码 and 品名, with quotes
@@ -274,7 +274,7 @@ Partial Public Class Frm_sksj
             Return False
         End Try
     End Function
-    Private Sub ToolStripButton2_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripButton2_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton2.Click
         Try
             Dim dj As Decimal = 0
             Dim je As Decimal = 0

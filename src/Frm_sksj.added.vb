@@ -1,0 +1,265 @@
+Imports System.Data.OleDb
+Imports System.Net
+' Members Frm_sksj calls that no file holds (notes/sksj.md §4), and the form's Load.
+Partial Public Class Frm_sksj
+    Inherits System.Windows.Forms.Form
+
+    Private Declare Function CreateFile Lib "kernel32" Alias "CreateFileA" (ByVal lpFileName As String, ByVal dwDesiredAccess As Integer, ByVal dwShareMode As Integer, ByVal lpSecurityAttributes As Integer, ByVal dwCreationDisposition As Integer, ByVal dwFlagsAndAttributes As Integer, ByVal hTemplateFile As Integer) As IntPtr
+
+    '明细列（收据明细），与 UpdateData 的列相同
+    Private Shared ReadOnly mxcols() As String = {"让利", "货号", "重量", "批次", "颜色", "条码", "数量", "单价", "金额", "折扣", "折后金额", "备注", "备注1", "备注2", "备注3", "备注4", "加工单价", "加工金额", "其它费用", "税率", "税额", "总金额", "单位", "规格", "平方数", "总平方数", "备注5", "备注6", "备注7", "备注8", "备注9", "备注10"}
+
+    Private Sub Frm_sksj_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        LinkLabel5_LinkClicked()
+        adddrp()
+        TranFrom()
+        If objtobillnum <> "" Then
+            getBilldata()
+        Else
+            Button1_Click(sender, e)
+        End If
+    End Sub
+
+    '执行带参数的 SQL（值按位置对应 ?）
+    Private Function pcmd(ByVal conn As OleDbConnection, ByVal tr As OleDbTransaction, ByVal sql As String, ByVal ParamArray v() As Object) As OleDbCommand
+        Dim cmd As New OleDbCommand(sql, conn)
+        cmd.Transaction = tr
+        For i As Integer = 0 To v.Length - 1
+            cmd.Parameters.AddWithValue("?" & i, v(i))
+        Next
+        Return cmd
+    End Function
+
+    Private Sub pinsert(ByVal conn As OleDbConnection, ByVal tr As OleDbTransaction, ByVal table As String, ByVal cols() As String, ByVal v() As Object)
+        pcmd(conn, tr, "INSERT INTO " & table & " (" & String.Join(",", cols) & ") VALUES (" & String.Join(",", Enumerable.Repeat("?", cols.Length)) & ")", v).ExecuteNonQuery()
+    End Sub
+
+    '新增单据：UpdateData 的镜像
+    Public Function InsertData(ByVal isprint As Boolean, ByVal isFK As Boolean) As Boolean
+        If Not CheckData() Then Return False
+        Dim bh As Integer = objdb.ReturnMaxValue("select MAX(编号) AS 编号 from 收款收据")
+        Dim conn As New OleDbConnection(objdb.objstr)
+        conn.Open()
+        Dim tr As OleDbTransaction = conn.BeginTransaction
+        Try
+            pinsert(conn, tr, "收款收据", Split("编号,业务员,送货日期,收款时间,收款状态,打印时间,打印人,应收金额,实收金额,找零金额,模板名称,单据号码,单据日期,付款类型,付款人名称,联系电话,联系地址,备注,摘要,会计,出纳,收款人,经手人,复核人,记帐人,金额,自定义1,自定义2,自定义3,自定义4,自定义5,联系人,送货方式", ","),
+                    New Object() {bh, Com_ywy.Text.Trim, dtp_shrq.Value.ToShortDateString, If(isFK, Now.ToString, ""), If(isFK, "已收", ""), If(isprint, Now.ToString, ""), If(isprint, DataStr.username, ""), txt_je.Text, txt_sfje.Text, txt_zl.Text,
+                    Com_mb.Text, txt_djhm.Text, 开单日期DateTimePicker.Value.ToString, Com_fklx.Text.Trim, txt_fkrmc.Text.Trim, Txt_phone.Text.Trim, txt_address.Text.Trim, txt_remark.Text, Com_zy.Text.Trim, Com_kj.Text, Com_cn.Text, Com_skr.Text, Com_jsr.Text, Com_fhr.Text, Com_jzr.Text, txt_je.Text.Trim,
+                    Txt_zdy1.Text, Txt_zdy2.Text, Txt_zdy3.Text, Txt_zdy4.Text, Txt_zdy5.Text, Txt_lxr.Text, Com_shfs.Text})
+            For Each r As DataGridViewRow In DataGridView5.Rows
+                If r.Cells(0).Value IsNot Nothing Then
+                    Dim v As New List(Of Object) From {bh}
+                    For Each c As String In mxcols
+                        v.Add(If(r.Cells(c).Value, "").ToString.Trim)
+                    Next
+                    pinsert(conn, tr, "收据明细", ("单据编号," & String.Join(",", mxcols)).Split(","c), v.ToArray)
+                End If
+            Next
+            Dim ip As String = ""
+            Try
+                ip = Dns.GetHostEntry(Dns.GetHostName()).AddressList(0).ToString
+            Catch ex As Exception
+            End Try
+            pinsert(conn, tr, "操作日志", Split("登陆名,操作内容,操作时间,系统日志,操作模块,备注,IP,操作系统", ","),
+                    New Object() {DataStr.username, "新增数据 单据编号:" & txt_djhm.Text & " 付款人名称:" & txt_fkrmc.Text & " 金额:" & txt_je.Text, Now.ToString(), "新增", "新增", "备注", ip, My.Computer.Info.OSFullName})
+            tr.Commit()
+            Return True
+        Catch ex As Exception
+            tr.Rollback()
+            MessageBox.Show(ex.Message)
+            Return False
+        Finally
+            conn.Close()
+        End Try
+    End Function
+
+    '明细合计
+    Public Sub rowcount()
+        Dim cols() As String = {"数量", "金额", "加工金额", "税额", "总金额", "折后金额"}
+        Dim labs() As ToolStripLabel = {ToolStripLabel8, ToolStripLabel10, ToolStripLabel23, ToolStripLabel21, ToolStripLabel25, ToolStripLabel12}
+        Dim sum(5) As Decimal
+        For Each r As DataGridViewRow In DataGridView5.Rows
+            For k As Integer = 0 To 5
+                If IsNumeric(r.Cells(cols(k)).Value) Then sum(k) += CDec(r.Cells(cols(k)).Value)
+            Next
+        Next
+        For k As Integer = 0 To 5
+            labs(k).Text = sum(k).ToString
+        Next
+        txt_je.Text = sum(5).ToString
+    End Sub
+
+    '新商品货号（系统配置 17）
+    Public Function GetNum() As String
+        Dim n As String = objdb.ReturnMaxValue("select MAX(编号) AS 编号 from 商品清单").ToString
+        Dim y As String = Now.Year.ToString, m As String = formatNum(Now.Month.ToString, 2)
+        Dim s As String = objdb.ReturnValue("select 项值 from 系统配置 where 编号=17")
+        Select Case s
+            Case "1" : Return Now.ToShortDateString.Trim.Replace("-", "").Replace("/", "") & formatNum(n, 3)
+            Case "2" : Return y & formatNum(n, 6)
+            Case "3" : Return y & m & formatNum(n, 4)
+            Case "4" : Return formatNum(n, 10)
+            Case "5" : Return "SH" & formatNum(n, 8)
+            Case "6" : Return "SH" & y & formatNum(n, 6)
+        End Select
+        If IsNumeric(Strings.Right(s, 1)) Then s = s.Replace(Strings.Right(s, 2), formatNum(n, Strings.Right(s, 1)))
+        Return s.Replace("YYYY", y).Replace("MM", m).Replace("DD", formatNum(Now.Day.ToString, 2))
+    End Function
+
+    '下拉框取历史值
+    Private Sub adddrp()
+        Dim drp() As Object = {Com_fklx, "付款类型", Com_zy, "摘要", Com_shfs, "送货方式", txt_remark, "备注", Com_ywy, "业务员", Com_fhr, "复核人", Com_skr, "收款人", Com_jzr, "记帐人", Com_cn, "出纳", Com_jsr, "经手人", Com_kj, "会计"}
+        For i As Integer = 0 To drp.Length - 1 Step 2
+            Dim c As ComboBox = drp(i)
+            Dim t As String = c.Text
+            c.Items.Clear()
+            Dim sql As String = "select distinct " & drp(i + 1) & " from 收款收据 where " & drp(i + 1) & "<>''"
+            If i >= 8 Then sql &= " union select 用户名 from 系统用户"
+            Dim rd As OleDbDataReader = objdb.myrd(sql)
+            Do While rd.Read
+                If Not IsDBNull(rd(0)) Then c.Items.Add(rd(0).ToString)
+            Loop
+            rd.Close()
+            c.Text = t
+        Next
+    End Sub
+
+    '按商品填一行：价格取系统配置 2
+    Private Sub fillrow(ByVal r As DataGridViewRow, ByVal hh As String)
+        Dim conn As New OleDbConnection(objdb.objstr)
+        conn.Open()
+        Try
+            Dim rd As OleDbDataReader = pcmd(conn, Nothing, "select * from 商品清单 where 货号=?", hh).ExecuteReader
+            If rd.Read Then
+                Dim price() As String = {"销售价", "销售价", "最低售价", "最高售价", "会员价", "含税售价", "进货价"}
+                Dim k As String = objdb.ReturnValue("select 项值 from 系统配置 where 编号=2")
+                Dim col As String = If(IsNumeric(k) AndAlso CInt(k) >= 1 AndAlso CInt(k) <= 6, price(CInt(k)), "销售价")
+                For Each f As String In New String() {"货号", "品名", "规格", "单位", "条码", "颜色", "批次", "重量", "折扣", "税率"}
+                    r.Cells(f).Value = If(IsDBNull(rd(f)), "", rd(f).ToString)
+                Next
+                r.Cells("单价").Value = If(IsDBNull(rd(col)), 0, rd(col))
+                For Each f As String In New String() {"平方数", "数量"}
+                    If Not IsNumeric(r.Cells(f).Value) Then r.Cells(f).Value = 1
+                Next
+                For Each f As String In New String() {"加工单价", "其它费用", "让利"}
+                    If Not IsNumeric(r.Cells(f).Value) Then r.Cells(f).Value = 0
+                Next
+                If Not IsNumeric(r.Cells("折扣").Value) Then r.Cells("折扣").Value = 100
+                If Not IsNumeric(r.Cells("税率").Value) Then r.Cells("税率").Value = 0
+                calcrow(r)
+            End If
+            rd.Close()
+        Finally
+            conn.Close()
+        End Try
+    End Sub
+
+    '一行的金额（cellTranDataNoPingFangMi 的公式）
+    Private Sub calcrow(ByVal r As DataGridViewRow)
+        Dim sl As Decimal = r.Cells("数量").Value
+        r.Cells("总平方数").Value = sl * CDec(r.Cells("平方数").Value)
+        r.Cells("金额").Value = sl * CDec(r.Cells("单价").Value)
+        r.Cells("加工金额").Value = sl * CDec(r.Cells("加工单价").Value)
+        r.Cells("税额").Value = (CDec(r.Cells("金额").Value) + CDec(r.Cells("加工金额").Value) + CDec(r.Cells("其它费用").Value)) * CDec(r.Cells("税率").Value) / 100
+        r.Cells("总金额").Value = CDec(r.Cells("金额").Value) + CDec(r.Cells("加工金额").Value) + CDec(r.Cells("其它费用").Value) + CDec(r.Cells("税额").Value)
+        r.Cells("折后金额").Value = CDec(r.Cells("总金额").Value) * CDec(r.Cells("折扣").Value) / 100 - CDec(r.Cells("让利").Value)
+    End Sub
+
+    '把选中的商品（selectint）放到当前行；isnew 为 True 时加新行
+    Private Sub additem(ByVal isnew As Boolean)
+        If selectint Is Nothing OrElse selectint.Trim = "" Then Exit Sub
+        Dim r As DataGridViewRow
+        If isnew OrElse DataGridView5.CurrentRow Is Nothing Then
+            r = DataGridView5.Rows(DataGridView5.Rows.Add())
+        Else
+            If DataGridView5.CurrentRow.IsNewRow Then DataGridView5.Rows.Add()
+            r = DataGridView5.Rows(DataGridView5.CurrentCell.RowIndex)
+        End If
+        fillrow(r, selectint)
+        rowcount()
+    End Sub
+
+    Private Sub getProductAdditems(ByVal hh As String)
+        fillrow(DataGridView5.Rows(DataGridView5.Rows.Add()), hh)
+    End Sub
+
+    '清空当前数据，新建一张单据
+    Private Sub AddnewBill()
+        DataGridView5.Rows.Clear()
+        For Each c As Control In New Control() {txt_fkrmc, Txt_lxr, Txt_phone, txt_address, txt_remark, Txt_zdy1, Txt_zdy2, Txt_zdy3, Txt_zdy4, Txt_zdy5, txt_sfje}
+            c.Text = ""
+        Next
+        objbill = ""
+        rowcount()
+        Button1_Click(Nothing, Nothing)
+    End Sub
+
+    '按系统配置选择明细运算方式
+    Private Sub cellTranData()
+        Dim cfg = Function(n As Integer) objdb.ReturnValue("select 项值 from 系统配置 where 编号=" & n)
+        If cfg(32) = "1" Then
+            cellTranDatageshulian()
+        ElseIf cfg(25) <> "1" Then
+            cellTranDataNoPingFangMi()
+        ElseIf DataGridView5.Columns("加工单价").HeaderText = "平边单价" Then
+            cellTranData_BOli()
+        ElseIf cfg(29) = "1" Then
+            cellTranDataPingFangMiXiShu()
+        Else
+            cellTranDataPingFangMi()
+        End If
+    End Sub
+
+    Private Sub txt_je_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        txt_je.Focus()
+        txt_je.SelectAll()
+    End Sub
+
+    '已收金额 = 应收金额
+    Private Sub txt_sfje_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_sfje.DoubleClick
+        txt_sfje.Text = Lab_yfje.Text
+    End Sub
+
+    '找零 = 已收 - 应收
+    Private Sub txt_sfje_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_sfje.TextChanged
+        If IsNumeric(txt_sfje.Text) And IsNumeric(Lab_yfje.Text) Then
+            txt_zl.Text = (CDec(txt_sfje.Text) - CDec(Lab_yfje.Text)).ToString
+        Else
+            txt_zl.Text = "0"
+        End If
+    End Sub
+
+    '结算打印
+    Private Sub Button7_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button7.Click
+        If checkRegedit() = False Then
+            MessageBox.Show("试用时间已到！")
+            Dim Regedit As New Frm_Regedit
+            Regedit.ShowDialog()
+            Exit Sub
+        End If
+        PostranPrint()
+        print(objbill, Com_Print.Text)
+        kaiqianxiang()
+    End Sub
+
+    '整单拆扣
+    Private Sub PictureBox1_Click()
+        Dim zk As Decimal = Val(ComboBox2.Text) * 100
+        For Each r As DataGridViewRow In DataGridView5.Rows
+            If Not r.IsNewRow AndAlso IsNumeric(r.Cells("总金额").Value) Then
+                r.Cells("折扣").Value = zk
+                r.Cells("折后金额").Value = CDec(r.Cells("总金额").Value) * zk / 100 - Val(r.Cells("让利").Value & "")
+            End If
+        Next
+        rowcount()
+    End Sub
+
+    '按当前的列设置重排窗体
+    Private Sub TranFrom()
+        showbillitem()
+        ChangeColumn3("送货单明细")
+        ChangeColumn5("送货单明细", DataGridView5)
+        ChangeColumn("送货单")
+        ChangeproductFilde()
+    End Sub
+End Class
