@@ -358,7 +358,10 @@ Public Class Frm_Regedit
     End Sub
 
     Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label1.Click
-        System.Diagnostics.Process.Start("iexplore", "tencent://message/?uin=" + SoftInfo.SoftRegeditQQ + "&Site=星河软件咨询服务&Menu=yes")
+        Try
+            System.Diagnostics.Process.Start("iexplore", "tencent://message/?uin=" + SoftInfo.SoftRegeditQQ + "&Site=星河软件咨询服务&Menu=yes")
+        Catch
+        End Try
     End Sub
 
     Private Sub GroupBox15_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GroupBox15.Enter
@@ -425,7 +428,10 @@ Public Class Frm_Regedit
 
     Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
 
-        System.Diagnostics.Process.Start("iexplore", "http://" + SoftInfo.SoftIPAddress + "/login.aspx")
+        Try
+            System.Diagnostics.Process.Start("iexplore", "http://" + SoftInfo.SoftIPAddress + "/login.aspx")
+        Catch
+        End Try
 
     End Sub
 
@@ -502,10 +508,16 @@ Public Class Frm_Regedit
     End Sub
 
     Private Sub LinkLabel4_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel4.LinkClicked
-        System.Diagnostics.Process.Start(My.Application.Info.DirectoryPath + "\help\送货单开单.exe")
+        Try
+            System.Diagnostics.Process.Start(My.Application.Info.DirectoryPath + "\help\送货单开单.exe")
+        Catch
+        End Try
     End Sub
 
     Private Sub LinkLabel5_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel5.LinkClicked
-        System.Diagnostics.Process.Start("iexplore", SoftInfo.SoftWebURL)
+        Try
+            System.Diagnostics.Process.Start("iexplore", SoftInfo.SoftWebURL)
+        Catch
+        End Try
     End Sub
 End Class

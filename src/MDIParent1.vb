@@ -179,4 +179,52 @@ Partial Public Class MDIParent1
         End
     End Sub
 
+    Private Sub 系统注册_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 系统注册ToolStripMenuItem.Click, 软件未授权ToolStripMenuItem.Click, ToolStripButton5.Click
+        Dim frm As New Frm_Regedit
+        frm.ShowDialog(Me)
+        软件未授权ToolStripMenuItem.Visible = Not System.IO.File.Exists("C:\WINDOWS\regblue.txt")
+    End Sub
+
+    Private Sub 数据升级ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 数据升级ToolStripMenuItem.Click
+        Dim frm As New Frm_dataupdate
+        frm.Show()
+        frm.BringToFront()
+    End Sub
+
+    Private Sub Sql语句执行ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Sql语句执行ToolStripMenuItem.Click
+        Dim frm As New Frm_sql
+        frm.Show()
+        frm.BringToFront()
+    End Sub
+
+    Private Sub 税收商品编码维护ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 税收商品编码维护ToolStripMenuItem.Click
+        Dim frm As New Frm_SsXML
+        frm.Show()
+        frm.BringToFront()
+    End Sub
+
+    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
+        If objdbole.CheckPopedom(DataStr.username, "数据备分恢复") = False Then
+            Exit Sub
+        End If
+        Dim frm As New Frm_backup
+        frm.StartPosition = FormStartPosition.CenterParent
+        frm.Show()
+        frm.BringToFront()
+    End Sub
+
+    Private Sub 软件帮助_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 软件帮助ToolStripMenuItem.Click, HelpToolStripButton.Click
+        Dim frm As New Frm_help
+        frm.Show()
+        frm.BringToFront()
+    End Sub
+
+    Private Sub 数据库路径ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 数据库路径ToolStripMenuItem.Click
+        Dim dlg As New OpenFileDialog
+        dlg.Filter = "所有数库据文件(*.dll,*.mdb,*.db)|*.dll;*.mdb;*.db"
+        If dlg.ShowDialog(Me) = DialogResult.OK AndAlso SoftInfo.Writetext(dlg.FileName) Then
+            MsgBox("数据库路径已保存，重新启动软件后生效！")
+        End If
+    End Sub
+
 End Class
