@@ -26,10 +26,7 @@ Namespace Global.FastReport
         Private _file As String = ""
         Private ReadOnly _data As New Dictionary(Of String, DataSet)
 
-        Public Property ReportResourceString As String
-            Get
-                Return If(_xml Is Nothing, Nothing, _xml.ToString())
-            End Get
+        Public WriteOnly Property ReportResourceString As String
             Set(value As String)
                 If value <> "" Then Take(System.Xml.Linq.XDocument.Parse(value), "")
             End Set
