@@ -11,17 +11,12 @@ Namespace Global.FastReport
         None = 0
     End Enum
 
-    Public Class Parameter
-        Public Name As String
-        Public Value As Object
-    End Class
-
     Public Class Report
         Inherits System.ComponentModel.Component
         Implements System.ComponentModel.ISupportInitialize
 
         Public Preview As Preview.PreviewControl
-        Public ReadOnly Parameters As New List(Of Parameter)
+        Public ReadOnly Parameters As New List(Of Data.Parameter)
         Private _xml As System.Xml.Linq.XDocument
         Private _file As String = ""
         Private ReadOnly _data As New Dictionary(Of String, DataSet)
@@ -50,7 +45,7 @@ Namespace Global.FastReport
             _data.Clear()
             Parameters.Clear()
             For Each p In xml.Descendants("Parameter")
-                Parameters.Add(New Parameter With {.Name = CStr(p.Attribute("Name"))})
+                Parameters.Add(New Data.Parameter With {.Name = CStr(p.Attribute("Name"))})
             Next
         End Sub
 
@@ -125,6 +120,13 @@ Namespace Global.FastReport
         Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
         End Sub
     End Class
+
+    Namespace Data
+        Public Class Parameter
+            Public Name As String
+            Public Value As Object
+        End Class
+    End Namespace
 
     Namespace Utils
         Public Enum UIStyle
