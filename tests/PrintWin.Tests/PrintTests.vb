@@ -48,6 +48,21 @@ Public Class PrintTests
         End Using
     End Sub
     <Fact>
+    Public Sub AMissingTemplateFileIsReported()
+        Using t As New TestDb, m As New Modal
+            t.Db().mycmd("update 商品清单模板 set 模板路径='\report\无此模板.frx'")
+            Using f As New Global.PrintWin.Frm_printProduct
+                f.objcmdstr = "SELECT *  from 商品清单"
+                f.Show()
+                Assert.Equal("", f.PreviewControl1.Text)
+                f.Hide()
+            End Using
+            Assert.Single(m.Messages)
+            Assert.Contains("FileNotFoundException", m.Messages(0))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub WaybillsShowWithTheirTemplateAndSaveOffsets()
         Using t As New TestDb, m As New Modal
             Dim db = t.Db()
