@@ -10,7 +10,7 @@ Partial Public Class Frm_showproduct
     ''' Saves the form as a product. It checks the required fields, captures the picture as bytes,
     ''' then inserts or updates depending on objAddkd and refreshes the grid.
     ''' </summary>
-    Private Sub Button2_Click(sender As Object, e As EventArgs)
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles ToolStripButton28.Click
         Dim strZp As String
         Dim imgBytes() As Byte = Nothing
         Dim picPath As String

@@ -129,6 +129,17 @@ Partial Public Class Frm_showproduct
 
         End Try
     End Sub
+    Function formatNum(ByVal num, ByVal formatLen)
+        Dim str As String = ""
+        Dim numLen As Integer = Len(num)
+        If formatLen < numLen Then
+            Return num
+        End If
+        For i As Integer = 1 To formatLen - numLen
+            str = str + "0"
+        Next
+        Return str & num
+    End Function
     ''' <summary>
     ''' Regenerates the pinyin code on every change to txt_pm, so any manual edit of txt_pybm is
     ''' lost when the name changes.
@@ -138,6 +149,7 @@ Partial Public Class Frm_showproduct
     End Sub
 
     Private Sub ToolStripButton4_Click_1(sender As System.Object, e As System.EventArgs)
+        ToolStripButton6_Click_1(sender, e)
     End Sub
 
     Private Sub ToolStripButton2_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton2.Click
@@ -292,6 +304,102 @@ Partial Public Class Frm_showproduct
         Com_sl.Text = 17
         com_zk.Text = 100
 
+    End Sub
+
+    ''' <summary>
+    ''' 新增商品: fills the choice lists from 商品清单, then clears the pane for a new product.
+    ''' </summary>
+    Private Sub ToolStripButton16_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton16.Click
+        Dim lists As Object() = {Com_规格, "规格", Com_类别, "类别", Com_产地, "产地", Com_单位, "单位", Com_颜色, "颜色", txt_cc, "尺寸", txt_bzq, "保质期", txt_pm, "品名", txt_pp, "品牌", Txt_dj, "等级", txt_zl, "重量", txt_pc, "批次", Txt_sccj, "生产厂家", txt_xkz, "许可证", txt_zxbz, "执行标准", Txt_kh, "款号", Txt_kcwz, "库存位置", Txt_cf, "成份", txt_zdy1, "自定义1", txt_zdy2, "自定义2", txt_zdy3, "自定义3", txt_zdy4, "自定义4", txt_zdy5, "自定义5", txt_bz, "备注"}
+        For i As Integer = 0 To lists.Length - 1 Step 2
+            objdbole.CreatDrp(lists(i), "select MAX(编号) AS 编号," & lists(i + 1) & " from 商品清单 group by " & lists(i + 1), lists(i + 1), "编号")
+        Next
+        ToolStripButton10_Click(sender, e)
+    End Sub
+
+    ''' <summary>
+    ''' 编辑: loads the grid's current row, picture included, into the detail pane.
+    ''' </summary>
+    Private Sub ToolStripButton13_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton13.Click
+        Dim r As DataGridViewRow = DataGridView5.CurrentRow
+        If r Is Nothing OrElse r.IsNewRow Then Exit Sub
+        objAddkd = False
+        objbill = r.Cells("编号").Value.ToString
+        rownum = r.Index
+        Label5.Text = "正在编辑..."
+        Dim fields As Object() = {txt_hh, "货号", txt_tm, "条码", txt_pm, "品名", txt_pybm, "拼音编码", Com_规格, "规格", Com_单位, "单位", Com_产地, "产地", Com_类别, "类别", Com_颜色, "颜色", txt_cc, "尺寸", txt_zl, "重量", txt_bzq, "保质期", txt_pc, "批次", txt_xkz, "许可证", txt_zxbz, "执行标准", txt_jhj, "进货价", txt_zdsj, "最低售价", txt_zgsj, "最高售价", txt_hyj, "会员价", txt_zdy1, "自定义1", txt_zdy2, "自定义2", txt_zdy3, "自定义3", txt_zdy4, "自定义4", txt_zdy5, "自定义5", txt_bz, "备注", Txt_dj, "等级", Txt_cf, "成份", Txt_sccj, "生产厂家", Txt_kcwz, "库存位置", Txt_kcsl, "库存数量", Txt_kh, "款号", txt_pp, "品牌", Txt_qckc, "期初库存", Txt_ssj, "销售价", Txt_hssj, "含税售价", Com_sl, "税率", com_zk, "折扣"}
+        For i As Integer = 0 To fields.Length - 1 Step 2
+            fields(i).Text = r.Cells(fields(i + 1)).Value.ToString
+        Next
+        If IsDate(r.Cells("上货时间").Value.ToString) Then dtp_shsj.Value = CDate(r.Cells("上货时间").Value)
+        Chk_shzp.Checked = r.Cells("是否赠品").Value.ToString = "1"
+        objimage = TryCast(r.Cells("图像").Value, Byte())
+        Try
+            PictureBox1.Image = Image.FromStream(New MemoryStream(objimage))
+        Catch ex As Exception
+            ' No picture stored (图像 holds 10): the pane shows the form's blank picture.
+            PictureBox1.Image = My.Resources.Resources.media_1_
+        End Try
+        ToolStripButton29.Enabled = rownum > 0
+        ToolStripButton32.Enabled = rownum < DataGridView5.Rows.Count - IIf(DataGridView5.AllowUserToAddRows, 2, 1)
+    End Sub
+
+    ''' <summary>
+    ''' 首条/上一条/下一条/最后条记录: moves the grid's current row and loads it into the pane.
+    ''' </summary>
+    Private Sub ToolStripButton29_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton29.Click, ToolStripButton30.Click, ToolStripButton31.Click, ToolStripButton32.Click
+        Dim last As Integer = DataGridView5.Rows.Count - IIf(DataGridView5.AllowUserToAddRows, 2, 1)
+        If last < 0 Then Exit Sub
+        Dim i As Integer = rownum + IIf(sender Is ToolStripButton30, -1, IIf(sender Is ToolStripButton31, 1, 0))
+        If sender Is ToolStripButton29 Then i = 0
+        If sender Is ToolStripButton32 Then i = last
+        i = Math.Max(0, Math.Min(i, last))
+        DataGridView5.CurrentCell = DataGridView5.Rows(i).Cells(DataGridView5.Columns.GetFirstColumn(DataGridViewElementStates.Visible).Index)
+        DataGridView5.Rows(i).Selected = True
+        ToolStripButton13_Click(sender, e)
+    End Sub
+
+    ''' <summary>
+    ''' 删除当前商品: deletes the product being edited.
+    ''' </summary>
+    Private Sub ToolStripButton33_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton33.Click
+        If objbill = "" Then
+            MsgBox("没有选择要删除的商品！")
+            Exit Sub
+        End If
+        If MsgBox("是否删除！", MsgBoxStyle.YesNo, "数据删除") = MsgBoxResult.No Then Exit Sub
+        Dim conn As OleDbConnection = objdbole.myconnect()
+        Try
+            conn.Open()
+            Dim cmd As New OleDbCommand("delete from 商品清单 where 编号=?", conn)
+            cmd.Parameters.AddWithValue("编号", objbill)
+            cmd.ExecuteNonQuery()
+        Catch ex As Exception
+            MsgBox("删除失败！" & ex.Message)
+            Exit Sub
+        Finally
+            conn.Close()
+        End Try
+        MsgBox("删除成功！")
+        DataGridView5.DataSource = objdbole.myds("SELECT *  FROM 商品清单 order by 编号 desc").Tables(0).DefaultView
+        ToolStripLabel8.Text = DataGridView5.RowCount - 1
+        CreateTree()
+        ToolStripButton16_Click(sender, e)
+    End Sub
+
+    Private Sub ToolStripButton5_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton5.Click
+        If DataGridView1.Visible Then DataGridView1.SelectAll() Else DataGridView5.SelectAll()
+    End Sub
+
+    Private Sub LinkLabel1_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
+        OpenFileDialog1.DefaultExt = "jpg"
+        OpenFileDialog1.Multiselect = False
+        OpenFileDialog1.Filter = "所有图片文件(*.jpg,*.jpeg,*.bmp,gif)|*.jpg;*.jpeg;*.bmp;*.gif"
+        OpenFileDialog1.ShowDialog()
+    End Sub
+
+    Private Sub DataGridView5_DataError(sender As System.Object, e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles DataGridView5.DataError
+        e.Cancel = True
     End Sub
 
     Private Sub 编辑当前行ToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles 编辑当前行ToolStripMenuItem.Click

@@ -210,13 +210,13 @@ Partial Public Class Frm_showproduct
                     strret = "SH" + Now.Year.ToString.Replace("-", "").Replace("/", "") + formatNum((objdb.ReturnMaxValue("select MAX(编号) AS 编号 from 商品清单") + n).ToString, 6)
                 Case Else
                     mychar = objdb.ReturnValue("select 项值 from 系统配置 where 编号=17")
-                    If IsNumeric(Right(mychar, 1)) Then
-                        strright = Right(objdb.ReturnValue("select top 1 货号   from 商品清单 order by 编号 desc").ToString, Right(mychar, 1))
+                    If IsNumeric(Strings.Right(mychar, 1)) Then
+                        strright = Strings.Right(objdb.ReturnValue("select top 1 货号   from 商品清单 order by 编号 desc").ToString, Strings.Right(mychar, 1))
                         If strright = "" Then
                             strright = 0
                         End If
                         strright = (CInt(strright) + 1) + n
-                        mychar = mychar.Replace(Right(mychar, 2), formatNum(strright, Right(mychar, 1)))
+                        mychar = mychar.Replace(Strings.Right(mychar, 2), formatNum(strright, Strings.Right(mychar, 1)))
                     End If
                     If mychar.Contains("YYYY") Then
                         mychar = mychar.Replace("YYYY", Now.Year.ToString.Replace("-", "").Replace("/", ""))
