@@ -703,7 +703,7 @@ Partial Public Class MDIexpress
                 If GetContrlState("Frm_product") Then
                     Exit Sub
                 End If
-                Dim frm = New Frm_product
+                Dim frm = New Frm_showproduct
                 frm.MdiParent = Me
                 frm.WindowState = FormWindowState.Maximized
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
