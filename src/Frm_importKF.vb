@@ -46,7 +46,6 @@ Public Class Frm_importKF
         Dim tbl2 As New DataTable
 
         Try
-            Dim con As New OleDb.OleDbConnection
             Dim oPath As String = ""
             Dim dlgOpen As New OpenFileDialog()
             dlgOpen.Title = "打开"
@@ -55,16 +54,7 @@ Public Class Frm_importKF
             If dlgOpen.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 oPath = dlgOpen.FileName
                 Me.Txt_filename.Text = dlgOpen.FileName
-                Dim MyExcelConnectionStr As String = "Provider=Microsoft.Jet.OleDb.4.0;Data Source=" & oPath & ";Extended ProPerties=""Excel 8.0;HDR=Yes;IMEX=1"""
-                con.ConnectionString = MyExcelConnectionStr
-                con.Close()
-                con.Open()
-                Dim SqlCmd As String = "SELECT * FROM [url$]"
-                Dim DataAdp As New OleDb.OleDbDataAdapter(SqlCmd, con)
-                tbl.Clear()
-                DataAdp.Fill(tbl)
-                tbl.AcceptChanges()
-                con.Close()
+                tbl = objdb.CSVToDataTable(oPath)
 
                 Dim bodys As String = ""
 

@@ -140,7 +140,7 @@ Partial Public Class Frm_sjrinfo
         End Try
     End Function
 
-    Private Sub PictureBox5_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox5_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox5.Click
         Dim dr As New Frm_zdy
         dr.tableStr = "客户资料"
         dr.dgv = DataGridView5
@@ -152,7 +152,7 @@ Partial Public Class Frm_sjrinfo
         End If
     End Sub
 
-    Private Sub ToolStripButton11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton11.Click
         If (MsgBox("是否要更新拼音编码！", 4, "数据更新") = MsgBoxResult.Yes) Then
             Try
                 Try
@@ -185,7 +185,7 @@ Partial Public Class Frm_sjrinfo
         End If
     End Sub
 
-    Private Sub ToolStripButton9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton9.Click
         Dim fileUrl As String = "c:\fileUrl.xls"
         Try
             ' Clears the previous export first. A failed delete is ignored, and the export below
@@ -205,7 +205,7 @@ Partial Public Class Frm_sjrinfo
         End Try
     End Sub
 
-    Private Sub ToolStripButton28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Protected Overridable Sub ToolStripButton28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton28.Click
         Dim rdStr As String
         Dim rdStr1 As String
         ' While DataGridView1 is shown, this button does the work of ToolStripButton8 instead of
@@ -285,11 +285,11 @@ Partial Public Class Frm_sjrinfo
         End If
     End Sub
 
-    Private Sub ToolStripButton21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton21.Click
         Me.Close()
     End Sub
 
-    Private Sub ToolStripButton29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton29.Click
         Dim str As String
 
         ' The lowest 客户编号 is the first record. The button stays disabled once it is reached.
@@ -300,7 +300,7 @@ Partial Public Class Frm_sjrinfo
         End If
     End Sub
 
-    Private Sub ToolStripButton30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton30.Click
         '前一条
         If objbill <> "" Then
             ' Navigation follows 客户编号 order, not 客户编码. The previous record is the largest number
@@ -315,7 +315,7 @@ Partial Public Class Frm_sjrinfo
 
     End Sub
 
-    Private Sub ToolStripButton31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton31.Click
         '后一条
         If objbill <> "" Then
             ' The next record is the smallest 客户编号 above the current one.
@@ -327,7 +327,7 @@ Partial Public Class Frm_sjrinfo
 
     End Sub
 
-    Private Sub ToolStripButton32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton32.Click
         Dim str As String
         ' The highest 客户编号 is the last record.
         str = objDB.ReturnValue("select top 1 客户编号 FROM 客户资料 order by 客户编号 desc")

@@ -161,15 +161,15 @@ Partial Public Class Frm_sjrinfo
     ''' before InitializeComponent, while every control field is still Nothing. objdbole and objdb
     ''' are two separate instances, and each form instance gets its own pair.
     ''' </summary>
-    Dim objdbole As New databaseOle
-    Dim objAddkd As Boolean = True
+    Protected objdbole As New databaseOle
+    Protected objAddkd As Boolean = True
     ''' <summary>
     ''' SELECT4 and objbill start as Nothing, not as an empty string, so code reading them before
     ''' assignment must allow for Nothing.
     ''' </summary>
-    Dim SELECT4 As String
+    Protected SELECT4 As String
     Dim objdb As New databaseOle
-    Dim objbill As String
+    Protected objbill As String
     ''' <summary>
     ''' Unlike the strings above, fullfile starts as an empty string, so it is not Nothing until
     ''' something assigns Nothing to it.
