@@ -124,13 +124,15 @@ Partial Public Class Frm_sjrinfo
         If ToolStripComboBox4.Text.Trim = "" Then MsgBox("没有选择要查找的项目！") : Exit Sub
         If ToolStripTextBox1.Text.Trim = "" Then MsgBox("没有输入要查找的内容！") : Exit Sub
         Dim conn As OleDbConnection = objdbole.myconnect()
-        Dim dt As New DataTable
+        Dim dt As DataTable = CType(DataGridView5.DataSource, DataView).Table.Clone()
         Try
             conn.Open()
             Dim cmd As New OleDbCommand("SELECT * FROM " & 表名 & " where [" & ToolStripComboBox4.Text.Trim.Replace("]", "]]") & "] like ? order by " & 主键 & " desc", conn)
             cmd.Parameters.AddWithValue("查找", "%" & ToolStripTextBox1.Text.Trim & "%")
             Dim rd As OleDbDataReader = cmd.ExecuteReader()
-            dt.Load(rd)
+            While rd.Read
+                dt.Rows.Add(dt.Columns.Cast(Of DataColumn).Select(Function(c) rd(c.ColumnName)).ToArray)
+            End While
             rd.Close()
         Finally
             conn.Close()
