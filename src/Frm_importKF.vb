@@ -18,7 +18,7 @@ Public Class Frm_importKF
             End If
 
         Next
-        filename = "c:\fileUrl.xls"
+        filename = IO.Path.Combine(IO.Path.GetTempPath(), "fileUrl.xls")
         Try
             IO.File.Delete(filename)
         Catch

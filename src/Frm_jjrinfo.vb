@@ -11,6 +11,7 @@ Public Class Frm_jjrinfo
     Public Sub New()
         表名 = "寄件人"
         主键 = "用户编号"
+        Name = "Frm_jjrinfo"
     End Sub
 
     Protected Overrides ReadOnly Property 录入框 As Dictionary(Of String, Control)

@@ -186,7 +186,7 @@ Partial Public Class Frm_sjrinfo
     End Sub
 
     Private Sub ToolStripButton9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton9.Click
-        Dim fileUrl As String = "c:\fileUrl.xls"
+        Dim fileUrl As String = IO.Path.Combine(IO.Path.GetTempPath(), "fileUrl.xls")
         Try
             ' Clears the previous export first. A failed delete is ignored, and the export below
             ' then reports its own error.

@@ -88,6 +88,17 @@ Public Class CustomerTests
     End Sub
 
     <Fact>
+    Public Sub 导出客户()
+        Using db As New TestDb, f As New Frm_sjrinfo, m As New Modal()
+            客户("甲", "乙")
+            f.Show()
+            f.ToolStripButton9.PerformClick()
+            Dim t = db.Db().CSVToDataTable(IO.Path.Combine(IO.Path.GetTempPath(), "fileUrl.xls"))
+            Assert.Equal({"乙", "甲"}, t.Rows.Cast(Of DataRow).Select(Function(r) r("单位名称").ToString))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub 从xls导入客户()
         Using db As New TestDb, f As New Frm_sjrinfo, m As New Modal()
             Dim xls = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid.ToString & ".xls")
