@@ -88,6 +88,30 @@ Public Class CustomerTests
     End Sub
 
     <Fact>
+    Public Sub 搜索()
+        Using db As New TestDb, f As New Frm_sjrinfo
+            客户("甲一", "乙二", "甲三")
+            f.Show()
+            f.ToolStripComboBox4.Text = "单位名称"
+            f.ToolStripTextBox1.Text = "甲"
+            f.ToolStripButton1.PerformClick()
+            Assert.Equal("2", f.ToolStripLabel8.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub 类别树()
+        Using db As New TestDb, f As New Frm_sjrinfo
+            客户("甲", "乙")
+            db.Db().mycmd("update 客户资料 set 类别='批发' where 单位名称='甲'")
+            f.Show()
+            Assert.Equal({"批发"}, f.TreeView1.Nodes(0).Nodes.Cast(Of TreeNode).Select(Function(n) n.Text))
+            f.TreeView1.SelectedNode = f.TreeView1.Nodes(0).Nodes(0)
+            Assert.Equal("1", f.ToolStripLabel8.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub 导出客户()
         Using db As New TestDb, f As New Frm_sjrinfo, m As New Modal()
             客户("甲", "乙")
