@@ -174,6 +174,20 @@ Public Class CustomerTests
     End Sub
 
     <Fact>
+    Public Sub 编辑寄件人()
+        Using db As New TestDb, f As New Frm_jjrinfo, m As New Modal()
+            db.Db().mycmd("insert into 寄件人 (单位名称,地址) values ('甲','一路')")
+            f.Show()
+            f.ToolStripButton13.PerformClick()
+            Assert.Equal("一路", f.T_s_address.Text)
+            f.T_s_address.Text = "二路"
+            f.ToolStripButton28.PerformClick()
+            Assert.Equal({"保存成功！"}, m.Messages)
+            Assert.Equal("二路|1", db.Value("select 地址 || '|' || count(*) from 寄件人"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub 选择客户()
         Using db As New TestDb, f As New Frm_sjrinfoSelect
             客户("甲", "乙")
