@@ -104,7 +104,7 @@ Partial Public Class Frm_KDimport
         ' this label afterwards.
         Label29.Text = "正在编辑，编号：" & objbill
     End Sub
-    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         Dim colname As New ArrayList
         colname = getColname()
         ' Each box's list is replaced by the sheet headings. Com_djhm is filled twice, which gives
@@ -256,7 +256,7 @@ Partial Public Class Frm_KDimport
     ''' Insert or update follows objAddkd, and each checks its own permission. After a successful
     ''' insert the form stays in add mode, so saving again adds another row.
     ''' </summary>
-    Private Sub Button2_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
         If objAddkd = True Then
             If objdb.CheckPopedom(DataStr.username, "新增") = False Then Exit Sub
             If InsertData(False, False) = True Then
@@ -477,7 +477,7 @@ Partial Public Class Frm_KDimport
     ''' Loads the chosen template and its 编号 but leaves objAddkd unchanged. The save mode stays
     ''' whatever Load or Button3 last set.
     ''' </summary>
-    Private Sub Com_mbmc_SelectedIndexChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub Com_mbmc_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles Com_mbmc.SelectedIndexChanged
         getdata("select top 1 * from 收据导入配置 where 模板名称='" & SqlText(Com_mbmc.Text) & "'")
         objbill = objdb.ReturnValue("select top 1 编号 from 收据导入配置 where 模板名称='" & SqlText(Com_mbmc.Text) & "'")
         Label29.Text = "正在编辑，编号：" & objbill
@@ -487,7 +487,7 @@ Partial Public Class Frm_KDimport
     ''' Switches to add mode without clearing the boxes, so a loaded mapping can be saved under a
     ''' new name as a new row.
     ''' </summary>
-    Private Sub Button3_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button3_Click(sender As System.Object, e As System.EventArgs) Handles Button3.Click
         objbill = ""
         objAddkd = True
         Label29.Text = "正在新增"
@@ -500,7 +500,7 @@ Partial Public Class Frm_KDimport
     ''' Nothing happens unless a template's 编号 is loaded. After deleting, neither the name list nor
     ''' objbill is refreshed.
     ''' </summary>
-    Private Sub Button5_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button5_Click(sender As System.Object, e As System.EventArgs) Handles Button5.Click
         If objbill <> "" Then
             If objdb.mycmd("delete from 收据导入配置 where 编号=" & objbill & "") Then
                 MsgBox("删除成功！")

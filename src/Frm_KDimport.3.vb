@@ -116,7 +116,7 @@ Partial Public Class Frm_KDimport
 
         End Try
     End Function
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         ' These locals share names with the combo box fields, so the controls must be reached
         ' through Me.
         Dim Com_djbh As String = ""
@@ -208,7 +208,7 @@ Partial Public Class Frm_KDimport
         Next
     End Sub
 
-    Private Sub ToolStripButton43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton43.Click
         Try
             Dim list As ArrayList = New ArrayList()
             Dim index As Integer
@@ -224,7 +224,7 @@ Partial Public Class Frm_KDimport
         End Try
     End Sub
 
-    Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton5.Click
         Try
             For i As Integer = 0 To DataGridView5.RowCount - 1
                 ' Only rows with a value in the first cell are selected, which skips the empty
@@ -238,7 +238,7 @@ Partial Public Class Frm_KDimport
         End Try
     End Sub
 
-    Private Sub ToolStripButton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton7.Click
         Try
             Dim sqllist As New ArrayList
             Dim index As Integer
@@ -288,20 +288,20 @@ Partial Public Class Frm_KDimport
         End Try
     End Sub
 
-    Private Sub ToolStripButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton6.Click
         ' The grid is not cleared first, so running the import again appends a second copy of the
         ' rows.
         Button4_Click(sender, e)
     End Sub
 
-    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
        
         Dim db As New Frm_selectSKbill
         db.Show()
 
     End Sub
 
-    Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
         Dim openUrl As String = "c:\fileUrl.xls"
         Try
             ' Deleting first lets the export write a new file. Errors, such as the file not
@@ -319,15 +319,15 @@ Partial Public Class Frm_KDimport
         End Try
     End Sub
 
-    Private Sub Label2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label2.Click
 
     End Sub
 
-    Private Sub Txt_filename_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Txt_filename_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_filename.TextChanged
 
     End Sub
 
-    Private Sub OpenFileDialog1_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub OpenFileDialog1_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFileDialog1.FileOk
 
     End Sub
 End Class

@@ -16,7 +16,7 @@ Partial Public Class Frm_sksj
     Dim copyrow As DataGridViewRow
     Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
 
-    Private Sub btnExportXML(ByVal setEd As String, ByVal curreJe As String, ByVal dt As DataTable, ByVal txtName As String, ByVal txtTaxNum As String, ByVal txtBank As String, ByVal txtAdd As String, ByVal txtMemo As String, ByVal txtChecker As String, ByVal txtpayee As String)
+    Friend Sub btnExportXML(ByVal setEd As String, ByVal curreJe As String, ByVal dt As DataTable, ByVal txtName As String, ByVal txtTaxNum As String, ByVal txtBank As String, ByVal txtAdd As String, ByVal txtMemo As String, ByVal txtChecker As String, ByVal txtpayee As String)
         Dim data As DataTable = dt
         Dim i As Integer
 
@@ -142,7 +142,7 @@ Partial Public Class Frm_sksj
         End If
 
     End Sub
-    Private Sub btnExportXML3(ByVal setEd As String, ByVal curreJe As String, ByVal dt As DataTable, ByVal txtName As String, ByVal txtTaxNum As String, ByVal txtBank As String, ByVal txtAdd As String, ByVal txtMemo As String, ByVal txtChecker As String, ByVal txtpayee As String)
+    Friend Sub btnExportXML3(ByVal setEd As String, ByVal curreJe As String, ByVal dt As DataTable, ByVal txtName As String, ByVal txtTaxNum As String, ByVal txtBank As String, ByVal txtAdd As String, ByVal txtMemo As String, ByVal txtChecker As String, ByVal txtpayee As String)
         Dim data As DataTable = dt
         Dim i As Integer
 
