@@ -14,4 +14,9 @@ Public Class DatabaseTests
             Assert.False(db.mycmd("insert into 无此表 values (1)"))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub PinYinGetGivesTheInitialsOfChineseText()
+        Assert.Equal("YGSAB", Global.PrintWin.databaseOle.PinYinGet("乙公司ab"))
+    End Sub
 End Class
