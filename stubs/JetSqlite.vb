@@ -38,6 +38,12 @@ Namespace Jet
             Return Source().IndexOf("Excel", StringComparison.OrdinalIgnoreCase) >= 0
         End Function
 
+        Public ReadOnly Property State As ConnectionState
+            Get
+                Return If(Db Is Nothing, ConnectionState.Closed, ConnectionState.Open)
+            End Get
+        End Property
+
         Public Sub Open()
             If IsExcel() OrElse Db IsNot Nothing Then Return
             Dim file As String = FilePath()
@@ -158,6 +164,19 @@ Namespace Jet
     End Class
 
     Public Class Command(Of TReader As {DataReader, New})
+        Inherits CommandBase
+
+        Public Function ExecuteReader(Optional ByVal behavior As CommandBehavior = CommandBehavior.Default) As TReader
+            Dim result As New TReader
+            Using c = Make(), r = c.ExecuteReader()
+                result.Load(r)
+            End Using
+            If (behavior And CommandBehavior.CloseConnection) <> 0 Then result.CloseWith = Connection
+            Return result
+        End Function
+    End Class
+
+    Public MustInherit Class CommandBase
         Implements IDisposable
         Public Property CommandText As String
         Public Property Connection As Connection
@@ -188,21 +207,15 @@ Namespace Jet
             End Using
         End Function
 
-        Public Function ExecuteReader(Optional ByVal behavior As CommandBehavior = CommandBehavior.Default) As TReader
-            Dim result As New TReader
-            Using c = Make(), r = c.ExecuteReader()
-                result.Load(r)
-            End Using
-            If (behavior And CommandBehavior.CloseConnection) <> 0 Then result.CloseWith = Connection
-            Return result
-        End Function
-
         Public Sub Dispose() Implements IDisposable.Dispose
         End Sub
     End Class
 
     Public Class DataAdapter
-        Private ReadOnly _cmd As New Command(Of DataReader)
+        Protected _cmd As CommandBase = New Command(Of DataReader)
+
+        Protected Sub New()
+        End Sub
 
         Public Sub New(ByVal selectCommandText As String, ByVal connection As Connection)
             _cmd.CommandText = selectCommandText
