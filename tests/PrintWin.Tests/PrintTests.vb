@@ -47,6 +47,7 @@ Public Class PrintTests
             Assert.Equal({"设置成功！"}, m.Messages)
         End Using
     End Sub
+
     <Fact>
     Public Sub AMissingTemplateFileIsReported()
         Using t As New TestDb, m As New Modal
@@ -95,6 +96,7 @@ Public Class PrintTests
             Assert.Empty(m.Messages)
         End Using
     End Sub
+
     Private Shared Sub TwoReceipts(db As Global.PrintWin.databaseOle)
         db.mycmd("insert into 收款收据模板 (模板名称, 模板路径) values ('二联', '\report\收款收据.frx')")
         db.mycmd("insert into 收款收据 (编号, 模板名称, 单据号码, 付款人名称, 金额) values (1, '二联', 'SK001', '张三', 30)")
