@@ -140,4 +140,15 @@ Public Class SystemScreenTests
             Assert.False(File.Exists("C:\WINDOWS\regblue.txt"))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub ErrorInfoShowsTheError()
+        Using t As New TestDb
+            Dim f = Global.PrintWin.My.MyProject.Forms.ErrorInfo
+            f.objex = New InvalidOperationException("坏了")
+            f.Show()
+            Assert.Contains("坏了", f.TextBox1.Text)
+            f.Close()
+        End Using
+    End Sub
 End Class
