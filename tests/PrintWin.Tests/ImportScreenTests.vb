@@ -5,7 +5,7 @@ Imports PrintWin
 Public Class ImportScreenTests
 
     ''' <summary>Answers Mono's open-file dialog with the given file.</summary>
-    Private Shared Sub Pick(ByVal d As Form, ByVal file As String)
+    Friend Shared Sub Pick(ByVal d As Form, ByVal file As String)
         Dim label = d.Controls.OfType(Of Label).First(Function(l) l.Text = "File name:")
         d.Controls.OfType(Of ComboBox).Where(Function(c) c.GetType() Is GetType(ComboBox)).OrderBy(Function(c) Math.Abs(c.Top - label.Top)).First().Text = file
         d.Controls.OfType(Of Button).First(Function(b) b.Text = "Open").PerformClick()

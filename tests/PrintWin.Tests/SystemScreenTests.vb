@@ -151,4 +151,23 @@ Public Class SystemScreenTests
             f.Close()
         End Using
     End Sub
+
+    <Fact>
+    Public Sub DatabasePathMenuWritesTheChosenFileToRegsoft()
+        Dim reg = Path.Combine(Global.PrintWin.My.MyProject.Application.Info.DirectoryPath, "regsoft.txt")
+        Dim before = File.ReadAllBytes(reg)
+        Using t As New TestDb, m As New Modal, main As New MDIParent1
+            Try
+                t.Value("select 1")
+                m.OnDialog = Sub(d) ImportScreenTests.Pick(d, t.File)
+                main.Show()
+                main.数据库路径ToolStripMenuItem.PerformClick()
+                Assert.Equal(t.File, SoftInfo.readtext(12))
+                Assert.Equal({"数据库路径已保存，重新启动软件后生效！"}, m.Messages)
+                main.Hide()
+            Finally
+                File.WriteAllBytes(reg, before)
+            End Try
+        End Using
+    End Sub
 End Class
