@@ -170,4 +170,14 @@ Public Class SystemScreenTests
             End Try
         End Using
     End Sub
+
+    <Fact>
+    Public Sub HelpSwallowsAVideoThatCannotStart()
+        Using f As New Frm_help
+            f.Show()
+            f.ListBox1.SelectedIndex = 0
+            f.Button1.PerformClick()
+            Assert.True(f.Visible)
+        End Using
+    End Sub
 End Class
