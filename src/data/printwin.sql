@@ -269,3 +269,8 @@ INSERT INTO 支票模板 (模板名称, 模板路径, 是否显示, 是否默认
 INSERT INTO 进帐单模板 (模板名称, 模板路径, 是否显示, 是否默认) VALUES ('进帐单', '\report\进帐单.frx', '1', '1');
 INSERT INTO 业务委托书模板 (模板名称, 模板路径, 是否显示, 是否默认) VALUES ('业务委托书', '\report\业务委托书.frx', '1', '1');
 INSERT INTO 电汇凭证模板 (模板名称, 模板路径, 是否显示, 是否默认) VALUES ('电汇凭证', '\report\电汇凭证.frx', '1', '1');
+
+-- 打印模板: one default template per table, the .frx files under report\ beside the exe
+INSERT INTO 收款收据模板 (模板名称, 模板路径, 是否显示, 是否默认) VALUES ('收款收据', '\report\收款收据.frx', '1', '1');
+INSERT INTO 快递模板 (模板名称, 模板路径, 是否显示, 是否默认, 往下偏移, 往右偏移) VALUES ('快递单', '\report\快递单.frx', '1', '1', 0, 0);
+INSERT INTO 商品清单模板 (模板名称, 模板路径, 是否显示, 是否默认, 往下偏移, 往右偏移) VALUES ('商品清单', '\report\商品清单.frx', '1', '1', 0, 0);
