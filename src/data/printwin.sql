@@ -265,12 +265,12 @@ INSERT INTO 自定义字段对应表 (表名, 字段名, 转换后列名, 是否
 
 INSERT INTO 企业资料 (编号, 公司名称, 地址, 电话, 购买日期, 授权号, 注册码, 是否注册报表) VALUES (1, '示例公司', '示例路1号', '000-00000000', '2024-01-01', '', '', '0');
 INSERT INTO 系统用户 (用户编号, 用户名, 是否默认) VALUES (1, 'admin', '1');
-INSERT INTO 支票模板 (模板名称, 模板路径, 是否显示, 是否默认) VALUES ('支票', '\report\支票.frx', '1', '1');
-INSERT INTO 进帐单模板 (模板名称, 模板路径, 是否显示, 是否默认) VALUES ('进帐单', '\report\进帐单.frx', '1', '1');
-INSERT INTO 业务委托书模板 (模板名称, 模板路径, 是否显示, 是否默认) VALUES ('业务委托书', '\report\业务委托书.frx', '1', '1');
-INSERT INTO 电汇凭证模板 (模板名称, 模板路径, 是否显示, 是否默认) VALUES ('电汇凭证', '\report\电汇凭证.frx', '1', '1');
 
 -- 打印模板: one default template per table, the .frx files under report\ beside the exe
 INSERT INTO 收款收据模板 (模板名称, 模板路径, 是否显示, 是否默认) VALUES ('收款收据', '\report\收款收据.frx', '1', '1');
 INSERT INTO 快递模板 (模板名称, 模板路径, 是否显示, 是否默认, 往下偏移, 往右偏移) VALUES ('快递单', '\report\快递单.frx', '1', '1', 0, 0);
 INSERT INTO 商品清单模板 (模板名称, 模板路径, 是否显示, 是否默认, 往下偏移, 往右偏移) VALUES ('商品清单', '\report\商品清单.frx', '1', '1', 0, 0);
+INSERT INTO 支票模板 (模板名称, 模板路径, 是否显示, 是否默认) VALUES ('支票', '\report\支票.frx', '1', '1');
+INSERT INTO 进帐单模板 (模板名称, 模板路径, 是否显示, 是否默认) VALUES ('进帐单', '\report\进帐单.frx', '1', '1');
+INSERT INTO 业务委托书模板 (模板名称, 模板路径, 是否显示, 是否默认) VALUES ('业务委托书', '\report\业务委托书.frx', '1', '1');
+INSERT INTO 电汇凭证模板 (模板名称, 模板路径, 是否显示, 是否默认) VALUES ('电汇凭证', '\report\电汇凭证.frx', '1', '1');
