@@ -112,4 +112,9 @@ Public Class DatabaseTests
             rd.Close()
         End Using
     End Sub
+
+    <Fact>
+    Public Sub PinYinGetGivesTheInitialsOfChineseText()
+        Assert.Equal("YGSAB", Global.PrintWin.databaseOle.PinYinGet("乙公司ab"))
+    End Sub
 End Class
