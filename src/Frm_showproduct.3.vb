@@ -41,7 +41,7 @@ Partial Public Class Frm_showproduct
             Try
                 ' The file-time value changes every 100 ns, so each save writes a new file under
                 ' upPic rather than overwriting an earlier one.
-                picPath = Application.StartupPath & "\upPic\" & Now.ToFileTime.ToString & ".bmp"
+                picPath = Path.Combine(Application.StartupPath, "upPic", Now.ToFileTime.ToString & ".bmp")
                 PictureBox1.Image.Save(picPath)
                 Dim fs As New FileStream(picPath, FileMode.Open)
                 ' A VB array bound is the last index, so a 1024-byte file gives indices 0 to 1023,

@@ -354,7 +354,7 @@ Partial Public Class Frm_showproduct
         If sender Is ToolStripButton29 Then i = 0
         If sender Is ToolStripButton32 Then i = last
         i = Math.Max(0, Math.Min(i, last))
-        DataGridView5.CurrentCell = DataGridView5.Rows(i).Cells(DataGridView5.Columns.GetFirstColumn(DataGridViewElementStates.Visible).Index)
+        DataGridView5.CurrentCell = DataGridView5.Rows(i).Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible)
         DataGridView5.Rows(i).Selected = True
         ToolStripButton13_Click(sender, e)
     End Sub
@@ -396,6 +396,11 @@ Partial Public Class Frm_showproduct
         OpenFileDialog1.Multiselect = False
         OpenFileDialog1.Filter = "所有图片文件(*.jpg,*.jpeg,*.bmp,gif)|*.jpg;*.jpeg;*.bmp;*.gif"
         OpenFileDialog1.ShowDialog()
+    End Sub
+
+    Private Sub DataGridView5_DataBindingComplete(sender As Object, e As System.Windows.Forms.DataGridViewBindingCompleteEventArgs) Handles DataGridView5.DataBindingComplete
+        ' Mono's grid makes no column for a binary field; 图像 gets the image column Windows makes.
+        If Not DataGridView5.Columns.Contains("图像") Then DataGridView5.Columns.Add(New DataGridViewImageColumn With {.Name = "图像", .HeaderText = "图像", .DataPropertyName = "图像"})
     End Sub
 
     Private Sub DataGridView5_DataError(sender As System.Object, e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles DataGridView5.DataError
