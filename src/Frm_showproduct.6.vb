@@ -159,7 +159,7 @@ Partial Public Class Frm_showproduct
     Private Sub ToolStripButton6_Click(sender As System.Object, e As System.EventArgs)
         ' Fixed output path. The old file is deleted first so the export starts fresh; a missing
         ' file or a failed delete is ignored.
-        Dim filename As String = "c:\fileUrl.xls"
+        Dim filename As String = Path.Combine(Path.GetTempPath(), "fileUrl.xls")
         Try
             File.Delete(filename)
         Catch ex As Exception
@@ -333,7 +333,7 @@ Partial Public Class Frm_showproduct
         Next
         If IsDate(r.Cells("上货时间").Value.ToString) Then dtp_shsj.Value = CDate(r.Cells("上货时间").Value)
         Chk_shzp.Checked = r.Cells("是否赠品").Value.ToString = "1"
-        objimage = TryCast(r.Cells("图像").Value, Byte())
+        objimage = TryCast(CType(r.DataBoundItem, DataRowView)("图像"), Byte())
         Try
             PictureBox1.Image = Image.FromStream(New MemoryStream(objimage))
         Catch ex As Exception
@@ -399,8 +399,8 @@ Partial Public Class Frm_showproduct
     End Sub
 
     Private Sub DataGridView5_DataBindingComplete(sender As Object, e As System.Windows.Forms.DataGridViewBindingCompleteEventArgs) Handles DataGridView5.DataBindingComplete
-        ' Mono's grid makes no column for a binary field; 图像 gets the image column Windows makes.
-        If Not DataGridView5.Columns.Contains("图像") Then DataGridView5.Columns.Add(New DataGridViewImageColumn With {.Name = "图像", .HeaderText = "图像", .DataPropertyName = "图像"})
+        ' Mono's grid makes no column for a binary field (nor shows one), so 图像 gets an empty one.
+        If Not DataGridView5.Columns.Contains("图像") Then DataGridView5.Columns.Add(New DataGridViewTextBoxColumn With {.Name = "图像", .HeaderText = "图像", .ReadOnly = True})
     End Sub
 
     Private Sub DataGridView5_DataError(sender As System.Object, e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles DataGridView5.DataError
