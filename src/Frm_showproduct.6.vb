@@ -399,7 +399,8 @@ Partial Public Class Frm_showproduct
     End Sub
 
     Private Sub DataGridView5_DataBindingComplete(sender As Object, e As System.Windows.Forms.DataGridViewBindingCompleteEventArgs) Handles DataGridView5.DataBindingComplete
-        ' Mono's grid makes no column for a binary field (nor shows one), so 图像 gets an empty one.
+        ' Mono's grid makes no column for the binary 图像 (and its image cells throw on bytes that
+        ' hold no picture), so the grid gets an empty 图像 column, as the layout code expects one.
         If Not DataGridView5.Columns.Contains("图像") Then DataGridView5.Columns.Add(New DataGridViewTextBoxColumn With {.Name = "图像", .HeaderText = "图像", .ReadOnly = True})
     End Sub
 
