@@ -117,6 +117,58 @@ Public Class ShowproductTests
             Assert.Equal("2", f.ToolStripLabel8.Text)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub AddRefusesACodeThatExists()
+        Using t As New TestDb
+            Seed(t)
+            Using f As New Frm_showproduct, m As New Modal()
+                f.Show()
+                f.txt_hh.Text = "A001"
+                f.txt_pm.Text = "梨"
+                f.Com_单位.Text = "个"
+                f.ToolStripButton28.PerformClick()
+                Assert.Equal({"该货号已存在，不能再保存！"}, m.Messages)
+                Assert.Equal("2", t.Value("select count(*) from 商品清单"))
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PinyinCodesFollowTheNamesUnderAChineseCulture()
+        Dim old = Threading.Thread.CurrentThread.CurrentCulture
+        Using t As New TestDb
+            Seed(t)
+            Using f As New Frm_showproduct, m As New Modal("Yes")
+                f.Show()
+                Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("zh-CN")
+                f.DataGridView5.SelectAll()
+                Try
+                    f.ToolStripButton11.PerformClick()
+                Finally
+                    Threading.Thread.CurrentThread.CurrentCulture = old
+                End Try
+                Assert.Equal("PG", t.Value("select 拼音编码 from 商品清单 where 货号='A001'"))
+                Assert.Equal("GB", t.Value("select 拼音编码 from 商品清单 where 货号='A002'"))
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PrintCurrentRowShowsThatProduct()
+        Using t As New TestDb
+            Seed(t)
+            Using f As New Frm_showproduct, m As New Modal()
+                f.Show()
+                f.DataGridView5.CurrentCell = f.DataGridView5.Rows(1).Cells("品名")
+                f.ToolStripButton9.PerformClick()
+                Dim p = Global.PrintWin.My.MyProject.Forms.Frm_printProduct
+                Assert.Contains("A001", p.PreviewControl1.Text)
+                Assert.DoesNotContain("A002", p.PreviewControl1.Text)
+                p.Close()
+            End Using
+        End Using
+    End Sub
 End Class
 
 ''' <summary>The product pickers.</summary>
