@@ -159,7 +159,7 @@ Partial Public Class Frm_showproduct
     Private Sub ToolStripButton6_Click(sender As System.Object, e As System.EventArgs)
         ' Fixed output path. The old file is deleted first so the export starts fresh; a missing
         ' file or a failed delete is ignored.
-        Dim filename As String = "c:\fileUrl.xls"
+        Dim filename As String = Path.Combine(Path.GetTempPath(), "fileUrl.xls")
         Try
             File.Delete(filename)
         Catch ex As Exception
@@ -333,7 +333,7 @@ Partial Public Class Frm_showproduct
         Next
         If IsDate(r.Cells("上货时间").Value.ToString) Then dtp_shsj.Value = CDate(r.Cells("上货时间").Value)
         Chk_shzp.Checked = r.Cells("是否赠品").Value.ToString = "1"
-        objimage = TryCast(r.Cells("图像").Value, Byte())
+        objimage = TryCast(CType(r.DataBoundItem, DataRowView)("图像"), Byte())
         Try
             PictureBox1.Image = Image.FromStream(New MemoryStream(objimage))
         Catch ex As Exception
@@ -354,7 +354,7 @@ Partial Public Class Frm_showproduct
         If sender Is ToolStripButton29 Then i = 0
         If sender Is ToolStripButton32 Then i = last
         i = Math.Max(0, Math.Min(i, last))
-        DataGridView5.CurrentCell = DataGridView5.Rows(i).Cells(DataGridView5.Columns.GetFirstColumn(DataGridViewElementStates.Visible).Index)
+        DataGridView5.CurrentCell = DataGridView5.Rows(i).Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible)
         DataGridView5.Rows(i).Selected = True
         ToolStripButton13_Click(sender, e)
     End Sub
@@ -396,6 +396,12 @@ Partial Public Class Frm_showproduct
         OpenFileDialog1.Multiselect = False
         OpenFileDialog1.Filter = "所有图片文件(*.jpg,*.jpeg,*.bmp,gif)|*.jpg;*.jpeg;*.bmp;*.gif"
         OpenFileDialog1.ShowDialog()
+    End Sub
+
+    Private Sub DataGridView5_DataBindingComplete(sender As Object, e As System.Windows.Forms.DataGridViewBindingCompleteEventArgs) Handles DataGridView5.DataBindingComplete
+        ' Mono's grid makes no column for the binary 图像 (and its image cells throw on bytes that
+        ' hold no picture), so the grid gets an empty 图像 column, as the layout code expects one.
+        If Not DataGridView5.Columns.Contains("图像") Then DataGridView5.Columns.Add(New DataGridViewTextBoxColumn With {.Name = "图像", .HeaderText = "图像", .ReadOnly = True})
     End Sub
 
     Private Sub DataGridView5_DataError(sender As System.Object, e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles DataGridView5.DataError
