@@ -160,4 +160,48 @@ Partial Public Class MDIexpress
     Public Sub New()
         InitializeComponent()
     End Sub
+
+    Private Sub MDIexpress_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        DataStr.username = "admin"
+        Label1.Text = "当前用户:" & DataStr.username
+        ToolStripStatusLabel1.Text = objdbole.objstr
+        TreeView1.ExpandAll()
+    End Sub
+
+    Private Sub MDIexpress_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        If MsgBox("确定要退出系统吗？", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "提示") <> MsgBoxResult.Yes Then
+            e.Cancel = True
+            Return
+        End If
+        End
+    End Sub
+
+    Private Sub TreeView1_AfterSelect(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreeView1.AfterSelect
+        selectTree()
+    End Sub
+
+    ''' <summary>
+    ''' True, and the open copy brought to front, when a form of that name (compared without case) is
+    ''' open in SplitContainer1.Panel2.
+    ''' </summary>
+    Private Function GetContrlState(ByVal name As String) As Boolean
+        For Each frm As Form In SplitContainer1.Panel2.Controls.OfType(Of Form)()
+            If String.Equals(frm.Name, name, StringComparison.OrdinalIgnoreCase) Then
+                frm.BringToFront()
+                Return True
+            End If
+        Next
+        Return False
+    End Function
+
+    ''' <summary>Closes an open copy of the named form in SplitContainer1.Panel2, so a fresh one opens.</summary>
+    Private Function GetContrlStateClose(ByVal name As String) As Boolean
+        For Each frm As Form In SplitContainer1.Panel2.Controls.OfType(Of Form)().ToList()
+            If String.Equals(frm.Name, name, StringComparison.OrdinalIgnoreCase) Then
+                frm.Close()
+                Return True
+            End If
+        Next
+        Return False
+    End Function
 End Class
