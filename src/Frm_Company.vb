@@ -66,7 +66,7 @@ Public Class Frm_Company
         Try
             ' The logo goes through a file named from the current file time. The upPic folder must
             ' already exist. If any step fails, eNotice1 stays Nothing and the update still runs.
-            eCecordPic = Application.StartupPath & "\upPic\" & Now.ToFileTime.ToString & ".bmp"
+            eCecordPic = IO.Path.Combine(Application.StartupPath, "upPic", Now.ToFileTime.ToString & ".bmp")
             ' Save(path) writes the image in its own format; the .bmp extension does not convert
             ' it.
             Pic_logo.Image.Save(eCecordPic)

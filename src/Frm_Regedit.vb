@@ -179,7 +179,7 @@ Public Class Frm_Regedit
         Dim dbole As New databaseOle
 
         Try
-            Dim strpath As String = System.Windows.Forms.Application.StartupPath & "\upPic\" & Now.ToFileTime.ToString & ".bmp"
+            Dim strpath As String = IO.Path.Combine(System.Windows.Forms.Application.StartupPath, "upPic", Now.ToFileTime.ToString & ".bmp")
             Me.Pic_logo.Image.Save(strpath)
 
             Dim fls As New FileStream(strpath, FileMode.Open)
