@@ -1,0 +1,142 @@
+''' <summary>Frm_sksj (收据\送货单): making, saving, reopening and printing bills, and the calculation modes.</summary>
+Public Class SksjTests
+
+    Public Sub New()
+        Global.PrintWin.DataStr.username = "admin"
+    End Sub
+
+    Private Shared Sub AddProducts(t As TestDb)
+        Dim db = t.Db()
+        db.mycmd("insert into 商品清单 (货号, 品名, 规格, 单位, 销售价, 折扣, 税率) values ('A01', '铅笔', 'HB', '支', 2.5, 100, 0)")
+        db.mycmd("insert into 商品清单 (货号, 品名, 规格, 单位, 销售价, 折扣, 税率) values ('B02', '橡皮', '大', '块', 1.5, 100, 0)")
+    End Sub
+
+    ''' <summary>Fills the header the way a user does and picks every product through 选择商品.</summary>
+    Private Shared Sub MakeBill(f As Global.PrintWin.Frm_sksj, m As Modal)
+        m.OnDialog = Sub(d)
+                         Dim p = CType(d, Global.PrintWin.Frm_selectpro)
+                         p.DataGridView5.SelectAll()
+                         p.DialogResult = DialogResult.OK
+                     End Sub
+        f.txt_fkrmc.Text = "张三商店"
+        f.Com_fklx.Text = "现金"
+        f.Com_jsr.Text = "admin"
+        f.ToolStripButton36.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub MakeSaveReopenAndPrintABill()
+        Using t As New TestDb, m As New Modal
+            AddProducts(t)
+            Using f As New Global.PrintWin.Frm_sksj
+                f.Show()
+                MakeBill(f, m)
+                Assert.Equal("4.0", f.txt_je.Text)
+                f.ToolStripButton9.PerformClick()
+                Assert.Equal("张三商店", t.Value("select 付款人名称 from 收款收据"))
+                Assert.Equal("2", t.Value("select count(*) from 收据明细 where 单据编号=1"))
+                f.txt_fkrmc.Text = ""
+                f.DataGridView5.Rows.Clear()
+                m.OnDialog = Sub(d)
+                                 Dim s = CType(d, Global.PrintWin.Frm_selectSKbill)
+                                 s.DataGridView5.CurrentCell = s.DataGridView5.Rows(0).Cells(0)
+                                 s.ToolStripButton1.PerformClick()
+                             End Sub
+                f.ToolStripButton6.PerformClick()
+                Assert.Equal("张三商店", f.txt_fkrmc.Text)
+                Assert.Equal({"A01", "B02"}, f.DataGridView5.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells("货号").Value.ToString).OrderBy(Function(x) x))
+                f.ToolStripButton10.PerformClick()
+                Dim p = Application.OpenForms.OfType(Of Global.PrintWin.Frm_printsksj).Single
+                Assert.Contains("张三商店", p.PreviewControl1.Text)
+                Assert.Contains("A01", p.PreviewControl1.Text)
+                p.Close()
+                f.Hide()
+            End Using
+            Assert.Equal({"新增成功！", "更新成功！"}, m.Messages)
+            Assert.NotEqual("", t.Value("select 打印时间 from 收款收据 where 编号=1"))
+        End Using
+    End Sub
+
+    ''' <summary>Opens a bill with product A01 (单价 2.5) on one line, sets cells, then enters column col
+    ''' of that line in the focused grid, as the user's move does; returns the line.</summary>
+    Private Shared Function Calc(sql As String, cells As Object(), col As String) As DataGridViewRow
+        Using t As New TestDb, m As New Modal
+            AddProducts(t)
+            For Each q In sql.Split(";"c)
+                If q <> "" Then t.Db().mycmd(q)
+            Next
+            Dim f As New Global.PrintWin.Frm_sksj
+            f.Show()
+            MakeBill(f, m)
+            Dim r = f.DataGridView5.Rows.Cast(Of DataGridViewRow).First(Function(x) x.Cells("货号").Value = "A01")
+            For i = 0 To cells.Length - 1 Step 2
+                r.Cells(cells(i)).Value = cells(i + 1)
+            Next
+            f.DataGridView5.Focus()
+            f.DataGridView5.CurrentCell = r.Cells(col)
+            f.Hide()
+            Return r
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub PlainModeAmountTaxAndDiscount()
+        Dim r = Calc("", {"数量", 4, "税率", 13, "折扣", 90}, "单价")
+        Assert.Equal({10D, 1.3D, 11.3D, 10.17D}, {"金额", "税额", "总金额", "折后金额"}.Select(Function(c) CDec(r.Cells(c).Value)))
+    End Sub
+
+    <Fact>
+    Public Sub SquareModeTakesTheAreaOfTheSize()
+        Dim r = Calc("update 系统配置 set 项值='1' where 编号 in (16,25)", {"数量", 2, "规格", "2*3"}, "规格")
+        Assert.Equal({6D, 30D}, {"平方数", "金额"}.Select(Function(c) CDec(r.Cells(c).Value)))
+    End Sub
+
+    <Fact>
+    Public Sub CoefficientModeMultipliesTheAreaByTheWeight()
+        Dim r = Calc("update 系统配置 set 项值='1' where 编号 in (16,25,29)", {"数量", 2, "重量", 0.5, "规格", "2*3"}, "规格")
+        Assert.Equal({3D, 15D}, {"平方数", "金额"}.Select(Function(c) CDec(r.Cells(c).Value)))
+    End Sub
+
+    <Fact>
+    Public Sub GlassModeWorksOutTheEdgeLengthAndItsCost()
+        Dim r = Calc("update 系统配置 set 项值='1' where 编号 in (16,25,29);update 自定义字段对应表 set 转换后列名='平边单价' where 表名='送货单明细' and 字段名='加工单价'",
+                     {"数量", 2, "加工单价", 5, "规格", "1200*600"}, "规格")
+        Assert.Equal({720000D, 7.2D, 36D}, {"平方数", "备注1", "加工金额"}.Select(Function(c) CDec(r.Cells(c).Value)))
+    End Sub
+
+    <Fact>
+    Public Sub ClothModeAddsTheRollsUpToTheQuantity()
+        Dim r = Calc("update 系统配置 set 项值='1' where 编号=32;update 自定义字段对应表 set 是否显示='1' where 表名='送货单明细' and 字段名='重量'", {"备注1", 1, "备注2", 2, "备注3", 3, "备注4", 0, "备注5", 0, "备注6", 0, "备注7", 0, "备注8", 0, "备注9", 0, "备注10", 0, "重量", 4}, "重量")
+        Assert.Equal({10D, 25D}, {"数量", "金额"}.Select(Function(c) CDec(r.Cells(c).Value)))
+    End Sub
+
+    <Fact>
+    Public Sub The61stReceiptIsRefusedWhileUnregistered()
+        Using t As New TestDb, m As New Modal
+            AddProducts(t)
+            For i = 1 To 60
+                t.Db().mycmd("insert into 收款收据 (付款人名称) values ('旧客户')")
+            Next
+            Dim regedit As String = ""
+            Using f As New Global.PrintWin.Frm_sksj
+                f.Show()
+                MakeBill(f, m)
+                m.OnDialog = Sub(d)
+                                 regedit = d.Name
+                                 AddHandler d.Shown, Sub()
+                                                         Dim r = CType(d, Global.PrintWin.Frm_Regedit)
+                                                         r.Txt_linkman.Text = "张三"
+                                                         r.Txt_mobi.Text = "13000000000"
+                                                         r.Txt_address.Text = "示例路1号"
+                                                         r.BeginInvoke(New Action(AddressOf r.Close))
+                                                     End Sub
+                             End Sub
+                f.ToolStripButton9.PerformClick()
+                f.Hide()
+            End Using
+            Assert.Equal("试用时间已到！", m.Messages(0))
+            Assert.Equal("Frm_Regedit", regedit)
+            Assert.Equal("60", t.Value("select count(*) from 收款收据"))
+        End Using
+    End Sub
+End Class
