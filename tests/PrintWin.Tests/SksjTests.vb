@@ -140,3 +140,79 @@ Public Class SksjTests
         End Using
     End Sub
 End Class
+
+''' <summary>Frm_selectSKbill (查询收据\送货单): the filters and deleting bills.</summary>
+Public Class SelectSKbillTests
+
+    <Fact>
+    Public Sub FiltersByPayerStatusAndPeriodThenDeletes()
+        Global.PrintWin.DataStr.username = "admin"
+        Using t As New TestDb, m As New Modal("Yes")
+            Dim db = t.Db()
+            db.mycmd("insert into 收款收据 (付款人名称, 单据日期, 收款状态) values ('张三', '" & Now.ToString & "', '已收')")
+            db.mycmd("insert into 收款收据 (付款人名称, 单据日期, 收款状态) values ('张三', '" & Now.ToString & "', '')")
+            db.mycmd("insert into 收款收据 (付款人名称, 单据日期, 收款状态) values ('李四', '" & Now.AddYears(-1).ToString & "', '')")
+            db.mycmd("insert into 收据明细 (单据编号, 货号) values (3, 'A01')")
+            Using f As New Global.PrintWin.Frm_selectSKbill
+                f.Show()
+                While f.TreeView1.Nodes.Count = 0
+                    Application.DoEvents()
+                End While
+                Dim shown = Function() f.DataGridView5.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells("编号").Value.ToString).ToArray
+                Assert.Equal({"3", "2", "1"}, shown())
+                f.TreeView1.SelectedNode = f.TreeView1.Nodes(0).Nodes.Cast(Of TreeNode).First(Function(n) n.Text = "张三")
+                Assert.Equal({"2", "1"}, shown())
+                f.ComboBox4.Text = "已收款"
+                Assert.Equal({"1"}, shown())
+                f.TreeView1.SelectedNode = f.TreeView1.Nodes(0)
+                f.ComboBox4.Text = "全部"
+                f.ComboBox3.Text = "上年"
+                Assert.Equal({"3"}, shown())
+                f.DataGridView5.Rows(0).Selected = True
+                f.删除行.PerformClick()
+                Assert.Equal(New String() {}, shown())
+                f.Hide()
+            End Using
+            Assert.Equal("2", t.Value("select count(*) from 收款收据"))
+            Assert.Equal("0", t.Value("select count(*) from 收据明细"))
+            Assert.Equal({"是否删除！", "删除成功！"}, m.Messages)
+        End Using
+    End Sub
+End Class
+
+''' <summary>Frm_KDimport (导入收据\送货单): bills from a spreadsheet.</summary>
+Public Class KDimportTests
+
+    <Fact>
+    Public Sub ImportsTheBillsOfAnXlsFile()
+        Using t As New TestDb, m As New Modal
+            Dim xls = IO.Path.Combine(t.Folder, "单据.xls")
+            Dim wb As New NPOI.HSSF.UserModel.HSSFWorkbook
+            Dim sh = wb.CreateSheet("Sheet1")
+            Dim rows = {({"单号", "日期", "客户", "金额"}), ({"D001", "2026-01-05", "张三", "12.5"}), ({"D002", "2026-01-06", "李四", "30"})}
+            For i = 0 To rows.Length - 1
+                Dim r = sh.CreateRow(i)
+                For j = 0 To 3
+                    r.CreateCell(j).SetCellValue(rows(i)(j))
+                Next
+            Next
+            Using fs = IO.File.Create(xls)
+                wb.Write(fs)
+            End Using
+            Using f As New Global.PrintWin.Frm_KDimport
+                f.Show()
+                f.Txt_filename.Text = xls
+                f.Com_djbh.Text = "[系统自动生成]"
+                f.Com_djhm.Text = "[单号]"
+                f.Com_date.Text = "[日期]"
+                f.Com_fkrmc.Text = "[客户]"
+                f.Com_je.Text = "[金额]"
+                f.Button4.PerformClick()
+                f.ToolStripButton7.PerformClick()
+                f.Hide()
+            End Using
+            Assert.Equal({"追加数据成功!"}, m.Messages)
+            Assert.Equal("D001张三12.5|D002李四30", String.Join("|", t.Db().myds("select 单据号码, 付款人名称, 金额 from 收款收据 order by 编号").Tables(0).Rows.Cast(Of DataRow).Select(Function(r) String.Concat(r.ItemArray))))
+        End Using
+    End Sub
+End Class
