@@ -262,4 +262,18 @@ Partial Public Class Frm_sksj
         ChangeColumn("送货单")
         ChangeproductFilde()
     End Sub
+
+    '下一张单据（上一张 ToolStripButton25 的镜像）
+    Private Sub ToolStripButton26_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton26.Click
+        If objdb.CheckPopedom(DataStr.username, "查询") = False OrElse objbill = "" Then Exit Sub
+        Dim conn As New OleDbConnection(objdb.objstr)
+        conn.Open()
+        Dim bill As String = pcmd(conn, Nothing, "select min(编号) FROM 收款收据 Where 编号>?", CInt(objbill)).ExecuteScalar.ToString
+        conn.Close()
+        If bill = "" Then
+            MsgBox("最后一张了！")
+        Else
+            Readbill(bill)
+        End If
+    End Sub
 End Class

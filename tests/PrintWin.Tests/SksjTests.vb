@@ -45,6 +45,7 @@ Public Class SksjTests
                 f.ToolStripButton6.PerformClick()
                 Assert.Equal("张三商店", f.txt_fkrmc.Text)
                 Assert.Equal({"A01", "B02"}, f.DataGridView5.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells("货号").Value.ToString).OrderBy(Function(x) x))
+                f.ToolStripButton26.PerformClick()
                 f.ToolStripButton10.PerformClick()
                 Dim p = Application.OpenForms.OfType(Of Global.PrintWin.Frm_printsksj).Single
                 Assert.Contains("张三商店", p.PreviewControl1.Text)
@@ -52,7 +53,7 @@ Public Class SksjTests
                 p.Close()
                 f.Hide()
             End Using
-            Assert.Equal({"新增成功！", "更新成功！"}, m.Messages)
+            Assert.Equal({"新增成功！", "最后一张了！", "更新成功！"}, m.Messages)
             Assert.NotEqual("", t.Value("select 打印时间 from 收款收据 where 编号=1"))
         End Using
     End Sub
