@@ -1,4 +1,3 @@
-Imports System.Data.OleDb
 ' Members Frm_selectSKbill uses that no file holds, and its handlers listed in EVENTS.md.
 Partial Public Class Frm_selectSKbill
     Inherits System.Windows.Forms.Form
@@ -15,7 +14,7 @@ Partial Public Class Frm_selectSKbill
     End Property
 
     Public Function ChangeColumn5(ByVal Table As String, ByVal objdatagridview As DataGridView)
-        Dim rd As OleDbDataReader = objdbole.myrd("select 字段名,转换后列名,是否显示,字段顺序,宽度 from 自定义字段对应表 where 表名='" & Replace(Table, "'", "''") & "' order by 字段顺序")
+        Dim rd As OleDb.OleDbDataReader = objdbole.myrd("select 字段名,转换后列名,是否显示,字段顺序,宽度 from 自定义字段对应表 where 表名='" & Replace(Table, "'", "''") & "' order by 字段顺序")
         Try
             Do While rd.Read
                 Try
@@ -91,11 +90,11 @@ Partial Public Class Frm_selectSKbill
     End Sub
 
     Private Sub 保存当前列显示顺序_Click(ByVal sender As Object, ByVal e As EventArgs) Handles 保存当前列显示顺序.Click
-        Dim conn As New OleDbConnection(objdbole.objstr)
+        Dim conn As New OleDb.OleDbConnection(objdbole.objstr)
         conn.Open()
         Try
             For Each c As DataGridViewColumn In DataGridView5.Columns
-                Dim cmd As New OleDbCommand("update 自定义字段对应表 set 字段顺序=?,宽度=? where 表名='送货单' and 字段名=?", conn)
+                Dim cmd As New OleDb.OleDbCommand("update 自定义字段对应表 set 字段顺序=?,宽度=? where 表名='送货单' and 字段名=?", conn)
                 cmd.Parameters.AddWithValue("?0", c.DisplayIndex)
                 cmd.Parameters.AddWithValue("?1", c.Width)
                 cmd.Parameters.AddWithValue("?2", c.Name)
@@ -118,14 +117,14 @@ Partial Public Class Frm_selectSKbill
     Private Sub 删除行_Click(ByVal sender As Object, ByVal e As EventArgs) Handles 删除行.Click
         If Not objdbole.CheckPopedom(username, "删除") Then Exit Sub
         If MsgBox("是否删除！", MsgBoxStyle.YesNo, "数据删除") <> vbYes Then Exit Sub
-        Dim conn As New OleDbConnection(objdbole.objstr)
+        Dim conn As New OleDb.OleDbConnection(objdbole.objstr)
         conn.Open()
-        Dim tr As OleDbTransaction = conn.BeginTransaction
+        Dim tr As OleDb.OleDbTransaction = conn.BeginTransaction
         Try
             For Each r As DataGridViewRow In DataGridView5.SelectedRows
                 If Not r.IsNewRow Then
                     For Each sql As String In New String() {"delete from 收据明细 where 单据编号=?", "delete from 收款收据 where 编号=?"}
-                        Dim cmd As New OleDbCommand(sql, conn)
+                        Dim cmd As New OleDb.OleDbCommand(sql, conn)
                         cmd.Transaction = tr
                         cmd.Parameters.AddWithValue("?", r.Cells("编号").Value)
                         cmd.ExecuteNonQuery()
@@ -154,10 +153,10 @@ Partial Public Class Frm_selectSKbill
 
     Private Sub 隐藏当前列ToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles 隐藏当前列ToolStripMenuItem.Click
         If DataGridView5.CurrentCell Is Nothing Then Exit Sub
-        Dim conn As New OleDbConnection(objdbole.objstr)
+        Dim conn As New OleDb.OleDbConnection(objdbole.objstr)
         conn.Open()
         Try
-            Dim cmd As New OleDbCommand("update 自定义字段对应表 set 是否显示='0' where 表名='送货单' and 字段名=?", conn)
+            Dim cmd As New OleDb.OleDbCommand("update 自定义字段对应表 set 是否显示='0' where 表名='送货单' and 字段名=?", conn)
             cmd.Parameters.AddWithValue("?", DataGridView5.Columns(DataGridView5.CurrentCell.ColumnIndex).Name)
             cmd.ExecuteNonQuery()
         Finally

@@ -1,5 +1,3 @@
-Imports System.Data.OleDb
-Imports System.Net
 ' Members Frm_sksj calls that no file holds (notes/sksj.md §4), and the form's Load.
 Partial Public Class Frm_sksj
     Inherits System.Windows.Forms.Form
@@ -21,8 +19,8 @@ Partial Public Class Frm_sksj
     End Sub
 
     '执行带参数的 SQL（值按位置对应 ?）
-    Private Function pcmd(ByVal conn As OleDbConnection, ByVal tr As OleDbTransaction, ByVal sql As String, ByVal ParamArray v() As Object) As OleDbCommand
-        Dim cmd As New OleDbCommand(sql, conn)
+    Private Function pcmd(ByVal conn As OleDb.OleDbConnection, ByVal tr As OleDb.OleDbTransaction, ByVal sql As String, ByVal ParamArray v() As Object) As OleDb.OleDbCommand
+        Dim cmd As New OleDb.OleDbCommand(sql, conn)
         cmd.Transaction = tr
         For i As Integer = 0 To v.Length - 1
             cmd.Parameters.AddWithValue("?" & i, v(i))
@@ -30,7 +28,7 @@ Partial Public Class Frm_sksj
         Return cmd
     End Function
 
-    Private Sub pinsert(ByVal conn As OleDbConnection, ByVal tr As OleDbTransaction, ByVal table As String, ByVal cols() As String, ByVal v() As Object)
+    Private Sub pinsert(ByVal conn As OleDb.OleDbConnection, ByVal tr As OleDb.OleDbTransaction, ByVal table As String, ByVal cols() As String, ByVal v() As Object)
         pcmd(conn, tr, "INSERT INTO " & table & " (" & String.Join(",", cols) & ") VALUES (" & String.Join(",", Enumerable.Repeat("?", cols.Length)) & ")", v).ExecuteNonQuery()
     End Sub
 
@@ -38,9 +36,9 @@ Partial Public Class Frm_sksj
     Public Function InsertData(ByVal isprint As Boolean, ByVal isFK As Boolean) As Boolean
         If Not CheckData() Then Return False
         Dim bh As Integer = objdb.ReturnMaxValue("select MAX(编号) AS 编号 from 收款收据")
-        Dim conn As New OleDbConnection(objdb.objstr)
+        Dim conn As New OleDb.OleDbConnection(objdb.objstr)
         conn.Open()
-        Dim tr As OleDbTransaction = conn.BeginTransaction
+        Dim tr As OleDb.OleDbTransaction = conn.BeginTransaction
         Try
             pinsert(conn, tr, "收款收据", Split("编号,业务员,送货日期,收款时间,收款状态,打印时间,打印人,应收金额,实收金额,找零金额,模板名称,单据号码,单据日期,付款类型,付款人名称,联系电话,联系地址,备注,摘要,会计,出纳,收款人,经手人,复核人,记帐人,金额,自定义1,自定义2,自定义3,自定义4,自定义5,联系人,送货方式", ","),
                     New Object() {bh, Com_ywy.Text.Trim, dtp_shrq.Value.ToShortDateString, If(isFK, Now.ToString, ""), If(isFK, "已收", ""), If(isprint, Now.ToString, ""), If(isprint, DataStr.username, ""), txt_je.Text, txt_sfje.Text, txt_zl.Text,
@@ -57,7 +55,7 @@ Partial Public Class Frm_sksj
             Next
             Dim ip As String = ""
             Try
-                ip = Dns.GetHostEntry(Dns.GetHostName()).AddressList(0).ToString
+                ip = Net.Dns.GetHostEntry(Net.Dns.GetHostName()).AddressList(0).ToString
             Catch ex As Exception
             End Try
             pinsert(conn, tr, "操作日志", Split("登陆名,操作内容,操作时间,系统日志,操作模块,备注,IP,操作系统", ","),
@@ -115,7 +113,7 @@ Partial Public Class Frm_sksj
             c.Items.Clear()
             Dim sql As String = "select distinct " & drp(i + 1) & " from 收款收据 where " & drp(i + 1) & "<>''"
             If i >= 8 Then sql &= " union select 用户名 from 系统用户"
-            Dim rd As OleDbDataReader = objdb.myrd(sql)
+            Dim rd As OleDb.OleDbDataReader = objdb.myrd(sql)
             Do While rd.Read
                 If Not IsDBNull(rd(0)) Then c.Items.Add(rd(0).ToString)
             Loop
@@ -126,10 +124,10 @@ Partial Public Class Frm_sksj
 
     '按商品填一行：价格取系统配置 2
     Private Sub fillrow(ByVal r As DataGridViewRow, ByVal hh As String)
-        Dim conn As New OleDbConnection(objdb.objstr)
+        Dim conn As New OleDb.OleDbConnection(objdb.objstr)
         conn.Open()
         Try
-            Dim rd As OleDbDataReader = pcmd(conn, Nothing, "select * from 商品清单 where 货号=?", hh).ExecuteReader
+            Dim rd As OleDb.OleDbDataReader = pcmd(conn, Nothing, "select * from 商品清单 where 货号=?", hh).ExecuteReader
             If rd.Read Then
                 Dim price() As String = {"销售价", "销售价", "最低售价", "最高售价", "会员价", "含税售价", "进货价"}
                 Dim k As String = objdb.ReturnValue("select 项值 from 系统配置 where 编号=2")
@@ -266,7 +264,7 @@ Partial Public Class Frm_sksj
     '下一张单据（上一张 ToolStripButton25 的镜像）
     Private Sub ToolStripButton26_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton26.Click
         If objdb.CheckPopedom(DataStr.username, "查询") = False OrElse objbill = "" Then Exit Sub
-        Dim conn As New OleDbConnection(objdb.objstr)
+        Dim conn As New OleDb.OleDbConnection(objdb.objstr)
         conn.Open()
         Dim bill As String = pcmd(conn, Nothing, "select min(编号) FROM 收款收据 Where 编号>?", CInt(objbill)).ExecuteScalar.ToString
         conn.Close()
