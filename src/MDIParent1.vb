@@ -154,6 +154,7 @@ Partial Public Class MDIParent1
     Dim drag As Boolean
     Dim mousex As Integer
     Dim mousey As Integer
+    Dim home As mainWin
 
     ''' <summary>
     ''' InitializeComponent must run before any control field is read, since every WithEvents field
@@ -168,6 +169,21 @@ Partial Public Class MDIParent1
         Label1.Text = "当前用户:" & DataStr.username
         ToolStripStatusLabel1.Text = objdbole.objstr
         软件未授权ToolStripMenuItem.Visible = Not System.IO.File.Exists("C:\WINDOWS\regblue.txt")
+        ShowHome()
+    End Sub
+
+    ''' <summary>The home page: mainWin's tiles inside GroupBox2 (返回首页 shows it again).</summary>
+    Private Sub ShowHome() Handles ToolStripButton7.Click
+        If home Is Nothing OrElse home.IsDisposed Then
+            home = New mainWin
+            home.TopLevel = False
+            home.FormBorderStyle = Windows.Forms.FormBorderStyle.None
+            home.Dock = DockStyle.Fill
+            GroupBox2.Controls.Add(home)
+        End If
+        home.Show()
+        home.BringToFront()
+        Label2.Text = "当前位置-->首页"
     End Sub
 
     Private Sub MDIParent1_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing

@@ -1,6 +1,7 @@
 Namespace My
 
-    'The start: MDIParent1 is the main form (shared/DESIGN.md, "The start").
+    'The start: MDIParent1 is the main form; the argument "express" starts the courier edition's shell,
+    'MDIexpress, instead.
     Partial Friend Class MyApplication
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
@@ -14,7 +15,11 @@ Namespace My
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
         Protected Overrides Sub OnCreateMainForm()
-            Me.MainForm = Global.PrintWin.MDIParent1
+            If Me.CommandLineArgs.Contains("express") Then
+                Me.MainForm = Global.PrintWin.MDIexpress
+            Else
+                Me.MainForm = Global.PrintWin.MDIParent1
+            End If
         End Sub
     End Class
 End Namespace

@@ -2,13 +2,61 @@ Imports System.Reflection
 
 Public Class ShellTests
 
-    <Fact>
-    Public Sub StartMakesMDIParent1TheMainForm()
+    Private Shared Function MainFormOf(ParamArray args As String()) As Form
         Dim app As New Global.PrintWin.My.MyApplication
+        GetType(Microsoft.VisualBasic.ApplicationServices.ConsoleApplicationBase).GetProperty("InternalCommandLine", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(app, New ObjectModel.ReadOnlyCollection(Of String)(args))
         GetType(Global.PrintWin.My.MyApplication).GetMethod("OnCreateMainForm", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(app, Nothing)
-        Dim main = GetType(Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase).GetProperty("MainForm", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(app)
-        Assert.IsType(Of Global.PrintWin.MDIParent1)(main)
+        Return GetType(Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase).GetProperty("MainForm", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(app)
+    End Function
+
+    <Fact>
+    Public Sub StartMakesMDIParent1OrWithExpressMDIexpressTheMainForm()
+        Assert.IsType(Of Global.PrintWin.MDIParent1)(MainFormOf())
+        Assert.IsType(Of Global.PrintWin.MDIexpress)(MainFormOf("express"))
     End Sub
+
+    <Fact>
+    Public Sub HomePageTilesOpenTheirScreens()
+        Using t As New TestDb, f As New Global.PrintWin.MDIParent1
+            f.Show()
+            Dim home = f.GroupBox2.Controls.OfType(Of Global.PrintWin.mainWin)().Single()
+            Assert.True(home.Visible)
+            home.Hide()
+            f.ToolStripButton7.PerformClick()
+            Assert.True(home.Visible)
+            Assert.Same(home, f.GroupBox2.Controls.OfType(Of Global.PrintWin.mainWin)().Single())
+            GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(home.PictureBox9, {EventArgs.Empty})
+            Dim opened = Application.OpenForms.OfType(Of Global.PrintWin.Frm_sjrinfo)().Single()
+            opened.Dispose()
+            f.Hide()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ExpressTreeOpensAScreenOnceInItsPanel()
+        Using t As New TestDb, f As New Global.PrintWin.MDIexpress
+            f.Show()
+            Assert.Equal("当前用户:admin", f.Label1.Text)
+            Dim pick = Function(text As String) AllNodes(f.TreeView1.Nodes).First(Function(n) n.Text = text)
+            f.TreeView1.SelectedNode = pick("客户资料")
+            f.TreeView1.SelectedNode = pick("公司资料")
+            f.TreeView1.SelectedNode = pick("客户资料")
+            Dim panel = f.SplitContainer1.Panel2.Controls.OfType(Of Form)().ToList()
+            Assert.Equal(1, panel.OfType(Of Global.PrintWin.Frm_sjrinfo)().Count())
+            Assert.Same(panel.OfType(Of Global.PrintWin.Frm_sjrinfo)().Single(), f.SplitContainer1.Panel2.Controls(0))
+            f.TreeView1.SelectedNode = pick("库存查询")
+            Dim first = f.SplitContainer1.Panel2.Controls.OfType(Of Global.PrintWin.Frm_kccc)().Single()
+            f.TreeView1.SelectedNode = pick("客户资料")
+            f.TreeView1.SelectedNode = pick("库存查询")
+            Assert.True(first.IsDisposed)
+            Assert.Single(f.SplitContainer1.Panel2.Controls.OfType(Of Global.PrintWin.Frm_kccc)())
+            f.Hide()
+        End Using
+    End Sub
+
+    Private Shared Function AllNodes(nodes As TreeNodeCollection) As IEnumerable(Of TreeNode)
+        Return nodes.Cast(Of TreeNode)().SelectMany(Function(n) {n}.Concat(AllNodes(n.Nodes)))
+    End Function
 
     <Fact>
     Public Sub LoadShowsUserAndDatabase()
