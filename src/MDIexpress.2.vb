@@ -98,13 +98,13 @@ Partial Public Class MDIexpress
                 Else
                     Exit Sub
                 End If
-                If GetContrlState("frm_express") Then
+                If GetContrlState("frm_expressnew") Then
                     Exit Sub
                 End If
-                If GetContrlState("frm_express") Then
+                If GetContrlState("frm_expressnew") Then
                     Exit Sub
                 End If
-                Dim frm = New frm_express
+                Dim frm = New frm_expressnew
                 frm.MdiParent = Me
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
                 SplitContainer1.Panel2.Controls.Add(frm)
@@ -121,13 +121,13 @@ Partial Public Class MDIexpress
                 Else
                     Exit Sub
                 End If
-                If GetContrlState("frm_express") Then
+                If GetContrlState("frm_expressnew") Then
                     Exit Sub
                 End If
-                If GetContrlState("frm_express") Then
+                If GetContrlState("frm_expressnew") Then
                     Exit Sub
                 End If
-                Dim frm = New frm_express
+                Dim frm = New frm_expressnew
                 frm.MdiParent = Me
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
                 SplitContainer1.Panel2.Controls.Add(frm)

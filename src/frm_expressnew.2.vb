@@ -2,7 +2,7 @@ Partial Public Class frm_expressnew
     Inherits System.Windows.Forms.Form
 
 
-    Private Sub ToolStripButton13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton13.Click
         Try
 
             Dim sqlstr As String
@@ -75,7 +75,7 @@ Partial Public Class frm_expressnew
 
                 Loop
                 dr.Close()
-                TabControl1.SelectedIndex = 2
+                TabControl1.SelectedIndex = 0
             End If
             objAddkd = False
             Label46.Text = "当前正在编辑单据编号: " + DataGridView5.CurrentRow.Cells("快递单编号").Value.ToString
@@ -86,7 +86,7 @@ Partial Public Class frm_expressnew
 
     End Sub
 
-    Private Sub CheckBox7_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox7_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox7.CheckedChanged
         If CheckBox7.Checked = True Then
             Return
 
@@ -97,13 +97,13 @@ Partial Public Class frm_expressnew
     End Sub
 
 
-    Private Sub ComboBox4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox4.SelectedIndexChanged
         T_m_mjbz.Text = ComboBox4.SelectedItem.ToString
 
 
     End Sub
 
-    Private Sub T_m_hdh_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub T_m_hdh_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T_m_hdh.TextChanged
         If T_m_hdh.Text.Trim <> "" Then
             Chb_m_qhd.Checked = True
         Else
@@ -112,7 +112,7 @@ Partial Public Class frm_expressnew
         End If
     End Sub
 
-    Private Sub T_m_bjje_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub T_m_bjje_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T_m_bjje.TextChanged
         If T_m_bjje.Text.Trim <> "" Then
             Chb_m_bj.Checked = True
         Else
@@ -120,7 +120,7 @@ Partial Public Class frm_expressnew
         End If
     End Sub
 
-    Private Sub T_m_dsje_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub T_m_dsje_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T_m_dsje.TextChanged
         If T_m_dsje.Text.Trim <> "" Then
             Chb_m_dshk.Checked = True
         Else
@@ -128,7 +128,7 @@ Partial Public Class frm_expressnew
         End If
     End Sub
 
-    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
         If CheckBox1.Checked = True Then
             Return
 
@@ -137,7 +137,7 @@ Partial Public Class frm_expressnew
         T_m_njms.Text = ""
     End Sub
 
-    Private Sub T_m_yjzh_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub T_m_yjzh_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T_m_yjzh.TextChanged
         If T_m_yjzh.Text.Trim <> "" Then
             Chb_m_sfyj.Checked = True
             Com_jsfs.SelectedIndex = 1
@@ -221,6 +221,7 @@ Partial Public Class frm_expressnew
         Dim ckdmb As String = ""
         ckdmb = Com_kdmb.Text
 
+        AddBill()
         Dim FsqlStr As String = ""
         FsqlStr = FsqlStr + " update 快递单主表 set "
         FsqlStr = FsqlStr & " 运单号='" & SqlText(T_m_ydh.Text.Trim) & "', 寄件人编号='" & SqlText(myjjr) & "', 收件人编号= '" & SqlText(myshr) & "', 订单编号='" & SqlText(T_m_ddbh.Text.Trim) & "', 买家ID='" & SqlText(T_m_mjid.Text.Trim) & "', 采集明细编号='', 出库单编号='', "

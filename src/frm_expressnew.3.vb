@@ -3,14 +3,6 @@ Partial Public Class frm_expressnew
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Doubles each single quote so a value can sit inside a '...' SQL literal, e.g. it's becomes
-    ''' it''s.
-    ''' </summary>
-    Private Function SqlText(ByVal value As String) As String
-        Return value.Replace("'", "''")
-    End Function
-
-    ''' <summary>
     ''' Runs in a fixed order: validate, add the recipient and then the sender to their tables if
     ''' new, read back both ids, update the bill, print, and reload the chosen bill. Any failure
     ''' shows a message and stops there.
@@ -90,6 +82,7 @@ Partial Public Class frm_expressnew
         struse = DataStr.username
         Dim strkddbh As String = ""
         strkddbh = Com_kdmb.Text
+        AddBill()
         '更新数据
         strcmd = ""
         strcmd = strcmd & " update 快递单主表 set "
@@ -229,7 +222,7 @@ Partial Public Class frm_expressnew
                 Loop
                 oraDa.Close()
                 ' Switches to the third tab after a bill is loaded.
-                TabControl1.SelectedIndex = 2
+                TabControl1.SelectedIndex = 0
             End If
             objAddkd = False
             ' updateDataPrint reads the bill number back from this label, so this prefix text must

@@ -112,7 +112,7 @@ Public Class mainWin
         If objdbole.CheckPopedom(DataStr.username, "快递单") = False Then
             Exit Sub
         End If
-        Dim obj As New frm_express
+        Dim obj As New frm_expressnew
         obj.Show()
         obj.BringToFront()
     End Sub

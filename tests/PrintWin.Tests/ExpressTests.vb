@@ -1,0 +1,68 @@
+Imports PrintWin
+
+''' <summary>The courier screen (frm_expressnew): waybills saved, found in 快递单查询, printed, and the print offsets.</summary>
+Public Class ExpressTests
+
+    ''' <summary>A default sender and the form shown with a recipient filled in.</summary>
+    Private Shared Function 快递单(ByVal t As TestDb) As frm_expressnew
+        t.Db().mycmd("insert into 寄件人 (姓名, 手机, 地址, 是否默认) values ('李寄', '139', '寄件路1号', '1')")
+        Dim f As New frm_expressnew
+        f.Show()
+        f.T_s_name.Text = "王收"
+        f.T_s_mobile.Text = "138"
+        f.T_s_address.Text = "中山路1号"
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub 新快递单保存后从查询打开修改并打印()
+        Using t As New TestDb, m As New Modal(), f = 快递单(t)
+            Assert.Equal("李寄", f.T_j_name.Text)
+            f.T_m_ydh.Text = "SF001"
+            f.ToolStripButton28.PerformClick()
+            Assert.Equal("王收", t.Value("select 姓名 from 快递单主表 where 运单号='SF001'"))
+            Assert.Equal("1", f.ToolStripLabel8.Text)
+            f.ToolStripButton11.PerformClick()
+            f.T_m_ydh.Text = ""
+            f.DataGridView5.CurrentCell = f.DataGridView5.Rows(0).Cells("运单号")
+            f.ToolStripButton13.PerformClick()
+            Assert.Equal("SF001", f.T_m_ydh.Text)
+            f.T_m_ydh.Text = "SF002"
+            Dim shown As String = Nothing
+            m.OnDialog = Sub(d)
+                             shown = CType(d, Frm_print_kdd).PreviewControl1.Text
+                             CType(d, Frm_print_kdd).Button7.PerformClick()
+                         End Sub
+            f.ToolStripButton12.PerformClick()
+            Assert.Contains("运单号:SF002 寄件人:李寄", shown)
+            Assert.Equal("1", t.Value("select count(*) from 快递单主表"))
+            Assert.Equal("true", t.Value("select 是否打印 from 快递单主表 where 运单号='SF002'"))
+            Assert.Equal({"保存成功！"}, m.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub 保存并打印时存下打印偏移()
+        Using t As New TestDb, m As New Modal(), f = 快递单(t)
+            f.TextBox21.Text = "5"
+            Dim shown As String = Nothing
+            m.OnDialog = Sub(d)
+                             shown = CType(d, Frm_print_kdd).PreviewControl1.Text
+                             d.Close()
+                         End Sub
+            f.ToolStripButton12.PerformClick()
+            Assert.Equal("5", t.Value("select 往下偏移 from 快递模板 where 模板名称='快递单'"))
+            Assert.Contains("往下偏移 = 5", shown)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub 收件人不全不保存()
+        Using t As New TestDb, m As New Modal(), f = 快递单(t)
+            f.T_s_mobile.Text = ""
+            f.ToolStripButton28.PerformClick()
+            Assert.Equal({"收件人手机没有填写 ！"}, m.Messages)
+            Assert.Equal("0", t.Value("select count(*) from 快递单主表"))
+        End Using
+    End Sub
+End Class
