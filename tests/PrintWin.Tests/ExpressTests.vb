@@ -66,3 +66,51 @@ Public Class ExpressTests
         End Using
     End Sub
 End Class
+
+''' <summary>取淘宝订单 (frm_tbdd): the collected order rows become waybills.</summary>
+Public Class TaobaoOrderTests
+
+    Private Shared Function 订单(ByVal t As TestDb) As frm_tbdd
+        t.Db().mycmd("insert into 寄件人 (姓名, 手机, 地址, 是否默认) values ('李寄', '139', '寄件路1号', '1')")
+        Dim f As New frm_tbdd
+        f.Show()
+        Dim dt = CType(f.DataGridView3.DataSource, DataTable)
+        For Each n In {"1001", "1002"}
+            Dim r = dt.NewRow()
+            r("昵称") = "买家甲" : r("订单编号") = n : r("收货人") = "王收" : r("收货人手机") = "138"
+            r("收货人地址") = "中山路1号" : r("宝贝名称") = "铅笔" & n : r("数量") = n.Substring(3)
+            dt.Rows.Add(r)
+        Next
+        f.DataGridView3.SelectAll()
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub 两个订单合并成一张快递单()
+        Using t As New TestDb, m As New Modal(), f = 订单(t)
+            f.ToolStripButton4.PerformClick()
+            Dim k = Application.OpenForms.OfType(Of frm_expressnew).Single
+            Assert.Equal("3", k.T_m_sl.Text)
+            k.ToolStripButton28.PerformClick()
+            k.Close()
+            Assert.Equal("1001,1002|铅笔1001,铅笔1002|买家甲|王收", t.Value("select 订单编号||'|'||内件描述||'|'||买家ID||'|'||姓名 from 快递单主表"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub 生成并打印每个订单一张快递单一起打印()
+        Using t As New TestDb, m As New Modal(), f = 订单(t)
+            Dim shown As String = Nothing
+            m.OnDialog = Sub(d)
+                             shown = CType(d, Frm_print_kdd).PreviewControl1.Text
+                             d.Close()
+                         End Sub
+            f.ToolStripButton41.PerformClick()
+            Assert.Equal("2", t.Value("select count(*) from 快递单主表"))
+            Assert.Contains("铅笔1001", shown)
+            Assert.Contains("铅笔1002", shown)
+            Assert.Equal({"保存成功！", "保存成功！"}, m.Messages)
+            Assert.Empty(Application.OpenForms.OfType(Of frm_expressnew))
+        End Using
+    End Sub
+End Class
