@@ -13,7 +13,6 @@ Partial Public Class frm_expressnew
         objAddkd = True
         objtb.addJJRItems(Com_kdmb, "SELECT 模板编号, 模板名称  FROM 快递模板  where 是否显示='1' order by 模板名称", "模板名称")
         Com_kdmb.SelectedItem = objdbole.ReturnValue("SELECT top 1 模板名称 FROM 快递模板 where 是否默认='1' and 是否显示='1'")
-        Com_jsfs.SelectedIndex = 0
         '默认寄件人
         Dim rd As OleDbDataReader = objdbole.myrd("SELECT top 1 * FROM 寄件人 where 是否默认='1'")
         If rd.Read Then
