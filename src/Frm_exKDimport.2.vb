@@ -47,7 +47,7 @@ Partial Public Class Frm_exKDimport
     ''' <summary>
     ''' Appends one grid row per spreadsheet row; the grid is not cleared first.
     ''' </summary>
-    Private Sub Button4_Click(ByVal Sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button4_Click(ByVal Sender As Object, ByVal e As System.EventArgs) Handles Button4.Click
         Dim b_billnumber As String = ""
         Dim dzb_billnumber As String = ""
         Dim b_billdate As String = ""
@@ -204,7 +204,7 @@ Partial Public Class Frm_exKDimport
         Return Nothing
     End Function
 
-    Private Sub ToolStripButton43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton43.Click
         Try
             Dim row_num = New Collections.ArrayList()
             ' Walks SelectedRows from the last index down, because each RemoveAt shrinks that
@@ -216,7 +216,7 @@ Partial Public Class Frm_exKDimport
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton5.Click
         Try
             For j As Integer = 0 To DataGridView5.RowCount - 1
                 ' Skips rows whose first cell is empty, such as the blank new-entry row.
@@ -228,7 +228,7 @@ Partial Public Class Frm_exKDimport
             MsgBox(ex.Message.ToString())
         End Try
     End Sub
-    Private Sub ToolStripButton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton7.Click
         Try
             Dim sqlList = New Collections.ArrayList()
             ' Stops at Count - 2 to skip the grid's trailing blank new-entry row.
@@ -272,16 +272,16 @@ Partial Public Class Frm_exKDimport
             MsgBox(ex.Message.ToString())
         End Try
     End Sub
-    Private Sub ToolStripButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton6.Click
         ' Re-runs the import, appending the rows again after the existing ones.
         Button4_Click(sender, e)
     End Sub
-    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
         Dim Frm As Frm_selectSKbill = New Frm_selectSKbill()
         Frm.Show()
     End Sub
-    Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim xlsFile As String = "c:\fileUrl.xls"
+    Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
+        Dim xlsFile As String = IO.Path.Combine(IO.Path.GetTempPath(), "fileUrl.xls")
         Try
             ' The old file is removed first; a failure here, such as a locked file, is ignored and
             ' the export is still attempted.
