@@ -24,6 +24,11 @@ CREATE TABLE 车位号管理 (编号 INTEGER PRIMARY KEY AUTOINCREMENT, 车位�
 CREATE TABLE 收款收据模板 (模板编号 INTEGER PRIMARY KEY AUTOINCREMENT, 模板名称 TEXT, 模板路径 TEXT, 图象 BLOB, 是否显示 TEXT DEFAULT '1', 是否默认 TEXT DEFAULT '0');
 CREATE TABLE 快递模板 (模板编号 INTEGER PRIMARY KEY AUTOINCREMENT, 模板名称 TEXT, 模板路径 TEXT, 图象 BLOB, 是否显示 TEXT DEFAULT '1', 是否默认 TEXT DEFAULT '0', 往下偏移 INTEGER DEFAULT 0, 往右偏移 INTEGER DEFAULT 0);
 CREATE TABLE 商品清单模板 (模板编号 INTEGER PRIMARY KEY AUTOINCREMENT, 模板名称 TEXT, 模板路径 TEXT, 是否显示 TEXT DEFAULT '1', 是否默认 TEXT DEFAULT '0', 往下偏移 INTEGER DEFAULT 0, 往右偏移 INTEGER DEFAULT 0);
+CREATE TABLE 发货单模板 (模板编号 INTEGER PRIMARY KEY AUTOINCREMENT, 模板名称 TEXT, 模板路径 TEXT, 图象 BLOB, 是否显示 TEXT DEFAULT '1', 是否默认 TEXT DEFAULT '0');
+CREATE TABLE 支票模板 (模板编号 INTEGER PRIMARY KEY AUTOINCREMENT, 模板名称 TEXT, 模板路径 TEXT, 图象 BLOB, 是否显示 TEXT DEFAULT '1', 是否默认 TEXT DEFAULT '0');
+CREATE TABLE 进帐单模板 (模板编号 INTEGER PRIMARY KEY AUTOINCREMENT, 模板名称 TEXT, 模板路径 TEXT, 图象 BLOB, 是否显示 TEXT DEFAULT '1', 是否默认 TEXT DEFAULT '0');
+CREATE TABLE 业务委托书模板 (模板编号 INTEGER PRIMARY KEY AUTOINCREMENT, 模板名称 TEXT, 模板路径 TEXT, 图象 BLOB, 是否显示 TEXT DEFAULT '1', 是否默认 TEXT DEFAULT '0');
+CREATE TABLE 电汇凭证模板 (模板编号 INTEGER PRIMARY KEY AUTOINCREMENT, 模板名称 TEXT, 模板路径 TEXT, 图象 BLOB, 是否显示 TEXT DEFAULT '1', 是否默认 TEXT DEFAULT '0');
 -- 收款单 (SqlClient in 收款单)
 CREATE TABLE 收款单主表 (编号 TEXT PRIMARY KEY, 客户编号 TEXT, 金额 REAL DEFAULT 0, 整单折扣 REAL DEFAULT 0, 实收金额 REAL DEFAULT 0, 单据日期 TEXT, 备注 TEXT, 收款银行编号 TEXT, 收款类型 TEXT, 收款方式 TEXT, 经手人编号 TEXT, 收款人编号 TEXT, 按单收款 TEXT, 是否审核 TEXT DEFAULT '0', 审核人 TEXT);
 CREATE TABLE 收款单明细表 (编号 INTEGER PRIMARY KEY AUTOINCREMENT, 收款单号 TEXT, 出库单号 TEXT, 收款金额 REAL DEFAULT 0, 摘要 TEXT);
@@ -265,3 +270,7 @@ INSERT INTO 系统用户 (用户编号, 用户名, 是否默认) VALUES (1, 'adm
 INSERT INTO 收款收据模板 (模板名称, 模板路径, 是否显示, 是否默认) VALUES ('收款收据', '\report\收款收据.frx', '1', '1');
 INSERT INTO 快递模板 (模板名称, 模板路径, 是否显示, 是否默认, 往下偏移, 往右偏移) VALUES ('快递单', '\report\快递单.frx', '1', '1', 0, 0);
 INSERT INTO 商品清单模板 (模板名称, 模板路径, 是否显示, 是否默认, 往下偏移, 往右偏移) VALUES ('商品清单', '\report\商品清单.frx', '1', '1', 0, 0);
+INSERT INTO 支票模板 (模板名称, 模板路径, 是否显示, 是否默认) VALUES ('支票', '\report\支票.frx', '1', '1');
+INSERT INTO 进帐单模板 (模板名称, 模板路径, 是否显示, 是否默认) VALUES ('进帐单', '\report\进帐单.frx', '1', '1');
+INSERT INTO 业务委托书模板 (模板名称, 模板路径, 是否显示, 是否默认) VALUES ('业务委托书', '\report\业务委托书.frx', '1', '1');
+INSERT INTO 电汇凭证模板 (模板名称, 模板路径, 是否显示, 是否默认) VALUES ('电汇凭证', '\report\电汇凭证.frx', '1', '1');
