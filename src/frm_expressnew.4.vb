@@ -11,8 +11,7 @@ Partial Public Class frm_expressnew
         objdbole = New databaseOle
         objdb = objdbole
         objAddkd = True
-        objtb.addJJRItems(Com_kdmb, "SELECT 模板编号, 模板名称  FROM 快递模板  where 是否显示='1' order by 模板名称", "模板名称")
-        Com_kdmb.SelectedItem = objdbole.ReturnValue("SELECT top 1 模板名称 FROM 快递模板 where 是否默认='1' and 是否显示='1'")
+        模板()
         '默认寄件人
         Dim rd As OleDbDataReader = objdbole.myrd("SELECT top 1 * FROM 寄件人 where 是否默认='1'")
         If rd.Read Then
@@ -22,6 +21,12 @@ Partial Public Class frm_expressnew
         End If
         rd.Close()
         ToolStripButton3_Click(Nothing, Nothing)
+    End Sub
+
+    ''' <summary>The shown templates of 快递模板, the default one chosen.</summary>
+    Private Sub 模板()
+        objtb.addJJRItems(Com_kdmb, "SELECT 模板编号, 模板名称  FROM 快递模板  where 是否显示='1' order by 模板名称", "模板名称")
+        Com_kdmb.SelectedItem = objdbole.ReturnValue("SELECT top 1 模板名称 FROM 快递模板 where 是否默认='1' and 是否显示='1'")
     End Sub
 
     ''' <summary>Runs SQL with its ? values bound in order: a select returns its reader (close it), anything else Nothing.</summary>
@@ -144,6 +149,12 @@ Partial Public Class frm_expressnew
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
+    End Sub
+
+    '编辑单据打印模板: the template manager of 快递模板, then the template list again
+    Private Sub ToolStripButton35_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton35.Click
+        Call New Frm_kdmb().ShowDialog(Me)
+        模板()
     End Sub
 
     '查询已开单据

@@ -57,6 +57,19 @@ Public Class ExpressTests
     End Sub
 
     <Fact>
+    Public Sub 编辑单据打印模板后模板列表重读()
+        Using t As New TestDb, m As New Modal(), f = 快递单(t)
+            m.OnDialog = Sub(d)
+                             t.Db().mycmd("insert into 快递模板 (模板名称, 模板路径) values ('圆通', '\report\快递单.frx')")
+                             d.Close()
+                         End Sub
+            f.ToolStripButton35.PerformClick()
+            Assert.Equal({"圆通", "快递单"}, f.Com_kdmb.Items.Cast(Of String))
+            Assert.Equal("快递单", f.Com_kdmb.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub 收件人不全不保存()
         Using t As New TestDb, m As New Modal(), f = 快递单(t)
             f.T_s_mobile.Text = ""
