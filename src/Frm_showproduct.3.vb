@@ -10,7 +10,7 @@ Partial Public Class Frm_showproduct
     ''' Saves the form as a product. It checks the required fields, captures the picture as bytes,
     ''' then inserts or updates depending on objAddkd and refreshes the grid.
     ''' </summary>
-    Private Sub Button2_Click(sender As Object, e As EventArgs)
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles ToolStripButton28.Click
         Dim strZp As String
         Dim imgBytes() As Byte = Nothing
         Dim picPath As String
@@ -41,7 +41,7 @@ Partial Public Class Frm_showproduct
             Try
                 ' The file-time value changes every 100 ns, so each save writes a new file under
                 ' upPic rather than overwriting an earlier one.
-                picPath = Application.StartupPath & "\upPic\" & Now.ToFileTime.ToString & ".bmp"
+                picPath = Path.Combine(Application.StartupPath, "upPic", Now.ToFileTime.ToString & ".bmp")
                 PictureBox1.Image.Save(picPath)
                 Dim fs As New FileStream(picPath, FileMode.Open)
                 ' A VB array bound is the last index, so a 1024-byte file gives indices 0 to 1023,
