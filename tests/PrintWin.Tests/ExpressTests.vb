@@ -99,6 +99,18 @@ Public Class TaobaoOrderTests
     End Function
 
     <Fact>
+    Public Sub 送货单的取淘宝订单打开它()
+        Using t As New TestDb, m As New Modal(), f As New Frm_sksj
+            DataStr.username = "admin"
+            f.Show()
+            f.ToolStripButton13.PerformClick()
+            Dim o = Application.OpenForms.OfType(Of frm_tbdd).Single
+            Assert.Equal("所有数据", o.ToolStripComboBox2.Text)
+            o.Close()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub 两个订单合并成一张快递单()
         Using t As New TestDb, m As New Modal(), f = 订单(t)
             f.ToolStripButton4.PerformClick()
