@@ -14,8 +14,14 @@ CREATE TABLE 寄件人 (用户编号 INTEGER PRIMARY KEY AUTOINCREMENT, 单位�
 CREATE TABLE 收款收据 (编号 INTEGER PRIMARY KEY AUTOINCREMENT, 模板名称 TEXT, 单据号码 TEXT, 单据日期 TEXT, 付款类型 TEXT, 付款人名称 TEXT, 联系人 TEXT, 联系电话 TEXT, 联系地址 TEXT, 备注 TEXT, 摘要 TEXT, 会计 TEXT, 出纳 TEXT, 收款人 TEXT, 经手人 TEXT, 复核人 TEXT, 记帐人 TEXT, 金额 REAL DEFAULT 0, 自定义1 TEXT, 自定义2 TEXT, 自定义3 TEXT, 自定义4 TEXT, 自定义5 TEXT, 送货方式 TEXT, 送货日期 TEXT, 业务员 TEXT, 应收金额 REAL DEFAULT 0, 实收金额 REAL DEFAULT 0, 找零金额 REAL DEFAULT 0, 打印时间 TEXT, 打印人 TEXT, 审核人 TEXT, 审核时间 TEXT, 收款时间 TEXT, 收款状态 TEXT);
 CREATE TABLE 收据明细 (编号 INTEGER PRIMARY KEY AUTOINCREMENT, 单据编号 INTEGER, 货号 TEXT, 条码 TEXT, 规格 TEXT, 单位 TEXT, 颜色 TEXT, 批次 TEXT, 重量 TEXT, 平方数 REAL, 数量 REAL DEFAULT 0, 总平方数 REAL, 单价 REAL DEFAULT 0, 金额 REAL DEFAULT 0, 加工单价 REAL, 加工金额 REAL, 其它费用 REAL, 税率 REAL, 税额 REAL, 总金额 REAL, 折扣 REAL, 折后金额 REAL, 让利 REAL, 备注 TEXT, 备注1 TEXT, 备注2 TEXT, 备注3 TEXT, 备注4 TEXT, 备注5 TEXT, 备注6 TEXT, 备注7 TEXT, 备注8 TEXT, 备注9 TEXT, 备注10 TEXT);
 CREATE TABLE 收据导入配置 (编号 INTEGER PRIMARY KEY AUTOINCREMENT, 模板名称 TEXT, 是否默认 TEXT COLLATE NOCASE, 导入文件 TEXT, 文件格式 TEXT, 分隔符 TEXT, 为空时结尾 TEXT, 单据编号 TEXT, 单据模板 TEXT, 单据号码 TEXT, 单据日期 TEXT, 付款类型 TEXT, 付款人名称 TEXT, 联系人 TEXT, 联系电话 TEXT, 联系地址 TEXT, 备注 TEXT, 摘要 TEXT, 会计 TEXT, 出纳 TEXT, 收款人 TEXT, 经手人 TEXT, 复核人 TEXT, 记帐人 TEXT, 金额 TEXT, 自定义1 TEXT, 自定义2 TEXT, 自定义3 TEXT, 自定义4 TEXT, 自定义5 TEXT, 送货方式 TEXT, 送货日期 TEXT, 业务员 TEXT, 应收金额 TEXT, 实收金额 TEXT, 找零金额 TEXT, 打印时间 TEXT, 打印人 TEXT, 审核人 TEXT, 审核时间 TEXT, 收款时间 TEXT, 收款状态 TEXT);
-CREATE TABLE 应收款明细表 (编号 INTEGER PRIMARY KEY AUTOINCREMENT, 单据日期 TEXT, 客户编号 TEXT, 客户名称 TEXT, 应收金额 REAL DEFAULT 0, 打印时间 TEXT, 打印人 TEXT, 生成应收日期 TEXT, 出库单号 TEXT, 税价合计 REAL DEFAULT 0, 已收金额 REAL DEFAULT 0, 是否收清 TEXT DEFAULT '0', 收款单号 TEXT, 备注 TEXT);
-CREATE TABLE 应收款汇总 (编号 INTEGER PRIMARY KEY AUTOINCREMENT, 客户编号 TEXT, 客户名称 TEXT, 来往金额 REAL DEFAULT 0);
+-- 应收款明细表 / 应收款汇总: the bills of 收款收据 as receivables (one row a bill / a customer), as Access's
+-- saved queries were; 收款单 writes 已收金额 back to the bill, its 应收款汇总 postings follow from the bills.
+CREATE VIEW 应收款明细表 AS SELECT 编号, 单据日期, (SELECT 客户编码 FROM 客户资料 WHERE 单位名称 = 付款人名称 LIMIT 1) AS 客户编号, 付款人名称 AS 客户名称, 应收金额, 打印时间, 打印人, 单据日期 AS 生成应收日期, 单据号码 AS 出库单号, 应收金额 AS 税价合计, 实收金额 AS 已收金额, CASE WHEN 收款状态 = '已收' OR 实收金额 >= 应收金额 THEN '1' ELSE '0' END AS 是否收清, NULL AS 收款单号, 备注 FROM 收款收据;
+CREATE TRIGGER 应收款明细表修改 INSTEAD OF UPDATE ON 应收款明细表 BEGIN UPDATE 收款收据 SET 打印时间 = NEW.打印时间, 打印人 = NEW.打印人, 实收金额 = NEW.已收金额, 备注 = NEW.备注, 收款状态 = CASE WHEN NEW.是否收清 = '1' THEN '已收' ELSE 收款状态 END WHERE 编号 = OLD.编号; END;
+CREATE TRIGGER 应收款明细表删除 INSTEAD OF DELETE ON 应收款明细表 BEGIN DELETE FROM 收款收据 WHERE 编号 = OLD.编号; END;
+CREATE VIEW 应收款汇总 AS SELECT MAX(编号) AS 编号, 客户编号, 客户名称, MAX(单据日期) AS 单据日期, SUM(税价合计 - 已收金额) AS 来往金额 FROM 应收款明细表 GROUP BY 客户名称;
+CREATE TRIGGER 应收款汇总新增 INSTEAD OF INSERT ON 应收款汇总 BEGIN SELECT 0; END;
+CREATE TRIGGER 应收款汇总修改 INSTEAD OF UPDATE ON 应收款汇总 BEGIN SELECT 0; END;
 CREATE TABLE 客户往来帐务明细 (编号 INTEGER PRIMARY KEY AUTOINCREMENT, 客户编号 TEXT, 客户名称 TEXT, 单据日期 TEXT, 单据号码 TEXT, 发生类型 TEXT, 发生方式 TEXT, 操作员 TEXT, 上次金额 REAL DEFAULT 0, 发生金额 REAL DEFAULT 0, 结余金额 REAL DEFAULT 0, 备注 TEXT);
 -- 快递单
 CREATE TABLE 快递单主表 (快递单编号 INTEGER PRIMARY KEY AUTOINCREMENT, 运单号 TEXT, 寄件人编号 INTEGER, 收件人编号 INTEGER, 订单编号 TEXT, 买家ID TEXT, 采集明细编号 TEXT, 出库单编号 TEXT, 单据生成时间 TEXT, 创建用户编号 TEXT, 快递单模板编号 TEXT, 结算方式 TEXT, 打印时间 TEXT, 是否打印 TEXT, 是否打印发货单 TEXT, 打印发货单时间 TEXT, 删除标志 TEXT, 作废标志 TEXT, 卖家备注 TEXT, 买家备注 TEXT, 数量 TEXT, 内件描述 TEXT, 打印商品名称 TEXT, 打印商品数量 TEXT, 打印发件时间 TEXT, 打印卖家备注 TEXT, 打印发件人签名 TEXT, 买家ID作为收件人单位名称 TEXT, 明细行数 TEXT, 明细总数量 TEXT, 明细总价钱 TEXT, 重量 TEXT, 快递费 TEXT, 业务员 TEXT, 证件号 TEXT, 保价金额 TEXT, 是否月结 TEXT, 月结帐号 TEXT, 体积 TEXT, 回单号 TEXT, 签回单 TEXT, 是否保价 TEXT, 是否代收货款 TEXT, 代收金额 TEXT, 包装费 TEXT, 是否文件 TEXT, 是否物品 TEXT, 是否其它 TEXT, 是否加急 TEXT, 是否非禁寄品 TEXT, 是否易碎品 TEXT, 签收短信通知 TEXT, 单位名称 TEXT, 姓名 TEXT, 省份 TEXT, 县市 TEXT, 区镇 TEXT, 地址 TEXT, 手机 TEXT, 电话 TEXT, 邮编 TEXT, 国家 TEXT);
@@ -25,12 +31,12 @@ CREATE TABLE 收款收据模板 (模板编号 INTEGER PRIMARY KEY AUTOINCREMENT,
 CREATE TABLE 快递模板 (模板编号 INTEGER PRIMARY KEY AUTOINCREMENT, 模板名称 TEXT, 模板路径 TEXT, 图象 BLOB, 是否显示 TEXT DEFAULT '1', 是否默认 TEXT DEFAULT '0', 往下偏移 INTEGER DEFAULT 0, 往右偏移 INTEGER DEFAULT 0);
 CREATE TABLE 商品清单模板 (模板编号 INTEGER PRIMARY KEY AUTOINCREMENT, 模板名称 TEXT, 模板路径 TEXT, 是否显示 TEXT DEFAULT '1', 是否默认 TEXT DEFAULT '0', 往下偏移 INTEGER DEFAULT 0, 往右偏移 INTEGER DEFAULT 0);
 -- 收款单 (SqlClient in 收款单)
-CREATE TABLE 收款单主表 (编号 TEXT PRIMARY KEY, 客户编号 TEXT, 金额 REAL DEFAULT 0, 整单折扣 REAL DEFAULT 0, 实收金额 REAL DEFAULT 0, 单据日期 TEXT, 备注 TEXT, 收款银行编号 TEXT, 收款类型 TEXT, 收款方式 TEXT, 经手人编号 TEXT, 收款人编号 TEXT, 按单收款 TEXT, 是否审核 TEXT DEFAULT '0', 审核人 TEXT);
+CREATE TABLE 收款单主表 (编号 TEXT PRIMARY KEY, 客户编号 TEXT, 金额 REAL DEFAULT 0, 整单折扣 REAL DEFAULT 0, 实收金额 REAL DEFAULT 0, 单据日期 TEXT, 备注 TEXT, 收款银行编号 TEXT, 收款类型 TEXT, 收款方式 TEXT, 经手人编号 TEXT, 收款人编号 TEXT, 按单收款 BIT DEFAULT 0, 是否审核 BIT DEFAULT 0, 审核人 TEXT);
 CREATE TABLE 收款单明细表 (编号 INTEGER PRIMARY KEY AUTOINCREMENT, 收款单号 TEXT, 出库单号 TEXT, 收款金额 REAL DEFAULT 0, 摘要 TEXT);
 CREATE TABLE 预收款明细表 (编号 INTEGER PRIMARY KEY AUTOINCREMENT, 单号 TEXT, 生成预收日期 TEXT, 客户编号 TEXT, 预收金额 REAL DEFAULT 0, 结算方式 TEXT, 银行 TEXT, 开单人 TEXT, 收款人 TEXT, 备注 TEXT);
 CREATE TABLE 银行 (银行编号 INTEGER PRIMARY KEY AUTOINCREMENT, 银行名称 TEXT, 金额 REAL DEFAULT 0);
 CREATE TABLE 帐号变化历史记录 (编号 INTEGER PRIMARY KEY AUTOINCREMENT, 相关帐号编号 TEXT, 上次金额 REAL, 发生金额 REAL, 结存金额 REAL, 单据日期 TEXT, 单据编号 TEXT, 经手人 TEXT, 发生类型 TEXT, 票据号码 TEXT, 实时日期 TEXT, 摘要 TEXT);
-CREATE TABLE 客户清单 (客户编号 TEXT PRIMARY KEY, 名称 TEXT);
+CREATE VIEW 客户清单 AS SELECT 客户编码 AS 客户编号, 单位名称 AS 名称 FROM 客户资料;
 -- SQL Server tables of database.vb, basic.vb, UserInfo and the typed adapters
 CREATE TABLE t_user (t_user_id TEXT PRIMARY KEY, t_user_name TEXT, t_user_pass TEXT, t_user_type TEXT, t_user_isdelete TEXT);
 CREATE TABLE t_group (t_group_id TEXT PRIMARY KEY, t_group_name TEXT, t_group_value TEXT, t_group_zone TEXT, t_group_isdelete TEXT);
@@ -260,6 +266,7 @@ INSERT INTO 自定义字段对应表 (表名, 字段名, 转换后列名, 是否
 
 INSERT INTO 企业资料 (编号, 公司名称, 地址, 电话, 购买日期, 授权号, 注册码, 是否注册报表) VALUES (1, '示例公司', '示例路1号', '000-00000000', '2024-01-01', '', '', '0');
 INSERT INTO 系统用户 (用户编号, 用户名, 是否默认) VALUES (1, 'admin', '1');
+INSERT INTO 银行 (银行名称, 金额) VALUES ('现金', 0);
 
 -- 打印模板: one default template per table, the .frx files under report\ beside the exe
 INSERT INTO 收款收据模板 (模板名称, 模板路径, 是否显示, 是否默认) VALUES ('收款收据', '\report\收款收据.frx', '1', '1');

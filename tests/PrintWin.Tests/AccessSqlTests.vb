@@ -41,7 +41,7 @@ Public Class AccessSqlTests
                 Dim d As New Date(2026, 3, 5, 14, 30, 0)
                 ' written as Frm_sksj.13 writes 单据日期: DateTimePicker.Value.ToString
                 For Each day In {d.AddMonths(-1), d, d.AddDays(1), d.AddDays(10)}
-                    db.mycmd("insert into 应收款明细表 (单据日期, 客户名称) values ('" & day.ToString & "', 'A')")
+                    db.mycmd("insert into 收款收据 (单据日期, 付款人名称) values ('" & day.ToString & "', 'A')")
                 Next
                 ' Frm_shysqk: one day, a range, today by year()/month()/day()
                 Dim q = " SELECT *  FROM 应收款明细表 where 客户名称 like '%A%'"
