@@ -10,7 +10,7 @@ Partial Public Class 收款单
 
 
     '审核
-    Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton4.Click
         Dim xh As String
         Dim tmp6 As String
         If EstimateSame() Then
@@ -181,7 +181,7 @@ Partial Public Class 收款单
 #End Region
 
 
-    Private Sub Txt_金额_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Txt_金额_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_金额.TextChanged
         If (ispostback = True) Then
             If IsNumeric(Txt_金额.Text.Trim) And IsNumeric(Txt_折扣.Text) Then
                 Txt_实收金额.Text = Txt_金额.Text.Trim * Txt_折扣.Text * 0.01

@@ -5,16 +5,8 @@ Partial Public Class 收款单
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents Lab_payState As System.Windows.Forms.Label
 
-    ''' <summary>
-    ''' Doubles single quotes so the value fits inside a quoted SQL literal. Nothing and DBNull
-    ''' become an empty string.
-    ''' </summary>
-    Private Function SqlText(ByVal value As Object) As String
-        If value Is Nothing OrElse IsDBNull(value) Then Return ""
-        Return CStr(value).Replace("'", "''")
-    End Function
 
-    Private Sub CheckBox1_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub CheckBox1_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles CheckBox1.CheckedChanged
         If Me.Txt_providerNum.Text.Trim <> "" And Me.Txt_provider.Text.Trim <> "" Then
             ' CDbl throws if the amount text is not numeric.
             If Me.Txt_金额.Text.Trim <> "" AndAlso CDbl(Me.Txt_金额.Text.Trim) <> 0 Then
@@ -102,7 +94,7 @@ Partial Public Class 收款单
         End If
 
     End Sub
-    Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         If Me.Txt_providerNum.Text.Trim <> "" Then
             objrd = objdb.myrd("select 来往金额 FROM 应收款汇总  where 客户编号='" & SqlText(Me.Txt_providerNum.Text.Trim) & "'")
             If objrd.Read() Then
@@ -112,7 +104,7 @@ Partial Public Class 收款单
 
         End If
     End Sub
-    Private Sub Panel1_Paint(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Panel1_Paint(ByVal sender As Object, ByVal e As System.EventArgs) Handles Panel1.Paint
         Panel1.Visible = False
         ' The prefix stripped here must match the text written to Lab_payState exactly, or the
         ' amount box gets the label text.
@@ -121,7 +113,7 @@ Partial Public Class 收款单
     Private Sub ToolStripButton6_Click(sender As System.Object, e As System.EventArgs)
 
     End Sub
-    Private Sub ToolStripButton7_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripButton7_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton7.Click
         '' 测试是否有相同品名的行
         If EstimateSame() Then
             MsgBox("一张单不能存在相同商品名！")
@@ -211,7 +203,7 @@ Partial Public Class 收款单
 
     End Sub
 
-    Private Sub ToolStripButton9_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripButton9_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton9.Click
         Me.Close()
     End Sub
     Private Sub PictureBox3_Click(sender As System.Object, e As System.EventArgs)

@@ -101,7 +101,7 @@ Partial Public Class 收款单
 
     End Function
 
-    Private Sub Txt_providerNum_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Txt_providerNum_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_providerNum.TextChanged
 
     End Sub
 
@@ -147,7 +147,7 @@ Partial Public Class 收款单
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton5.Click
 
         Dim selectSaleNum As New 选择收款单
         If (selectSaleNum.ShowDialog(Me) = System.Windows.Forms.DialogResult.OK) Then
@@ -255,7 +255,7 @@ Partial Public Class 收款单
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
 
         ' Duplicate delivery notes are rejected before any field checks or messages from
         ' CheckData.
@@ -361,6 +361,29 @@ Partial Public Class 收款单
 
         End If
 
+    End Sub
+
+    ''' <summary>
+    ''' Makes the database and the detail table (出库单号, 生成应收日期, 应收金额, 已收金额, 未收金额, 收款金额, 摘要),
+    ''' (bound to the grid by the code that fills it), fills the choices (银行, 收款类型, 结算方式, 收款人 from 系统用户) and opens DataStr.TranNum when one is set.
+    ''' </summary>
+    Private Sub 收款单_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        objdb = New database
+        objdt = New DataTable
+        For Each c In {"出库单号", "生成应收日期", "应收金额", "已收金额", "未收金额", "收款金额", "摘要"}
+            objdt.Columns.Add(c)
+        Next
+        For Each t In {"select 银行名称 from 银行", "select 用户名 from 系统用户"}
+            objrd = objdb.myrd(t)
+            While objrd.Read()
+                If t.Contains("银行") Then com_bank.Items.Add(objrd.GetValue(0).ToString) Else Com_Payer.Items.Add(objrd.GetValue(0).ToString)
+            End While
+            objrd.Close()
+        Next
+        Com_type.Items.AddRange({"应收款", "预收款"})
+        Com_mode.Items.AddRange({"现金", "转帐", "支票", "汇款"})
+        Tool_handler.Text = DataStr.username
+        If DataStr.TranNum <> "" Then Tran()
     End Sub
 
 End Class

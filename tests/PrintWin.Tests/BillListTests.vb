@@ -1,0 +1,70 @@
+Imports PrintWin
+
+''' <summary>Bills as Frm_sksj saves them (收款收据 + 收据明细), for the lists and 收款单.</summary>
+Friend Module 送货单
+    ''' <summary>A customer 客户编码 K+名称, and a bill for it per (单据号码, 货号, 数量, 单价), dated 2026-12-0n.</summary>
+    Sub 开单(ByVal 客户 As String, ParamArray 行() As Object)
+        Dim db As New databaseOle
+        db.mycmd("insert into 客户资料 (客户编码, 单位名称) values ('K" & 客户 & "', '" & 客户 & "')")
+        For i = 0 To 行.Length - 1 Step 4
+            db.mycmd("insert into 收款收据 (单据号码, 单据日期, 付款人名称, 应收金额, 实收金额, 模板名称) values ('" & 行(i) & "', '2026-12-0" & (i \ 4 + 1) & " 10:00:00', '" & 客户 & "', " & 行(i + 2) * 行(i + 3) & ", 0, '收款收据')")
+            db.mycmd("insert into 收据明细 (单据编号, 货号, 数量, 单价, 金额) values ((select max(编号) from 收款收据), '" & 行(i + 1) & "', " & 行(i + 2) & ", " & 行(i + 3) & ", " & 行(i + 2) * 行(i + 3) & ")")
+        Next
+    End Sub
+End Module
+
+Public Class 收款单Tests
+
+    Private Shared Sub 填写(ByVal f As 收款单, ByVal 金额 As String)
+        f.Txt_providerNum.Text = "K甲"
+        f.Txt_provider.Text = "甲"
+        f.Txt_金额.Text = 金额
+        f.Txt_实收金额.Text = 金额
+        f.Com_type.SelectedItem = "应收款"
+        f.Com_mode.SelectedItem = "现金"
+        f.com_bank.SelectedItem = "现金"
+        f.Com_Payer.SelectedItem = "admin"
+        f.CheckBox1.Checked = True
+    End Sub
+
+    ''' <summary>The detail rows the grid is bound to (Mono's grid lags behind rows added to its table).</summary>
+    Private Shared Function 明细(ByVal f As 收款单) As IEnumerable(Of String)
+        Return CType(f.DataGridView1.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0) & ":" & r(4) & ":" & r(5)))
+    End Function
+
+    <Fact>
+    Public Sub 按单收款保存后选择收款单再打开()
+        Using db As New TestDb, m As New Modal, f As New 收款单
+            开单("甲", "D1", "A", 10, 10, "D2", "A", 5, 10)
+            f.Show()
+            填写(f, "120")
+            Assert.Equal({"D1:100:100", "D2:50:20"}, 明细(f))
+            f.ToolStripButton7.PerformClick()
+            Assert.Equal("2", db.Value("select count(*) from 收款单明细表 where 收款单号='收款单-1'"))
+            m.OnDialog = Sub(d) d.Controls.OfType(Of Button).First.PerformClick()
+            f.ToolStripButton5.PerformClick()
+            Assert.Equal("当前修改的单据编号为: 收款单-1", f.Lab_alertMsg.Text)
+            Assert.Equal("甲", f.Txt_provider.Text)
+            Assert.Equal({"D1:100:100", "D2:50:20"}, 明细(f))
+            Assert.Equal({"保存收款单成功！"}, m.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub 审核收款记入单据和银行()
+        Using db As New TestDb, m As New Modal, f As New 收款单
+            开单("甲", "D1", "A", 10, 10, "D2", "A", 5, 10)
+            f.Show()
+            填写(f, "120")
+            f.ToolStripButton4.PerformClick()
+            Assert.Equal({"审核收款单成功！"}, m.Messages)
+            Assert.Equal("已收|100.0", db.Value("select 收款状态 || '|' || 实收金额 from 收款收据 where 单据号码='D1'"))
+            Assert.Equal("30", db.Value("select 来往金额 from 应收款汇总 where 客户编号='K甲'"))
+            Assert.Equal("120.0", db.Value("select 金额 from 银行"))
+            m.OnDialog = Sub(d) d.Controls.OfType(Of Button).First.PerformClick()
+            f.ToolStripButton5.PerformClick()
+            Assert.EndsWith("已审核，无法修改！", f.Lab_alertMsg.Text)
+            Assert.False(f.ToolStripButton7.Enabled)
+        End Using
+    End Sub
+End Class
