@@ -45,5 +45,9 @@ Namespace Global.System.Data.OleDb
         Public Sub New(ByVal selectCommandText As String, ByVal selectConnection As OleDbConnection)
             MyBase.New(selectCommandText, selectConnection)
         End Sub
+
+        Public Sub New(ByVal selectCommand As OleDbCommand)
+            _cmd = selectCommand
+        End Sub
     End Class
 End Namespace

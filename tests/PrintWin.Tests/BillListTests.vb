@@ -68,3 +68,45 @@ Public Class 收款单Tests
         End Using
     End Sub
 End Class
+
+Public Class Frm_shmxTests
+
+    Private Shared Sub 期间(ByVal f As Frm_shmx)
+        f.DateTimePicker1.Value = New Date(2026, 12, 1)
+        f.DateTimePicker2.Value = New Date(2026, 12, 2)
+    End Sub
+
+    <Fact>
+    Public Sub 对帐单列出一个客户的明细并打印其单据()
+        Using db As New TestDb, m As New Modal, f As New Frm_shmx
+            开单("甲", "D1", "A", 10, 10, "D2", "B", 5, 10, "D3", "A", 1, 10)
+            开单("乙", "E1", "A", 2, 10)
+            f.Show()
+            期间(f)
+            f.ToolStripComboBox4.Text = "甲"
+            f.ToolStripButton6.PerformClick()
+            Assert.Equal({"D1:A", "D2:B"}, f.DataGridView5.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("单据号码").Value & ":" & r.Cells("货号").Value)))
+            Assert.Equal("150", f.ToolStripLabel5.Text)
+            f.ToolStripButton8.PerformClick()
+            Dim p = Application.OpenForms.OfType(Of Frm_printsksj).Single
+            Assert.Contains("D2", p.PreviewControl1.Text)
+            Assert.DoesNotContain("D3", p.PreviewControl1.Text)
+            p.Close()
+            Assert.Empty(m.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub 送货汇总合计两张单据并导出()
+        Using db As New TestDb, m As New Modal, f As New Frm_shhz
+            开单("甲", "D1", "A", 10, 10, "D2", "A", 5, 10)
+            f.Show()
+            期间(f)
+            f.ToolStripButton6.PerformClick()
+            Assert.Equal({"甲:A:15:150"}, f.DataGridView5.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("付款人名称").Value & ":" & r.Cells("货号").Value & ":" & r.Cells("数量").Value & ":" & r.Cells("金额").Value)))
+            f.ToolStripButton4.PerformClick()
+            Dim t = db.Db().CSVToDataTable(IO.Path.Combine(IO.Path.GetTempPath(), "fileUrl.xls"))
+            Assert.Equal("15", t.Rows(0)("数量").ToString)
+        End Using
+    End Sub
+End Class
