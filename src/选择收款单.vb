@@ -17,12 +17,12 @@ Public Class 选择收款单
     End Sub
 
     Private Sub 选择收款单_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        DataGridView1.DataSource = New database().myds("SELECT 收款单主表.编号, 收款单主表.客户编号, IFNULL(客户清单.名称, '') AS 客户名称, 单据日期, 金额, 整单折扣, 实收金额, 收款银行编号, 收款类型, 收款方式, 经手人编号, 收款人编号, 按单收款, IFNULL(备注, '') AS 备注, 是否审核 FROM 收款单主表 LEFT JOIN 客户清单 ON 收款单主表.客户编号 = 客户清单.客户编号 ORDER BY 单据日期 DESC").Tables(0)
+        DataGridView1.DataSource = New database().myds("SELECT 收款单主表.编号, 收款单主表.客户编号, 客户清单.名称 AS 客户名称, 单据日期, 金额, 整单折扣, 实收金额, 收款银行编号, 收款类型, 收款方式, 经手人编号, 收款人编号, 按单收款, 收款单主表.备注, 是否审核 FROM 收款单主表 LEFT JOIN 客户清单 ON 收款单主表.客户编号 = 客户清单.客户编号 ORDER BY 单据日期 DESC").Tables(0)
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click, DataGridView1.CellDoubleClick
         If DataGridView1.CurrentRow Is Nothing Then Return
-        objarray = CType(DataGridView1.CurrentRow.DataBoundItem, DataRowView).Row.ItemArray
+        objarray = CType(DataGridView1.CurrentRow.DataBoundItem, DataRowView).Row.ItemArray.Select(Function(v) If(IsDBNull(v), "", v)).ToArray
         DialogResult = DialogResult.OK
     End Sub
 End Class
