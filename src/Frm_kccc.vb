@@ -233,7 +233,7 @@ Public Class Frm_kccc
     End Sub
 
     Private Sub ToolStripButton15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton15.Click
-        Dim url$ = "c:\fileUrl.xls"
+        Dim url$ = IO.Path.Combine(IO.Path.GetTempPath(), "fileUrl.xls")
         Try
             File.Delete(url)
         Catch

@@ -292,7 +292,7 @@ Public Class Frm_kfwlzwmx
         Dim fileurl As String
         ' The export always writes to this one path. Any file that cannot be deleted is left in
         ' place, and the export is still attempted.
-        fileurl = "c:\fileUrl.xls"
+        fileurl = IO.Path.Combine(IO.Path.GetTempPath(), "fileUrl.xls")
         Try
             File.Delete(fileurl)
         Catch ex As Exception

@@ -294,7 +294,7 @@ Public Class Frm_kfyshz
     Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton4.Click
         ' A fixed path is reused. Deleting the old file first lets a new export replace it, and a
         ' failed delete is ignored.
-        Dim fileUrl As String = "c:\fileUrl.xls"
+        Dim fileUrl As String = IO.Path.Combine(IO.Path.GetTempPath(), "fileUrl.xls")
         Try
             System.IO.File.Delete(fileUrl)
         Catch

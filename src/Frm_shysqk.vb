@@ -307,7 +307,7 @@ Public Class Frm_shysqk
     Private Sub ToolStripButton4_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton4.Click
 
 
-        Dim pathurl As String = "c:\fileUrl.xls"
+        Dim pathurl As String = IO.Path.Combine(IO.Path.GetTempPath(), "fileUrl.xls")
 
         Try
 

@@ -110,3 +110,30 @@ Public Class Frm_shmxTests
         End Using
     End Sub
 End Class
+
+Public Class Frm_kcccTests
+
+    <Fact>
+    Public Sub 库存按单据扣减搜索打印导出()
+        Using db As New TestDb, m As New Modal, f As New Frm_kccc
+            db.Db().mycmd("insert into 商品清单 (货号, 品名, 期初库存, 进货价) values ('A', '铅笔', 20, 2), ('B', '橡皮', 8, 1)")
+            开单("甲", "D1", "A", 10, 10, "D2", "A", 5, 10)
+            f.Show()
+            Assert.Equal("5", db.Value("select 库存数量 from 商品清单 where 货号='A'"))
+            Assert.Equal("13", f.ToolStripLabel9.Text)
+            f.ToolStripComboBox4.Text = "品名"
+            f.ToolStripTextBox1.Text = "铅"
+            f.ToolStripButton3.PerformClick()
+            Assert.Equal("1", f.ToolStripLabel8.Text)
+            Assert.Equal("15", f.ToolStripLabel2.Text)
+            f.ToolStripButton17.PerformClick()
+            Dim p = Application.OpenForms.OfType(Of Frm_printKccc).Single
+            Assert.Contains("A 铅笔", p.PreviewControl1.Text)
+            Assert.DoesNotContain("橡皮", p.PreviewControl1.Text)
+            p.Close()
+            f.ToolStripButton15.PerformClick()
+            Dim t = db.Db().CSVToDataTable(IO.Path.Combine(IO.Path.GetTempPath(), "fileUrl.xls"))
+            Assert.Equal("铅笔", t.Rows(0)("品名").ToString)
+        End Using
+    End Sub
+End Class
