@@ -133,6 +133,7 @@ Public Class Frm_kfyshz
             If Not IsNothing(DataGridView5.CurrentRow.Cells("编号").Value) Then
                 ' Now.ToString writes the print time in the current culture's date format.
                 objdbole.mycmd("update   应收款明细表 set 打印时间='" & Now.ToString & "',打印人='" & SqlText(DataStr.username) & "'  where 编号=" & DataGridView5.CurrentRow.Cells("编号").Value.ToString)
+                DataStr.收款收据单号 = DataGridView5.CurrentRow.Cells("编号").Value.ToString
                 Frm_printsksj.Show()
             End If
         Catch ex As Exception

@@ -16,10 +16,10 @@ CREATE TABLE 收据明细 (编号 INTEGER PRIMARY KEY AUTOINCREMENT, 单据编�
 CREATE TABLE 收据导入配置 (编号 INTEGER PRIMARY KEY AUTOINCREMENT, 模板名称 TEXT, 是否默认 TEXT COLLATE NOCASE, 导入文件 TEXT, 文件格式 TEXT, 分隔符 TEXT, 为空时结尾 TEXT, 单据编号 TEXT, 单据模板 TEXT, 单据号码 TEXT, 单据日期 TEXT, 付款类型 TEXT, 付款人名称 TEXT, 联系人 TEXT, 联系电话 TEXT, 联系地址 TEXT, 备注 TEXT, 摘要 TEXT, 会计 TEXT, 出纳 TEXT, 收款人 TEXT, 经手人 TEXT, 复核人 TEXT, 记帐人 TEXT, 金额 TEXT, 自定义1 TEXT, 自定义2 TEXT, 自定义3 TEXT, 自定义4 TEXT, 自定义5 TEXT, 送货方式 TEXT, 送货日期 TEXT, 业务员 TEXT, 应收金额 TEXT, 实收金额 TEXT, 找零金额 TEXT, 打印时间 TEXT, 打印人 TEXT, 审核人 TEXT, 审核时间 TEXT, 收款时间 TEXT, 收款状态 TEXT);
 -- 应收款明细表 / 应收款汇总: the bills of 收款收据 as receivables (one row a bill / a customer), as Access's
 -- saved queries were; 收款单 writes 已收金额 back to the bill, its 应收款汇总 postings follow from the bills.
-CREATE VIEW 应收款明细表 AS SELECT 编号, 单据日期, (SELECT 客户编码 FROM 客户资料 WHERE 单位名称 = 付款人名称 LIMIT 1) AS 客户编号, 付款人名称 AS 客户名称, 应收金额, 打印时间, 打印人, 单据日期 AS 生成应收日期, 单据号码 AS 出库单号, 应收金额 AS 税价合计, 实收金额 AS 已收金额, CASE WHEN 收款状态 = '已收' OR 实收金额 >= 应收金额 THEN '1' ELSE '0' END AS 是否收清, NULL AS 收款单号, 备注 FROM 收款收据;
+CREATE VIEW 应收款明细表 AS SELECT 编号, 单据日期, (SELECT 客户编码 FROM 客户资料 WHERE 单位名称 = 付款人名称 LIMIT 1) AS 客户编号, 付款人名称 AS 客户名称, 应收金额, 打印时间, 打印人, 单据日期 AS 生成应收日期, 单据号码 AS 出库单号, 应收金额 AS 税价合计, 实收金额 AS 已收金额, CASE WHEN 收款状态 = '已收' OR 实收金额 >= 应收金额 THEN '1' ELSE '0' END AS 是否收清, NULL AS 收款单号, 备注, 应收金额 - 实收金额 AS 来往金额 FROM 收款收据;
 CREATE TRIGGER 应收款明细表修改 INSTEAD OF UPDATE ON 应收款明细表 BEGIN UPDATE 收款收据 SET 打印时间 = NEW.打印时间, 打印人 = NEW.打印人, 实收金额 = NEW.已收金额, 备注 = NEW.备注, 收款状态 = CASE WHEN NEW.是否收清 = '1' THEN '已收' ELSE 收款状态 END WHERE 编号 = OLD.编号; END;
 CREATE TRIGGER 应收款明细表删除 INSTEAD OF DELETE ON 应收款明细表 BEGIN DELETE FROM 收款收据 WHERE 编号 = OLD.编号; END;
-CREATE VIEW 应收款汇总 AS SELECT MAX(编号) AS 编号, 客户编号, 客户名称, MAX(单据日期) AS 单据日期, SUM(税价合计 - 已收金额) AS 来往金额 FROM 应收款明细表 GROUP BY 客户名称;
+CREATE VIEW 应收款汇总 AS SELECT MAX(编号) AS 编号, 客户编号, 客户名称, MAX(单据日期) AS 单据日期, SUM(来往金额) AS 来往金额 FROM 应收款明细表 GROUP BY 客户名称;
 CREATE TRIGGER 应收款汇总新增 INSTEAD OF INSERT ON 应收款汇总 BEGIN SELECT 0; END;
 CREATE TRIGGER 应收款汇总修改 INSTEAD OF UPDATE ON 应收款汇总 BEGIN SELECT 0; END;
 CREATE TABLE 客户往来帐务明细 (编号 INTEGER PRIMARY KEY AUTOINCREMENT, 客户编号 TEXT, 客户名称 TEXT, 单据日期 TEXT, 单据号码 TEXT, 发生类型 TEXT, 发生方式 TEXT, 操作员 TEXT, 上次金额 REAL DEFAULT 0, 发生金额 REAL DEFAULT 0, 结余金额 REAL DEFAULT 0, 备注 TEXT);
