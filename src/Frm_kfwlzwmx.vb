@@ -404,4 +404,12 @@ Public Class Frm_kfwlzwmx
 
     End Sub
 
+    Private Sub ToolStripButton31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton31.Click
+        Dim objfrm As New Frm_zdy
+        objfrm.tableStr = "客户往来帐务明细"
+        objfrm.dgv = DataGridView5
+        If objfrm.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+            ChangeColumn2("客户往来帐务明细", DataGridView5)
+        End If
+    End Sub
 End Class

@@ -406,4 +406,13 @@ Public Class Frm_kfyshz
         ' Doubles single quotes for use inside a '...' literal. For example, it's becomes it''s.
         Return Replace(value, "'", "''")
     End Function
+
+    Private Sub ToolStripButton31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton31.Click
+        Dim objfrm As New Frm_zdy
+        objfrm.tableStr = "客户应收汇总"
+        objfrm.dgv = DataGridView5
+        If objfrm.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+            ChangeColumn2("客户应收汇总", DataGridView5)
+        End If
+    End Sub
 End Class

@@ -408,4 +408,13 @@ Public Class Frm_shysqk
     Private Sub Label2_Click(sender As System.Object, e As System.EventArgs) Handles Label2.Click
 
     End Sub
+
+    Private Sub ToolStripButton31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton31.Click
+        Dim objfrm As New Frm_zdy
+        objfrm.tableStr = "送货应收情况"
+        objfrm.dgv = DataGridView5
+        If objfrm.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+            ChangeColumn2("送货应收情况", DataGridView5)
+        End If
+    End Sub
 End Class
