@@ -134,6 +134,10 @@ Public Class Frm_kcccTests
             f.ToolStripButton15.PerformClick()
             Dim t = db.Db().CSVToDataTable(IO.Path.Combine(IO.Path.GetTempPath(), "fileUrl.xls"))
             Assert.Equal("铅笔", t.Rows(0)("品名").ToString)
+            Dim 表格 = Function() IO.Directory.GetFiles(IO.Path.GetTempPath(), "PrintWin_*.xls").Length
+            Dim n = 表格()
+            f.ToolStripButton16.PerformClick()
+            Assert.Equal(n + 1, 表格())
         End Using
     End Sub
 End Class
