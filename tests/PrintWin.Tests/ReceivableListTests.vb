@@ -137,3 +137,38 @@ Public Class Frm_kfwlzwmxTests
         End Using
     End Sub
 End Class
+
+''' <summary>A bill made and saved in Frm_sksj shows in the lists.</summary>
+Public Class 送货单到列表Tests
+
+    <Fact>
+    Public Sub 送货单开的单据出现在应收与明细中()
+        Using db As New TestDb, m As New Modal
+            DataStr.username = "admin"
+            db.Db().mycmd("insert into 商品清单 (货号, 品名, 规格, 单位, 销售价, 折扣, 税率) values ('A01', '铅笔', 'HB', '支', 2.5, 100, 0)")
+            Using s As New Frm_sksj
+                s.Show()
+                m.OnDialog = Sub(d)
+                                 Dim p = CType(d, Frm_selectpro)
+                                 p.DataGridView5.SelectAll()
+                                 p.DialogResult = DialogResult.OK
+                             End Sub
+                s.txt_fkrmc.Text = "张三商店"
+                s.Com_fklx.Text = "现金"
+                s.Com_jsr.Text = "admin"
+                s.ToolStripButton36.PerformClick()
+                s.ToolStripButton9.PerformClick()
+                s.Hide()
+            End Using
+            Using f As New Frm_shysqk
+                f.Show()
+                Assert.Equal("张三商店", f.DataGridView5.Rows(0).Cells("客户名称").Value)
+                Assert.Equal("2.5", f.ToolStripLabel5.Text)
+            End Using
+            Using f As New Frm_shmx
+                f.Show()
+                Assert.Equal({"A01:铅笔"}, f.DataGridView5.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("货号").Value & ":" & r.Cells("品名").Value)))
+            End Using
+        End Using
+    End Sub
+End Class
