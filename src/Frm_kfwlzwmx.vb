@@ -135,6 +135,7 @@ Public Class Frm_kfwlzwmx
                 ' The print time and user are written before the print form opens. Now.ToString()
                 ' follows the current culture's date format.
                 objdbole.mycmd("update   应收款明细表 set 打印时间='" + Now.ToString() + "',打印人='" + DataStr.username + "'  where 编号=" + DataGridView5.CurrentRow.Cells("编号").Value.ToString())
+                DataStr.收款收据单号 = DataGridView5.CurrentRow.Cells("编号").Value.ToString
                 Frm_printsksj.Show()
 
             End If
@@ -292,7 +293,7 @@ Public Class Frm_kfwlzwmx
         Dim fileurl As String
         ' The export always writes to this one path. Any file that cannot be deleted is left in
         ' place, and the export is still attempted.
-        fileurl = "c:\fileUrl.xls"
+        fileurl = IO.Path.Combine(IO.Path.GetTempPath(), "fileUrl.xls")
         Try
             File.Delete(fileurl)
         Catch ex As Exception
@@ -403,4 +404,12 @@ Public Class Frm_kfwlzwmx
 
     End Sub
 
+    Private Sub ToolStripButton31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton31.Click
+        Dim objfrm As New Frm_zdy
+        objfrm.tableStr = "客户往来帐务明细"
+        objfrm.dgv = DataGridView5
+        If objfrm.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+            ChangeColumn2("客户往来帐务明细", DataGridView5)
+        End If
+    End Sub
 End Class

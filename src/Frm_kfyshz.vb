@@ -133,6 +133,7 @@ Public Class Frm_kfyshz
             If Not IsNothing(DataGridView5.CurrentRow.Cells("编号").Value) Then
                 ' Now.ToString writes the print time in the current culture's date format.
                 objdbole.mycmd("update   应收款明细表 set 打印时间='" & Now.ToString & "',打印人='" & SqlText(DataStr.username) & "'  where 编号=" & DataGridView5.CurrentRow.Cells("编号").Value.ToString)
+                DataStr.收款收据单号 = DataGridView5.CurrentRow.Cells("编号").Value.ToString
                 Frm_printsksj.Show()
             End If
         Catch ex As Exception
@@ -294,7 +295,7 @@ Public Class Frm_kfyshz
     Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton4.Click
         ' A fixed path is reused. Deleting the old file first lets a new export replace it, and a
         ' failed delete is ignored.
-        Dim fileUrl As String = "c:\fileUrl.xls"
+        Dim fileUrl As String = IO.Path.Combine(IO.Path.GetTempPath(), "fileUrl.xls")
         Try
             System.IO.File.Delete(fileUrl)
         Catch
@@ -405,4 +406,13 @@ Public Class Frm_kfyshz
         ' Doubles single quotes for use inside a '...' literal. For example, it's becomes it''s.
         Return Replace(value, "'", "''")
     End Function
+
+    Private Sub ToolStripButton31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton31.Click
+        Dim objfrm As New Frm_zdy
+        objfrm.tableStr = "客户应收汇总"
+        objfrm.dgv = DataGridView5
+        If objfrm.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+            ChangeColumn2("客户应收汇总", DataGridView5)
+        End If
+    End Sub
 End Class

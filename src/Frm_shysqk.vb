@@ -142,6 +142,7 @@ Public Class Frm_shysqk
                 ' follows the current culture's date format.
                 objdbole.mycmd("update   应收款明细表 set 打印时间='" & Now.ToString & "',打印人='" & SqlText(DataStr.username) & "'  where 编号=" & DataGridView5.CurrentRow.Cells("编号").Value.ToString)
 
+                DataStr.收款收据单号 = DataGridView5.CurrentRow.Cells("编号").Value.ToString
                 Frm_printsksj.Show()
 
             End If
@@ -307,7 +308,7 @@ Public Class Frm_shysqk
     Private Sub ToolStripButton4_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton4.Click
 
 
-        Dim pathurl As String = "c:\fileUrl.xls"
+        Dim pathurl As String = IO.Path.Combine(IO.Path.GetTempPath(), "fileUrl.xls")
 
         Try
 
@@ -406,5 +407,14 @@ Public Class Frm_shysqk
 
     Private Sub Label2_Click(sender As System.Object, e As System.EventArgs) Handles Label2.Click
 
+    End Sub
+
+    Private Sub ToolStripButton31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton31.Click
+        Dim objfrm As New Frm_zdy
+        objfrm.tableStr = "送货应收情况"
+        objfrm.dgv = DataGridView5
+        If objfrm.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+            ChangeColumn2("送货应收情况", DataGridView5)
+        End If
     End Sub
 End Class
