@@ -51,10 +51,10 @@ Partial Public Class MDIexpress
                     Exit Sub
                 End If
                 Dim frm = New 用户权限
-                ' Setting MdiParent makes the form a non-top-level child, which Controls.Add
+                ' TopLevel = False makes the form a non-top-level child, which Controls.Add
                 ' requires of a Form; a top-level form added to a control collection throws
-                ' ArgumentException. The Add on the next line then moves the form into Panel2.
-                frm.MdiParent = Me
+                ' ArgumentException (and Mono refuses an MDI child whose parent is not the panel's).
+                frm.TopLevel = False
                 ' Without a border, the child looks like part of the panel rather than a floating
                 ' window.
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
@@ -84,7 +84,7 @@ Partial Public Class MDIexpress
                     Exit Sub
                 End If
                 Dim frm = New Frm_log
-                frm.MdiParent = Me
+                frm.TopLevel = False
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
                 SplitContainer1.Panel2.Controls.Add(frm)
 
@@ -105,7 +105,7 @@ Partial Public Class MDIexpress
                     Exit Sub
                 End If
                 Dim frm = New frm_expressnew
-                frm.MdiParent = Me
+                frm.TopLevel = False
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
                 SplitContainer1.Panel2.Controls.Add(frm)
 
@@ -128,7 +128,7 @@ Partial Public Class MDIexpress
                     Exit Sub
                 End If
                 Dim frm = New frm_expressnew
-                frm.MdiParent = Me
+                frm.TopLevel = False
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
                 SplitContainer1.Panel2.Controls.Add(frm)
 
@@ -151,7 +151,7 @@ Partial Public Class MDIexpress
                     Exit Sub
                 End If
                 Dim frm = New Frm_kdmb
-                frm.MdiParent = Me
+                frm.TopLevel = False
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
                 SplitContainer1.Panel2.Controls.Add(frm)
 
@@ -172,7 +172,7 @@ Partial Public Class MDIexpress
                     Exit Sub
                 End If
                 Dim frm = New Frm_jjrinfo
-                frm.MdiParent = Me
+                frm.TopLevel = False
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
                 SplitContainer1.Panel2.Controls.Add(frm)
 
@@ -198,7 +198,7 @@ Partial Public Class MDIexpress
                 End If
 
                 Dim frm = New Frm_shhz
-                frm.MdiParent = Me
+                frm.TopLevel = False
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
                 SplitContainer1.Panel2.Controls.Add(frm)
 
@@ -215,7 +215,7 @@ Partial Public Class MDIexpress
                 End If
 
                 Dim frm = New 收款单
-                frm.MdiParent = Me
+                frm.TopLevel = False
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
                 SplitContainer1.Panel2.Controls.Add(frm)
 
@@ -237,7 +237,7 @@ Partial Public Class MDIexpress
                 End If
 
                 Dim frm = New Frm_kccc
-                frm.MdiParent = Me
+                frm.TopLevel = False
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
                 SplitContainer1.Panel2.Controls.Add(frm)
 
@@ -261,7 +261,7 @@ Partial Public Class MDIexpress
                 End If
 
                 Dim frm = New Frm_selectSKbill
-                frm.MdiParent = Me
+                frm.TopLevel = False
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
                 SplitContainer1.Panel2.Controls.Add(frm)
 
@@ -287,7 +287,7 @@ Partial Public Class MDIexpress
                 End If
 
                 Dim frm = New Frm_shmx
-                frm.MdiParent = Me
+                frm.TopLevel = False
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
                 SplitContainer1.Panel2.Controls.Add(frm)
 
@@ -304,7 +304,7 @@ Partial Public Class MDIexpress
                 End If
 
                 Dim frm = New Frm_shysqk
-                frm.MdiParent = Me
+                frm.TopLevel = False
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
                 SplitContainer1.Panel2.Controls.Add(frm)
 
@@ -320,7 +320,7 @@ Partial Public Class MDIexpress
                 End If
 
                 Dim frm = New Frm_kfwlzwmx
-                frm.MdiParent = Me
+                frm.TopLevel = False
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
                 SplitContainer1.Panel2.Controls.Add(frm)
 
@@ -336,7 +336,7 @@ Partial Public Class MDIexpress
                 End If
 
                 Dim frm = New Frm_kfyshz
-                frm.MdiParent = Me
+                frm.TopLevel = False
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
                 SplitContainer1.Panel2.Controls.Add(frm)
 
@@ -359,7 +359,7 @@ Partial Public Class MDIexpress
                 End If
 
                 Dim frm = New Frm_showproduct
-                frm.MdiParent = Me
+                frm.TopLevel = False
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
                 SplitContainer1.Panel2.Controls.Add(frm)
 
@@ -381,7 +381,7 @@ Partial Public Class MDIexpress
                     Exit Sub
                 End If
                 Dim frm = New Frm_sjrinfo
-                frm.MdiParent = Me
+                frm.TopLevel = False
                 frm.WindowState = FormWindowState.Maximized
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
                 SplitContainer1.Panel2.Controls.Add(frm)
@@ -403,7 +403,7 @@ Partial Public Class MDIexpress
                     Exit Sub
                 End If
                 Dim frm = New Frm_Company
-                frm.MdiParent = Me
+                frm.TopLevel = False
                 frm.WindowState = FormWindowState.Maximized
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
                 SplitContainer1.Panel2.Controls.Add(frm)
@@ -425,7 +425,7 @@ Partial Public Class MDIexpress
                     Exit Sub
                 End If
                 Dim frm = New Frm_sksj
-                frm.MdiParent = Me
+                frm.TopLevel = False
                 frm.WindowState = FormWindowState.Maximized
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
                 SplitContainer1.Panel2.Controls.Add(frm)
@@ -449,7 +449,7 @@ Partial Public Class MDIexpress
                     Exit Sub
                 End If
                 Dim frm = New Frm_mb_sksj
-                frm.MdiParent = Me
+                frm.TopLevel = False
                 frm.WindowState = FormWindowState.Maximized
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
                 SplitContainer1.Panel2.Controls.Add(frm)
@@ -471,7 +471,7 @@ Partial Public Class MDIexpress
                     Exit Sub
                 End If
                 Dim frm = New Frm_systemUser
-                frm.MdiParent = Me
+                frm.TopLevel = False
                 frm.WindowState = FormWindowState.Maximized
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
                 SplitContainer1.Panel2.Controls.Add(frm)
@@ -495,7 +495,7 @@ Partial Public Class MDIexpress
                     Exit Sub
                 End If
                 Dim frm = New Frm_ffdmb
-                frm.MdiParent = Me
+                frm.TopLevel = False
                 frm.WindowState = FormWindowState.Maximized
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
                 SplitContainer1.Panel2.Controls.Add(frm)
@@ -519,7 +519,7 @@ Partial Public Class MDIexpress
                     Exit Sub
                 End If
                 Dim frm = New Frm_mb_zp
-                frm.MdiParent = Me
+                frm.TopLevel = False
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
                 SplitContainer1.Panel2.Controls.Add(frm)
 
@@ -540,7 +540,7 @@ Partial Public Class MDIexpress
                     Exit Sub
                 End If
                 Dim frm = New Frm_zp
-                frm.MdiParent = Me
+                frm.TopLevel = False
                 frm.WindowState = FormWindowState.Maximized
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
                 SplitContainer1.Panel2.Controls.Add(frm)
@@ -562,7 +562,7 @@ Partial Public Class MDIexpress
                     Exit Sub
                 End If
                 Dim frm = New Frm_jzd
-                frm.MdiParent = Me
+                frm.TopLevel = False
                 frm.WindowState = FormWindowState.Maximized
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
                 SplitContainer1.Panel2.Controls.Add(frm)
@@ -584,7 +584,7 @@ Partial Public Class MDIexpress
                     Exit Sub
                 End If
                 Dim frm = New Frm_mb_jzd
-                frm.MdiParent = Me
+                frm.TopLevel = False
                 frm.WindowState = FormWindowState.Maximized
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
                 SplitContainer1.Panel2.Controls.Add(frm)
@@ -606,7 +606,7 @@ Partial Public Class MDIexpress
                     Exit Sub
                 End If
                 Dim frm = New Frm_ywwts
-                frm.MdiParent = Me
+                frm.TopLevel = False
                 frm.WindowState = FormWindowState.Maximized
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
                 SplitContainer1.Panel2.Controls.Add(frm)
@@ -628,7 +628,7 @@ Partial Public Class MDIexpress
                     Exit Sub
                 End If
                 Dim frm = New Frm_mb_ywwts
-                frm.MdiParent = Me
+                frm.TopLevel = False
                 frm.WindowState = FormWindowState.Maximized
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
                 SplitContainer1.Panel2.Controls.Add(frm)
@@ -647,7 +647,7 @@ Partial Public Class MDIexpress
                     Exit Sub
                 End If
                 Dim frm = New Frm_mb_dhpz
-                frm.MdiParent = Me
+                frm.TopLevel = False
                 frm.WindowState = FormWindowState.Maximized
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
                 SplitContainer1.Panel2.Controls.Add(frm)
@@ -664,7 +664,7 @@ Partial Public Class MDIexpress
                     Exit Sub
                 End If
                 Dim frm = New Frm_dhpz
-                frm.MdiParent = Me
+                frm.TopLevel = False
                 frm.WindowState = FormWindowState.Maximized
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
                 SplitContainer1.Panel2.Controls.Add(frm)
@@ -682,7 +682,7 @@ Partial Public Class MDIexpress
                     Exit Sub
                 End If
                 Dim frm = New Frm_Regedit
-                frm.MdiParent = Me
+                frm.TopLevel = False
                 frm.WindowState = FormWindowState.Maximized
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
                 SplitContainer1.Panel2.Controls.Add(frm)
@@ -704,7 +704,7 @@ Partial Public Class MDIexpress
                     Exit Sub
                 End If
                 Dim frm = New Frm_showproduct
-                frm.MdiParent = Me
+                frm.TopLevel = False
                 frm.WindowState = FormWindowState.Maximized
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
                 SplitContainer1.Panel2.Controls.Add(frm)
@@ -727,7 +727,7 @@ Partial Public Class MDIexpress
                     Exit Sub
                 End If
                 Dim frm = New 数据清空
-                frm.MdiParent = Me
+                frm.TopLevel = False
                 frm.WindowState = FormWindowState.Maximized
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
                 SplitContainer1.Panel2.Controls.Add(frm)
@@ -745,7 +745,7 @@ Partial Public Class MDIexpress
                     Exit Sub
                 End If
                 Dim frm = New 类别
-                frm.MdiParent = Me
+                frm.TopLevel = False
                 frm.WindowState = FormWindowState.Maximized
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
                 SplitContainer1.Panel2.Controls.Add(frm)
@@ -768,7 +768,7 @@ Partial Public Class MDIexpress
                     Exit Sub
                 End If
                 Dim frm = New Frm_backup
-                frm.MdiParent = Me
+                frm.TopLevel = False
                 frm.WindowState = FormWindowState.Maximized
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
                 SplitContainer1.Panel2.Controls.Add(frm)

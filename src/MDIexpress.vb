@@ -165,7 +165,6 @@ Partial Public Class MDIexpress
         DataStr.username = "admin"
         Label1.Text = "当前用户:" & DataStr.username
         ToolStripStatusLabel1.Text = objdbole.objstr
-        TreeView1.ExpandAll()
     End Sub
 
     Private Sub MDIexpress_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
@@ -176,7 +175,8 @@ Partial Public Class MDIexpress
         End
     End Sub
 
-    Private Sub TreeView1_AfterSelect(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreeView1.AfterSelect
+    Private Sub TreeView1_NodeMouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeNodeMouseClickEventArgs) Handles TreeView1.NodeMouseClick
+        TreeView1.SelectedNode = e.Node
         selectTree()
     End Sub
 
