@@ -290,7 +290,7 @@ Partial Public Class Frm_sksj
         End If
     End Sub
 
-    Private Sub ToolStripButton4_Click(sender As Object, e As EventArgs) Handles ToolStripButton4.Click
+    Private Sub ToolStripButton4_Click(sender As Object, e As EventArgs) Handles ToolStripButton4.Click, 导出明细数据.Click
         objdb.DatagridViewToExcelOrderDisp(DataGridView5)
     End Sub
 
@@ -308,7 +308,7 @@ Partial Public Class Frm_sksj
         End Try
     End Sub
 
-    Private Sub ToolStripButton7_Click(sender As Object, e As EventArgs) Handles ToolStripButton7.Click
+    Private Sub ToolStripButton7_Click(sender As Object, e As EventArgs) Handles ToolStripButton7.Click, 设置表格列名与显示顺序.Click
         Dim frm As New Frm_zdy
         frm.tableStr = "送货单明细"
         frm.dgv = DataGridView5

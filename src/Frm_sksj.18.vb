@@ -522,7 +522,7 @@ Partial Public Class Frm_sksj
         PictureBox1_Click()
     End Sub
 
-    Private Sub ToolStripButton17_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton17.Click
+    Private Sub ToolStripButton17_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton17.Click, 增加商品.Click
         If objdb.CheckPopedom(DataStr.username, "商品资料") = True Then
 
         Else

@@ -41,7 +41,7 @@ Partial Public Class Frm_sksj
 
     End Sub
 
-    Private Sub ToolStripButton20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton20.Click
+    Private Sub ToolStripButton20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton20.Click, 设置商品单价取值.Click
         Dim dlg As New Frm_systemconfig
         dlg.objint = "2"
         If dlg.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
@@ -490,7 +490,7 @@ Partial Public Class Frm_sksj
     End Sub
 
 
-    Private Sub ToolStripButton21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton21.Click
+    Private Sub ToolStripButton21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton21.Click, 设置输金额求单价或数量.Click
         Dim dlg As New Frm_systemconfig
         dlg.objint = "12"
         If dlg.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then

@@ -212,7 +212,7 @@ Partial Public Class Frm_sksj
     ''' Saves every column's DisplayIndex as 字段顺序 plus its width, sent together through backTrans2.
     ''' Rows are matched by the grid column Name, so it must equal 字段名.
     ''' </summary>
-    Private Sub ToolStripButton22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton22.Click
+    Private Sub ToolStripButton22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton22.Click, 保存当前列显示顺序.Click
 
         Try
             Dim mylist As New ArrayList
@@ -262,7 +262,7 @@ Partial Public Class Frm_sksj
         myrd.Close()
     End Sub
 
-    Private Sub ToolStripButton23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton23.Click
+    Private Sub ToolStripButton23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton23.Click, 设置规格是否参与运算.Click
 
         Dim fr As New Frm_systemconfig
         fr.objint = "16"

@@ -361,7 +361,7 @@ Partial Public Class Frm_sksj
 
     End Sub
 
-    Private Sub ToolStripMenuItem7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 玻璃行业ToolStripMenuItem7.Click
         Try
             ' Resets the 送货单 header mapping. Some fields get a display name that differs from the
             ' field name, e.g. 单据日期 is shown as 开单日期 and 付款人名称 as 客户名称.

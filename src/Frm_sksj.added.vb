@@ -2,8 +2,6 @@
 Partial Public Class Frm_sksj
     Inherits System.Windows.Forms.Form
 
-    Private Declare Function CreateFile Lib "kernel32" Alias "CreateFileA" (ByVal lpFileName As String, ByVal dwDesiredAccess As Integer, ByVal dwShareMode As Integer, ByVal lpSecurityAttributes As Integer, ByVal dwCreationDisposition As Integer, ByVal dwFlagsAndAttributes As Integer, ByVal hTemplateFile As Integer) As IntPtr
-
     '明细列（收据明细），与 UpdateData 的列相同
     Private Shared ReadOnly mxcols() As String = {"让利", "货号", "重量", "批次", "颜色", "条码", "数量", "单价", "金额", "折扣", "折后金额", "备注", "备注1", "备注2", "备注3", "备注4", "加工单价", "加工金额", "其它费用", "税率", "税额", "总金额", "单位", "规格", "平方数", "总平方数", "备注5", "备注6", "备注7", "备注8", "备注9", "备注10"}
 
@@ -273,5 +271,90 @@ Partial Public Class Frm_sksj
         Else
             Readbill(bill)
         End If
+    End Sub
+
+    '关闭小票面板：恢复 Button6 隐藏的项目
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
+        GroupBox1.Visible = False
+        PictureBox2.Visible = True
+        ChangeColumn("送货单")
+    End Sub
+
+    '车位项目
+    Private Sub ToolStripButton33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton33.Click
+        Dim frm As New Frm_CheWei
+        frm.ShowDialog(Me)
+    End Sub
+
+    '系统配置：27 双击表头隐藏列，25 平方参与金额运算，26 水电月度行数运算
+    Private Sub 设置运算_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 是否启用双击明细表头隐藏列ToolStripMenuItem.Click, 设置平方是否参加运ToolStripMenuItem.Click, 设置水电月度行表运算模式ToolStripMenuItem.Click
+        Dim dlg As New Frm_systemconfig
+        dlg.objint = If(sender Is 设置平方是否参加运ToolStripMenuItem, "25", If(sender Is 设置水电月度行表运算模式ToolStripMenuItem, "26", "27"))
+        dlg.ShowDialog(Me)
+    End Sub
+
+    '隐藏当前列（送货单明细）
+    Private Sub 隐藏当前列ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 隐藏当前列ToolStripMenuItem.Click
+        If DataGridView5.CurrentCell Is Nothing OrElse DataGridView5.CurrentCell.ColumnIndex = 0 Then Exit Sub
+        hidecolumn(DataGridView5, "送货单明细")
+    End Sub
+
+    Private Sub hidecolumn(ByVal dgv As DataGridView, ByVal table As String)
+        Dim conn As New OleDb.OleDbConnection(objdb.objstr)
+        conn.Open()
+        pcmd(conn, Nothing, "update 自定义字段对应表 set 是否显示='0' where 表名=? and 字段名=?", table, dgv.Columns(dgv.CurrentCell.ColumnIndex).Name).ExecuteNonQuery()
+        conn.Close()
+        ChangeColumn5(table, dgv)
+    End Sub
+
+    '填充上月行数：备注2 = 该客户同一货号上一张单据的 备注1（本月行数）
+    Private Sub 填充上月行数数据ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 填充上月行数数据ToolStripMenuItem.Click
+        Dim conn As New OleDb.OleDbConnection(objdb.objstr)
+        conn.Open()
+        For Each r As DataGridViewRow In DataGridView5.Rows
+            If Not r.IsNewRow AndAlso r.Cells("货号").Value & "" <> "" Then
+                Dim v As Object = pcmd(conn, Nothing, "select 收据明细.备注1 from 收据明细 inner join 收款收据 on 收据明细.单据编号=收款收据.编号 where 收款收据.付款人名称=? and 收据明细.货号=? and 收款收据.编号<>? order by 收款收据.编号 desc", txt_fkrmc.Text.Trim, r.Cells("货号").Value.ToString, Val(objbill)).ExecuteScalar
+                If v IsNot Nothing Then
+                    r.Cells("备注2").Value = v.ToString
+                    If DataGridView5.Columns("备注2").Visible Then
+                        DataGridView5.CurrentCell = r.Cells("备注2")
+                        cellTranData()
+                    End If
+                End If
+            End If
+        Next
+        conn.Close()
+        rowcount()
+    End Sub
+
+    '商品列表（DataGridView2）的右键菜单：增加商品后刷新
+    Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click
+        ToolStripButton17_Click(sender, e)
+        ToolStripComboBox4_TextChanged(sender, e)
+    End Sub
+
+    Private Sub ToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem4.Click
+        Dim frm As New Frm_zdy
+        frm.tableStr = "送货单商品明细"
+        frm.dgv = DataGridView2
+        If frm.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then ChangeColumn5("送货单商品明细", DataGridView2)
+    End Sub
+
+    Private Sub ToolStripMenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem5.Click
+        Dim conn As New OleDb.OleDbConnection(objdb.objstr)
+        conn.Open()
+        For Each c As DataGridViewColumn In DataGridView2.Columns
+            pcmd(conn, Nothing, "update 自定义字段对应表 set 字段顺序=?,宽度=? where 字段名=? and 表名='送货单商品明细'", c.DisplayIndex.ToString, c.Width.ToString, c.Name).ExecuteNonQuery()
+        Next
+        conn.Close()
+        MsgBox("保存成功 ！")
+    End Sub
+
+    Private Sub ToolStripMenuItem6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem6.Click
+        If DataGridView2.CurrentCell IsNot Nothing Then hidecolumn(DataGridView2, "送货单商品明细")
+    End Sub
+
+    Private Sub 导出明细数据ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 导出明细数据ToolStripMenuItem.Click
+        objdb.DatagridViewToExcelOrderDisp(DataGridView2)
     End Sub
 End Class
