@@ -5,14 +5,14 @@ Public Class SksjTests
         Global.PrintWin.DataStr.username = "admin"
     End Sub
 
-    Private Shared Sub AddProducts(t As TestDb)
+    Friend Shared Sub AddProducts(t As TestDb)
         Dim db = t.Db()
         db.mycmd("insert into 商品清单 (货号, 品名, 规格, 单位, 销售价, 折扣, 税率) values ('A01', '铅笔', 'HB', '支', 2.5, 100, 0)")
         db.mycmd("insert into 商品清单 (货号, 品名, 规格, 单位, 销售价, 折扣, 税率) values ('B02', '橡皮', '大', '块', 1.5, 100, 0)")
     End Sub
 
     ''' <summary>Fills the header the way a user does and picks every product through 选择商品.</summary>
-    Private Shared Sub MakeBill(f As Global.PrintWin.Frm_sksj, m As Modal)
+    Friend Shared Sub MakeBill(f As Global.PrintWin.Frm_sksj, m As Modal)
         m.OnDialog = Sub(d)
                          Dim p = CType(d, Global.PrintWin.Frm_selectpro)
                          p.DataGridView5.SelectAll()
