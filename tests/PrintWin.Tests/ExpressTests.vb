@@ -1,0 +1,141 @@
+Imports PrintWin
+
+''' <summary>The courier screen (frm_expressnew): waybills saved, found in 快递单查询, printed, and the print offsets.</summary>
+Public Class ExpressTests
+
+    ''' <summary>A default sender and the form shown with a recipient filled in.</summary>
+    Private Shared Function 快递单(ByVal t As TestDb) As frm_expressnew
+        t.Db().mycmd("insert into 寄件人 (姓名, 手机, 地址, 是否默认) values ('李寄', '139', '寄件路1号', '1')")
+        Dim f As New frm_expressnew
+        f.Show()
+        f.T_s_name.Text = "王收"
+        f.T_s_mobile.Text = "138"
+        f.T_s_address.Text = "中山路1号"
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub 新快递单保存后从查询打开修改并打印()
+        Using t As New TestDb, m As New Modal(), f = 快递单(t)
+            Assert.Equal("李寄", f.T_j_name.Text)
+            f.T_m_ydh.Text = "SF001"
+            f.ToolStripButton28.PerformClick()
+            Assert.Equal("王收", t.Value("select 姓名 from 快递单主表 where 运单号='SF001'"))
+            Assert.Equal("1", f.ToolStripLabel8.Text)
+            f.ToolStripButton11.PerformClick()
+            f.T_m_ydh.Text = ""
+            f.DataGridView5.CurrentCell = f.DataGridView5.Rows(0).Cells("运单号")
+            f.ToolStripButton13.PerformClick()
+            Assert.Equal("SF001", f.T_m_ydh.Text)
+            f.T_m_ydh.Text = "SF002"
+            Dim shown As String = Nothing
+            m.OnDialog = Sub(d)
+                             shown = CType(d, Frm_print_kdd).PreviewControl1.Text
+                             CType(d, Frm_print_kdd).Button7.PerformClick()
+                         End Sub
+            f.ToolStripButton12.PerformClick()
+            Assert.Contains("运单号:SF002 寄件人:李寄", shown)
+            Assert.Equal("1", t.Value("select count(*) from 快递单主表"))
+            Assert.Equal("true", t.Value("select 是否打印 from 快递单主表 where 运单号='SF002'"))
+            Assert.Equal({"保存成功！"}, m.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub 保存并打印时存下打印偏移()
+        Using t As New TestDb, m As New Modal(), f = 快递单(t)
+            f.TextBox21.Text = "5"
+            Dim shown As String = Nothing
+            m.OnDialog = Sub(d)
+                             shown = CType(d, Frm_print_kdd).PreviewControl1.Text
+                             d.Close()
+                         End Sub
+            f.ToolStripButton12.PerformClick()
+            Assert.Equal("5", t.Value("select 往下偏移 from 快递模板 where 模板名称='快递单'"))
+            Assert.Contains("往下偏移 = 5", shown)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub 编辑单据打印模板后模板列表重读()
+        Using t As New TestDb, m As New Modal(), f = 快递单(t)
+            m.OnDialog = Sub(d)
+                             t.Db().mycmd("insert into 快递模板 (模板名称, 模板路径) values ('圆通', '\report\快递单.frx')")
+                             d.Close()
+                         End Sub
+            f.ToolStripButton35.PerformClick()
+            Assert.Equal({"圆通", "快递单"}, f.Com_kdmb.Items.Cast(Of String))
+            Assert.Equal("快递单", f.Com_kdmb.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub 收件人不全不保存()
+        Using t As New TestDb, m As New Modal(), f = 快递单(t)
+            f.T_s_mobile.Text = ""
+            f.ToolStripButton28.PerformClick()
+            Assert.Equal({"收件人手机没有填写 ！"}, m.Messages)
+            Assert.Equal("0", t.Value("select count(*) from 快递单主表"))
+        End Using
+    End Sub
+End Class
+
+''' <summary>取淘宝订单 (frm_tbdd): the collected order rows become waybills.</summary>
+Public Class TaobaoOrderTests
+
+    Private Shared Function 订单(ByVal t As TestDb) As frm_tbdd
+        t.Db().mycmd("insert into 寄件人 (姓名, 手机, 地址, 是否默认) values ('李寄', '139', '寄件路1号', '1')")
+        Dim f As New frm_tbdd
+        f.Show()
+        Dim dt = CType(f.DataGridView3.DataSource, DataTable)
+        For Each n In {"1001", "1002"}
+            Dim r = dt.NewRow()
+            r("昵称") = "买家甲" : r("订单编号") = n : r("收货人") = "王收" : r("收货人手机") = "138"
+            r("收货人地址") = "中山路1号" : r("宝贝名称") = "铅笔" & n : r("数量") = n.Substring(3)
+            dt.Rows.Add(r)
+        Next
+        f.DataGridView3.SelectAll()
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub 送货单的取淘宝订单打开它()
+        Using t As New TestDb, m As New Modal(), f As New Frm_sksj
+            DataStr.username = "admin"
+            f.Show()
+            f.ToolStripButton13.PerformClick()
+            Dim o = Application.OpenForms.OfType(Of frm_tbdd).Single
+            Assert.Equal("所有数据", o.ToolStripComboBox2.Text)
+            o.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub 两个订单合并成一张快递单()
+        Using t As New TestDb, m As New Modal(), f = 订单(t)
+            f.ToolStripButton4.PerformClick()
+            Dim k = Application.OpenForms.OfType(Of frm_expressnew).Single
+            Assert.Equal("3", k.T_m_sl.Text)
+            k.ToolStripButton28.PerformClick()
+            k.Close()
+            Assert.Equal("1001,1002|铅笔1001,铅笔1002|买家甲|王收", t.Value("select 订单编号||'|'||内件描述||'|'||买家ID||'|'||姓名 from 快递单主表"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub 生成并打印每个订单一张快递单一起打印()
+        Using t As New TestDb, m As New Modal(), f = 订单(t)
+            Dim shown As String = Nothing
+            m.OnDialog = Sub(d)
+                             shown = CType(d, Frm_print_kdd).PreviewControl1.Text
+                             d.Close()
+                         End Sub
+            f.ToolStripButton41.PerformClick()
+            Assert.Equal("2", t.Value("select count(*) from 快递单主表"))
+            Assert.Contains("铅笔1001", shown)
+            Assert.Contains("铅笔1002", shown)
+            Assert.Equal({"保存成功！", "保存成功！"}, m.Messages)
+            Assert.Empty(Application.OpenForms.OfType(Of frm_expressnew))
+        End Using
+    End Sub
+End Class
