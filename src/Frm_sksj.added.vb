@@ -357,4 +357,12 @@ Partial Public Class Frm_sksj
     Private Sub 导出明细数据ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 导出明细数据ToolStripMenuItem.Click
         objdb.DatagridViewToExcelOrderDisp(DataGridView2)
     End Sub
+
+    '开快递单：当前客户信息交给快递单（frm_expressnew 的 formsfbill/fromsfbillInfo）
+    Private Sub ToolStripButton32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton32.Click
+        Dim frm As New frm_expressnew
+        frm.formsfbill = True
+        frm.fromsfbillInfo = String.Join(vbTab, New String() {txt_fkrmc.Text.Trim, Txt_lxr.Text.Trim, Txt_phone.Text.Trim, txt_address.Text.Trim})
+        frm.Show()
+    End Sub
 End Class

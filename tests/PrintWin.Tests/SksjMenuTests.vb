@@ -121,4 +121,22 @@ Public Class SksjMenuTests
         Assert.Contains("找零:6", receipt)
         Assert.Contains(ChrW(27) & "p", receipt)
     End Sub
+
+    <Fact>
+    Public Sub WaybillTakesTheCustomer()
+        Using t As New TestDb, m As New Modal
+            Using f As New Global.PrintWin.Frm_sksj
+                f.Show()
+                f.txt_fkrmc.Text = "张三商店"
+                f.Txt_lxr.Text = "张三"
+                f.Txt_phone.Text = "13000000000"
+                f.txt_address.Text = "示例路1号"
+                f.ToolStripButton32.PerformClick()
+                Dim w = Application.OpenForms.OfType(Of Global.PrintWin.frm_expressnew).Single
+                Assert.Equal({"张三商店", "张三", "13000000000", "示例路1号"}, {w.T_s_dwmc.Text, w.T_s_name.Text, w.T_s_mobile.Text, w.T_s_address.Text})
+                w.Close()
+                f.Hide()
+            End Using
+        End Using
+    End Sub
 End Class
