@@ -224,8 +224,10 @@ Partial Public Class frm_tbdd
         MsgBox(" 删除成功！")
     End Sub
 
-    ''' <summary>Opens a shop page for the current order in 淘宝业务处理 (WebBrowser3).</summary>
-    Private Sub ShopPage(ByVal url As String)
+    ''' <summary>Opens a shop page for the current order in 淘宝业务处理 (WebBrowser3), on the server
+    ''' regsoft.txt line 11 names (SoftInfo.SoftIPAddress: this machine).</summary>
+    Private Sub ShopPage(ByVal path As String)
+        Dim url As String = "http://" & SoftInfo.SoftIPAddress & path
         If DataGridView3.CurrentRow Is Nothing OrElse DataGridView3.CurrentRow.DataBoundItem Is Nothing Then Exit Sub
         TabControl1.SelectedTab = TabPage3
         TabControl2.SelectedTab = TabPage8
@@ -234,17 +236,17 @@ Partial Public Class frm_tbdd
 
     '订单 (订单详情)
     Private Sub ToolStripButton22_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton22.Click
-        ShopPage("http://trade.taobao.com/trade/detail/trade_item_detail.htm?bizOrderId=")
+        ShopPage("/trade/detail/trade_item_detail.htm?bizOrderId=")
     End Sub
 
     '发货 (发货处理)
     Private Sub ToolStripButton24_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton24.Click
-        ShopPage("http://wuliu.taobao.com/user/consign.htm?trade_id=")
+        ShopPage("/user/consign.htm?trade_id=")
     End Sub
 
     '物流 (查询物流)
     Private Sub ToolStripButton25_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton25.Click
-        ShopPage("http://wuliu.taobao.com/user/order_detail_new.htm?trade_id=")
+        ShopPage("/user/order_detail_new.htm?trade_id=")
     End Sub
 
     '买家 (买家联系), as Frm_sjrinfoSelect's 与买家联系
