@@ -158,7 +158,7 @@ Partial Public Class Frm_sksj
 
                 ' The name comes from the current file time, so repeated calls get different
                 ' names; the upPic folder must exist or the picture step fails.
-                filename = System.Windows.Forms.Application.StartupPath & "\upPic\" & Now.ToFileTime.ToString() & ".bmp"
+                filename = IO.Path.Combine(System.Windows.Forms.Application.StartupPath, "upPic", Now.ToFileTime.ToString() & ".bmp")
                 PictureBox2.Image.Save(filename)
                 MyStream = New FileStream(filename, FileMode.Open)
                 ' ReDim takes the upper bound, so Length - 1 gives exactly Length bytes.
@@ -234,7 +234,7 @@ Partial Public Class Frm_sksj
             Try
 
 
-                filename = System.Windows.Forms.Application.StartupPath & "\upPic\" & Now.ToFileTime.ToString() & ".bmp"
+                filename = IO.Path.Combine(System.Windows.Forms.Application.StartupPath, "upPic", Now.ToFileTime.ToString() & ".bmp")
                 PictureBox2.Image.Save(filename)
                 MyStream = New FileStream(filename, FileMode.Open)
                 ReDim Bytes(CInt(MyStream.Length - 1))

@@ -223,7 +223,7 @@ Partial Public Class Frm_sksj
                 Dim fileName As String
                 ' The picture is saved to a file named from the current file time under upPic,
                 ' then read back as bytes for the image column.
-                fileName = Application.StartupPath & "\upPic\" & Now.ToFileTime().ToString() & ".bmp"
+                fileName = IO.Path.Combine(Application.StartupPath, "upPic", Now.ToFileTime().ToString() & ".bmp")
                 Me.PictureBox2.Image.Save(fileName)
                 Dim fileStream As FileStream
                 fileStream = New FileStream(fileName, FileMode.Open)
