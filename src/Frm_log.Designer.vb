@@ -38,6 +38,7 @@ Partial Class Frm_log
         Me.Controls.Add(Me.DataGridView1)
         Me.Name = "Frm_log"
         Me.Text = "系统日志"
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 

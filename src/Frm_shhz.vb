@@ -7,6 +7,7 @@ Public Class Frm_shhz
 
     Public Sub New()
         Text = "送货汇总"
+        Name = "Frm_shhz"
         表名 = "送货汇总"
     End Sub
 

@@ -24,7 +24,9 @@ Public Class Frm_shmx
 
     Public Sub New()
         Text = "送货明细\对帐单"
+        Name = "Frm_shmx"
         ClientSize = New Size(900, 520)
+        WindowState = FormWindowState.Maximized
         Dim bar As New ToolStrip, foot As New ToolStrip With {.Dock = DockStyle.Bottom}
         bar.Items.AddRange({New ToolStripLabel("客户:"), ToolStripComboBox4, New ToolStripLabel("从"), New ToolStripControlHost(DateTimePicker1), New ToolStripLabel("到"), New ToolStripControlHost(DateTimePicker2), ToolStripButton6, ToolStripButton4, ToolStripButton8, ToolStripButton5})
         foot.Items.AddRange({New ToolStripLabel("记录数:"), ToolStripLabel8, New ToolStripLabel("金额合计:"), ToolStripLabel5})

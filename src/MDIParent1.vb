@@ -7,7 +7,7 @@ Imports NPOI.SS.UserModel
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class MDIParent1
-    Inherits System.Windows.Forms.Form
+    Inherits TreeShell
 
     'Form 重写 Dispose，以清理组件列表。
     <System.Diagnostics.DebuggerNonUserCode()> _
@@ -46,7 +46,6 @@ Partial Public Class MDIParent1
     Friend WithEvents SaveToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents MenuStrip As System.Windows.Forms.MenuStrip
-    Friend WithEvents TreeView1 As System.Windows.Forms.TreeView
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
@@ -57,7 +56,6 @@ Partial Public Class MDIParent1
     Friend WithEvents ToolStripButton4 As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripButton19 As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripLabel1 As System.Windows.Forms.ToolStripLabel
     Friend WithEvents ToolStripButton2 As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripButton3 As System.Windows.Forms.ToolStripButton
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
@@ -154,6 +152,7 @@ Partial Public Class MDIParent1
     Dim drag As Boolean
     Dim mousex As Integer
     Dim mousey As Integer
+    Dim normalBounds As Rectangle
     Dim home As mainWin
 
     ''' <summary>
@@ -162,6 +161,16 @@ Partial Public Class MDIParent1
     ''' </summary>
     Public Sub New()
         InitializeComponent()
+    End Sub
+
+    Protected Overrides ReadOnly Property ChildPanel As Control
+        Get
+            Return GroupBox2
+        End Get
+    End Property
+
+    Private Sub TreeView1_NodeMouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeNodeMouseClickEventArgs) Handles TreeView1.NodeMouseClick
+        Label2.Text = "当前位置-->" & e.Node.Text
     End Sub
 
     Private Sub MDIParent1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
@@ -241,6 +250,70 @@ Partial Public Class MDIParent1
         If dlg.ShowDialog(Me) = DialogResult.OK AndAlso SoftInfo.Writetext(dlg.FileName) Then
             MsgBox("数据库路径已保存，重新启动软件后生效！")
         End If
+    End Sub
+
+    Private Sub 关闭_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton17.Click, ToolStripButton4.Click
+        Me.Close()
+    End Sub
+
+    Private Sub 最小化_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton14.Click, ToolStripButton6.Click
+        Me.WindowState = FormWindowState.Minimized
+    End Sub
+
+    ''' <summary>
+    ''' 还原: the borderless window fills the screen's working area, or goes back to where it was. It sizes
+    ''' itself, as Mono reads WindowState back as Normal while the window manager holds it maximised.
+    ''' </summary>
+    Private Sub 还原_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton15.Click
+        If normalBounds.IsEmpty Then
+            normalBounds = Me.Bounds
+            Me.Bounds = Screen.FromControl(Me).WorkingArea
+        Else
+            Me.Bounds = normalBounds
+            normalBounds = Rectangle.Empty
+        End If
+    End Sub
+
+    ''' <summary>Dragging the title strip moves the borderless window.</summary>
+    Private Sub 标题_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel5.MouseDown, Panel7.MouseDown, Label4.MouseDown
+        drag = True
+        mousex = Windows.Forms.Cursor.Position.X - Me.Left
+        mousey = Windows.Forms.Cursor.Position.Y - Me.Top
+    End Sub
+
+    Private Sub 标题_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel5.MouseMove, Panel7.MouseMove, Label4.MouseMove
+        If drag Then
+            Me.Left = Windows.Forms.Cursor.Position.X - mousex
+            Me.Top = Windows.Forms.Cursor.Position.Y - mousey
+        End If
+    End Sub
+
+    Private Sub 标题_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel5.MouseUp, Panel7.MouseUp, Label4.MouseUp
+        drag = False
+    End Sub
+
+    Private Sub 计算器_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripButton.Click
+        Try
+            System.Diagnostics.Process.Start("calc")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub 记事本_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripButton.Click
+        Try
+            System.Diagnostics.Process.Start("notepad")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub 浏览目录_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
+        Try
+            System.Diagnostics.Process.Start("Explorer", My.Application.Info.DirectoryPath)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
 
 End Class

@@ -1,5 +1,57 @@
-Partial Public Class MDIexpress
+''' <summary>
+''' What the two shells share: a click on a node of TreeView1 opens its screen (selectTree) in the
+''' shell's ChildPanel, MDIexpress's SplitContainer1.Panel2 or MDIParent1's GroupBox2.
+''' </summary>
+Public MustInherit Class TreeShell
     Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TreeView1 As System.Windows.Forms.TreeView
+    Friend WithEvents ToolStripLabel1 As System.Windows.Forms.ToolStripLabel
+    Private objdbole As New databaseOle
+
+    ''' <summary>The panel the screens open in.</summary>
+    Protected MustOverride ReadOnly Property ChildPanel As Control
+
+    Protected Overrides Sub OnLoad(ByVal e As System.EventArgs)
+        AddHandler ChildPanel.ControlAdded, AddressOf ChildPanel_ControlAdded
+        MyBase.OnLoad(e)
+    End Sub
+
+    ''' <summary>A screen added to the panel keeps the place selectTree gives it (Mono's Show would
+    ''' move a CenterScreen form to the centre of the screen).</summary>
+    Private Sub ChildPanel_ControlAdded(ByVal sender As Object, ByVal e As ControlEventArgs)
+        If TypeOf e.Control Is Form Then CType(e.Control, Form).StartPosition = FormStartPosition.Manual
+    End Sub
+
+    Private Sub TreeView1_NodeMouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeNodeMouseClickEventArgs) Handles TreeView1.NodeMouseClick
+        TreeView1.SelectedNode = e.Node
+        selectTree()
+    End Sub
+
+    ''' <summary>
+    ''' True, and the open copy brought to front, when a form of that name (compared without case) is
+    ''' open in ChildPanel.
+    ''' </summary>
+    Private Function GetContrlState(ByVal name As String) As Boolean
+        For Each frm As Form In ChildPanel.Controls.OfType(Of Form)()
+            If String.Equals(frm.Name, name, StringComparison.OrdinalIgnoreCase) Then
+                frm.BringToFront()
+                Return True
+            End If
+        Next
+        Return False
+    End Function
+
+    ''' <summary>Closes an open copy of the named form in ChildPanel, so a fresh one opens.</summary>
+    Private Function GetContrlStateClose(ByVal name As String) As Boolean
+        For Each frm As Form In ChildPanel.Controls.OfType(Of Form)().ToList()
+            If String.Equals(frm.Name, name, StringComparison.OrdinalIgnoreCase) Then
+                frm.Close()
+                Return True
+            End If
+        Next
+        Return False
+    End Function
 
     ''' <summary>
     ''' Opens the function chosen in TreeView1 by matching the selected node's text, so each Case
@@ -58,14 +110,14 @@ Partial Public Class MDIexpress
                 ' Without a border, the child looks like part of the panel rather than a floating
                 ' window.
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
-                SplitContainer1.Panel2.Controls.Add(frm)
+                ChildPanel.Controls.Add(frm)
 
                 ' Centres the form in Panel2. "/" yields a Double, which is rounded to even when
                 ' assigned: a panel width of 1000 and a form width of 801 give 99.5, stored as
                 ' 100. A form wider than the panel gets a negative offset: (600 - 800) / 2 = -100,
                 ' so its left part lies outside the panel.
-                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
-                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Left = (ChildPanel.Width - frm.Width) / 2
+                frm.Top = (ChildPanel.Height - frm.Height) / 2
                 ' Left and Top are set before Show, so the form appears already centred.
                 frm.Show()
                 ' Panel2 keeps the children opened earlier, so BringToFront places the newest form
@@ -86,10 +138,10 @@ Partial Public Class MDIexpress
                 Dim frm = New Frm_log
                 frm.TopLevel = False
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
-                SplitContainer1.Panel2.Controls.Add(frm)
+                ChildPanel.Controls.Add(frm)
 
-                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
-                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Left = (ChildPanel.Width - frm.Width) / 2
+                frm.Top = (ChildPanel.Height - frm.Height) / 2
                 frm.Show()
                 frm.BringToFront()
             Case "快递单"
@@ -107,10 +159,10 @@ Partial Public Class MDIexpress
                 Dim frm = New frm_expressnew
                 frm.TopLevel = False
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
-                SplitContainer1.Panel2.Controls.Add(frm)
+                ChildPanel.Controls.Add(frm)
 
-                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
-                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Left = (ChildPanel.Width - frm.Width) / 2
+                frm.Top = (ChildPanel.Height - frm.Height) / 2
                 frm.Show()
                 frm.BringToFront()
             Case "开快递单"
@@ -130,10 +182,10 @@ Partial Public Class MDIexpress
                 Dim frm = New frm_expressnew
                 frm.TopLevel = False
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
-                SplitContainer1.Panel2.Controls.Add(frm)
+                ChildPanel.Controls.Add(frm)
 
-                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
-                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Left = (ChildPanel.Width - frm.Width) / 2
+                frm.Top = (ChildPanel.Height - frm.Height) / 2
                 frm.Show()
                 frm.BringToFront()
             Case "快递单模板"
@@ -153,10 +205,10 @@ Partial Public Class MDIexpress
                 Dim frm = New Frm_kdmb
                 frm.TopLevel = False
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
-                SplitContainer1.Panel2.Controls.Add(frm)
+                ChildPanel.Controls.Add(frm)
 
-                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
-                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Left = (ChildPanel.Width - frm.Width) / 2
+                frm.Top = (ChildPanel.Height - frm.Height) / 2
                 frm.Show()
                 frm.BringToFront()
             Case "寄件人信息"
@@ -174,10 +226,10 @@ Partial Public Class MDIexpress
                 Dim frm = New Frm_jjrinfo
                 frm.TopLevel = False
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
-                SplitContainer1.Panel2.Controls.Add(frm)
+                ChildPanel.Controls.Add(frm)
 
-                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
-                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Left = (ChildPanel.Width - frm.Width) / 2
+                frm.Top = (ChildPanel.Height - frm.Height) / 2
                 frm.Show()
                 frm.BringToFront()
             Case "送货汇总"
@@ -200,10 +252,10 @@ Partial Public Class MDIexpress
                 Dim frm = New Frm_shhz
                 frm.TopLevel = False
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
-                SplitContainer1.Panel2.Controls.Add(frm)
+                ChildPanel.Controls.Add(frm)
 
-                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
-                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Left = (ChildPanel.Width - frm.Width) / 2
+                frm.Top = (ChildPanel.Height - frm.Height) / 2
                 frm.Show()
                 frm.BringToFront()
             ' No permission check here; only GetContrlStateClose runs before the form is created.
@@ -217,10 +269,10 @@ Partial Public Class MDIexpress
                 Dim frm = New 收款单
                 frm.TopLevel = False
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
-                SplitContainer1.Panel2.Controls.Add(frm)
+                ChildPanel.Controls.Add(frm)
 
-                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
-                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Left = (ChildPanel.Width - frm.Width) / 2
+                frm.Top = (ChildPanel.Height - frm.Height) / 2
                 frm.Show()
                 frm.BringToFront()
             Case "库存查询"
@@ -239,10 +291,10 @@ Partial Public Class MDIexpress
                 Dim frm = New Frm_kccc
                 frm.TopLevel = False
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
-                SplitContainer1.Panel2.Controls.Add(frm)
+                ChildPanel.Controls.Add(frm)
 
-                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
-                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Left = (ChildPanel.Width - frm.Width) / 2
+                frm.Top = (ChildPanel.Height - frm.Height) / 2
                 frm.Show()
                 frm.BringToFront()
             ' VB string literals have no escape sequences, so "\" is a literal backslash that must
@@ -263,10 +315,10 @@ Partial Public Class MDIexpress
                 Dim frm = New Frm_selectSKbill
                 frm.TopLevel = False
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
-                SplitContainer1.Panel2.Controls.Add(frm)
+                ChildPanel.Controls.Add(frm)
 
-                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
-                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Left = (ChildPanel.Width - frm.Width) / 2
+                frm.Top = (ChildPanel.Height - frm.Height) / 2
                 frm.Show()
                 frm.BringToFront()
                 ' Unlike the other branches, this form is maximized only after it has been shown
@@ -289,10 +341,10 @@ Partial Public Class MDIexpress
                 Dim frm = New Frm_shmx
                 frm.TopLevel = False
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
-                SplitContainer1.Panel2.Controls.Add(frm)
+                ChildPanel.Controls.Add(frm)
 
-                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
-                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Left = (ChildPanel.Width - frm.Width) / 2
+                frm.Top = (ChildPanel.Height - frm.Height) / 2
                 frm.Show()
                 frm.BringToFront()
             Case "送货应收情况"
@@ -306,10 +358,10 @@ Partial Public Class MDIexpress
                 Dim frm = New Frm_shysqk
                 frm.TopLevel = False
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
-                SplitContainer1.Panel2.Controls.Add(frm)
+                ChildPanel.Controls.Add(frm)
 
-                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
-                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Left = (ChildPanel.Width - frm.Width) / 2
+                frm.Top = (ChildPanel.Height - frm.Height) / 2
                 frm.Show()
                 frm.BringToFront()
             Case "客户往来帐务明细"
@@ -322,10 +374,10 @@ Partial Public Class MDIexpress
                 Dim frm = New Frm_kfwlzwmx
                 frm.TopLevel = False
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
-                SplitContainer1.Panel2.Controls.Add(frm)
+                ChildPanel.Controls.Add(frm)
 
-                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
-                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Left = (ChildPanel.Width - frm.Width) / 2
+                frm.Top = (ChildPanel.Height - frm.Height) / 2
                 frm.Show()
                 frm.BringToFront()
             Case "客户应收汇总"
@@ -338,11 +390,11 @@ Partial Public Class MDIexpress
                 Dim frm = New Frm_kfyshz
                 frm.TopLevel = False
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
-                SplitContainer1.Panel2.Controls.Add(frm)
+                ChildPanel.Controls.Add(frm)
 
 
-                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
-                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Left = (ChildPanel.Width - frm.Width) / 2
+                frm.Top = (ChildPanel.Height - frm.Height) / 2
                 frm.Show()
                 frm.BringToFront()
             Case "商品资料"
@@ -361,10 +413,10 @@ Partial Public Class MDIexpress
                 Dim frm = New Frm_showproduct
                 frm.TopLevel = False
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
-                SplitContainer1.Panel2.Controls.Add(frm)
+                ChildPanel.Controls.Add(frm)
 
-                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
-                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Left = (ChildPanel.Width - frm.Width) / 2
+                frm.Top = (ChildPanel.Height - frm.Height) / 2
                 frm.Show()
                 frm.BringToFront()
             Case "客户资料"
@@ -384,10 +436,10 @@ Partial Public Class MDIexpress
                 frm.TopLevel = False
                 frm.WindowState = FormWindowState.Maximized
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
-                SplitContainer1.Panel2.Controls.Add(frm)
+                ChildPanel.Controls.Add(frm)
 
-                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
-                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Left = (ChildPanel.Width - frm.Width) / 2
+                frm.Top = (ChildPanel.Height - frm.Height) / 2
                 frm.Show()
                 frm.BringToFront()
             Case "公司资料"
@@ -406,10 +458,10 @@ Partial Public Class MDIexpress
                 frm.TopLevel = False
                 frm.WindowState = FormWindowState.Maximized
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
-                SplitContainer1.Panel2.Controls.Add(frm)
+                ChildPanel.Controls.Add(frm)
 
-                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
-                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Left = (ChildPanel.Width - frm.Width) / 2
+                frm.Top = (ChildPanel.Height - frm.Height) / 2
                 frm.Show()
                 frm.BringToFront()
             Case "收据\送货单"
@@ -428,10 +480,10 @@ Partial Public Class MDIexpress
                 frm.TopLevel = False
                 frm.WindowState = FormWindowState.Maximized
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
-                SplitContainer1.Panel2.Controls.Add(frm)
+                ChildPanel.Controls.Add(frm)
 
-                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
-                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Left = (ChildPanel.Width - frm.Width) / 2
+                frm.Top = (ChildPanel.Height - frm.Height) / 2
                 frm.Show()
                 frm.BringToFront()
             Case "收据\送货单\模板"
@@ -452,10 +504,10 @@ Partial Public Class MDIexpress
                 frm.TopLevel = False
                 frm.WindowState = FormWindowState.Maximized
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
-                SplitContainer1.Panel2.Controls.Add(frm)
+                ChildPanel.Controls.Add(frm)
 
-                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
-                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Left = (ChildPanel.Width - frm.Width) / 2
+                frm.Top = (ChildPanel.Height - frm.Height) / 2
                 frm.Show()
                 frm.BringToFront()
             Case "系统用户"
@@ -474,10 +526,10 @@ Partial Public Class MDIexpress
                 frm.TopLevel = False
                 frm.WindowState = FormWindowState.Maximized
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
-                SplitContainer1.Panel2.Controls.Add(frm)
+                ChildPanel.Controls.Add(frm)
 
-                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
-                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Left = (ChildPanel.Width - frm.Width) / 2
+                frm.Top = (ChildPanel.Height - frm.Height) / 2
                 frm.Show()
                 frm.BringToFront()
             Case "发货单模板"
@@ -498,10 +550,10 @@ Partial Public Class MDIexpress
                 frm.TopLevel = False
                 frm.WindowState = FormWindowState.Maximized
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
-                SplitContainer1.Panel2.Controls.Add(frm)
+                ChildPanel.Controls.Add(frm)
 
-                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
-                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Left = (ChildPanel.Width - frm.Width) / 2
+                frm.Top = (ChildPanel.Height - frm.Height) / 2
                 frm.Show()
                 frm.BringToFront()
             Case "支票模板"
@@ -521,10 +573,10 @@ Partial Public Class MDIexpress
                 Dim frm = New Frm_mb_zp
                 frm.TopLevel = False
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
-                SplitContainer1.Panel2.Controls.Add(frm)
+                ChildPanel.Controls.Add(frm)
 
-                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
-                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Left = (ChildPanel.Width - frm.Width) / 2
+                frm.Top = (ChildPanel.Height - frm.Height) / 2
                 frm.Show()
                 frm.BringToFront()
             Case "支票"
@@ -543,10 +595,10 @@ Partial Public Class MDIexpress
                 frm.TopLevel = False
                 frm.WindowState = FormWindowState.Maximized
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
-                SplitContainer1.Panel2.Controls.Add(frm)
+                ChildPanel.Controls.Add(frm)
 
-                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
-                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Left = (ChildPanel.Width - frm.Width) / 2
+                frm.Top = (ChildPanel.Height - frm.Height) / 2
                 frm.Show()
                 frm.BringToFront()
             Case "进帐单"
@@ -565,10 +617,10 @@ Partial Public Class MDIexpress
                 frm.TopLevel = False
                 frm.WindowState = FormWindowState.Maximized
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
-                SplitContainer1.Panel2.Controls.Add(frm)
+                ChildPanel.Controls.Add(frm)
 
-                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
-                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Left = (ChildPanel.Width - frm.Width) / 2
+                frm.Top = (ChildPanel.Height - frm.Height) / 2
                 frm.Show()
                 frm.BringToFront()
             Case "进帐单模板"
@@ -587,10 +639,10 @@ Partial Public Class MDIexpress
                 frm.TopLevel = False
                 frm.WindowState = FormWindowState.Maximized
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
-                SplitContainer1.Panel2.Controls.Add(frm)
+                ChildPanel.Controls.Add(frm)
 
-                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
-                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Left = (ChildPanel.Width - frm.Width) / 2
+                frm.Top = (ChildPanel.Height - frm.Height) / 2
                 frm.Show()
                 frm.BringToFront()
             Case "业务委托书"
@@ -609,10 +661,10 @@ Partial Public Class MDIexpress
                 frm.TopLevel = False
                 frm.WindowState = FormWindowState.Maximized
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
-                SplitContainer1.Panel2.Controls.Add(frm)
+                ChildPanel.Controls.Add(frm)
 
-                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
-                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Left = (ChildPanel.Width - frm.Width) / 2
+                frm.Top = (ChildPanel.Height - frm.Height) / 2
                 frm.Show()
                 frm.BringToFront()
             Case "业务委托书模板"
@@ -631,10 +683,10 @@ Partial Public Class MDIexpress
                 frm.TopLevel = False
                 frm.WindowState = FormWindowState.Maximized
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
-                SplitContainer1.Panel2.Controls.Add(frm)
+                ChildPanel.Controls.Add(frm)
 
-                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
-                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Left = (ChildPanel.Width - frm.Width) / 2
+                frm.Top = (ChildPanel.Height - frm.Height) / 2
                 frm.Show()
                 frm.BringToFront()
             Case "电汇凭证模板"
@@ -650,10 +702,10 @@ Partial Public Class MDIexpress
                 frm.TopLevel = False
                 frm.WindowState = FormWindowState.Maximized
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
-                SplitContainer1.Panel2.Controls.Add(frm)
+                ChildPanel.Controls.Add(frm)
 
-                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
-                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Left = (ChildPanel.Width - frm.Width) / 2
+                frm.Top = (ChildPanel.Height - frm.Height) / 2
                 frm.Show()
                 frm.BringToFront()
             Case "电汇凭证"
@@ -667,10 +719,10 @@ Partial Public Class MDIexpress
                 frm.TopLevel = False
                 frm.WindowState = FormWindowState.Maximized
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
-                SplitContainer1.Panel2.Controls.Add(frm)
+                ChildPanel.Controls.Add(frm)
 
-                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
-                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Left = (ChildPanel.Width - frm.Width) / 2
+                frm.Top = (ChildPanel.Height - frm.Height) / 2
                 frm.Show()
                 frm.BringToFront()
             Case "软件注册"
@@ -685,10 +737,10 @@ Partial Public Class MDIexpress
                 frm.TopLevel = False
                 frm.WindowState = FormWindowState.Maximized
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
-                SplitContainer1.Panel2.Controls.Add(frm)
+                ChildPanel.Controls.Add(frm)
 
-                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
-                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Left = (ChildPanel.Width - frm.Width) / 2
+                frm.Top = (ChildPanel.Height - frm.Height) / 2
                 frm.Show()
                 frm.BringToFront()
             Case "商品资料"
@@ -707,10 +759,10 @@ Partial Public Class MDIexpress
                 frm.TopLevel = False
                 frm.WindowState = FormWindowState.Maximized
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
-                SplitContainer1.Panel2.Controls.Add(frm)
+                ChildPanel.Controls.Add(frm)
 
-                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
-                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Left = (ChildPanel.Width - frm.Width) / 2
+                frm.Top = (ChildPanel.Height - frm.Height) / 2
                 frm.Show()
                 frm.BringToFront()
             Case "数据清空"
@@ -730,10 +782,10 @@ Partial Public Class MDIexpress
                 frm.TopLevel = False
                 frm.WindowState = FormWindowState.Maximized
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
-                SplitContainer1.Panel2.Controls.Add(frm)
+                ChildPanel.Controls.Add(frm)
 
-                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
-                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Left = (ChildPanel.Width - frm.Width) / 2
+                frm.Top = (ChildPanel.Height - frm.Height) / 2
                 frm.Show()
                 frm.BringToFront()
             Case "类别"
@@ -748,10 +800,10 @@ Partial Public Class MDIexpress
                 frm.TopLevel = False
                 frm.WindowState = FormWindowState.Maximized
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
-                SplitContainer1.Panel2.Controls.Add(frm)
+                ChildPanel.Controls.Add(frm)
 
-                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
-                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Left = (ChildPanel.Width - frm.Width) / 2
+                frm.Top = (ChildPanel.Height - frm.Height) / 2
                 frm.Show()
                 frm.BringToFront()
             Case "数据库备分、恢复"
@@ -771,10 +823,10 @@ Partial Public Class MDIexpress
                 frm.TopLevel = False
                 frm.WindowState = FormWindowState.Maximized
                 frm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
-                SplitContainer1.Panel2.Controls.Add(frm)
+                ChildPanel.Controls.Add(frm)
 
-                frm.Left = (SplitContainer1.Panel2.Width - frm.Width) / 2
-                frm.Top = (SplitContainer1.Panel2.Height - frm.Height) / 2
+                frm.Left = (ChildPanel.Width - frm.Width) / 2
+                frm.Top = (ChildPanel.Height - frm.Height) / 2
                 frm.Show()
                 frm.BringToFront()
             ' Nodes with no matching Case, such as group headings, open nothing. Only the status

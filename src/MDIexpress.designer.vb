@@ -1,5 +1,5 @@
 Partial Class MDIexpress
-    Inherits System.Windows.Forms.Form
+    Inherits TreeShell
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
@@ -36,6 +36,7 @@ Partial Class MDIexpress
         Dim TreeNode32 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("银行单据", New System.Windows.Forms.TreeNode() {TreeNode39, TreeNode30, TreeNode24, TreeNode22})
         Dim TreeNode12 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("公司资料")
         Dim TreeNode13 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("商品资料")
+        Dim TreeNode58 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("类别")
         Dim TreeNode14 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("客户资料")
         Dim TreeNode3 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("系统用户")
         Dim TreeNode4 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("用户权限")
@@ -43,7 +44,7 @@ Partial Class MDIexpress
         Dim TreeNode6 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("数据清空")
         Dim TreeNode15 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("系统日志")
         Dim TreeNode16 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("数据库备分、恢复")
-        Dim TreeNode44 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("系统维护", New System.Windows.Forms.TreeNode() {TreeNode12, TreeNode13, TreeNode14, TreeNode3, TreeNode4, TreeNode5, TreeNode6, TreeNode15, TreeNode16})
+        Dim TreeNode44 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("系统维护", New System.Windows.Forms.TreeNode() {TreeNode12, TreeNode13, TreeNode58, TreeNode14, TreeNode3, TreeNode4, TreeNode5, TreeNode6, TreeNode15, TreeNode16})
         Dim TreeNode20 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("软件安装")
         Dim TreeNode17 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("收据开单")
         Dim TreeNode18 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("送货单开单")
@@ -916,6 +917,8 @@ Partial Class MDIexpress
         TreeNode12.Text = "公司资料"
         TreeNode13.Name = "商品资料"
         TreeNode13.Text = "商品资料"
+        TreeNode58.Name = "类别"
+        TreeNode58.Text = "类别"
         TreeNode14.Name = "客户资料"
         TreeNode14.Text = "客户资料"
         TreeNode3.Name = "系统用户"

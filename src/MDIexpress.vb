@@ -8,7 +8,7 @@ Imports System.Resources
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class MDIexpress
-    Inherits System.Windows.Forms.Form
+    Inherits TreeShell
 
     'Form 重写 Dispose，以清理组件列表。
     <System.Diagnostics.DebuggerNonUserCode()> _
@@ -91,7 +91,6 @@ Partial Public Class MDIexpress
     Friend WithEvents StatusBarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolsMenu As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SplitContainer1 As System.Windows.Forms.SplitContainer
-    Friend WithEvents TreeView1 As System.Windows.Forms.TreeView
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
@@ -102,7 +101,6 @@ Partial Public Class MDIexpress
     Friend WithEvents ToolStripButton4 As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripButton19 As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripLabel1 As System.Windows.Forms.ToolStripLabel
     Friend WithEvents ToolStripButton2 As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripLabel2 As System.Windows.Forms.ToolStripLabel
     Friend WithEvents ToolStripButton3 As System.Windows.Forms.ToolStripButton
@@ -161,6 +159,12 @@ Partial Public Class MDIexpress
         InitializeComponent()
     End Sub
 
+    Protected Overrides ReadOnly Property ChildPanel As Control
+        Get
+            Return SplitContainer1.Panel2
+        End Get
+    End Property
+
     Private Sub MDIexpress_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         DataStr.username = "admin"
         Label1.Text = "当前用户:" & DataStr.username
@@ -174,34 +178,4 @@ Partial Public Class MDIexpress
         End If
         End
     End Sub
-
-    Private Sub TreeView1_NodeMouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeNodeMouseClickEventArgs) Handles TreeView1.NodeMouseClick
-        TreeView1.SelectedNode = e.Node
-        selectTree()
-    End Sub
-
-    ''' <summary>
-    ''' True, and the open copy brought to front, when a form of that name (compared without case) is
-    ''' open in SplitContainer1.Panel2.
-    ''' </summary>
-    Private Function GetContrlState(ByVal name As String) As Boolean
-        For Each frm As Form In SplitContainer1.Panel2.Controls.OfType(Of Form)()
-            If String.Equals(frm.Name, name, StringComparison.OrdinalIgnoreCase) Then
-                frm.BringToFront()
-                Return True
-            End If
-        Next
-        Return False
-    End Function
-
-    ''' <summary>Closes an open copy of the named form in SplitContainer1.Panel2, so a fresh one opens.</summary>
-    Private Function GetContrlStateClose(ByVal name As String) As Boolean
-        For Each frm As Form In SplitContainer1.Panel2.Controls.OfType(Of Form)().ToList()
-            If String.Equals(frm.Name, name, StringComparison.OrdinalIgnoreCase) Then
-                frm.Close()
-                Return True
-            End If
-        Next
-        Return False
-    End Function
 End Class

@@ -82,6 +82,7 @@ Partial Class mainWin
         Me.P_系统首页.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
+        Me.P_系统首页.AutoScroll = True
         Me.P_系统首页.BackColor = System.Drawing.Color.Transparent
         Me.P_系统首页.Controls.Add(Me.PictureBox6)
         Me.P_系统首页.Controls.Add(Me.PictureBox5)

@@ -1,5 +1,5 @@
 Partial Class MDIParent1
-    Inherits System.Windows.Forms.Form
+    Inherits TreeShell
 
     '注意: 以下过程是 Windows 窗体设计器所必需的
     '可以使用 Windows 窗体设计器修改它。
@@ -36,6 +36,7 @@ Partial Class MDIParent1
         Dim TreeNode26 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("银行单据", New System.Windows.Forms.TreeNode() {TreeNode19, TreeNode21, TreeNode23, TreeNode25})
         Dim TreeNode27 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("公司资料")
         Dim TreeNode28 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("商品资料")
+        Dim TreeNode58 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("类别")
         Dim TreeNode29 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("客户资料")
         Dim TreeNode30 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("系统用户")
         Dim TreeNode31 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("用户权限")
@@ -43,7 +44,7 @@ Partial Class MDIParent1
         Dim TreeNode33 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("数据清空")
         Dim TreeNode34 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("系统日志")
         Dim TreeNode35 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("数据库备分、恢复")
-        Dim TreeNode36 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("系统维护", New System.Windows.Forms.TreeNode() {TreeNode27, TreeNode28, TreeNode29, TreeNode30, TreeNode31, TreeNode32, TreeNode33, TreeNode34, TreeNode35})
+        Dim TreeNode36 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("系统维护", New System.Windows.Forms.TreeNode() {TreeNode27, TreeNode28, TreeNode58, TreeNode29, TreeNode30, TreeNode31, TreeNode32, TreeNode33, TreeNode34, TreeNode35})
         Dim TreeNode37 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("软件安装")
         Dim TreeNode38 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("收据开单")
         Dim TreeNode39 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("送货单开单")
@@ -550,6 +551,7 @@ Partial Class MDIParent1
         Me.ToolStripLabel1.ForeColor = System.Drawing.Color.Red
         Me.ToolStripLabel1.Name = "ToolStripLabel1"
         Me.ToolStripLabel1.Size = New System.Drawing.Size(0, 40)
+        Me.ToolStripLabel1.Visible = False
         '
         'StatusStrip
         '
@@ -775,6 +777,8 @@ Partial Class MDIParent1
         TreeNode27.Text = "公司资料"
         TreeNode28.Name = "商品资料"
         TreeNode28.Text = "商品资料"
+        TreeNode58.Name = "类别"
+        TreeNode58.Text = "类别"
         TreeNode29.Name = "客户资料"
         TreeNode29.Text = "客户资料"
         TreeNode30.Name = "系统用户"

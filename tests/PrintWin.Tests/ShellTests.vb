@@ -49,6 +49,30 @@ Public Class ShellTests
             click("库存查询")
             Assert.True(first.IsDisposed)
             Assert.Single(panel.OfType(Of Global.PrintWin.Frm_kccc)())
+            click("送货汇总")
+            click("送货汇总")
+            Assert.Single(panel.OfType(Of Global.PrintWin.Frm_shhz)())
+            click("类别")
+            Assert.IsType(Of Global.PrintWin.类别)(panel(0))
+            f.Hide()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub MDIParent1TreeOpensAScreenOnceInGroupBox2()
+        Using t As New TestDb, f As New Global.PrintWin.MDIParent1
+            f.Show()
+            Dim click = Sub(text As String) GetType(TreeView).GetMethod("OnNodeMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.TreeView1, {New TreeNodeMouseClickEventArgs(AllNodes(f.TreeView1.Nodes).First(Function(n) n.Text = text), MouseButtons.Left, 1, 0, 0)})
+            click("公司资料")
+            Dim company = f.GroupBox2.Controls.OfType(Of Global.PrintWin.Frm_Company)().Single()
+            Assert.Equal("当前位置-->公司资料", f.Label2.Text)
+            click("支票")
+            Assert.IsType(Of Global.PrintWin.Frm_zp)(f.GroupBox2.Controls(0))
+            click("公司资料")
+            Assert.Same(company, f.GroupBox2.Controls(0))
+            Assert.Single(f.GroupBox2.Controls.OfType(Of Global.PrintWin.Frm_Company)())
+            f.ToolStripButton7.PerformClick()
+            Assert.IsType(Of Global.PrintWin.mainWin)(f.GroupBox2.Controls(0))
             f.Hide()
         End Using
     End Sub
@@ -73,7 +97,7 @@ Public Class ShellTests
     Public Sub ClosingAnsweredNoKeepsTheWindow()
         Using f As New Global.PrintWin.MDIParent1, m As New Modal("No")
             f.Show()
-            f.Close()
+            f.ToolStripButton4.PerformClick()
             Assert.Equal({"确定要退出系统吗？"}, m.Messages)
             Assert.True(f.Visible)
             Assert.False(f.IsDisposed)
