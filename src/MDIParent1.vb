@@ -293,24 +293,21 @@ Partial Public Class MDIParent1
     End Sub
 
     Private Sub 计算器_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripButton.Click
-        Try
-            System.Diagnostics.Process.Start("calc")
-        Catch ex As Exception
-            MsgBox(ex.Message)
-        End Try
+        启动("calc")
     End Sub
 
     Private Sub 记事本_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripButton.Click
-        Try
-            System.Diagnostics.Process.Start("notepad")
-        Catch ex As Exception
-            MsgBox(ex.Message)
-        End Try
+        启动("notepad")
     End Sub
 
     Private Sub 浏览目录_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
+        启动("Explorer", My.Application.Info.DirectoryPath)
+    End Sub
+
+    ''' <summary>Starts a program of the toolbar; where it is missing the error shows and the shell goes on.</summary>
+    Private Sub 启动(ByVal program As String, Optional ByVal arguments As String = "")
         Try
-            System.Diagnostics.Process.Start("Explorer", My.Application.Info.DirectoryPath)
+            System.Diagnostics.Process.Start(program, arguments)
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
