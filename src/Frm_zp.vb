@@ -55,7 +55,11 @@ Public Class Frm_zp
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         Button1_Click(sender, e)
-        PreviewControl1.Print()
+        Try
+            PreviewControl1.Print()
+        Catch ex As Exception
+            MsgBox(ex.Message, vbInformation, "错误提示")
+        End Try
     End Sub
 End Class
 

@@ -53,4 +53,16 @@ Public Class BankSlipTests
             Assert.Empty(m.Messages)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub PrintWithNoPrinterShowsTheErrorAndTheSlipStays()
+        Using db As New TestDb, m As New Modal(), f As New Frm_zp
+            f.Show()
+            f.Txt_dh.Text = "A002"
+            f.Button2.PerformClick()
+            Assert.Equal({"No printers are installed."}, m.Messages)
+            Assert.True(f.Visible)
+            Assert.Contains("支票 A002", f.PreviewControl1.Text)
+        End Using
+    End Sub
 End Class
