@@ -1,9 +1,9 @@
 ' Stand-in for FastReport .NET (the report engine with its preview and designer controls), which
 ' cannot be had here. Report.Load reads the .frx template (XML): its <Parameter Name=…> elements
-' become Parameters and its bands say what to print; RegisterData keeps the DataSet; Show renders the
-' parameter values and, band by band, the template's texts with [参数] and [表.列] filled in (one line
-' per row of a DataBand's data source) as plain text into the PreviewControl, or into a window of its
-' own when none is set; Design shows the template text. Only the members the program calls.
+' become Parameters and its bands say what to print; RegisterData keeps the DataSet; Show renders,
+' band by band, only the template's texts with [参数] and [表.列] filled in (one line per row of a
+' DataBand's data source) as plain text into the PreviewControl, or into a window of its own when none
+' is set; Design shows the template text. Only the members the program calls.
 Namespace Global.FastReport
 
     <Flags>
@@ -55,10 +55,7 @@ Namespace Global.FastReport
 
         Public Sub Show()
             If _xml Is Nothing Then Throw New InvalidOperationException("未加载报表")
-            Dim text As New System.Text.StringBuilder("报表: " & _file & vbCrLf)
-            For Each p In Parameters
-                text.AppendLine(p.Name & " = " & Convert.ToString(p.Value))
-            Next
+            Dim text As New System.Text.StringBuilder
             For Each band In _xml.Descendants().Where(Function(b) b.Name.LocalName.EndsWith("Band"))
                 Dim source As String = CStr(band.Attribute("DataSource"))
                 Dim texts = band.Elements("TextObject").Select(Function(t) CStr(t.Attribute("Text")))

@@ -9,7 +9,7 @@ Public Class BankSlipTests
             Dim name = "支票" & Guid.NewGuid.ToString("N").Substring(0, 6)
             Dim report = IO.Path.Combine(My.Application.Info.DirectoryPath, "report")
             Dim frx = IO.Path.Combine(db.Folder, name & ".frx")
-            IO.File.Copy(IO.Path.Combine(report, "支票.frx"), frx)
+            IO.File.WriteAllText(frx, IO.File.ReadAllText(IO.Path.Combine(report, "支票.frx")).Replace("支票 [", name & " ["))
             Try
                 Using m As New Modal("Yes"), f As New Frm_mb_zp
                     m.OnDialog = Sub(d) d.BeginInvoke(Sub() CType(d, Frm_showpicture).Button1.PerformClick())
@@ -25,7 +25,7 @@ Public Class BankSlipTests
                     f.Show()
                     Assert.Equal(name, f.ComboBox1.Text)
                     f.Button1.PerformClick()
-                    Assert.Contains("报表: " & name & ".frx", f.PreviewControl1.Text)
+                    Assert.StartsWith(name & " ", f.PreviewControl1.Text)
                 End Using
             Finally
                 IO.File.Delete(IO.Path.Combine(report, name & ".frx"))

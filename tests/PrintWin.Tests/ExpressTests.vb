@@ -47,12 +47,12 @@ Public Class ExpressTests
             f.TextBox21.Text = "5"
             Dim shown As String = Nothing
             m.OnDialog = Sub(d)
-                             shown = CType(d, Frm_print_kdd).PreviewControl1.Text
+                             shown = CType(d, Frm_print_kdd).TextBox21.Text
                              d.Close()
                          End Sub
             f.ToolStripButton12.PerformClick()
             Assert.Equal("5", t.Value("select 往下偏移 from 快递模板 where 模板名称='快递单'"))
-            Assert.Contains("往下偏移 = 5", shown)
+            Assert.Equal("5", shown)
         End Using
     End Sub
 

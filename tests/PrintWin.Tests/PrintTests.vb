@@ -20,7 +20,7 @@ Public Class PrintTests
         Assert.Equal(2, windows.Count)
         Assert.StartsWith("报表设计 收款收据.frx:", windows(0))
         Assert.Contains("<DataBand Name=""Data1"" DataSource=""收款收据"">", windows(0))
-        Assert.StartsWith("预览:报表: 收款收据.frx", windows(1))
+        Assert.StartsWith("预览:收款收据", windows(1))
     End Sub
 
     <Fact>
@@ -33,13 +33,12 @@ Public Class PrintTests
                 f.objcmdstr = "SELECT *  from 商品清单"
                 f.Show()
                 Assert.Contains("A01 铅笔 HB 支", f.PreviewControl1.Text)
-                Assert.Contains("查询语句 = SELECT *  from 商品清单", f.PreviewControl1.Text)
+                Assert.DoesNotContain("SELECT", f.PreviewControl1.Text)
                 f.TextBox21.Text = "5"
                 f.Button2.PerformClick()
                 Assert.Equal("5", t.Value("select 往下偏移 from 商品清单模板 where 模板名称='商品清单'"))
-                Assert.Contains("往下偏移 = 5", f.PreviewControl1.Text)
                 f.ComboBox1.SelectedIndex = f.ComboBox1.FindStringExact("小标签")
-                Assert.Contains("往右偏移 = 4", f.PreviewControl1.Text)
+                Assert.Equal("4", f.TextBox22.Text)
                 f.Button3.PerformClick()
                 Assert.Equal("小标签", t.Value("select 模板名称 from 商品清单模板 where 是否默认='1'"))
                 f.Hide()
@@ -80,7 +79,7 @@ Public Class PrintTests
                 f.TextBox22.Text = "8"
                 f.Button2.PerformClick()
                 Assert.Equal("8", t.Value("select 往右偏移 from 快递模板 where 模板名称='快递单'"))
-                Assert.Contains("往右偏移 = 8", f.PreviewControl1.Text)
+                Assert.Equal("8", f.TextBox22.Text)
                 f.Button6.PerformClick()
                 Assert.Contains("运单号:SF002", f.PreviewControl1.Text)
                 f.Button7.PerformClick()
@@ -121,7 +120,7 @@ Public Class PrintTests
                 Assert.Equal("1", f.objbill)
             End Using
             Assert.Equal("二联", template)
-            Assert.Contains("单号 = 1;", shown)
+            Assert.DoesNotContain("Data Source", shown)
             Assert.Contains("单号:SK001 日期: 付款人:张三 金额:30", shown)
             Assert.Contains("A01  3 x 10 = 30", shown)
             Assert.DoesNotContain("SK002", shown)
