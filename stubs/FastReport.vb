@@ -9,6 +9,7 @@ Namespace Global.FastReport
     <Flags>
     Public Enum PreviewButtons
         None = 0
+        Print = 1
     End Enum
 
     Public Class Report
@@ -156,7 +157,26 @@ Namespace Global.FastReport
         Public Class PreviewControl
             Inherits Utils.TextView
             Public PageOffset As Point
-            Public Buttons As PreviewButtons
+            Private ReadOnly Bar As New ToolStrip With {.Dock = DockStyle.Top}
+
+            ''' <summary>The toolbar's 打印 prints the page; a print error (no printer) is shown as the print screens show it.</summary>
+            Public Sub New()
+                Bar.Items.Add("打印", Nothing, Sub()
+                                                 Try
+                                                     Print()
+                                                 Catch ex As Exception
+                                                     MsgBox(ex.Message, MsgBoxStyle.Information, "错误提示")
+                                                 End Try
+                                             End Sub)
+                Controls.Add(Bar)
+            End Sub
+
+            ''' <summary>Without PreviewButtons.Print (Frm_print_kdd, which has its own 打印) there is no toolbar.</summary>
+            Public WriteOnly Property Buttons As PreviewButtons
+                Set(value As PreviewButtons)
+                    Bar.Visible = value.HasFlag(PreviewButtons.Print)
+                End Set
+            End Property
 
             ''' <summary>Prints the rendered text on the default printer.</summary>
             Public Sub Print()
