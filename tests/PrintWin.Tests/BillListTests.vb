@@ -130,6 +130,7 @@ Public Class Frm_kcccTests
             f.ToolStripButton17.PerformClick()
             Dim p = Application.OpenForms.OfType(Of Frm_printKccc).Single
             Assert.Contains("A 铅笔", p.PreviewControl1.Text)
+            Assert.Contains("期初:20 销售:15 结余:5 金额:10", p.PreviewControl1.Text)
             Assert.DoesNotContain("橡皮", p.PreviewControl1.Text)
             p.Close()
             f.ToolStripButton15.PerformClick()
