@@ -85,6 +85,7 @@ Public Class Frm_mb_sksj
         If DataGridView1.CurrentRow Is Nothing Then Exit Sub
         Dim id = 模板编号()
         Frm_showpicture.mbbh = id
+        Frm_showpicture.mbTable = 表名
         Frm_showpicture.mbcmdVisable = "update " & 表名 & " set 是否显示='0' where 模板编号<>" & id
         Frm_showpicture.mbCmd = "update " & 表名 & " set 是否默认=iif(模板编号=" & id & ",'1','0'),是否显示=iif(模板编号=" & id & ",'1',是否显示)"
         Dim frm As New Frm_showpicture

@@ -2,6 +2,7 @@ Public Class Frm_showpicture
     Public Shared mbCmd As String = ""
     Public Shared mbcmdVisable As String
     Public Shared mbbh As String
+    Public Shared mbTable As String = "收款收据模板"
 
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
         ' A click switches between fit-to-window and actual size.
@@ -69,7 +70,7 @@ Public Class Frm_showpicture
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Try
             Dim db As New databaseOle
-            SaveFileDialog1.FileName = My.Application.Info.DirectoryPath + db.ReturnValue("select 模板路径 from 收款收据模板 where 模板编号=" & Val(mbbh))
+            SaveFileDialog1.FileName = My.Application.Info.DirectoryPath + db.ReturnValue("select 模板路径 from " & mbTable & " where 模板编号=" & Val(mbbh))
             ' The source template path is kept before the dialog runs, because FileName then holds
             ' the user's chosen target.
             reportpath = SaveFileDialog1.FileName
@@ -91,14 +92,14 @@ Public Class Frm_showpicture
                             IO.File.Copy(reportpath, SaveFileDialog1.FileName)
                             ' Every "frx" in the path is replaced, so "D:\out\a.frx" gives
                             ' "D:\out\a.jpg".
-                            PictureBox1.Image.Save(SaveFileDialog1.FileName.Replace("frx", "jpg"))
+                            If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Save(SaveFileDialog1.FileName.Replace("frx", "jpg"))
                         Else
                             MsgBox("保存出错了!")
                         End If
                     End If
                 Else
                     IO.File.Copy(reportpath, SaveFileDialog1.FileName)
-                    PictureBox1.Image.Save(SaveFileDialog1.FileName.Replace("frx", "jpg"))
+                    If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Save(SaveFileDialog1.FileName.Replace("frx", "jpg"))
                     MessageBox.Show("报表文件保存成功！")
                     Try
                         ' Archiving runs only for new files, and a failure here still lets
