@@ -108,7 +108,10 @@ Public Class Frm_showpicture
                     Catch ex As Exception
 
                     End Try
-                    Process.Start("Explorer", "/select," + SaveFileDialog1.FileName)
+                    Try
+                        Process.Start("Explorer", "/select," + SaveFileDialog1.FileName)
+                    Catch
+                    End Try
                 End If
             Else
                 MessageBox.Show("报表文件不正确！后缀须包含.frx")

@@ -34,7 +34,11 @@ Public Class Modal
                 pick.PerformClick()
             ElseIf f.Modal AndAlso OnDialog IsNot Nothing AndAlso Not _seen.Contains(f) Then
                 _seen.Add(f)
-                OnDialog(f)
+                Try
+                    OnDialog(f)
+                Catch
+                    _seen.Remove(f) ' not ready yet (its Load still filling it on a busy machine): again at the next tick
+                End Try
             End If
         Next
     End Sub
