@@ -11,6 +11,7 @@ Partial Public Class frm_expressnew
         objdbole = New databaseOle
         objdb = objdbole
         objAddkd = True
+        DataGridView5.AllowUserToAddRows = False
         模板()
         '默认寄件人
         Dim rd As OleDbDataReader = objdbole.myrd("SELECT top 1 * FROM 寄件人 where 是否默认='1'")

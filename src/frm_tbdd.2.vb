@@ -9,6 +9,7 @@ Partial Public Class frm_tbdd
 
     Private Sub frm_tbdd_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         addCol()
+        DataGridView3.AllowUserToAddRows = False
         DataGridView3.DataSource = dt_order
         For Each c As DataColumn In dt_order.Columns
             ToolStripComboBox1.Items.Add(c.ColumnName)

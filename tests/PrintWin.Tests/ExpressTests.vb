@@ -14,6 +14,15 @@ Public Class ExpressTests
         Return f
     End Function
 
+    ''' <summary>Two bills saved (the second through 新增快递单), then the query tab.</summary>
+    Private Shared Sub 两张(ByVal f As frm_expressnew)
+        f.ToolStripButton28.PerformClick()
+        f.ToolStripButton11.PerformClick()
+        f.T_s_name.Text = "赵收" : f.T_s_mobile.Text = "137" : f.T_s_address.Text = "中山路2号"
+        f.ToolStripButton28.PerformClick()
+        f.TabControl1.SelectedTab = f.TabPage12
+    End Sub
+
     <Fact>
     Public Sub 新快递单保存后从查询打开修改并打印()
         Using t As New TestDb, m As New Modal(), f = 快递单(t)
@@ -70,6 +79,18 @@ Public Class ExpressTests
     End Sub
 
     <Fact>
+    Public Sub 筛选无结果后所有数据只列出已存的快递单()
+        Using t As New TestDb, m As New Modal(), f = 快递单(t)
+            两张(f)
+            f.ToolStripComboBox5.SelectedIndex = 4
+            Assert.Equal("0", f.ToolStripLabel8.Text)
+            f.ToolStripComboBox5.SelectedIndex = 0
+            Assert.Equal("2", f.ToolStripLabel8.Text)
+            Assert.Equal(2, f.DataGridView5.Rows.Count)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub 收件人不全不保存()
         Using t As New TestDb, m As New Modal(), f = 快递单(t)
             f.T_s_mobile.Text = ""
@@ -106,6 +127,7 @@ Public Class TaobaoOrderTests
             f.ToolStripButton13.PerformClick()
             Dim o = Application.OpenForms.OfType(Of frm_tbdd).Single
             Assert.Equal("所有数据", o.ToolStripComboBox2.Text)
+            Assert.Equal(0, o.DataGridView3.Rows.Count)
             o.Close()
         End Using
     End Sub
