@@ -85,6 +85,13 @@ Partial Public Class frm_expressnew
         Label46.Text = "正在新增..."
     End Sub
 
+    ''' <summary>Marks the bills "a;b;" printed (是否打印, 打印时间), as 保存并打印 does.</summary>
+    Friend Shared Sub MarkPrinted(ByVal bills As String)
+        For Each b In bills.Split(New Char() {";"c}, StringSplitOptions.RemoveEmptyEntries)
+            Query("update 快递单主表 set 打印时间=?, 是否打印='true' where 快递单编号=?", Now.ToString, b)
+        Next
+    End Sub
+
     '选择客户
     Private Sub LinkLabel5_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles LinkLabel5.LinkClicked
         Frm_sjrinfoSelect.objrowID = Nothing
@@ -136,8 +143,10 @@ Partial Public Class frm_expressnew
             bills = r.Cells("快递单编号").Value.ToString & ";" & bills
         Next
         If bills = "" Then MsgBox("请选择要打印的快递单！") : Exit Sub
+        MarkPrinted(bills)
         DataStr.快递单编号 = bills
         Call New Frm_print_kdd().ShowDialog(Me)
+        ToolStripButton3_Click(Nothing, Nothing)
     End Sub
 
     '导出

@@ -174,9 +174,10 @@ Partial Public Class frm_tbdd
         开单(Selected)
     End Sub
 
-    ''' <summary>Prints the waybills "a;b;" in one batch.</summary>
+    ''' <summary>Prints the waybills "a;b;" in one batch, marked printed.</summary>
     Private Sub PrintBills(ByVal bills As String)
         If bills = "" Then MsgBox("没有可打印的快递单！") : Exit Sub
+        frm_expressnew.MarkPrinted(bills)
         DataStr.快递单编号 = bills
         Call New Frm_print_kdd().ShowDialog(Me)
     End Sub

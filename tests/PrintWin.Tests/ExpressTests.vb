@@ -91,6 +91,19 @@ Public Class ExpressTests
     End Sub
 
     <Fact>
+    Public Sub 查询页打印两张快递单后都标为已打印()
+        Using t As New TestDb, m As New Modal(), f = 快递单(t)
+            两张(f)
+            m.OnDialog = Sub(d) d.Close()
+            f.ToolStripButton15.PerformClick()
+            f.ToolStripButton16.PerformClick()
+            Assert.Equal("2|2", t.Value("select sum(是否打印='true')||'|'||count(打印时间) from 快递单主表"))
+            f.ToolStripComboBox5.SelectedIndex = 1
+            Assert.Equal("0", f.ToolStripLabel8.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub 收件人不全不保存()
         Using t As New TestDb, m As New Modal(), f = 快递单(t)
             f.T_s_mobile.Text = ""
@@ -153,7 +166,7 @@ Public Class TaobaoOrderTests
                              d.Close()
                          End Sub
             f.ToolStripButton41.PerformClick()
-            Assert.Equal("2", t.Value("select count(*) from 快递单主表"))
+            Assert.Equal("2", t.Value("select count(*) from 快递单主表 where 是否打印='true'"))
             Assert.Contains("铅笔1001", shown)
             Assert.Contains("铅笔1002", shown)
             Assert.Equal({"保存成功！", "保存成功！"}, m.Messages)
