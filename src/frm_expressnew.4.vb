@@ -83,6 +83,15 @@ Partial Public Class frm_expressnew
     Private Sub ToolStripButton11_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton11.Click
         objAddkd = True
         Label46.Text = "正在新增..."
+        ToolStripButton36_Click(Nothing, Nothing)
+    End Sub
+
+    '清空当前录入窗口: the recipient and the bill's own inputs (the sender stays)
+    Private Sub ToolStripButton36_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton36.Click
+        For Each c As Control In GroupBox6.Controls.Cast(Of Control).Concat(GroupBox4.Controls.Cast(Of Control))
+            If c.Name.StartsWith("T_s_") OrElse c.Name.StartsWith("T_m_") Then c.Text = ""
+            If c.Name.ToLower.StartsWith("chb_m_") Then CType(c, CheckBox).Checked = False
+        Next
     End Sub
 
     ''' <summary>Marks the bills "a;b;" printed (是否打印, 打印时间), as 保存并打印 does.</summary>

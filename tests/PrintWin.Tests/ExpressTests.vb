@@ -104,6 +104,20 @@ Public Class ExpressTests
     End Sub
 
     <Fact>
+    Public Sub 新增快递单清空收件人和本单录入()
+        Using t As New TestDb, m As New Modal(), f = 快递单(t)
+            f.T_s_zip.Text = "200000"
+            f.T_m_kdh.Text = "12"
+            f.ToolStripButton28.PerformClick()
+            f.ToolStripButton11.PerformClick()
+            Assert.Equal("||李寄", f.T_s_name.Text & "|" & f.T_s_zip.Text & f.T_m_kdh.Text & "|" & f.T_j_name.Text)
+            f.ToolStripButton28.PerformClick()
+            Assert.Equal({"保存成功！", "收件人没有填写，请选择收件人！"}, m.Messages)
+            Assert.Equal("1", t.Value("select count(*) from 快递单主表"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub 收件人不全不保存()
         Using t As New TestDb, m As New Modal(), f = 快递单(t)
             f.T_s_mobile.Text = ""
