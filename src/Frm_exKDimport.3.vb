@@ -29,6 +29,19 @@ Partial Public Class Frm_exKDimport
         End Using
     End Sub
 
+    '选择文件: Frm_KDimport's (its getColname asks for the file), on one never shown; the file, its format and the sheet's columns as the boxes' choices
+    Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Using kd As New Frm_KDimport
+            Dim colname As ArrayList = kd.getColname()
+            If colname Is Nothing Then Exit Sub
+            Txt_filename.Text = kd.Txt_filename.Text
+            Com_filegs.Text = kd.Com_filegs.Text
+            For Each c In {Com_djhm, Com_address, Com_bz, Com_cn, Com_date, Com_dyr, Com_dysj, Com_djbh, Com_fhr, Com_fileEnd, Com_fklx, Com_fkrmc, Com_je, Com_jsr, Com_jzr, Com_kj, Com_lxdh, Com_lxr, Com_sffs, Com_sfrq, Com_shr, Com_shsj, Com_skr, Com_sksj, Com_skzt, Com_ssje, Com_ysje, Com_ywy, Com_zdy1, Com_zdy2, Com_zdy3, Com_zdy4, Com_zdy5, Com_zlje, Com_zy}
+                kd.comAdditem(colname, c)
+            Next
+        End Using
+    End Sub
+
     ''' <summary>What Frm_KDimport's getdata put into its boxes, into the same-named boxes here.</summary>
     Private Sub TakeOver(ByVal from As Control)
         For Each c As Control In from.Controls

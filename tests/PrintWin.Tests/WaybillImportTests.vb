@@ -29,4 +29,23 @@ Public Class WaybillImportTests
             Assert.Equal("SF001:王收,SF002:赵收", t.Value("select group_concat(单据号码||':'||付款人名称) from (select * from 收款收据 order by 单据号码)"))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub 选择文件填入导入文件和表的列()
+        Using t As New TestDb, m As New Modal(), f As New Frm_exKDimport
+            Dim xls = IO.Path.Combine(t.Folder, "运单.xls")
+            Dim sheet As New DataTable
+            sheet.Columns.Add("运单号")
+            sheet.Columns.Add("收件人")
+            ExprotXLS.ExportDataTableToExcel(sheet, xls, "Sheet1")
+            f.Show()
+            m.OnDialog = Sub(d)
+                             d.Controls.OfType(Of ComboBox).First(Function(c) c.Text = "").Text = xls
+                             d.Controls.OfType(Of Button).First(Function(b) b.Text = "Open").PerformClick()
+                         End Sub
+            f.Button1.PerformClick()
+            Assert.Equal(xls, f.Txt_filename.Text)
+            Assert.Equal({"[运单号]", "[收件人]", "[系统自动生成]", "[当前日期]"}, f.Com_djhm.Items.Cast(Of String))
+        End Using
+    End Sub
 End Class
