@@ -11,6 +11,7 @@ Partial Public Class frm_expressnew
         objdbole = New databaseOle
         objdb = objdbole
         objAddkd = True
+        DataGridView5.AllowUserToAddRows = False
         模板()
         '默认寄件人
         Dim rd As OleDbDataReader = objdbole.myrd("SELECT top 1 * FROM 寄件人 where 是否默认='1'")
@@ -82,6 +83,22 @@ Partial Public Class frm_expressnew
     Private Sub ToolStripButton11_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton11.Click
         objAddkd = True
         Label46.Text = "正在新增..."
+        ToolStripButton36_Click(Nothing, Nothing)
+    End Sub
+
+    '清空当前录入窗口: the recipient and the bill's own inputs (the sender stays)
+    Private Sub ToolStripButton36_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton36.Click
+        For Each c As Control In GroupBox6.Controls.Cast(Of Control).Concat(GroupBox4.Controls.Cast(Of Control))
+            If c.Name.StartsWith("T_s_") OrElse c.Name.StartsWith("T_m_") Then c.Text = ""
+            If c.Name.ToLower.StartsWith("chb_m_") Then CType(c, CheckBox).Checked = False
+        Next
+    End Sub
+
+    ''' <summary>Marks the bills "a;b;" printed (是否打印, 打印时间), as 保存并打印 does.</summary>
+    Friend Shared Sub MarkPrinted(ByVal bills As String)
+        For Each b In bills.Split(New Char() {";"c}, StringSplitOptions.RemoveEmptyEntries)
+            Query("update 快递单主表 set 打印时间=?, 是否打印='true' where 快递单编号=?", Now.ToString, b)
+        Next
     End Sub
 
     '选择客户
@@ -135,8 +152,10 @@ Partial Public Class frm_expressnew
             bills = r.Cells("快递单编号").Value.ToString & ";" & bills
         Next
         If bills = "" Then MsgBox("请选择要打印的快递单！") : Exit Sub
+        MarkPrinted(bills)
         DataStr.快递单编号 = bills
         Call New Frm_print_kdd().ShowDialog(Me)
+        ToolStripButton3_Click(Nothing, Nothing)
     End Sub
 
     '导出

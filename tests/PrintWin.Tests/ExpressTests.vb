@@ -14,6 +14,15 @@ Public Class ExpressTests
         Return f
     End Function
 
+    ''' <summary>Two bills saved (the second through 新增快递单), then the query tab.</summary>
+    Private Shared Sub 两张(ByVal f As frm_expressnew)
+        f.ToolStripButton28.PerformClick()
+        f.ToolStripButton11.PerformClick()
+        f.T_s_name.Text = "赵收" : f.T_s_mobile.Text = "137" : f.T_s_address.Text = "中山路2号"
+        f.ToolStripButton28.PerformClick()
+        f.TabControl1.SelectedTab = f.TabPage12
+    End Sub
+
     <Fact>
     Public Sub 新快递单保存后从查询打开修改并打印()
         Using t As New TestDb, m As New Modal(), f = 快递单(t)
@@ -70,6 +79,45 @@ Public Class ExpressTests
     End Sub
 
     <Fact>
+    Public Sub 筛选无结果后所有数据只列出已存的快递单()
+        Using t As New TestDb, m As New Modal(), f = 快递单(t)
+            两张(f)
+            f.ToolStripComboBox5.SelectedIndex = 4
+            Assert.Equal("0", f.ToolStripLabel8.Text)
+            f.ToolStripComboBox5.SelectedIndex = 0
+            Assert.Equal("2", f.ToolStripLabel8.Text)
+            Assert.Equal(2, f.DataGridView5.Rows.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub 查询页打印两张快递单后都标为已打印()
+        Using t As New TestDb, m As New Modal(), f = 快递单(t)
+            两张(f)
+            m.OnDialog = Sub(d) d.Close()
+            f.ToolStripButton15.PerformClick()
+            f.ToolStripButton16.PerformClick()
+            Assert.Equal("2|2", t.Value("select sum(是否打印='true')||'|'||count(打印时间) from 快递单主表"))
+            f.ToolStripComboBox5.SelectedIndex = 1
+            Assert.Equal("0", f.ToolStripLabel8.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub 新增快递单清空收件人和本单录入()
+        Using t As New TestDb, m As New Modal(), f = 快递单(t)
+            f.T_s_zip.Text = "200000"
+            f.T_m_kdh.Text = "12"
+            f.ToolStripButton28.PerformClick()
+            f.ToolStripButton11.PerformClick()
+            Assert.Equal("||李寄", f.T_s_name.Text & "|" & f.T_s_zip.Text & f.T_m_kdh.Text & "|" & f.T_j_name.Text)
+            f.ToolStripButton28.PerformClick()
+            Assert.Equal({"保存成功！", "收件人没有填写，请选择收件人！"}, m.Messages)
+            Assert.Equal("1", t.Value("select count(*) from 快递单主表"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub 收件人不全不保存()
         Using t As New TestDb, m As New Modal(), f = 快递单(t)
             f.T_s_mobile.Text = ""
@@ -106,6 +154,7 @@ Public Class TaobaoOrderTests
             f.ToolStripButton13.PerformClick()
             Dim o = Application.OpenForms.OfType(Of frm_tbdd).Single
             Assert.Equal("所有数据", o.ToolStripComboBox2.Text)
+            Assert.Equal(0, o.DataGridView3.Rows.Count)
             o.Close()
         End Using
     End Sub
@@ -131,7 +180,7 @@ Public Class TaobaoOrderTests
                              d.Close()
                          End Sub
             f.ToolStripButton41.PerformClick()
-            Assert.Equal("2", t.Value("select count(*) from 快递单主表"))
+            Assert.Equal("2", t.Value("select count(*) from 快递单主表 where 是否打印='true'"))
             Assert.Contains("铅笔1001", shown)
             Assert.Contains("铅笔1002", shown)
             Assert.Equal({"保存成功！", "保存成功！"}, m.Messages)
