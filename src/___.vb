@@ -198,6 +198,7 @@ Partial Public Class 收款单
             ' same delivery note out of the grid.
             sqlstr += " WHERE (收款单明细表.收款单号 = '" + SqlText(selectSaleNum.objarray(0).ToString.Trim) + "') AND (应收款明细表.客户编号 = '" + SqlText(selectSaleNum.objarray(1).ToString.Trim) + "')"
             Me.objrd = Me.objdb.myrd(sqlstr)
+            Me.DataGridView1.DataSource = Nothing
             Me.objdt.Clear()
             While Me.objrd.Read
                 Dim row As DataRow
@@ -220,10 +221,10 @@ Partial Public Class 收款单
                 decSum = decTotal - decShouk
                 row(4) = decSum
                 Me.objdt.Rows.Add(row)
-                Me.DataGridView1.DataSource = Me.objdt
-                Me.DataGridView1.Refresh()
             End While
             Me.objrd.Close()
+            Me.DataGridView1.DataSource = Me.objdt
+            Me.DataGridView1.Refresh()
             ' Only the amount received now and the summary remain editable.
             Me.DataGridView1.Columns(0).ReadOnly = True
             Me.DataGridView1.Columns(1).ReadOnly = True

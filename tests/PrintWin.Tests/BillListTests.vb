@@ -52,6 +52,26 @@ Public Class 收款单Tests
     End Sub
 
     <Fact>
+    Public Sub 保存的收款单选择收款单打开后审核记入单据()
+        Using db As New TestDb, m As New Modal
+            开单("甲", "D1", "A", 10, 10, "D2", "A", 5, 10)
+            Using f As New 收款单
+                f.Show()
+                填写(f, "150")
+                f.ToolStripButton7.PerformClick()
+            End Using
+            Using f As New 收款单
+                f.Show()
+                m.OnDialog = Sub(d) d.Controls.OfType(Of Button).First.PerformClick()
+                f.ToolStripButton5.PerformClick()
+                f.ToolStripButton4.PerformClick()
+            End Using
+            Assert.Equal({"保存收款单成功！", "审核收款单成功！"}, m.Messages)
+            Assert.Equal("已收,已收", String.Join(",", db.Db().myds("select 收款状态 from 收款收据 order by 单据号码").Tables(0).Rows.Cast(Of DataRow).Select(Function(r) r(0))))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub 审核收款记入单据和银行()
         Using db As New TestDb, m As New Modal, f As New 收款单
             开单("甲", "D1", "A", 10, 10, "D2", "A", 5, 10)
