@@ -302,7 +302,7 @@ Partial Public Class Frm_KDimport
     End Sub
 
     Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
-        Dim openUrl As String = "c:\fileUrl.xls"
+        Dim openUrl As String = IO.Path.Combine(IO.Path.GetTempPath(), "fileUrl.xls")
         Try
             ' Deleting first lets the export write a new file. Errors, such as the file not
             ' existing yet, are ignored.

@@ -76,7 +76,7 @@ Partial Public Class Frm_selectSKbill
     End Sub
 
     Private Sub ToolStripButton15_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton15.Click
-        Dim url As String = "c:\fileUrl.xls"
+        Dim url As String = IO.Path.Combine(IO.Path.GetTempPath(), "fileUrl.xls")
         Try
             IO.File.Delete(url)
         Catch
