@@ -17,9 +17,9 @@ Public Class Frm_sql
             '不然则执行语句
             If objdb.mycmd(Me.RichTextBox1.Text) Then
                 Try
-                    ' Any error while filling the grid is swallowed, so a statement that returns
-                    ' no result table still reports success.
-                    Me.DataGridView5.DataSource = objdb.myds(Me.RichTextBox1.Text).Tables(0).DefaultView
+                    ' Only a select fills the grid (myds runs the statement again). Any error while
+                    ' filling it is swallowed, so the statement still reports success.
+                    If Me.RichTextBox1.Text.Trim.StartsWith("select", StringComparison.OrdinalIgnoreCase) Then Me.DataGridView5.DataSource = objdb.myds(Me.RichTextBox1.Text).Tables(0).DefaultView
                 Catch ex As Exception
                 End Try
 

@@ -124,6 +124,17 @@ Public Class SystemScreenTests
     End Sub
 
     <Fact>
+    Public Sub SqlRunsAnInsertOnce()
+        Using t As New TestDb, m As New Modal, f As New Frm_sql
+            f.Show()
+            f.RichTextBox1.Text = "insert into 系统用户 (用户名) values ('王五')"
+            f.Button1.PerformClick()
+            Assert.Equal("1", t.Value("select count(*) from 系统用户 where 用户名='王五'"))
+            Assert.Equal({"执行成功！"}, m.Messages)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub RegistrationRefusesAMadeUpCode()
         Using t As New TestDb, m As New Modal
             Using f As New Frm_Regedit
