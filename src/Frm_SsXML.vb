@@ -554,7 +554,7 @@ Public Class Frm_SsXML
             Dim objarray As New ArrayList
 
             For nowrow = Me.DataGridView1.SelectedRows.Count - 1 To 0 Step -1
-                Me.DataGridView1.Rows.RemoveAt(Me.DataGridView1.SelectedRows(nowrow).Index)
+                CType(Me.DataGridView1.SelectedRows(nowrow).DataBoundItem, DataRowView).Delete()
             Next
             MsgBox(" 删除成功！")
 

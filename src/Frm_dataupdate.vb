@@ -300,7 +300,7 @@ Public Class Frm_dataupdate
             ' shortens the selection collection behind the current position. Rows leave the bound
             ' DataView only; the source file is not changed.
             For i As Integer = Me.DataGridView1.SelectedRows.Count - 1 To 0 Step -1
-                Me.DataGridView1.Rows.RemoveAt(DataGridView1.SelectedRows.Item(i).Index)
+                CType(DataGridView1.SelectedRows.Item(i).DataBoundItem, DataRowView).Delete()
             Next
             MsgBox(" 删除成功！")
 

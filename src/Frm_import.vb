@@ -580,10 +580,9 @@ Public Class Frm_import
         Try
             Dim arrList As New ArrayList
             ' Removing rows shrinks SelectedRows, so walking from the end keeps index i valid.
-            ' Selecting the new-row placeholder makes RemoveAt throw; the empty Catch then
-            ' swallows it and skips the success message.
+            ' The new-row placeholder holds no row of the table, so selecting it deletes nothing.
             For i As Integer = DataGridView1.SelectedRows.Count - 1 To 0 Step -1
-                DataGridView1.Rows.RemoveAt(DataGridView1.SelectedRows.Item(i).Index)
+                CType(DataGridView1.SelectedRows.Item(i).DataBoundItem, DataRowView).Delete()
             Next
             MsgBox(" 删除成功！")
         Catch ex As Exception
