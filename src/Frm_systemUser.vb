@@ -51,9 +51,11 @@ Public Class Frm_systemUser
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         If DataGridView1.CurrentRow Is Nothing OrElse TextBox1.Text.Trim = "" Then Exit Sub
         Dim 原名 As String = DataGridView1.CurrentRow.Cells("用户名").Value.ToString
+        Dim 行 As Integer = DataGridView1.CurrentRow.Index
         If 执行("update 系统用户 set 用户名=?,是否默认=? where 用户编号=?", TextBox1.Text.Trim, IIf(CheckBox1.Checked, "1", "0"), DataGridView1.CurrentRow.Cells("用户编号").Value) Then
             执行("update 权限清单 set 用户=? where 用户=?", TextBox1.Text.Trim, 原名)
             读用户()
+            DataGridView1.CurrentCell = DataGridView1.Rows(行).Cells("用户名")
         End If
     End Sub
 
