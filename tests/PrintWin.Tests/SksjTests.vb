@@ -156,7 +156,8 @@ Public Class SelectSKbillTests
             db.mycmd("insert into 收据明细 (单据编号, 货号) values (3, 'A01')")
             Using f As New Global.PrintWin.Frm_selectSKbill
                 f.Show()
-                While f.TreeView1.Nodes.Count = 0 OrElse f.TreeView1.Nodes(0).Nodes.Count < 2
+                Dim until = Now.AddSeconds(20)
+                While (f.TreeView1.Nodes.Count = 0 OrElse f.TreeView1.Nodes(0).Nodes.Count < 2) AndAlso Now < until
                     Application.DoEvents()
                 End While
                 Dim shown = Function() f.DataGridView5.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells("编号").Value.ToString).ToArray
