@@ -126,11 +126,8 @@ Partial Public Class Frm_sksj
         End If
     End Sub
 
-    Private Sub DataGridView5_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView5.CellEnter
+    Private Sub DataGridView5_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView5.CellEndEdit
         Try
-            ' CellEnter also fires when the current cell is changed from code. This check limits
-            ' the work to moves made while the grid has focus.
-            If Not Me.DataGridView5.Focused Then Exit Sub
             Me.cellTranData()
 
         Catch ex As Exception

@@ -20,9 +20,10 @@ Public Class SksjMenuTests
         item.PerformClick()
     End Sub
 
-    Private Shared Sub Enter(f As Global.PrintWin.Frm_sksj, r As DataGridViewRow, col As String)
-        f.DataGridView5.Focus()
+    Private Shared Sub Edit(f As Global.PrintWin.Frm_sksj, r As DataGridViewRow, col As String)
         f.DataGridView5.CurrentCell = r.Cells(col)
+        f.DataGridView5.BeginEdit(True)
+        f.DataGridView5.EndEdit()
     End Sub
 
     <Fact>
@@ -36,13 +37,13 @@ Public Class SksjMenuTests
                 Setting(f.设置平方是否参加运ToolStripMenuItem, "1", m)
                 r.Cells("数量").Value = 2
                 r.Cells("平方数").Value = 3
-                Enter(f, r, "单价")
+                Edit(f, r, "单价")
                 Assert.Equal(2 * 2.5D * 3, CDec(r.Cells("金额").Value))
                 f.物业管理ToolStripMenuItem.PerformClick()
                 Setting(f.设置水电月度行表运算模式ToolStripMenuItem, "1", m)
                 r.Cells("备注1").Value = 150
                 r.Cells("备注2").Value = 30
-                Enter(f, r, "备注2")
+                Edit(f, r, "备注2")
                 Assert.Equal(120D, CDec(r.Cells("数量").Value))
                 f.Hide()
             End Using

@@ -58,8 +58,16 @@ Public Class SksjTests
         End Using
     End Sub
 
-    ''' <summary>Opens a bill with product A01 (单价 2.5) on one line, sets cells, then enters column col
-    ''' of that line in the focused grid, as the user's move does; returns the line.</summary>
+    ''' <summary>Types text into cell c as the user does (the cell in edit mode, its editing box
+    ''' filled); the edit ends when the next cell is entered, as with Tab.</summary>
+    Friend Shared Sub Type(c As DataGridViewCell, text As String)
+        c.DataGridView.CurrentCell = c
+        c.DataGridView.BeginEdit(True)
+        c.DataGridView.EditingControl.Text = text
+    End Sub
+
+    ''' <summary>Opens a bill with product A01 (单价 2.5) on one line, sets cells, then edits column col
+    ''' of that line, as the user's typing does; returns the line.</summary>
     Private Shared Function Calc(sql As String, cells As Object(), col As String) As DataGridViewRow
         Using t As New TestDb, m As New Modal
             AddProducts(t)
@@ -73,12 +81,32 @@ Public Class SksjTests
             For i = 0 To cells.Length - 1 Step 2
                 r.Cells(cells(i)).Value = cells(i + 1)
             Next
-            f.DataGridView5.Focus()
             f.DataGridView5.CurrentCell = r.Cells(col)
+            f.DataGridView5.BeginEdit(True)
+            f.DataGridView5.EndEdit()
             f.Hide()
             Return r
         End Using
     End Function
+
+    <Fact>
+    Public Sub TypingQuantityThenPriceGivesTheirProduct()
+        Using t As New TestDb, m As New Modal
+            AddProducts(t)
+            Using f As New Global.PrintWin.Frm_sksj
+                f.Show()
+                MakeBill(f, m)
+                Dim r = f.DataGridView5.Rows.Cast(Of DataGridViewRow).First(Function(x) x.Cells("货号").Value = "A01")
+                Type(r.Cells("数量"), "200")
+                Type(r.Cells("单价"), "3")
+                f.DataGridView5.CurrentCell = r.Cells("金额")
+                Assert.Equal({200D, 600D}, {"数量", "金额"}.Select(Function(c) CDec(r.Cells(c).Value)))
+                f.ToolStripButton9.PerformClick()
+                f.Hide()
+            End Using
+            Assert.Equal("600", t.Value("select 金额 from 收据明细 where 货号='A01'"))
+        End Using
+    End Sub
 
     <Fact>
     Public Sub PlainModeAmountTaxAndDiscount()
