@@ -136,8 +136,11 @@ Partial Public Class Frm_sksj
             xmldoc.Save(stuff.ToString())
             xmldoc.Save(savepath)
             MessageBox.Show("保存成功！")
-            ' Opens Explorer with the saved file selected.
-            System.Diagnostics.Process.Start("Explorer", "/select," + savepath)
+            ' Opens Explorer with the saved file selected; where there is none, the file stays written.
+            Try
+                System.Diagnostics.Process.Start("Explorer", "/select," + savepath)
+            Catch
+            End Try
 
         End If
 
@@ -313,7 +316,10 @@ Partial Public Class Frm_sksj
             xmldoc.Save(stuff.ToString())
             xmldoc.Save(savepath)
             MessageBox.Show("保存成功！")
-            System.Diagnostics.Process.Start("Explorer", "/select," + savepath)
+            Try
+                System.Diagnostics.Process.Start("Explorer", "/select," + savepath)
+            Catch
+            End Try
 
         End If
 
