@@ -401,6 +401,8 @@ Partial Public Class Frm_showproduct
     Private Sub DataGridView5_DataBindingComplete(sender As Object, e As System.Windows.Forms.DataGridViewBindingCompleteEventArgs) Handles DataGridView5.DataBindingComplete
         ' Mono's grid makes no column for the binary 图像 (and its image cells throw on bytes that
         ' hold no picture), so the grid gets an empty 图像 column, as the layout code expects one.
+        ' A new binding leaves it before the new columns; it goes after them again (编号, 货号 stay 0, 1).
+        If DataGridView5.Columns.Contains("图像") AndAlso DataGridView5.Columns("图像").DataPropertyName = "" AndAlso DataGridView5.Columns("图像").Index < DataGridView5.Columns.Count - 1 Then DataGridView5.Columns.Remove("图像")
         If Not DataGridView5.Columns.Contains("图像") Then DataGridView5.Columns.Add(New DataGridViewTextBoxColumn With {.Name = "图像", .HeaderText = "图像", .ReadOnly = True})
     End Sub
 

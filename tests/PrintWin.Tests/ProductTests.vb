@@ -97,6 +97,23 @@ Public Class ShowproductTests
     End Sub
 
     <Fact>
+    Public Sub DeleteAfterASearchRemovesTheProduct()
+        Using t As New TestDb
+            Seed(t)
+            Using f As New Frm_showproduct, m As New Modal("Yes")
+                f.Show()
+                f.ToolStripComboBox4.Text = "类别"
+                f.ToolStripTextBox1.Text = "文具"
+                f.ToolStripButton1.PerformClick()
+                f.DataGridView5.Rows(0).Selected = True
+                f.ToolStripButton43.PerformClick()
+                Assert.Equal({"是否删除！", "删除成功！"}, m.Messages)
+                Assert.Equal("A001", t.Value("select group_concat(货号) from 商品清单"))
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ImportAnXlsAndSaveIt()
         Using t As New TestDb, f As New Frm_showproduct, m As New Modal("No")
             Dim xls = Path.Combine(t.Folder, "in.xls")
