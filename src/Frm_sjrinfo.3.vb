@@ -118,6 +118,7 @@ Partial Public Class Frm_sjrinfo
         DataGridView1.Visible = False
         DataGridView5.DataSource = objdbole.myds(SELECT4).Tables(0).DefaultView
         ToolStripLabel8.Text = DataGridView5.RowCount - 1
+        ChangeColumn(表名, DataGridView5)
     End Sub
 
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
@@ -139,6 +140,7 @@ Partial Public Class Frm_sjrinfo
         End Try
         DataGridView5.DataSource = dt.DefaultView
         ToolStripLabel8.Text = DataGridView5.RowCount - 1
+        ChangeColumn(表名, DataGridView5)
     End Sub
 
     Private Sub TreeView1_AfterSelect(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreeView1.AfterSelect
@@ -149,6 +151,7 @@ Partial Public Class Frm_sjrinfo
         End If
         DataGridView5.DataSource = objdbole.myds(SELECT4).Tables(0).DefaultView
         ToolStripLabel8.Text = DataGridView5.RowCount - 1
+        ChangeColumn(表名, DataGridView5)
     End Sub
 
     ''' <summary>编辑: the current grid row into the inputs.</summary>
@@ -195,6 +198,7 @@ Partial Public Class Frm_sjrinfo
         MsgBox("删除成功！")
         DataGridView5.DataSource = objdbole.myds(SELECT4).Tables(0).DefaultView
         ToolStripLabel8.Text = DataGridView5.RowCount - 1
+        ChangeColumn(表名, DataGridView5)
         ToolStripButton16_Click(Nothing, Nothing)
     End Sub
 
@@ -203,6 +207,7 @@ Partial Public Class Frm_sjrinfo
         If New Frm_importKF().ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             DataGridView5.DataSource = objdbole.myds(SELECT4).Tables(0).DefaultView
             ToolStripLabel8.Text = DataGridView5.RowCount - 1
+            ChangeColumn(表名, DataGridView5)
             CreateTree()
             GetNum()
         End If

@@ -112,6 +112,19 @@ Public Class CustomerTests
     End Sub
 
     <Fact>
+    Public Sub 点类别树后列名不变()
+        Using db As New TestDb, f As New Frm_sjrinfo
+            客户("甲")
+            db.Db().mycmd("update 自定义字段对应表 set 转换后列名='客户名称' where 表名='客户资料' and 字段名='单位名称'")
+            db.Db().mycmd("update 自定义字段对应表 set 是否显示='0' where 表名='客户资料' and 字段名='地址'")
+            f.Show()
+            f.TreeView1.SelectedNode = f.TreeView1.Nodes(0)
+            Assert.Equal("客户名称", f.DataGridView5.Columns("单位名称").HeaderText)
+            Assert.False(f.DataGridView5.Columns("地址").Visible)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub 导出客户()
         Using db As New TestDb, f As New Frm_sjrinfo, m As New Modal()
             客户("甲", "乙")
