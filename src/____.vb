@@ -9,7 +9,7 @@ Imports System.Data.OleDb
 Class 员工权限
     Private objdb As New databaseOle
     ''' <summary>The rights the program checks with CheckPopedom.</summary>
-    Private Shared ReadOnly 权限 As String() = {"用户权限", "系统用户", "系统日志", "数据清空", "数据备分恢复", "公司资料", "商品资料", "客户资料", "寄件人信息", "快递单", "收据\送货单", "查询", "模板", "汇总查询打印", "对帐单查询打印", "库存查询打印", "银行单据", "新增", "修改", "打印"}
+    Private Shared ReadOnly 权限 As String() = {"用户权限", "系统用户", "系统日志", "数据清空", "数据备分恢复", "公司资料", "商品资料", "客户资料", "寄件人信息", "快递单", "收据\送货单", "查询", "模板", "汇总查询打印", "对帐单查询打印", "库存查询打印", "银行单据", "新增", "修改", "删除", "打印"}
 
     Private Sub 员工权限_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         CheckedListBox1.Items.AddRange(权限)
