@@ -127,6 +127,18 @@ Partial Public Class Frm_sksj
     End Sub
 
     Private Sub DataGridView5_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView5.CellEndEdit
+        ' Mono makes a new line a real row only after this event, and until then its cells read
+        ' Nothing: there the calculation runs once the edit is over, on the cell just edited.
+        If e.RowIndex = Me.DataGridView5.NewRowIndex Then
+            Me.BeginInvoke(New MethodInvoker(Sub()
+                                                 If Me.DataGridView5.Rows(e.RowIndex).IsNewRow Then Exit Sub
+                                                 Dim c As DataGridViewCell = Me.DataGridView5.CurrentCell
+                                                 Me.DataGridView5.CurrentCell = Me.DataGridView5(e.ColumnIndex, e.RowIndex)
+                                                 DataGridView5_CellEndEdit(sender, e)
+                                                 Me.DataGridView5.CurrentCell = c
+                                             End Sub))
+            Exit Sub
+        End If
         Try
             Me.cellTranData()
 

@@ -62,6 +62,7 @@ Public Class SksjTests
     ''' filled); the edit ends when the next cell is entered, as with Tab.</summary>
     Friend Shared Sub Type(c As DataGridViewCell, text As String)
         c.DataGridView.CurrentCell = c
+        Application.DoEvents()
         c.DataGridView.BeginEdit(True)
         c.DataGridView.EditingControl.Text = text
     End Sub
@@ -90,21 +91,24 @@ Public Class SksjTests
     End Function
 
     <Fact>
-    Public Sub TypingQuantityThenPriceGivesTheirProduct()
+    Public Sub TypingANewLineThenQuantityThenPriceGivesTheirProduct()
         Using t As New TestDb, m As New Modal
-            AddProducts(t)
             Using f As New Global.PrintWin.Frm_sksj
                 f.Show()
-                MakeBill(f, m)
-                Dim r = f.DataGridView5.Rows.Cast(Of DataGridViewRow).First(Function(x) x.Cells("货号").Value = "A01")
-                Type(r.Cells("数量"), "200")
-                Type(r.Cells("单价"), "3")
-                f.DataGridView5.CurrentCell = r.Cells("金额")
-                Assert.Equal({200D, 600D}, {"数量", "金额"}.Select(Function(c) CDec(r.Cells(c).Value)))
+                f.txt_fkrmc.Text = "张三商店"
+                f.Com_fklx.Text = "现金"
+                f.Com_jsr.Text = "admin"
+                Dim g = f.DataGridView5
+                Type(g.Rows(0).Cells("品名"), "钢笔")
+                Type(g.Rows(0).Cells("数量"), "200")
+                Type(g.Rows(0).Cells("单价"), "3")
+                g.CurrentCell = g.Rows(0).Cells("金额")
+                Assert.Equal({200D, 600D, 600D}, {"数量", "金额", "折后金额"}.Select(Function(c) CDec(g.Rows(0).Cells(c).Value)))
                 f.ToolStripButton9.PerformClick()
                 f.Hide()
             End Using
-            Assert.Equal("600", t.Value("select 金额 from 收据明细 where 货号='A01'"))
+            Assert.Equal({"新增成功！"}, m.Messages)
+            Assert.Equal("钢笔|600.0|600.0", t.Value("select 商品清单.品名 || '|' || 收据明细.金额 || '|' || 收款收据.金额 from 收据明细 join 商品清单 on 商品清单.货号=收据明细.货号 join 收款收据 on 收款收据.编号=收据明细.单据编号"))
         End Using
     End Sub
 
