@@ -58,8 +58,17 @@ Public Class SksjTests
         End Using
     End Sub
 
-    ''' <summary>Opens a bill with product A01 (单价 2.5) on one line, sets cells, then enters column col
-    ''' of that line in the focused grid, as the user's move does; returns the line.</summary>
+    ''' <summary>Types text into cell c as the user does (the cell in edit mode, its editing box
+    ''' filled); the edit ends when the next cell is entered, as with Tab.</summary>
+    Friend Shared Sub Type(c As DataGridViewCell, text As String)
+        c.DataGridView.CurrentCell = c
+        Application.DoEvents()
+        c.DataGridView.BeginEdit(True)
+        c.DataGridView.EditingControl.Text = text
+    End Sub
+
+    ''' <summary>Opens a bill with product A01 (单价 2.5) on one line, sets cells, then edits column col
+    ''' of that line, as the user's typing does; returns the line.</summary>
     Private Shared Function Calc(sql As String, cells As Object(), col As String) As DataGridViewRow
         Using t As New TestDb, m As New Modal
             AddProducts(t)
@@ -73,12 +82,35 @@ Public Class SksjTests
             For i = 0 To cells.Length - 1 Step 2
                 r.Cells(cells(i)).Value = cells(i + 1)
             Next
-            f.DataGridView5.Focus()
             f.DataGridView5.CurrentCell = r.Cells(col)
+            f.DataGridView5.BeginEdit(True)
+            f.DataGridView5.EndEdit()
             f.Hide()
             Return r
         End Using
     End Function
+
+    <Fact>
+    Public Sub TypingANewLineThenQuantityThenPriceGivesTheirProduct()
+        Using t As New TestDb, m As New Modal
+            Using f As New Global.PrintWin.Frm_sksj
+                f.Show()
+                f.txt_fkrmc.Text = "张三商店"
+                f.Com_fklx.Text = "现金"
+                f.Com_jsr.Text = "admin"
+                Dim g = f.DataGridView5
+                Type(g.Rows(0).Cells("品名"), "钢笔")
+                Type(g.Rows(0).Cells("数量"), "200")
+                Type(g.Rows(0).Cells("单价"), "3")
+                g.CurrentCell = g.Rows(0).Cells("金额")
+                Assert.Equal({200D, 600D, 600D}, {"数量", "金额", "折后金额"}.Select(Function(c) CDec(g.Rows(0).Cells(c).Value)))
+                f.ToolStripButton9.PerformClick()
+                f.Hide()
+            End Using
+            Assert.Equal({"新增成功！"}, m.Messages)
+            Assert.Equal("钢笔|600.0|600.0", t.Value("select 商品清单.品名 || '|' || 收据明细.金额 || '|' || 收款收据.金额 from 收据明细 join 商品清单 on 商品清单.货号=收据明细.货号 join 收款收据 on 收款收据.编号=收据明细.单据编号"))
+        End Using
+    End Sub
 
     <Fact>
     Public Sub PlainModeAmountTaxAndDiscount()
