@@ -68,8 +68,8 @@ Public Class SksjTests
     End Sub
 
     ''' <summary>Opens a bill with product A01 (单价 2.5) on one line, sets cells, then edits column col
-    ''' of that line, as the user's typing does; returns the line.</summary>
-    Private Shared Function Calc(sql As String, cells As Object(), col As String) As DataGridViewRow
+    ''' of that line, as the user's typing does; returns the line's values of the columns wanted.</summary>
+    Private Shared Function Calc(sql As String, cells As Object(), col As String, ParamArray wanted As String()) As Decimal()
         Using t As New TestDb, m As New Modal
             AddProducts(t)
             For Each q In sql.Split(";"c)
@@ -86,7 +86,7 @@ Public Class SksjTests
             f.DataGridView5.BeginEdit(True)
             f.DataGridView5.EndEdit()
             f.Hide()
-            Return r
+            Return wanted.Select(Function(c) CDec(r.Cells(c).Value)).ToArray
         End Using
     End Function
 
@@ -114,33 +114,28 @@ Public Class SksjTests
 
     <Fact>
     Public Sub PlainModeAmountTaxAndDiscount()
-        Dim r = Calc("", {"数量", 4, "税率", 13, "折扣", 90}, "单价")
-        Assert.Equal({10D, 1.3D, 11.3D, 10.17D}, {"金额", "税额", "总金额", "折后金额"}.Select(Function(c) CDec(r.Cells(c).Value)))
+        Assert.Equal({10D, 1.3D, 11.3D, 10.17D}, Calc("", {"数量", 4, "税率", 13, "折扣", 90}, "单价", "金额", "税额", "总金额", "折后金额"))
     End Sub
 
     <Fact>
     Public Sub SquareModeTakesTheAreaOfTheSize()
-        Dim r = Calc("update 系统配置 set 项值='1' where 编号 in (16,25)", {"数量", 2, "规格", "2*3"}, "规格")
-        Assert.Equal({6D, 30D}, {"平方数", "金额"}.Select(Function(c) CDec(r.Cells(c).Value)))
+        Assert.Equal({6D, 30D}, Calc("update 系统配置 set 项值='1' where 编号 in (16,25)", {"数量", 2, "规格", "2*3"}, "规格", "平方数", "金额"))
     End Sub
 
     <Fact>
     Public Sub CoefficientModeMultipliesTheAreaByTheWeight()
-        Dim r = Calc("update 系统配置 set 项值='1' where 编号 in (16,25,29)", {"数量", 2, "重量", 0.5, "规格", "2*3"}, "规格")
-        Assert.Equal({3D, 15D}, {"平方数", "金额"}.Select(Function(c) CDec(r.Cells(c).Value)))
+        Assert.Equal({3D, 15D}, Calc("update 系统配置 set 项值='1' where 编号 in (16,25,29)", {"数量", 2, "重量", 0.5, "规格", "2*3"}, "规格", "平方数", "金额"))
     End Sub
 
     <Fact>
     Public Sub GlassModeWorksOutTheEdgeLengthAndItsCost()
-        Dim r = Calc("update 系统配置 set 项值='1' where 编号 in (16,25,29);update 自定义字段对应表 set 转换后列名='平边单价' where 表名='送货单明细' and 字段名='加工单价'",
-                     {"数量", 2, "加工单价", 5, "规格", "1200*600"}, "规格")
-        Assert.Equal({720000D, 7.2D, 36D}, {"平方数", "备注1", "加工金额"}.Select(Function(c) CDec(r.Cells(c).Value)))
+        Assert.Equal({720000D, 7.2D, 36D}, Calc("update 系统配置 set 项值='1' where 编号 in (16,25,29);update 自定义字段对应表 set 转换后列名='平边单价' where 表名='送货单明细' and 字段名='加工单价'",
+                     {"数量", 2, "加工单价", 5, "规格", "1200*600"}, "规格", "平方数", "备注1", "加工金额"))
     End Sub
 
     <Fact>
     Public Sub ClothModeAddsTheRollsUpToTheQuantity()
-        Dim r = Calc("update 系统配置 set 项值='1' where 编号=32;update 自定义字段对应表 set 是否显示='1' where 表名='送货单明细' and 字段名='重量'", {"备注1", 1, "备注2", 2, "备注3", 3, "备注4", 0, "备注5", 0, "备注6", 0, "备注7", 0, "备注8", 0, "备注9", 0, "备注10", 0, "重量", 4}, "重量")
-        Assert.Equal({10D, 25D}, {"数量", "金额"}.Select(Function(c) CDec(r.Cells(c).Value)))
+        Assert.Equal({10D, 25D}, Calc("update 系统配置 set 项值='1' where 编号=32;update 自定义字段对应表 set 是否显示='1' where 表名='送货单明细' and 字段名='重量'", {"备注1", 1, "备注2", 2, "备注3", 3, "备注4", 0, "备注5", 0, "备注6", 0, "备注7", 0, "备注8", 0, "备注9", 0, "备注10", 0, "重量", 4}, "重量", "数量", "金额"))
     End Sub
 
     <Fact>
