@@ -126,6 +126,13 @@ Partial Public Class Frm_sksj
         End If
     End Sub
 
+    Private Sub DataGridView5_CellBeginEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles DataGridView5.CellBeginEdit
+        ' Mono parses an edit with the converter of the value already in the cell: over the whole
+        ' numbers the code puts in (数量 1, 单价 0) 1.5 was refused. The edit starts from its text.
+        Dim c As DataGridViewCell = Me.DataGridView5(e.ColumnIndex, e.RowIndex)
+        If c.Value IsNot Nothing Then c.Value = c.Value.ToString
+    End Sub
+
     Private Sub DataGridView5_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView5.CellEndEdit
         ' Mono makes a new line a real row only after this event, and until then its cells read
         ' Nothing: there the calculation runs once the edit is over, on the cell just edited.

@@ -113,6 +113,24 @@ Public Class SksjTests
     End Sub
 
     <Fact>
+    Public Sub ADecimalQuantityIsTakenOverThePickedOne()
+        Using t As New TestDb, m As New Modal
+            t.Db().mycmd("insert into 商品清单 (货号, 品名, 销售价, 折扣, 税率) values ('C03', '尺子', 2, 100, 0)")
+            Using f As New Global.PrintWin.Frm_sksj
+                f.Show()
+                MakeBill(f, m)
+                Type(f.DataGridView5.Rows(0).Cells("数量"), "1.5")
+                f.DataGridView5.CurrentCell = f.DataGridView5.Rows(0).Cells("单价")
+                Assert.Equal(3D, CDec(f.DataGridView5.Rows(0).Cells("金额").Value))
+                f.ToolStripButton9.PerformClick()
+                f.Hide()
+            End Using
+            Assert.Equal({"新增成功！"}, m.Messages)
+            Assert.Equal("1.5|3.0", t.Value("select 数量 || '|' || 金额 from 收据明细"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub PlainModeAmountTaxAndDiscount()
         Dim r = Calc("", {"数量", 4, "税率", 13, "折扣", 90}, "单价")
         Assert.Equal({10D, 1.3D, 11.3D, 10.17D}, {"金额", "税额", "总金额", "折后金额"}.Select(Function(c) CDec(r.Cells(c).Value)))
