@@ -107,7 +107,7 @@ Partial Public Class Frm_sksj
     ''' the 送货单明细 mappings, then the 送货单 mappings.
     ''' </summary>
     Private Sub 导出数据库中列与自定义对应表ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 导出数据库中列与自定义对应表ToolStripMenuItem.Click
-        Dim RptPath As String = "c:\fileUrl.xls"
+        Dim RptPath As String = IO.Path.Combine(IO.Path.GetTempPath(), "fileUrl.xls")
         ' The delete is kept in its own Try so that if it fails, the export is still attempted. If
         ' the old file is still open, the export call will probably fail and show its message.
         Try
@@ -122,14 +122,17 @@ Partial Public Class Frm_sksj
             myds = objdb.myds("SELECT 编号,表名,字段名,转换后列名,是否显示,字段顺序,宽度 FROM 自定义字段对应表 where 是否显示='1' and 字段名<>转换后列名 and 表名='送货单明细'")
             ExprotXLS.ExportDataTableToExcel(myds.Tables(0), RptPath, "URL")
             ' Process.Start opens the file with whatever program the shell associates with .xls
-            ' files.
-            Process.Start(RptPath)
+            ' files; where there is none, the file is written and nothing follows.
+            Try
+                Process.Start(RptPath)
+            Catch
+            End Try
         Catch ex As Exception
             MessageBox.Show(ex.Message.ToString)
         End Try
 
         ' The second export has its own Try blocks, so it still runs when the first one fails.
-        Dim RptPath2 As String = "c:\fileUrl2.xls"
+        Dim RptPath2 As String = IO.Path.Combine(IO.Path.GetTempPath(), "fileUrl2.xls")
         Try
             IO.File.Delete(RptPath2)
         Catch ex As Exception
@@ -138,7 +141,10 @@ Partial Public Class Frm_sksj
             Dim myds As New DataSet
             myds = objdb.myds("SELECT 编号,表名,字段名,转换后列名,是否显示,字段顺序,宽度 FROM 自定义字段对应表 where 是否显示='1' and 字段名<>转换后列名 and 表名='送货单'")
             ExprotXLS.ExportDataTableToExcel(myds.Tables(0), RptPath2, "URL")
-            Process.Start(RptPath2)
+            Try
+                Process.Start(RptPath2)
+            Catch
+            End Try
         Catch ex As Exception
             MessageBox.Show(ex.Message.ToString)
         End Try

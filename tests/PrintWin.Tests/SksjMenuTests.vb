@@ -75,6 +75,22 @@ Public Class SksjMenuTests
     End Sub
 
     <Fact>
+    Public Sub MappingExportWritesBothTables()
+        Using t As New TestDb, m As New Modal
+            Using f As New Global.PrintWin.Frm_sksj
+                f.Show()
+                f.物业管理ToolStripMenuItem.PerformClick()
+                f.导出数据库中列与自定义对应表ToolStripMenuItem.PerformClick()
+                f.Hide()
+            End Using
+            Dim names = Function(file As String) t.Db().CSVToDataTable(Path.Combine(Path.GetTempPath(), file)).Rows.Cast(Of DataRow).Select(Function(r) r("转换后列名").ToString)
+            Assert.Contains("收费项目", names("fileUrl.xls"))
+            Assert.Contains("客户名称", names("fileUrl2.xls"))
+            Assert.Empty(m.Messages)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub CopiedLineIsInsertedAboveTheCurrentOne()
         Using t As New TestDb, m As New Modal
             SksjTests.AddProducts(t)
