@@ -384,6 +384,7 @@ Partial Public Class 收款单
         Com_type.Items.AddRange({"应收款", "预收款"})
         Com_mode.Items.AddRange({"现金", "转帐", "支票", "汇款"})
         Tool_handler.Text = DataStr.username
+        ispostback = True ' Txt_金额_TextChanged skips one change, the designer's initial text; this designer gives none
         If DataStr.TranNum <> "" Then Tran()
     End Sub
 

@@ -20,7 +20,6 @@ Public Class 收款单Tests
         f.Txt_providerNum.Text = "K甲"
         f.Txt_provider.Text = "甲"
         f.Txt_金额.Text = 金额
-        f.Txt_实收金额.Text = 金额
         f.Com_type.SelectedItem = "应收款"
         f.Com_mode.SelectedItem = "现金"
         f.com_bank.SelectedItem = "现金"
@@ -68,6 +67,23 @@ Public Class 收款单Tests
             End Using
             Assert.Equal({"保存收款单成功！", "审核收款单成功！"}, m.Messages)
             Assert.Equal("已收,已收", String.Join(",", db.Db().myds("select 收款状态 from 收款收据 order by 单据号码").Tables(0).Rows.Cast(Of DataRow).Select(Function(r) r(0))))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub 应收金额链接填入金额后实收金额按折扣()
+        Using db As New TestDb, m As New Modal, f As New 收款单
+            开单("甲", "D1", "A", 10, 10)
+            f.Show()
+            f.Txt_providerNum.Text = "K甲"
+            f.Txt_provider.Text = "甲"
+            f.Txt_折扣.Text = "90"
+            GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.LinkLabel1, {New LinkLabelLinkClickedEventArgs(f.LinkLabel1.Links(0))})
+            f.Panel1.Refresh()
+            Assert.Equal({"100", "90"}, {f.Txt_金额.Text, f.Txt_实收金额.Text})
+            f.CheckBox1.Checked = True
+            Assert.Equal({"D1:100:100"}, 明细(f))
+            Assert.Empty(m.Messages)
         End Using
     End Sub
 
