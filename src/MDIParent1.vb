@@ -174,7 +174,6 @@ Partial Public Class MDIParent1
     End Sub
 
     Private Sub MDIParent1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
-        DataStr.username = "admin"
         Label1.Text = "当前用户:" & DataStr.username
         ToolStripStatusLabel1.Text = objdbole.objstr
         软件未授权ToolStripMenuItem.Visible = Not System.IO.File.Exists("C:\WINDOWS\regblue.txt")

@@ -166,7 +166,6 @@ Partial Public Class MDIexpress
     End Property
 
     Private Sub MDIexpress_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
-        DataStr.username = "admin"
         Label1.Text = "当前用户:" & DataStr.username
         ToolStripStatusLabel1.Text = objdbole.objstr
     End Sub

@@ -1,7 +1,7 @@
 Namespace My
 
-    'The start: MDIParent1 is the main form; the argument "express" starts the courier edition's shell,
-    'MDIexpress, instead.
+    'The start: Frm_login chooses the current user (取消 ends the program); then MDIParent1 is the main form;
+    'the argument "express" starts the courier edition's shell, MDIexpress, instead.
     Partial Friend Class MyApplication
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
@@ -15,6 +15,7 @@ Namespace My
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
         Protected Overrides Sub OnCreateMainForm()
+            If New Global.PrintWin.Frm_login().ShowDialog() <> Global.System.Windows.Forms.DialogResult.OK Then End
             If Me.CommandLineArgs.Contains("express") Then
                 Me.MainForm = Global.PrintWin.MDIexpress
             Else

@@ -11,8 +11,22 @@ Public Class ShellTests
 
     <Fact>
     Public Sub StartMakesMDIParent1OrWithExpressMDIexpressTheMainForm()
-        Assert.IsType(Of Global.PrintWin.MDIParent1)(MainFormOf())
-        Assert.IsType(Of Global.PrintWin.MDIexpress)(MainFormOf("express"))
+        Using t As New TestDb, m As New Modal With {.OnDialog = Sub(d) CType(d, Global.PrintWin.Frm_login).Button1.PerformClick()}
+            Assert.IsType(Of Global.PrintWin.MDIParent1)(MainFormOf())
+            Assert.Equal("admin", Global.PrintWin.DataStr.登陆名)
+            t.Db().mycmd("insert into 系统用户 (用户名) values ('张三')")
+            m.OnDialog = Sub(d)
+                             Dim f = CType(d, Global.PrintWin.Frm_login)
+                             f.ComboBox1.SelectedItem = "张三"
+                             f.Button1.PerformClick()
+                         End Sub
+            Using f = CType(MainFormOf("express"), Global.PrintWin.MDIexpress)
+                f.Show()
+                Assert.Equal("当前用户:张三", f.Label1.Text)
+                Assert.Equal("张三", Global.PrintWin.DataStr.登陆名)
+                f.Hide()
+            End Using
+        End Using
     End Sub
 
     <Fact>
@@ -85,8 +99,7 @@ Public Class ShellTests
     Public Sub LoadShowsUserAndDatabase()
         Using f As New Global.PrintWin.MDIParent1
             f.Show()
-            Assert.Equal("admin", Global.PrintWin.DataStr.username)
-            Assert.Equal("当前用户:admin", f.Label1.Text)
+            Assert.Equal("当前用户:" & Global.PrintWin.DataStr.username, f.Label1.Text)
             Assert.Contains("printwin.dll", f.ToolStripStatusLabel1.Text)
             Assert.True(f.软件未授权ToolStripMenuItem.Visible)
             f.Hide()

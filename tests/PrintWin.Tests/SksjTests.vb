@@ -212,6 +212,24 @@ Public Class SelectSKbillTests
             Assert.Equal({"是否删除！", "删除成功！"}, m.Messages)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub AUserWithoutThe删除RightIsRefused删除行()
+        Using t As New TestDb, m As New Modal("Yes")
+            t.Db().mycmd("insert into 系统用户 (用户名) values ('张三')")
+            t.Db().mycmd("insert into 权限清单 (用户, 权限名称) values ('张三', '查询')")
+            t.Db().mycmd("insert into 收款收据 (付款人名称) values ('李四')")
+            Global.PrintWin.DataStr.username = "张三"
+            Using f As New Global.PrintWin.Frm_selectSKbill
+                f.Show()
+                f.DataGridView5.Rows(0).Selected = True
+                f.删除行.PerformClick()
+                f.Hide()
+            End Using
+            Assert.Equal({"您没有 删除 的权限！"}, m.Messages)
+            Assert.Equal("1", t.Value("select count(*) from 收款收据"))
+        End Using
+    End Sub
 End Class
 
 ''' <summary>Frm_KDimport (导入收据\送货单): bills from a spreadsheet.</summary>

@@ -15,6 +15,7 @@ Public Class TestDb
     Public Sub New()
         Directory.CreateDirectory(Folder)
         Global.PrintWin.SoftInfo.Softdatabase = File
+        Global.PrintWin.DataStr.username = "admin" ' the user the start's dialog chooses in a fresh database
     End Sub
 
     ''' <summary>A databaseOle over this database, as the forms make theirs.</summary>
