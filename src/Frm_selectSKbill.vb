@@ -75,12 +75,13 @@ Partial Public Class Frm_selectSKbill
 
 
     ''' <summary>
-    ''' Runs on a worker thread and only forwards to CreateTree through Invoke, so the tree is still
-    ''' built on the UI thread that owns TreeView1.
+    ''' Runs on a worker thread and only forwards to CreateTree through BeginInvoke, so the tree is
+    ''' still built on the UI thread that owns TreeView1 (Mono's Invoke sometimes ran it on this thread,
+    ''' whose X calls then deadlocked with the UI thread's).
     ''' </summary>
     Public Sub THRCreateTree()
         Dim d1 As New MyMethod(AddressOf CreateTree)
-        Me.Invoke(d1)
+        Me.BeginInvoke(d1)
 
     End Sub
     Private Sub CreateTree()
