@@ -18,9 +18,21 @@ Public MustInherit Class TreeShell
     End Sub
 
     ''' <summary>A screen added to the panel keeps the place selectTree gives it (Mono's Show would
-    ''' move a CenterScreen form to the centre of the screen).</summary>
+    ''' move a CenterScreen form to the centre of the screen); one larger than the panel opens
+    ''' maximised in it (ChildForm_Load), as centred its toolbars would lie outside the panel.</summary>
     Private Sub ChildPanel_ControlAdded(ByVal sender As Object, ByVal e As ControlEventArgs)
         If TypeOf e.Control Is Form Then CType(e.Control, Form).StartPosition = FormStartPosition.Manual
+        If TypeOf e.Control Is Form Then AddHandler CType(e.Control, Form).Load, AddressOf ChildForm_Load
+    End Sub
+
+    ''' <summary>Maximised, a screen taller than the panel keeps its own height and scrolls, as its
+    ''' anchored parts would otherwise lie on each other.</summary>
+    Private Sub ChildForm_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim frm As Form = CType(sender, Form)
+        If frm.Width > ChildPanel.ClientSize.Width OrElse frm.Height > ChildPanel.ClientSize.Height Then
+            frm.AutoScrollMinSize = New Size(0, frm.Height)
+            frm.WindowState = FormWindowState.Maximized
+        End If
     End Sub
 
     Private Sub TreeView1_NodeMouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeNodeMouseClickEventArgs) Handles TreeView1.NodeMouseClick
@@ -115,7 +127,7 @@ Public MustInherit Class TreeShell
                 ' Centres the form in Panel2. "/" yields a Double, which is rounded to even when
                 ' assigned: a panel width of 1000 and a form width of 801 give 99.5, stored as
                 ' 100. A form wider than the panel gets a negative offset: (600 - 800) / 2 = -100,
-                ' so its left part lies outside the panel.
+                ' and then opens maximised in the panel (ChildForm_Load).
                 frm.Left = (ChildPanel.Width - frm.Width) / 2
                 frm.Top = (ChildPanel.Height - frm.Height) / 2
                 ' Left and Top are set before Show, so the form appears already centred.
