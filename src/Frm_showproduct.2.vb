@@ -23,11 +23,11 @@ Partial Public Class Frm_showproduct
         ' The grid's RowCount includes the blank new-row line when the grid allows adding rows, so
         ' the label shows RowCount minus one.
         ToolStripLabel8.Text = DataGridView5.RowCount - 1
-        ' The search list is filled before ChangeColumn renames headers, so it holds the database
-        ' field names that the search query puts inside brackets.
+        ' The search list holds the columns' names, the database field names that the search query
+        ' puts inside brackets (the binding has already renamed the headers).
         ToolStripComboBox4.Items.Clear()
         For i As Integer = 0 To DataGridView5.ColumnCount - 1
-            ToolStripComboBox4.Items.Add(DataGridView5.Columns(i).HeaderText.Trim)
+            ToolStripComboBox4.Items.Add(DataGridView5.Columns(i).Name.Trim)
         Next
         Me.ChangeColumn("商品资料")
         Me.ChangeColumn("商品资料", DataGridView5)

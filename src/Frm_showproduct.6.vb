@@ -404,6 +404,7 @@ Partial Public Class Frm_showproduct
         ' A new binding leaves it before the new columns; it goes after them again (编号, 货号 stay 0, 1).
         If DataGridView5.Columns.Contains("图像") AndAlso DataGridView5.Columns("图像").DataPropertyName = "" AndAlso DataGridView5.Columns("图像").Index < DataGridView5.Columns.Count - 1 Then DataGridView5.Columns.Remove("图像")
         If Not DataGridView5.Columns.Contains("图像") Then DataGridView5.Columns.Add(New DataGridViewTextBoxColumn With {.Name = "图像", .HeaderText = "图像", .ReadOnly = True})
+        ChangeColumn("商品资料", DataGridView5) ' every binding (删除, 刷新, 搜索, the tree) keeps the captions of 自定义字段对应表
     End Sub
 
     Private Sub DataGridView5_DataError(sender As System.Object, e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles DataGridView5.DataError

@@ -97,6 +97,20 @@ Public Class ShowproductTests
     End Sub
 
     <Fact>
+    Public Sub ASecondReloadKeepsARenamedCaption()
+        Using t As New TestDb
+            Seed(t)
+            t.Db().mycmd("update 自定义字段对应表 set 转换后列名='商品名称' where 表名='商品资料' and 字段名='品名'")
+            Using f As New Frm_showproduct
+                f.Show()
+                f.TreeView1.SelectedNode = f.TreeView1.Nodes(0).Nodes(0)
+                f.TreeView1.SelectedNode = f.TreeView1.Nodes(0)
+                Assert.Equal("商品名称", f.DataGridView5.Columns("品名").HeaderText)
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub DeleteAfterASearchRemovesTheProduct()
         Using t As New TestDb
             Seed(t)
