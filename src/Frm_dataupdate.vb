@@ -26,9 +26,8 @@ Public Class Frm_dataupdate
     Private Sub addproduct()
         Try
             Dim Arraystr As New ArrayList
-            ' Count - 2 stops before the grid's last row, the empty new-row placeholder. Scanning
-            ' it would read Nothing values and throw.
-            For i As Integer = 0 To DataGridView1.Rows.Count - 2
+            ' Every row of the grid (it has no new-row line).
+            For i As Integer = 0 To DataGridView1.Rows.Count - 1
                 ' DBNull cells turn into "" through ToString, so empty database fields count as
                 ' blank here. One bad row aborts the whole import, because the statements are only
                 ' sent after this loop ends.
@@ -285,8 +284,7 @@ Public Class Frm_dataupdate
             If Me.OpenFileDialog1.FileName.ToString.Trim <> "OpenFileDialog1" Then
                 Dim sqlstr As String = "SELECT *  FROM " & Me.ToolStripComboBox4.Text.Trim
                 Me.DataGridView1.DataSource = myds(sqlstr).Tables.Item(0).DefaultView
-                ' Minus one leaves out the new-row placeholder from the shown count.
-                Me.ToolStripLabel8.Text = Me.DataGridView1.RowCount - 1
+                Me.ToolStripLabel8.Text = Me.DataGridView1.RowCount
             End If
         Catch ex As Exception
 
@@ -338,7 +336,7 @@ Public Class Frm_dataupdate
             ' lookup returns Nothing, the removal throws, and nothing is saved.
             Me.DataGridView1.Columns.RemoveAt(Me.DataGridView1.Columns.Item("编号").Index)
             Dim Arraystr As New ArrayList
-            For i As Integer = 0 To DataGridView1.Rows.Count - 2
+            For i As Integer = 0 To DataGridView1.Rows.Count - 1
                 ' Rows with a blank 货号 are skipped without a message, unlike the product import,
                 ' which stops at the first bad row.
                 If DataGridView1.Rows(i).Cells("货号").Value.ToString.Trim <> "" Then
@@ -382,7 +380,7 @@ Public Class Frm_dataupdate
             Dim Arraystr As New ArrayList
             Dim str1 As String
             Dim str2 As String
-            For i As Integer = 0 To DataGridView1.Rows.Count - 2
+            For i As Integer = 0 To DataGridView1.Rows.Count - 1
                 ' No column is removed here, so every source column, key included, has to exist in
                 ' 收款收据.
                 If DataGridView1.Rows(i).Cells("付款人名称").Value.ToString.Trim <> "" Then
@@ -424,7 +422,7 @@ Public Class Frm_dataupdate
             Dim Arraystr As New ArrayList
             Dim str1 As String
             Dim str2 As String
-            For i As Integer = 0 To DataGridView1.Rows.Count - 2
+            For i As Integer = 0 To DataGridView1.Rows.Count - 1
                 If DataGridView1.Rows(i).Cells("单位名称").Value.ToString.Trim <> "" Then
                     str1 = "insert into 客户资料 ("
                     str2 = " values ("
@@ -465,7 +463,7 @@ Public Class Frm_dataupdate
             Dim Arraystr As New ArrayList
             Dim str1 As String
             Dim str2 As String
-            For i As Integer = 0 To DataGridView1.Rows.Count - 2
+            For i As Integer = 0 To DataGridView1.Rows.Count - 1
                 If DataGridView1.Rows(i).Cells("公司名称").Value.ToString.Trim <> "" Then
                     str1 = "insert into 企业资料 ("
                     str2 = " values ("
@@ -507,7 +505,7 @@ Public Class Frm_dataupdate
             Dim Arraystr As New ArrayList
             Dim str1 As String
             Dim str2 As String
-            For i As Integer = 0 To DataGridView1.Rows.Count - 2
+            For i As Integer = 0 To DataGridView1.Rows.Count - 1
                 If DataGridView1.Rows(i).Cells("单位名称").Value.ToString.Trim <> "" Then
                     str1 = "insert into 寄件人 ("
                     str2 = " values ("
@@ -547,7 +545,7 @@ Public Class Frm_dataupdate
             Dim Arraystr As New ArrayList
             Dim str1 As String
             Dim str2 As String
-            For i As Integer = 0 To DataGridView1.Rows.Count - 2
+            For i As Integer = 0 To DataGridView1.Rows.Count - 1
                 If DataGridView1.Rows(i).Cells("用户名").Value.ToString.Trim <> "" Then
                     str1 = "insert into 系统用户 ("
                     str2 = " values ("

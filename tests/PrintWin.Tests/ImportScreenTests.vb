@@ -54,6 +54,24 @@ Public Class ImportScreenTests
     End Sub
 
     <Fact>
+    Public Sub DataUpdateImportsEveryRowAfterTheLastLineWasClicked()
+        Using old As New TestDb
+            old.Db().mycmd("insert into 系统用户 (用户名) values ('甲'), ('乙')")
+            Using t As New TestDb, m As New Modal, f As New Frm_dataupdate
+                m.OnDialog = Sub(d) Pick(d, old.File)
+                f.Show()
+                f.ToolStripButton13.PerformClick()
+                f.ToolStripComboBox4.SelectedItem = "企业资料"
+                f.DataGridView1.CurrentCell = f.DataGridView1.Rows(f.DataGridView1.Rows.Count - 1).Cells(0)
+                f.DataGridView1.CurrentCell = f.DataGridView1.Rows(0).Cells(0)
+                f.ToolStripComboBox4.SelectedItem = "系统用户"
+                f.ToolStripButton1.PerformClick()
+                Assert.Equal("admin,甲,乙", String.Join(",", t.Db().myds("select 用户名 from 系统用户 order by 用户编号").Tables(0).Rows.Cast(Of DataRow).Select(Function(r) r(0))))
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ImportOpensASpreadsheetAndHandsOverTheTickedRows()
         Using t As New TestDb, m As New Modal
             Dim dt As New DataTable
