@@ -45,7 +45,10 @@ Public Class Frm_systemUser
             MsgBox("用户名不能为空！")
             Exit Sub
         End If
-        If 执行("insert into 系统用户 (用户名,是否默认) values (?,?)", TextBox1.Text.Trim, IIf(CheckBox1.Checked, "1", "0")) Then 读用户()
+        If 执行("insert into 系统用户 (用户名,是否默认) values (?,?)", TextBox1.Text.Trim, IIf(CheckBox1.Checked, "1", "0")) Then
+            读用户()
+            DataGridView1.CurrentCell = DataGridView1.Rows(DataGridView1.Rows.Count - 1).Cells("用户名")
+        End If
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click

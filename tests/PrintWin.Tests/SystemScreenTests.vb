@@ -43,6 +43,18 @@ Public Class SystemScreenTests
     End Sub
 
     <Fact>
+    Public Sub SystemUserRenamesTheUserJustAdded()
+        Using t As New TestDb, m As New Modal, f As New Frm_systemUser
+            f.Show()
+            f.TextBox1.Text = "王五"
+            f.Button1.PerformClick()
+            f.TextBox1.Text = "赵六"
+            f.Button2.PerformClick()
+            Assert.Equal("admin,赵六", String.Join(",", t.Db().myds("select 用户名 from 系统用户 order by 用户编号").Tables(0).Rows.Cast(Of DataRow).Select(Function(r) r(0))))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub LogListsTheRowsOf操作日志()
         Using t As New TestDb
             t.Db().mycmd("insert into 操作日志 (登陆名,操作内容,操作时间) values ('admin','修改数据','2024-01-01')")
