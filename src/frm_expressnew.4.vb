@@ -90,7 +90,7 @@ Partial Public Class frm_expressnew
     Private Sub ToolStripButton36_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton36.Click
         For Each c As Control In GroupBox6.Controls.Cast(Of Control).Concat(GroupBox4.Controls.Cast(Of Control))
             If c.Name.StartsWith("T_s_") OrElse c.Name.StartsWith("T_m_") Then c.Text = ""
-            If c.Name.ToLower.StartsWith("chb_m_") Then CType(c, CheckBox).Checked = False
+            If c.Name.ToLower.StartsWith("chb_m_") OrElse c Is Chk_qsdxtz Then CType(c, CheckBox).Checked = False
         Next
     End Sub
 
