@@ -25,13 +25,15 @@ Public MustInherit Class TreeShell
         If TypeOf e.Control Is Form Then AddHandler CType(e.Control, Form).Load, AddressOf ChildForm_Load
     End Sub
 
-    ''' <summary>Maximised, a screen taller than the panel keeps its own height and scrolls, as its
-    ''' anchored parts would otherwise lie on each other.</summary>
+    ''' <summary>Maximised, a screen taller than the panel keeps its own height and scrolls (its
+    ''' anchored parts would otherwise lie on each other), shown from its top (toolbar) though Mono
+    ''' scrolls to the focused control.</summary>
     Private Sub ChildForm_Load(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim frm As Form = CType(sender, Form)
-        If frm.Width > ChildPanel.ClientSize.Width OrElse frm.Height > ChildPanel.ClientSize.Height Then
+        If frm.WindowState = FormWindowState.Normal AndAlso (frm.Width > ChildPanel.ClientSize.Width OrElse frm.Height > ChildPanel.ClientSize.Height) Then
             frm.AutoScrollMinSize = New Size(0, frm.Height)
             frm.WindowState = FormWindowState.Maximized
+            frm.BeginInvoke(Sub() frm.AutoScrollPosition = Point.Empty)
         End If
     End Sub
 
