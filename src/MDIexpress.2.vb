@@ -21,8 +21,10 @@ Public MustInherit Class TreeShell
     ''' move a CenterScreen form to the centre of the screen); one larger than the panel opens
     ''' maximised in it (ChildForm_Load), as centred its toolbars would lie outside the panel.</summary>
     Private Sub ChildPanel_ControlAdded(ByVal sender As Object, ByVal e As ControlEventArgs)
-        If TypeOf e.Control Is Form Then CType(e.Control, Form).StartPosition = FormStartPosition.Manual
-        If TypeOf e.Control Is Form Then AddHandler CType(e.Control, Form).Load, AddressOf ChildForm_Load
+        If TypeOf e.Control Is Form Then
+            CType(e.Control, Form).StartPosition = FormStartPosition.Manual
+            AddHandler CType(e.Control, Form).Load, AddressOf ChildForm_Load
+        End If
     End Sub
 
     ''' <summary>Maximised, a screen taller than the panel keeps its own height and scrolls (its
