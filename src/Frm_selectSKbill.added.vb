@@ -71,7 +71,7 @@ Partial Public Class Frm_selectSKbill
         filterbills()
     End Sub
 
-    Private Sub ToolStripButton16_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton16.Click
+    Private Sub ToolStripButton16_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton16.Click, 导出明细数据.Click
         objdbole.DatagridViewToExcelOrderDisp(DataGridView5)
     End Sub
 

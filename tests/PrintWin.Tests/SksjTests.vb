@@ -243,6 +243,24 @@ Public Class SelectSKbillTests
             Assert.Equal("1", t.Value("select count(*) from 收款收据"))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub TheRightClick导出WritesTheListedBills()
+        Global.PrintWin.DataStr.username = "admin"
+        Using t As New TestDb, m As New Modal
+            t.Db().mycmd("insert into 收款收据 (单据号码, 付款人名称) values ('D1', '张三'), ('D2', '李四')")
+            Using f As New Global.PrintWin.Frm_selectSKbill
+                f.Show()
+                Dim before = IO.Directory.GetFiles(IO.Path.GetTempPath(), "PrintWin_*.xls")
+                f.导出明细数据.PerformClick()
+                Dim shown = IO.Directory.GetFiles(IO.Path.GetTempPath(), "PrintWin_*.xls").Except(before).Single()
+                Assert.Equal({"D2", "D1", ""}, t.Db().CSVToDataTable(shown).Rows.Cast(Of DataRow).Select(Function(r) r("单据号码").ToString))
+                IO.File.Delete(shown)
+                f.Hide()
+            End Using
+            Assert.Empty(m.Messages)
+        End Using
+    End Sub
 End Class
 
 ''' <summary>Frm_KDimport (导入收据\送货单): bills from a spreadsheet.</summary>
