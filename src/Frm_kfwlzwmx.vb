@@ -77,7 +77,7 @@ Public Class Frm_kfwlzwmx
             Dim cc As Integer = 0
             ToolStripLabel5.Text = CStr(0)
             For i As Integer = 0 To DataGridView5.Rows.Count - 1
-
+                If DataGridView5.Columns.Contains("发生金额") Then ToolStripLabel5.Text += DataGridView5.Rows(i).Cells("发生金额").Value
             Next
 
         Catch ex As Exception

@@ -136,6 +136,17 @@ Public Class Frm_kfwlzwmxTests
             Assert.Equal({"D1", "D9", ""}, t.Rows.Cast(Of DataRow).Select(Function(r) r("出库单号").ToString))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub 金额合计发生金额()
+        Using db As New TestDb, m As New Modal, f As New Frm_kfwlzwmx
+            db.Db().mycmd("insert into 客户往来帐务明细 (客户编号, 发生金额) values ('K甲', -300), ('K甲', -88.5), ('K乙', -150)")
+            f.Show()
+            Assert.Equal("-538.5", f.ToolStripLabel5.Text)
+            f.ToolStripButton13.PerformClick()
+            Assert.Empty(m.Messages)
+        End Using
+    End Sub
 End Class
 
 ''' <summary>A bill made and saved in Frm_sksj shows in the lists.</summary>
