@@ -112,10 +112,10 @@ Public MustInherit Class TreeShell
                 End If
                 ' When GetContrlState returns True, the branch exits before a new instance is
                 ' created.
-                If GetContrlState("用户权限") Then
+                If GetContrlState("员工权限") Then
                     Exit Sub
                 End If
-                If GetContrlState("用户权限") Then
+                If GetContrlState("员工权限") Then
                     Exit Sub
                 End If
                 Dim frm = New 用户权限
