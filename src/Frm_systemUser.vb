@@ -45,6 +45,7 @@ Public Class Frm_systemUser
             MsgBox("用户名不能为空！")
             Exit Sub
         End If
+        If CheckBox1.Checked Then 执行("update 系统用户 set 是否默认=?", "0")
         If 执行("insert into 系统用户 (用户名,是否默认) values (?,?)", TextBox1.Text.Trim, IIf(CheckBox1.Checked, "1", "0")) Then
             读用户()
             DataGridView1.CurrentCell = DataGridView1.Rows(DataGridView1.Rows.Count - 1).Cells("用户名")
@@ -55,6 +56,7 @@ Public Class Frm_systemUser
         If DataGridView1.CurrentRow Is Nothing OrElse TextBox1.Text.Trim = "" Then Exit Sub
         Dim 原名 As String = DataGridView1.CurrentRow.Cells("用户名").Value.ToString
         Dim 行 As Integer = DataGridView1.CurrentRow.Index
+        If CheckBox1.Checked Then 执行("update 系统用户 set 是否默认=?", "0")
         If 执行("update 系统用户 set 用户名=?,是否默认=? where 用户编号=?", TextBox1.Text.Trim, IIf(CheckBox1.Checked, "1", "0"), DataGridView1.CurrentRow.Cells("用户编号").Value) Then
             执行("update 权限清单 set 用户=? where 用户=?", TextBox1.Text.Trim, 原名)
             读用户()

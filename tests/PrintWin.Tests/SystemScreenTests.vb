@@ -55,6 +55,23 @@ Public Class SystemScreenTests
     End Sub
 
     <Fact>
+    Public Sub SystemUserSavedAs是否默认IsTheOnlyDefaultAndPreselectedAtTheStart()
+        Using t As New TestDb, m As New Modal, f As New Frm_systemUser
+            f.Show()
+            f.TextBox1.Text = "张三"
+            f.Button1.PerformClick()
+            Using l As New Frm_login
+                l.Show()
+                Assert.Equal("张三", l.ComboBox1.Text)
+            End Using
+            f.DataGridView1.CurrentCell = f.DataGridView1.Rows(0).Cells("用户名")
+            f.CheckBox1.Checked = True
+            f.Button2.PerformClick()
+            Assert.Equal("admin", t.Value("select group_concat(用户名) from 系统用户 where 是否默认='1'"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub LogListsTheRowsOf操作日志()
         Using t As New TestDb
             t.Db().mycmd("insert into 操作日志 (登陆名,操作内容,操作时间) values ('admin','修改数据','2024-01-01')")
