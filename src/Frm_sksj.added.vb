@@ -183,7 +183,7 @@ Partial Public Class Frm_sksj
     Private Sub AddnewBill()
         DataGridView5.Rows.Clear()
         For Each c As Control In New Control() {txt_fkrmc, Txt_lxr, Txt_phone, txt_address, txt_remark, Txt_zdy1, Txt_zdy2, Txt_zdy3, Txt_zdy4, Txt_zdy5, txt_sfje}
-            c.Text = ""
+            c.Text = If(c Is txt_sfje, "0", "")
         Next
         objbill = ""
         rowcount()

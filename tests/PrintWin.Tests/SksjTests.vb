@@ -58,6 +58,24 @@ Public Class SksjTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ABillSavedAfterF2StartsUnpaidLikeTheFirst()
+        Using t As New TestDb, m As New Modal
+            AddProducts(t)
+            Using f As New Global.PrintWin.Frm_sksj
+                f.Show()
+                MakeBill(f, m)
+                f.ToolStripButton9.PerformClick()
+                GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.DataGridView5, {New KeyEventArgs(Keys.F2)})
+                MakeBill(f, m)
+                f.ToolStripButton9.PerformClick()
+                f.Hide()
+            End Using
+            Assert.Equal({"新增成功！", "新增成功！"}, m.Messages)
+            Assert.Equal("0.0:0|0.0:0", t.Value("select group_concat(已收金额 || ':' || 是否收清, '|') from 应收款明细表"))
+        End Using
+    End Sub
+
     ''' <summary>Types text into cell c as the user does (the cell in edit mode, its editing box
     ''' filled); the edit ends when the next cell is entered, as with Tab.</summary>
     Friend Shared Sub Type(c As DataGridViewCell, text As String)
