@@ -530,6 +530,14 @@ Partial Public Class Frm_sksj
         End Try
     End Sub
 
+    Private Sub 删除行_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 删除行.Click, ToolStripButton3.Click
+        ' The selected lines go, except the new-row line at the end (the grid cannot remove it).
+        For Each row As DataGridViewRow In DataGridView5.SelectedRows
+            If Not row.IsNewRow Then DataGridView5.Rows.Remove(row)
+        Next
+        rowcount()
+    End Sub
+
     Private Sub ContextMenuStrip1_Opened(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContextMenuStrip1.Opened
         ' Opening the context menu hides the pop-up list.
         ListBox1.Visible = False

@@ -110,6 +110,28 @@ Public Class SksjMenuTests
     End Sub
 
     <Fact>
+    Public Sub DeletingTheSelectedLinesRecountsTheTotals()
+        Using t As New TestDb, m As New Modal
+            SksjTests.AddProducts(t)
+            Using f As New Global.PrintWin.Frm_sksj
+                f.Show()
+                SksjTests.MakeBill(f, m)
+                Dim g = f.DataGridView5
+                g.ClearSelection()
+                g.Rows.Cast(Of DataGridViewRow).First(Function(x) x.Cells("货号").Value = "A01").Selected = True
+                f.删除行.PerformClick()
+                Assert.Equal({"B02"}, g.Rows.Cast(Of DataGridViewRow).Where(Function(x) Not x.IsNewRow).Select(Function(x) x.Cells("货号").Value.ToString))
+                Assert.Equal({"1", "1.5", "壹元伍角"}, {f.ToolStripLabel8.Text, f.txt_je.Text, f.txt_dx.Text})
+                g.SelectAll()
+                f.ToolStripButton3.PerformClick()
+                Assert.True(g.Rows.Cast(Of DataGridViewRow).Single.IsNewRow)
+                Assert.Equal({"0", "0"}, {f.ToolStripLabel8.Text, f.txt_je.Text})
+                f.Hide()
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub SettlingASaleWritesTheReceiptToThePort()
         Dim port = Path.Combine(Path.GetDirectoryName(GetType(Global.PrintWin.Frm_sksj).Assembly.Location), "LPT1")
         File.Delete(port)
