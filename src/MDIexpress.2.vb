@@ -27,13 +27,22 @@ Public MustInherit Class TreeShell
         End If
     End Sub
 
-    ''' <summary>Maximised, a screen taller than the panel keeps its own height and scrolls (its
-    ''' anchored parts would otherwise lie on each other), shown from its top (toolbar) though Mono
-    ''' scrolls to the focused control.</summary>
+    ''' <summary>Maximised, a screen larger than the panel keeps its designed size as its scroll area
+    ''' (its anchored parts would otherwise lie on each other), shown from its top (toolbar) though Mono
+    ''' scrolls to the focused control. Under Mono a screen maximised before it was added (by selectTree
+    ''' or its designer) has already taken the panel's size, so a new copy gives the designed one. The
+    ''' home page, docked to fill the panel, is left as it is.</summary>
     Private Sub ChildForm_Load(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim frm As Form = CType(sender, Form)
-        If frm.WindowState = FormWindowState.Normal AndAlso (frm.Width > ChildPanel.ClientSize.Width OrElse frm.Height > ChildPanel.ClientSize.Height) Then
-            frm.AutoScrollMinSize = New Size(0, frm.Height)
+        If frm.Dock <> DockStyle.None Then Exit Sub
+        Dim designed As Size = frm.Size
+        If frm.WindowState = FormWindowState.Maximized Then
+            Using copy As Form = CType(Activator.CreateInstance(frm.GetType()), Form)
+                designed = copy.ClientSize
+            End Using
+        End If
+        If designed.Width > ChildPanel.ClientSize.Width OrElse designed.Height > ChildPanel.ClientSize.Height Then
+            frm.AutoScrollMinSize = designed
             frm.WindowState = FormWindowState.Maximized
             frm.BeginInvoke(Sub() frm.AutoScrollPosition = Point.Empty)
         End If

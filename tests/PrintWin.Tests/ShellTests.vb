@@ -91,6 +91,23 @@ Public Class ShellTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ScreensLargerThanGroupBox2KeepTheirDesignedSizeToScroll()
+        Using t As New TestDb, m As New Modal, f As New Global.PrintWin.MDIParent1
+            f.Show()
+            Dim click = Sub(text As String) GetType(TreeView).GetMethod("OnNodeMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.TreeView1, {New TreeNodeMouseClickEventArgs(AllNodes(f.TreeView1.Nodes).First(Function(n) n.Text = text), MouseButtons.Left, 1, 0, 0)})
+            click("收据\送货单")
+            click("公司资料")
+            Dim sksj = f.GroupBox2.Controls.OfType(Of Global.PrintWin.Frm_sksj)().Single()
+            Dim company = f.GroupBox2.Controls.OfType(Of Global.PrintWin.Frm_Company)().Single()
+            Using designed As New Global.PrintWin.Frm_sksj, designedCompany As New Global.PrintWin.Frm_Company
+                Assert.Equal({designed.ClientSize, designedCompany.ClientSize}, {sksj.AutoScrollMinSize, company.AutoScrollMinSize})
+                Assert.Equal(designed.DataGridView5.Height, sksj.DataGridView5.Height)
+            End Using
+            f.Hide()
+        End Using
+    End Sub
+
     Private Shared Function AllNodes(nodes As TreeNodeCollection) As IEnumerable(Of TreeNode)
         Return nodes.Cast(Of TreeNode)().SelectMany(Function(n) {n}.Concat(AllNodes(n.Nodes)))
     End Function
