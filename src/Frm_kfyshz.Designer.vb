@@ -318,6 +318,7 @@ Partial Class Frm_kfyshz
         '
         Me.ToolStripTextBox1.Name = "ToolStripTextBox1"
         Me.ToolStripTextBox1.Size = New System.Drawing.Size(203, 44)
+        Me.ToolStripTextBox1.TextBox.MinimumSize = New System.Drawing.Size(203, 0)
         '
         'ToolStripSeparator5
         '

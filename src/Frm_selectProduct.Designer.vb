@@ -120,6 +120,7 @@ Partial Class frm_selectProduct
         '
         Me.ToolStripTextBox1.Name = "ToolStripTextBox1"
         Me.ToolStripTextBox1.Size = New System.Drawing.Size(132, 27)
+        Me.ToolStripTextBox1.TextBox.MinimumSize = New System.Drawing.Size(132, 0)
         Me.ToolStripTextBox1.Visible = False
         '
         'ToolStripButton1

@@ -149,6 +149,7 @@ Partial Class Frm_shysqk
         '
         Me.ToolStripTextBox1.Name = "ToolStripTextBox1"
         Me.ToolStripTextBox1.Size = New System.Drawing.Size(153, 44)
+        Me.ToolStripTextBox1.TextBox.MinimumSize = New System.Drawing.Size(153, 0)
         '
         'ToolStripButton6
         '

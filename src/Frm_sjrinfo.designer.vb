@@ -213,6 +213,7 @@ Partial Class Frm_sjrinfo
         '
         Me.ToolStripTextBox1.Name = "ToolStripTextBox1"
         Me.ToolStripTextBox1.Size = New System.Drawing.Size(200, 44)
+        Me.ToolStripTextBox1.TextBox.MinimumSize = New System.Drawing.Size(200, 0)
         '
         'ToolStripButton1
         '

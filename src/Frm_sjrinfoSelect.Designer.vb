@@ -132,6 +132,7 @@ Partial Class Frm_sjrinfoSelect
         '
         Me.ToolStripTextBox1.Name = "ToolStripTextBox1"
         Me.ToolStripTextBox1.Size = New System.Drawing.Size(132, 28)
+        Me.ToolStripTextBox1.TextBox.MinimumSize = New System.Drawing.Size(132, 0)
         '
         'ToolStripButton1
         '

@@ -1624,6 +1624,7 @@ Partial Class frm_expressnew
         '
         Me.ToolStripTextBox1.Name = "ToolStripTextBox1"
         Me.ToolStripTextBox1.Size = New System.Drawing.Size(100, 51)
+        Me.ToolStripTextBox1.TextBox.MinimumSize = New System.Drawing.Size(100, 0)
         '
         'ToolStripButton1
         '

@@ -556,6 +556,7 @@ Partial Class frm_tbdd
         Me.ToolStripComboBox1.Size = New System.Drawing.Size(80, 50)
         Me.ToolStripTextBox2.Name = "ToolStripTextBox2"
         Me.ToolStripTextBox2.Size = New System.Drawing.Size(100, 50)
+        Me.ToolStripTextBox2.TextBox.MinimumSize = New System.Drawing.Size(100, 0)
         Me.ToolStripButton27.Image = CType(resources.GetObject("ToolStripButton27.Image"), System.Drawing.Image)
         Me.ToolStripButton27.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
         Me.ToolStripButton27.ImageTransparentColor = System.Drawing.Color.Magenta

@@ -97,6 +97,14 @@ Public Class ShowproductTests
     End Sub
 
     <Fact>
+    Public Sub SearchBoxKeepsItsDesignedWidth()
+        Using t As New TestDb, f As New Frm_showproduct
+            f.Show()
+            Assert.Equal(200, f.ToolStripTextBox1.Width) ' Mono sizes an empty box from its text: 0 px
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ASecondReloadKeepsARenamedCaption()
         Using t As New TestDb
             Seed(t)
