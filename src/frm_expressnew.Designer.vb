@@ -1727,7 +1727,7 @@ Partial Class frm_expressnew
         Me.DataGridView5.Name = "DataGridView5"
         Me.DataGridView5.RowTemplate.Height = 23
         Me.DataGridView5.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
-        Me.DataGridView5.Size = New System.Drawing.Size(1263, 21)
+        Me.DataGridView5.Size = New System.Drawing.Size(1218, 559)
         Me.DataGridView5.TabIndex = 34
         '
         'OpenFileDialog1
