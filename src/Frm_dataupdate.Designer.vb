@@ -56,7 +56,7 @@ Partial Class Frm_dataupdate
         '
         'ToolStrip7
         '
-        Me.ToolStrip7.BackColor = System.Drawing.Color.Transparent
+        Me.ToolStrip7.BackColor = System.Drawing.SystemColors.Control
         Me.ToolStrip7.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButton13, Me.ToolStripSeparator1, Me.ToolStripLabel13, Me.ToolStripSeparator11, Me.ToolStripComboBox4, Me.ToolStripLabel1, Me.ToolStripComboBox1, Me.ToolStripButton1, Me.ToolStripSeparator2, Me.ToolStripButton5, Me.ToolStripButton43, Me.ToolStripSeparator15, Me.ToolStripButton18, Me.ToolStripSeparator16, Me.ToolStripButton3})
         Me.ToolStrip7.Location = New System.Drawing.Point(0, 0)
         Me.ToolStrip7.Name = "ToolStrip7"

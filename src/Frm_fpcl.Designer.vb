@@ -243,7 +243,7 @@ Partial Class Frm_fpcl
         '
         'ToolStrip3
         '
-        Me.ToolStrip3.BackColor = System.Drawing.Color.Transparent
+        Me.ToolStrip3.BackColor = System.Drawing.SystemColors.Control
         Me.ToolStrip3.ImageScalingSize = New System.Drawing.Size(40, 40)
         Me.ToolStrip3.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButton14, Me.ToolStripButton39, Me.ToolStripButton10, Me.ToolStripButton9, Me.ToolStripButton34, Me.ToolStripButton6, Me.ToolStripButton40, Me.ToolStripButton50, Me.ToolStripButton38, Me.ToolStripButton32, Me.ToolStripSeparator12, Me.ToolStripButton24, Me.ToolStripButton25, Me.ToolStripButton26, Me.ToolStripButton27, Me.ToolStripSeparator24, Me.ToolStripButton28, Me.ToolStripButton29, Me.ToolStripButton30, Me.ToolStripSeparator10, Me.ToolStripButton19, Me.ToolStripButton11, Me.ToolStripSeparator18, Me.ToolStripButton17, Me.ToolStripButton18, Me.ToolStripSeparator8, Me.ToolStripButton31, Me.ToolStripButton16, Me.ToolStripSeparator23, Me.ToolStripButton12, Me.ToolStripSeparator19, Me.ToolStripButton33})
         Me.ToolStrip3.Location = New System.Drawing.Point(0, 0)
