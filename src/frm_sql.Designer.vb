@@ -72,7 +72,7 @@ Partial Class Frm_sql
         '
         Me.Button1.Location = New System.Drawing.Point(93, 166)
         Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(75, 23)
+        Me.Button1.Size = New System.Drawing.Size(75, 25)
         Me.Button1.TabIndex = 2
         Me.Button1.Text = "开始执行"
         Me.Button1.UseVisualStyleBackColor = True
@@ -81,7 +81,7 @@ Partial Class Frm_sql
         '
         Me.Button2.Location = New System.Drawing.Point(199, 166)
         Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(75, 23)
+        Me.Button2.Size = New System.Drawing.Size(75, 25)
         Me.Button2.TabIndex = 3
         Me.Button2.Text = "清   空"
         Me.Button2.UseVisualStyleBackColor = True
