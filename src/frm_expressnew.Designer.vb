@@ -1624,6 +1624,7 @@ Partial Class frm_expressnew
         '
         Me.ToolStripTextBox1.Name = "ToolStripTextBox1"
         Me.ToolStripTextBox1.Size = New System.Drawing.Size(100, 51)
+        Me.ToolStripTextBox1.TextBox.MinimumSize = New System.Drawing.Size(100, 0)
         '
         'ToolStripButton1
         '
@@ -1726,7 +1727,7 @@ Partial Class frm_expressnew
         Me.DataGridView5.Name = "DataGridView5"
         Me.DataGridView5.RowTemplate.Height = 23
         Me.DataGridView5.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
-        Me.DataGridView5.Size = New System.Drawing.Size(1263, 21)
+        Me.DataGridView5.Size = New System.Drawing.Size(1218, 559)
         Me.DataGridView5.TabIndex = 34
         '
         'OpenFileDialog1
