@@ -320,6 +320,7 @@ Namespace Jet
             q = Regex.Replace(q, "\bCCur\(([^()]*)\)", "CAST($1 AS REAL)", opts)
             q = Regex.Replace(q, "\bCStr\(([^()]*)\)", "CAST($1 AS TEXT)", opts)
             q = Regex.Replace(q, "\b(year|month|day)\(([^()]*)\)", Function(m) "CAST(strftime('%" & "Ymd"("ymd".IndexOf(Char.ToLower(m.Groups(1).Value(0)))) & "'," & m.Groups(2).Value & ") AS INTEGER)", opts)
+            q = Regex.Replace(q, "\b[^\W\d]\w*(\s*\+\s*[^\W\d]\w*)+(?=\s+AS\b)", Function(m) m.Value.Replace("+", "||"), opts)
             q = Regex.Replace(q, "\bformat\(([^(),]*),\s*" & Mark & "\d+" & Mark & "\s*\)", "strftime('%Y-%m-%d 00:00:00',$1)", opts)
             Return Regex.Replace(q, Mark & "(\d+)" & Mark, Function(m) "'" & literals(CInt(m.Groups(1).Value)).Replace("'", "''") & "'")
         End Function

@@ -90,4 +90,15 @@ Public Class AccessSqlTests
             Assert.Equal("寄", db.ReturnValue("SELECT 寄件人.单位名称 FROM ((快递单主表 INNER JOIN  寄件人 ON CStr(快递单主表.寄件人编号) = CStr(寄件人.用户编号)) INNER JOIN  客户资料 ON CStr(快递单主表.收件人编号) = CStr(客户资料.客户编号)) where 快递单主表.快递单编号=1"))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub PlusJoinsTextColumns()
+        Using t As New TestDb
+            Dim db = t.Db()
+            db.mycmd("insert into 客户资料 (单位名称, 省份, 县市, 区镇, 地址) values ('甲公司', '广东省', '深圳市', '南山区', '科技园1号'), ('乙公司', '广东省', '广州市', '', '天河路2号')")
+            ' Frm_sksj.14: the customer pop-up's address
+            Dim rows = db.myds("SELECT 客户编码, 单位名称, 姓名, 手机, 电话, 省份 + 县市 + 区镇 + 地址 AS 地址 FROM 客户资料 where 单位名称 like '%公司%' order by 客户编号").Tables(0).Rows
+            Assert.Equal({"广东省深圳市南山区科技园1号", "广东省广州市天河路2号"}, {rows(0)("地址"), rows(1)("地址")})
+        End Using
+    End Sub
 End Class
