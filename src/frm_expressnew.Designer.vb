@@ -1450,6 +1450,7 @@ Partial Class frm_expressnew
         'ToolStrip7
         '
         Me.ToolStrip7.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButton13, Me.ToolStripSeparator1, Me.ToolStripButton16, Me.ToolStripSeparator5, Me.ToolStripButton14, Me.ToolStripSeparator12, Me.ToolStripButton15, Me.ToolStripSeparator20, Me.ToolStripButton43, Me.ToolStripSeparator15, Me.ToolStripButton21, Me.ToolStripButton19, Me.ToolStripButton20, Me.ToolStripButton5, Me.ToolStripSeparator2, Me.ToolStripButton2, Me.ToolStripSeparator14, Me.ToolStripLabel14, Me.ToolStripComboBox5, Me.ToolStripLabel13, Me.ToolStripComboBox4, Me.ToolStripTextBox1, Me.ToolStripButton1, Me.ToolStripSeparator16, Me.ToolStripButton3, Me.ToolStripSeparator17})
+        Me.ToolStrip7.LayoutStyle = System.Windows.Forms.ToolStripLayoutStyle.Flow
         Me.ToolStrip7.Location = New System.Drawing.Point(4, 4)
         Me.ToolStrip7.Name = "ToolStrip7"
         Me.ToolStrip7.Size = New System.Drawing.Size(1208, 51)
@@ -1722,12 +1723,12 @@ Partial Class frm_expressnew
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.DataGridView5.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView5.Location = New System.Drawing.Point(-1, 60)
+        Me.DataGridView5.Location = New System.Drawing.Point(-1, 102)
         Me.DataGridView5.Margin = New System.Windows.Forms.Padding(4)
         Me.DataGridView5.Name = "DataGridView5"
         Me.DataGridView5.RowTemplate.Height = 23
         Me.DataGridView5.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
-        Me.DataGridView5.Size = New System.Drawing.Size(1218, 559)
+        Me.DataGridView5.Size = New System.Drawing.Size(1218, 517)
         Me.DataGridView5.TabIndex = 34
         '
         'OpenFileDialog1

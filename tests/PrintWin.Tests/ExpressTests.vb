@@ -91,14 +91,6 @@ Public Class ExpressTests
     End Sub
 
     <Fact>
-    Public Sub 快递单查询的列表铺到行数栏()
-        Using t As New TestDb, m As New Modal(), f = 快递单(t)
-            f.TabControl1.SelectedTab = f.TabPage12
-            Assert.Equal(f.ToolStrip8.Top, f.DataGridView5.Bottom)
-        End Using
-    End Sub
-
-    <Fact>
     Public Sub 查询页打印两张快递单后都标为已打印()
         Using t As New TestDb, m As New Modal(), f = 快递单(t)
             两张(f)

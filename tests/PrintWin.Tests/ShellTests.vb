@@ -76,6 +76,21 @@ Public Class ShellTests
     End Sub
 
     <Fact>
+    Public Sub ExpressQueryShowsEveryToolbarItemAboveItsList()
+        Using t As New TestDb, m As New Modal, f As New Global.PrintWin.MDIexpress
+            f.Show()
+            GetType(TreeView).GetMethod("OnNodeMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.TreeView1, {New TreeNodeMouseClickEventArgs(AllNodes(f.TreeView1.Nodes).First(Function(n) n.Text = "快递单"), MouseButtons.Left, 1, 0, 0)})
+            Dim express = f.SplitContainer1.Panel2.Controls.OfType(Of Global.PrintWin.frm_expressnew)().Single()
+            express.TabControl1.SelectedTab = express.TabPage12
+            Dim strip = express.ToolStrip7
+            Assert.Empty(strip.Items.Cast(Of ToolStripItem).Where(Function(i) i.IsOnOverflow OrElse Not strip.ClientRectangle.Contains(i.Bounds)).Select(Function(i) i.Name))
+            Assert.True(express.DataGridView5.Top >= strip.Bottom)
+            Assert.Equal(express.ToolStrip8.Top, express.DataGridView5.Bottom)
+            f.Hide()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub MDIParent1TreeOpensAScreenOnceInGroupBox2()
         Using t As New TestDb, f As New Global.PrintWin.MDIParent1
             f.Show()
