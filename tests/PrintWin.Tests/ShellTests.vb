@@ -51,7 +51,7 @@ Public Class ShellTests
         Using t As New TestDb, f As New Global.PrintWin.MDIexpress
             f.Show()
             Assert.Equal("当前用户:admin", f.Label1.Text)
-            Dim click = Sub(text As String) GetType(TreeView).GetMethod("OnNodeMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.TreeView1, {New TreeNodeMouseClickEventArgs(AllNodes(f.TreeView1.Nodes).First(Function(n) n.Text = text), MouseButtons.Left, 1, 0, 0)})
+            Dim click = Sub(text As String) ClickNode(f.TreeView1, text)
             click("客户资料")
             click("公司资料")
             click("客户资料")
@@ -79,7 +79,7 @@ Public Class ShellTests
     Public Sub ExpressQueryShowsEveryToolbarItemAboveItsList()
         Using t As New TestDb, m As New Modal, f As New Global.PrintWin.MDIexpress
             f.Show()
-            GetType(TreeView).GetMethod("OnNodeMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.TreeView1, {New TreeNodeMouseClickEventArgs(AllNodes(f.TreeView1.Nodes).First(Function(n) n.Text = "快递单"), MouseButtons.Left, 1, 0, 0)})
+            ClickNode(f.TreeView1, "快递单")
             Dim express = f.SplitContainer1.Panel2.Controls.OfType(Of Global.PrintWin.frm_expressnew)().Single()
             express.TabControl1.SelectedTab = express.TabPage12
             Dim strip = express.ToolStrip7
@@ -94,7 +94,7 @@ Public Class ShellTests
     Public Sub MDIParent1TreeOpensAScreenOnceInGroupBox2()
         Using t As New TestDb, f As New Global.PrintWin.MDIParent1
             f.Show()
-            Dim click = Sub(text As String) GetType(TreeView).GetMethod("OnNodeMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.TreeView1, {New TreeNodeMouseClickEventArgs(AllNodes(f.TreeView1.Nodes).First(Function(n) n.Text = text), MouseButtons.Left, 1, 0, 0)})
+            Dim click = Sub(text As String) ClickNode(f.TreeView1, text)
             click("公司资料")
             Dim company = f.GroupBox2.Controls.OfType(Of Global.PrintWin.Frm_Company)().Single()
             Assert.Equal("当前位置-->公司资料", f.Label2.Text)
@@ -113,7 +113,7 @@ Public Class ShellTests
     Public Sub ScreensLargerThanGroupBox2KeepTheirDesignedSizeToScroll()
         Using t As New TestDb, m As New Modal, f As New Global.PrintWin.MDIParent1
             f.Show()
-            Dim click = Sub(text As String) GetType(TreeView).GetMethod("OnNodeMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.TreeView1, {New TreeNodeMouseClickEventArgs(AllNodes(f.TreeView1.Nodes).First(Function(n) n.Text = text), MouseButtons.Left, 1, 0, 0)})
+            Dim click = Sub(text As String) ClickNode(f.TreeView1, text)
             click("收据\送货单")
             click("公司资料")
             Dim sksj = f.GroupBox2.Controls.OfType(Of Global.PrintWin.Frm_sksj)().Single()
@@ -124,6 +124,11 @@ Public Class ShellTests
             End Using
             f.Hide()
         End Using
+    End Sub
+
+    ''' <summary>A left click on the node of that text, as TreeView raises it.</summary>
+    Private Shared Sub ClickNode(tree As TreeView, text As String)
+        GetType(TreeView).GetMethod("OnNodeMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(tree, {New TreeNodeMouseClickEventArgs(AllNodes(tree.Nodes).First(Function(n) n.Text = text), MouseButtons.Left, 1, 0, 0)})
     End Sub
 
     Private Shared Function AllNodes(nodes As TreeNodeCollection) As IEnumerable(Of TreeNode)
