@@ -49,7 +49,7 @@ Public Class Frm_CheWei
 
             ToolStripLabel8.Text = DataGridView5.RowCount - 1
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -84,6 +84,10 @@ Public Class Frm_CheWei
     End Sub
 
     Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton5.Click
+        If DataGridView5.CurrentRow Is Nothing OrElse DataGridView5.CurrentRow.IsNewRow Then
+            MsgBox("没有选择记录！")
+            Exit Sub
+        End If
         objrowID = DataGridView5.CurrentRow.Cells("编号").Value.ToString
         Me.DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()
@@ -101,6 +105,7 @@ Public Class Frm_CheWei
         If objdbole.mycmd("insert into 车位号管理 (车位号,锁定状态,备注)values('" & Txt_cwh.Text.Trim.Replace("'", "''") & "','0','" & Txt_remark.Text.Trim.Replace("'", "''") & "')") Then
             MsgBox("保存成功！")
             DataGridView5.DataSource = objdbole.myds("SELECT * FROM 车位号管理 ").Tables(0).DefaultView
+            ToolStripLabel8.Text = DataGridView5.RowCount - 1
         End If
 
     End Sub
