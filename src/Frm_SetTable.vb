@@ -28,13 +28,16 @@ Public Class Frm_SetTable
                 strstr = OpenFileDialog.FileName
                 Txt_filename.Text = OpenFileDialog.FileName
                 Dim strHtml As String
-                strHtml = File.OpenText(Txt_filename.Text).ReadToEnd()
+                Using reader As StreamReader = File.OpenText(Txt_filename.Text)
+                    strHtml = reader.ReadToEnd()
+                End Using
                 Return strHtml
             ElseIf strstr = "" Then
                 Return ""
             End If
         Catch ex As Exception
             MsgBox(Err.Description, MsgBoxStyle.Critical, "System Error!")
+            Return ""
         End Try
     End Function
     '替换正则表达式
@@ -263,6 +266,7 @@ Public Class Frm_SetTable
         Dim bodystr As String = TextBox2.Text.ToString.Trim
         ' Line one of TextBox2 holds the captions and line two the field names; they are paired by
         ' position.
+        If bodystr.Split(System.Environment.NewLine).Length < 2 Then Exit Sub
         Dim bodystr1 As String = bodystr.Split(System.Environment.NewLine).GetValue(0).ToString
         Dim bodystr2 As String = bodystr.Split(System.Environment.NewLine).GetValue(1).ToString
         ' On a count mismatch nothing is queued for 送货单明细, but the header updates from TranTable
