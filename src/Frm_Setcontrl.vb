@@ -15,8 +15,8 @@ Public Class Frm_Setcontrl
     End Sub
 
     ''' <summary>
-    ''' Writes one line per control, for example "364-63-23-75-True-Button1-" for Button1. The
-    ''' seventh field is left empty. A name containing "-" shifts every later field when the line is
+    ''' Writes one line per control, for example "364-63-23-75-True-Button1-Top, Left" for Button1. The
+    ''' seventh field holds the anchor. A name containing "-" shifts every later field when the line is
     ''' read back.
     ''' </summary>
     Public Function readContrl(ByVal objControl As Control) As String
@@ -28,7 +28,7 @@ Public Class Frm_Setcontrl
         Dim objVisible As String = objControl.Visible.ToString
         Dim objanchor As String = objControl.Anchor.ToString
         Dim objName As String = objControl.Name.ToString
-        Dim objLocation As String
+        Dim objLocation As String = objanchor
         Return Locx & "-" & Locy & "-" & objHight & "-" & objWidth & "-" & objVisible & "-" & objName & "-" & _
             objLocation
     End Function
@@ -44,7 +44,7 @@ Public Class Frm_Setcontrl
     End Sub
 
     ''' <summary>
-    ''' Fields are X-Y-Height-Width-Visible-Name-extra, with height before width, as readContrl
+    ''' Fields are X-Y-Height-Width-Visible-Name-Anchor, with height before width, as readContrl
     ''' writes them. Fewer than seven fields or non-numeric size text throws here.
     ''' </summary>
     Private Sub SetContrl(ByVal objControl As Control, ByVal objstr As String)
@@ -60,7 +60,7 @@ Public Class Frm_Setcontrl
         objControl.Width = objWidth
         objControl.Visible = objVisible
         ' Text that matches none of these cases falls back to Top, Left.
-        Select Case objName
+        Select Case objLocation
             Case "Top, Left"
                 objControl.Anchor = AnchorStyles.Top Or AnchorStyles.Left
             Case "Top, Bottom, Left"
@@ -100,7 +100,7 @@ Public Class Frm_Setcontrl
             Dim objC As Control
             For Each objC In objcontrol.Controls
                 If objC.Controls.Count > 0 Then
-                    GetAllControls(objC)
+                    SetAllControls(objC, setStr)
                 Else
                     ' Matching is by exact Name, case-sensitive.
                     If objC.Name = setStr.Split("-").GetValue(5) Then
@@ -115,6 +115,8 @@ Public Class Frm_Setcontrl
 
     Private Sub TextBox2_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TextBox2.MouseDown
         _oldPosition = Cursor.Position
+        OldX = e.X
+        OldY = e.Y
 
     End Sub
 
@@ -151,7 +153,7 @@ Public Class Frm_Setcontrl
                     ' corners select no edge.
                     rectleft = New Rectangle(0, 2, 2, objcontion.Height - 4)
                     rectright = New Rectangle(objcontion.Width - 2, 2, 2, _
-                                   objcontion.Width)
+                                   objcontion.Height - 4)
                     recttop = New Rectangle(2, 0, objcontion.Width - 4, 2)
                     rectbottom = New Rectangle(2, objcontion.Height - 2, _
                                objcontion.Width - 4, 2)
@@ -196,7 +198,7 @@ Public Class Frm_Setcontrl
 
             Case "2"
                 If e.Button = Windows.Forms.MouseButtons.Left Then
-                    ' OldX and OldY start at 0 and change only for the right and bottom edges.
+                    ' OldX and OldY hold the point where the button was pressed.
                     objOffsetX = e.X - OldX
                     objOffsetY = e.Y - OldY
                     Application.DoEvents()
