@@ -18,7 +18,7 @@ Partial Public Class Frm_exKDimport
                 Else
                     ' Nothing is inserted during the import loop, so the table maximum stays fixed
                     ' and adding the row index keeps values distinct within one import: a maximum
-                    ' of 120 gives 120, 121, 122 for rows 0 to 2.
+                    ' of 120 gives 121, 122, 123 for rows 0 to 2 (ReturnMaxValue adds the 1).
                     objstr = (objdb.ReturnMaxValue("select MAX(编号) AS 编号 from 收款收据") + i).ToString()
                 End If
             ElseIf strvalue = "[当前日期]" Then
@@ -88,7 +88,7 @@ Partial Public Class Frm_exKDimport
 
         For i As Integer = 0 To dt_skd.Rows.Count - 1
             Try
-                dzb_billnumber = setvalue(Com_djbh, b_billnumber, i, dt_skd)
+                dzb_billnumber = setvalue(Com_djbh, dzb_billnumber, i, dt_skd)
                 b_billnumber = setvalue(Com_djhm, b_billnumber, i, dt_skd)
                 b_billdate = setvalue(Com_date, b_billdate, i, dt_skd)
                 b_paytype = setvalue(Com_sffs, b_paytype, i, dt_skd)
@@ -200,8 +200,8 @@ Partial Public Class Frm_exKDimport
 
 
         End Try
-        ' Any failure returns Nothing instead of a bill number.
-        Return Nothing
+        ' Any failure returns an empty string instead of a bill number.
+        Return ""
     End Function
 
     Private Sub ToolStripButton43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton43.Click
@@ -210,10 +210,13 @@ Partial Public Class Frm_exKDimport
             ' Walks SelectedRows from the last index down, because each RemoveAt shrinks that
             ' collection; going upward would skip entries or run past its end.
             For i As Integer = DataGridView5.SelectedRows.Count - 1 To 0 Step -1
-                DataGridView5.Rows.RemoveAt(DataGridView5.SelectedRows(i).Index)
+                If Not DataGridView5.SelectedRows(i).IsNewRow Then
+                    DataGridView5.Rows.RemoveAt(DataGridView5.SelectedRows(i).Index)
+                End If
             Next
             MsgBox(" 删除成功！")
         Catch ex As Exception
+            MsgBox(ex.Message.ToString())
         End Try
     End Sub
     Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton5.Click
