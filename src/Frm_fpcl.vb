@@ -7,16 +7,22 @@ Public Class Frm_fpcl
        
         Try
 
-            ' One Try covers all three opens, so if one file fails to open, the files after it are
-            ' not loaded and no error is shown.
+            ' Each open has its own Try, so if one file fails to open, the error is shown and the
+            ' other files are still loaded.
             AxFramerControl2.Open(My.Application.Info.DirectoryPath & "\data\kpkh")
-
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+        Try
             OpenExcel(My.Application.Info.DirectoryPath & "\data\mb")
-
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+        Try
             AxFramerControl3.Open(My.Application.Info.DirectoryPath & "\data\khinfo")
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
       
 
@@ -98,10 +104,18 @@ Public Class Frm_fpcl
 
     End Sub
 
+    Private _savingKhInfo As Boolean
+
     Private Sub AxFramerControl3_BeforeDocumentSaved(sender As Object, e As AxDSOFramer._DFramerCtlEvents_BeforeDocumentSavedEvent) Handles AxFramerControl3.BeforeDocumentSaved
+        If _savingKhInfo Then Return
         Dim strFile As String
         strFile = AxFramerControl3.DocumentFullName
-        AxFramerControl3.Save("c:\test.xls", True)
+        _savingKhInfo = True
+        Try
+            AxFramerControl3.Save(strFile, True)
+        Finally
+            _savingKhInfo = False
+        End Try
     End Sub
 
     Private Sub AxFramerControl3_OnFileCommand(sender As Object, e As AxDSOFramer._DFramerCtlEvents_OnFileCommandEvent) Handles AxFramerControl3.OnFileCommand
