@@ -7,13 +7,15 @@ Imports System.IO
 Public Class Frm_kfwlzwmx
     Inherits System.Windows.Forms.Form
     Private objdbole As New databaseOle
+    Private ledgerView As Object
 
     Private Sub Frm_selectSKbill_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim objsql As String
         ' The field list below is built from these column headers, so a column left out here
         ' cannot be chosen as a search field.
         objsql = "SELECT 编号	,客户编号,客户名称,单据日期,单据号码,发生类型,发生方式,操作员,上次金额,发生金额,结余金额,备注  FROM 客户往来帐务明细  "
-        DataGridView5.DataSource = objdbole.myds(objsql).Tables(0).DefaultView
+        ledgerView = objdbole.myds(objsql).Tables(0).DefaultView
+        DataGridView5.DataSource = ledgerView
         rowcount()
 
         ToolStripComboBox4.Items.Clear()
@@ -93,8 +95,8 @@ Public Class Frm_kfwlzwmx
             ' The shared flag makes this form a picker. It returns OK with the chosen 编号 in
             ' objbill, and the flag is cleared so the next opening browses normally.
             If isfromsksj = True Then
-                DialogResult = System.Windows.Forms.DialogResult.OK
                 objbill = DataGridView5.CurrentRow.Cells("编号").Value.ToString()
+                DialogResult = System.Windows.Forms.DialogResult.OK
                 isfromsksj = False
             Else
                 Dim objfrm As New Frm_sksj
@@ -142,7 +144,7 @@ Public Class Frm_kfwlzwmx
 
 
         Catch ex As Exception
-
+            MsgBox(ex.Message.ToString)
         End Try
 
     End Sub
@@ -162,6 +164,10 @@ Public Class Frm_kfwlzwmx
     End Sub
 
     Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
+        If DataGridView5.DataSource Is ledgerView Then
+            MsgBox("当前显示的是往来帐务明细，不能删除！")
+            Exit Sub
+        End If
         If MsgBox("是否删除！", MsgBoxStyle.YesNo, "数据删除") = MsgBoxResult.Yes Then
             Try
                 Try
@@ -237,13 +243,13 @@ Public Class Frm_kfwlzwmx
                     If DateTimePicker2.Value.ToShortDateString = DateTimePicker1.Value.ToShortDateString Then
                         str = " where " + SearchField() + " like '%" + ToolStripTextBox1.Text.Trim().Replace("'", "''") + "%' and " + "  format(单据日期,'yyyy-mm-dd')=#" + DateTimePicker1.Value.ToShortDateString + "#"
                     Else
-                        str = " where " + SearchField() + " like '%" + ToolStripTextBox1.Text.Trim().Replace("'", "''") + "%' and " + "单据日期 >=#" + DateTimePicker1.Value.ToShortDateString + "# and 单据日期<=#" + DateTimePicker2.Value.ToShortDateString + "#"
+                        str = " where " + SearchField() + " like '%" + ToolStripTextBox1.Text.Trim().Replace("'", "''") + "%' and " + "单据日期 >=#" + DateTimePicker1.Value.ToString("yyyy-MM-dd") + "# and 单据日期<#" + DateTimePicker2.Value.Date.AddDays(1).ToString("yyyy-MM-dd") + "#"
                     End If
                 Else
                     If DateTimePicker2.Value.ToShortDateString = DateTimePicker1.Value.ToShortDateString Then
                         str = " where " + SearchField() + " = " + SearchNumber() + " and " + " format(单据日期,'yyyy-mm-dd')=#" + DateTimePicker1.Value.ToShortDateString + "#"
                     Else
-                        str = " where " + SearchField() + " = " + SearchNumber() + " and " + "单据日期 >=#" + DateTimePicker1.Value.ToShortDateString + "# and 单据日期<=#" + DateTimePicker2.Value.ToShortDateString + "#"
+                        str = " where " + SearchField() + " = " + SearchNumber() + " and " + "单据日期 >=#" + DateTimePicker1.Value.ToString("yyyy-MM-dd") + "# and 单据日期<#" + DateTimePicker2.Value.Date.AddDays(1).ToString("yyyy-MM-dd") + "#"
                     End If
 
 
@@ -264,7 +270,7 @@ Public Class Frm_kfwlzwmx
             End If
             rowcount()
         Catch ex As Exception
-
+            MsgBox(ex.Message.ToString)
         End Try
     End Sub
 
@@ -277,7 +283,7 @@ Public Class Frm_kfwlzwmx
             DataGridView5.DataSource = objdbole.myds(str1).Tables(0).DefaultView
             rowcount()
         Catch ex As Exception
-
+            MsgBox(ex.Message.ToString)
         End Try
     End Sub
 
@@ -375,10 +381,10 @@ Public Class Frm_kfwlzwmx
                 DataGridView5.DataSource = objdbole.myds(str0).Tables(0).DefaultView
                 rowcount()
             Catch ex As Exception
-
+                MsgBox(ex.Message.ToString)
             End Try
         Catch ex As Exception
-
+            MsgBox(ex.Message.ToString)
         End Try
     End Sub
 
