@@ -83,8 +83,8 @@ Public Class Frm_kfyshz
             ' after one pick so the next opening behaves normally.
             If isfromsksj = True Then
                 ' Setting DialogResult closes a modal window; the caller reads objbill afterwards.
-                Me.DialogResult = Windows.Forms.DialogResult.OK
                 objbill = DataGridView5.CurrentRow.Cells("编号").Value.ToString
+                Me.DialogResult = Windows.Forms.DialogResult.OK
                 isfromsksj = False
 
             Else
@@ -137,7 +137,7 @@ Public Class Frm_kfyshz
                 Frm_printsksj.Show()
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message.ToString)
         End Try
 
     End Sub
@@ -225,8 +225,8 @@ Public Class Frm_kfyshz
 
 
                 sqlstr = " SELECT *  FROM 应收款明细表"
-                ' 编号 is compared as a number. CLng throws on non-numeric text, and the empty Catch
-                ' then leaves the grid as it was.
+                ' 编号 is compared as a number. CLng throws on non-numeric text, and the Catch
+                ' then reports it and leaves the grid as it was.
                 If ToolStripComboBox4.Text.Trim.ToString = "编号" Then
                     ' When both pickers show the same day, the match is made on the formatted
                     ' date, so any time of day on that date still matches.
@@ -237,14 +237,14 @@ Public Class Frm_kfyshz
                     Else
 
 
-                        str1 = " where " & SqlName(ToolStripComboBox4.Text.Trim) & " = " & CLng(ToolStripTextBox1.Text.Trim) & " and 单据日期 >=#" & DateTimePicker1.Value.ToShortDateString & "# and 单据日期<=#" & DateTimePicker2.Value.ToShortDateString & "#"
+                        str1 = " where " & SqlName(ToolStripComboBox4.Text.Trim) & " = " & CLng(ToolStripTextBox1.Text.Trim) & " and 单据日期 >=#" & DateTimePicker1.Value.ToString("yyyy-MM-dd") & "# and 单据日期<#" & DateTimePicker2.Value.Date.AddDays(1).ToString("yyyy-MM-dd") & "#"
                     End If
 
                 Else
                     If DateTimePicker2.Value.ToShortDateString = DateTimePicker1.Value.ToShortDateString Then
                         str1 = " where " & SqlName(ToolStripComboBox4.Text.Trim) & " like '%" & SqlText(ToolStripTextBox1.Text.Trim) & "%' and   format(单据日期,'yyyy-mm-dd')=#" & DateTimePicker1.Value.ToShortDateString & "#"
                     Else
-                        str1 = " where " & SqlName(ToolStripComboBox4.Text.Trim) & " like '%" & SqlText(ToolStripTextBox1.Text.Trim) & "%' and 单据日期 >=#" & DateTimePicker1.Value.ToShortDateString & "# and 单据日期<=#" & DateTimePicker2.Value.ToShortDateString & "#"
+                        str1 = " where " & SqlName(ToolStripComboBox4.Text.Trim) & " like '%" & SqlText(ToolStripTextBox1.Text.Trim) & "%' and 单据日期 >=#" & DateTimePicker1.Value.ToString("yyyy-MM-dd") & "# and 单据日期<#" & DateTimePicker2.Value.Date.AddDays(1).ToString("yyyy-MM-dd") & "#"
                     End If
 
                 End If
@@ -265,7 +265,7 @@ Public Class Frm_kfyshz
 
             rowcount()
         Catch ex As Exception
-
+            MsgBox(ex.Message.ToString)
         End Try
     End Sub
 
