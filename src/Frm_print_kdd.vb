@@ -82,11 +82,12 @@ Public Class Frm_print_kdd
             PictureBox4.Visible = True
             PictureBox4.Visible = True
             Dim rd As OleDb.OleDbDataReader = objdbole.myrd("select 图象 from 快递模板 where 模板名称='" & SqlText(text.Trim) & "'")
+            PictureBox4.Image = Nothing
             ' If several templates share a name, the last image that loads is the one kept.
             Do While (rd.Read())
                 Try
                     ' IIf evaluates both branches. A null 图象 turns into "", which cannot be cast
-                    ' to Byte(), so the empty Catch leaves the previous picture showing.
+                    ' to Byte(), so the empty Catch leaves the picture cleared.
                     Dim Data() As Byte = CType(IIf(IsDBNull(rd("图象")), "", rd("图象")), Byte())
                     Dim ms As New IO.MemoryStream(Data)
                     PictureBox4.Image = Image.FromStream(ms)
@@ -143,9 +144,12 @@ Public Class Frm_print_kdd
             Dim sql As String = xxx & " where 快递单主表.快递单编号=" & SqlNumber(bill)
             DA = New OleDb.OleDbDataAdapter(sql, db.myconnect)
             db.myconnect.Open()
-            ' The table name "快递单主表" must match the data source name the template expects.
-            DA.Fill(FDataSet, "快递单主表")
-            db.myconnect.Close()
+            Try
+                ' The table name "快递单主表" must match the data source name the template expects.
+                DA.Fill(FDataSet, "快递单主表")
+            Finally
+                db.myconnect.Close()
+            End Try
             Me.Report1.RegisterData(FDataSet, "快递单主表")
             ' The loaded template must define at least five parameters in this order: connection
             ' string, SQL, the CheckBox1 flag, down offset, right offset.
@@ -217,8 +221,11 @@ Public Class Frm_print_kdd
             Dim sql As String = xxx & who
             DA = New OleDb.OleDbDataAdapter(sql, db.myconnect)
             db.myconnect.Open()
-            DA.Fill(FDataSet, "快递单主表")
-            db.myconnect.Close()
+            Try
+                DA.Fill(FDataSet, "快递单主表")
+            Finally
+                db.myconnect.Close()
+            End Try
             Me.Report1.RegisterData(FDataSet, "快递单主表")
             Report1.Parameters(0).Value = db.myconnect.ConnectionString
             Report1.Parameters(1).Value = sql
@@ -331,9 +338,6 @@ Public Class Frm_print_kdd
         End If
 
     End Sub
-    ''' <summary>
-    ''' Errors here are swallowed without any message, unlike PrintTranMore.
-    ''' </summary>
     Private Sub PrintTranMoreSelect()
         Try
             Dim linkman As String
@@ -379,8 +383,11 @@ Public Class Frm_print_kdd
             Dim sql As String = xxx & who
             DA = New OleDb.OleDbDataAdapter(sql, db.myconnect)
             db.myconnect.Open()
-            DA.Fill(FDataSet, "快递单主表")
-            db.myconnect.Close()
+            Try
+                DA.Fill(FDataSet, "快递单主表")
+            Finally
+                db.myconnect.Close()
+            End Try
             Me.Report1.RegisterData(FDataSet, "快递单主表")
             Report1.Parameters(0).Value = db.myconnect.ConnectionString
             Report1.Parameters(1).Value = sql
@@ -394,7 +401,7 @@ Public Class Frm_print_kdd
             Me.PictureBox4.Visible = False
             objpic4show = False
         Catch ex As Exception
-
+            MsgBox(ex.ToString, MsgBoxStyle.Information, "错误提示")
         End Try
     End Sub
 
@@ -436,8 +443,11 @@ Public Class Frm_print_kdd
             Dim sql As String = xxx & " where 快递单主表.快递单编号=" & SqlNumber(DataStr.快递单编号)
             DA = New OleDb.OleDbDataAdapter(sql, db.myconnect)
             db.myconnect.Open()
-            DA.Fill(FDataSet, "快递单主表")
-            db.myconnect.Close()
+            Try
+                DA.Fill(FDataSet, "快递单主表")
+            Finally
+                db.myconnect.Close()
+            End Try
             Me.Report1.RegisterData(FDataSet, "快递单主表")
             Report1.Parameters(0).Value = db.myconnect.ConnectionString
             Report1.Parameters(1).Value = sql
@@ -450,7 +460,7 @@ Public Class Frm_print_kdd
             Me.PictureBox4.Visible = False
             objpic4show = False
         Catch ex As Exception
-
+            MsgBox(ex.ToString, MsgBoxStyle.Information, "错误提示")
         End Try
     End Sub
 
@@ -519,7 +529,7 @@ Public Class Frm_print_kdd
         Try
             Me.PreviewControl1.Print()
         Catch ex As Exception
-
+            MsgBox(ex.Message.ToString, MsgBoxStyle.OkOnly, Nothing)
         End Try
     End Sub
 
