@@ -22,7 +22,7 @@ Public Class frm_selectProduct
     End Sub
 
     Private Sub ToolStripButton1_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton1.Click
-        ' Any query failure is swallowed and the grid keeps its previous rows.
+        ' Any query failure is reported and the grid keeps its previous rows.
         Try
             If ToolStripComboBox4.Text.Trim = "" Then
                 MsgBox("没有选择要查找的项目！")
@@ -47,6 +47,7 @@ Public Class frm_selectProduct
             DataGridView5.DataSource = objdbole.myds(Sqlstr).Tables(0).DefaultView
             ToolStripLabel8.Text = DataGridView5.RowCount - 1
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -70,6 +71,7 @@ Public Class frm_selectProduct
 
     Private Sub ToolStripButton19_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton19.Click
         '与买家联系
+        If DataGridView5.CurrentRow Is Nothing OrElse DataGridView5.CurrentRow.IsNewRow Then Exit Sub
         System.Diagnostics.Process.Start("iexplore", "http://amos1.taobao.com/msg.ww?v=2&uid=" & Me.DataGridView5.CurrentRow.Cells("旺旺ID").Value.ToString & "&site=cntaobao&s=1")
     End Sub
 
