@@ -43,6 +43,7 @@ Partial Public Class Frm_selectSKbill
 
         Else
             Me.Close()
+            Exit Sub
         End If
         Dim sql2, sql1 As String
         sql1 = "SELECT *  FROM 收款收据  "
@@ -274,8 +275,8 @@ Partial Public Class Frm_selectSKbill
             ' Setting DialogResult closes the modal form once this handler returns. The flag is
             ' reset so the next open goes to the editor.
             If isfromsksj = True Then
-                Me.DialogResult = DialogResult.OK
                 objbill = DataGridView5.CurrentRow.Cells("编号").Value.ToString
+                Me.DialogResult = DialogResult.OK
                 isfromsksj = False
             Else
                 Dim frmsksj As New Frm_sksj
