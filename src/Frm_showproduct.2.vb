@@ -90,7 +90,8 @@ Partial Public Class Frm_showproduct
             End While
             objdbole.backTrans2(cends)
         Catch ex As Exception
-
+            ErrorInfo.objex = ex
+            ErrorInfo.ShowDialog()
         Finally
             ' The reader is closed even when the query or the batch throws.
             odr.Close()
@@ -208,7 +209,7 @@ Partial Public Class Frm_showproduct
             DataGridView5.DataSource = objdbole.myds(ck).Tables(0).DefaultView
             ToolStripLabel8.Text = DataGridView5.RowCount - 1
         Catch ex As Exception
-
+            MsgBox(ex.Message.ToString, MsgBoxStyle.Information, "错误提示！")
         End Try
     End Sub
 #End Region
