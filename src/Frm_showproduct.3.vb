@@ -69,7 +69,7 @@ Partial Public Class Frm_showproduct
                     strSql += ":logo,?,?,?,?,?,?,?,?,?,?  )"
 
                     Dim connStr As String = objdbole.objstr
-                    Dim conn As New OleDbConnection(connStr)
+                    Using conn As New OleDbConnection(connStr)
                     conn.Open()
                     Dim sqlText As String = String.Format(strSql)
                     Dim cmd As New OleDbCommand(sqlText, conn)
@@ -120,6 +120,7 @@ Partial Public Class Frm_showproduct
                     cmd.Parameters.AddWithValue("?", strZp)
                     cmd.Parameters.AddWithValue("?", txt_pp.Text)
                     cmd.ExecuteNonQuery()
+                    End Using
                     MsgBox("保存成功！")
 
                     Dim strQuery As String = "SELECT *  FROM 商品清单 order by 货号 desc"
@@ -140,7 +141,7 @@ Partial Public Class Frm_showproduct
                     strSql = strSql & " ,图像=:logo, 备注=?, 上货时间=? , 等级=? , 成份=?, 生产厂家=?, 库存位置=?, 库存数量=?,款号=?, 是否赠品=?, 品牌=?   where 编号=" & objbill & ""
 
                     Dim connStr As String = objdbole.objstr
-                    Dim conn As New OleDbConnection(connStr)
+                    Using conn As New OleDbConnection(connStr)
                     conn.Open()
                     Dim sqlText As String = String.Format(strSql)
                     Dim cmd As New OleDbCommand(sqlText, conn)
@@ -173,9 +174,9 @@ Partial Public Class Frm_showproduct
                     cmd.Parameters.AddWithValue("?", txt_zdy3.Text)
                     cmd.Parameters.AddWithValue("?", txt_zdy4.Text)
                     cmd.Parameters.AddWithValue("?", txt_zdy5.Text)
-                    ' Unlike the insert, imgBytes is passed as it is, with no substitute when it
-                    ' is Nothing.
-                    cmd.Parameters.AddWithValue(":logo", imgBytes)
+                    ' As in the insert, the number 10 is stored in 图像 when imgBytes is
+                    ' Nothing.
+                    cmd.Parameters.AddWithValue(":logo", If(imgBytes Is Nothing, CObj(10), CObj(imgBytes)))
                     cmd.Parameters.AddWithValue("?", txt_bz.Text)
                     cmd.Parameters.AddWithValue("?", CStr(dtp_shsj.Value))
                     cmd.Parameters.AddWithValue("?", Txt_dj.Text)
@@ -187,6 +188,7 @@ Partial Public Class Frm_showproduct
                     cmd.Parameters.AddWithValue("?", strZp)
                     cmd.Parameters.AddWithValue("?", txt_pp.Text)
                     cmd.ExecuteNonQuery()
+                    End Using
                     MsgBox("更新成功！")
 
                     Dim strQuery As String = "SELECT *  FROM 商品清单 order by 货号 desc"
@@ -304,7 +306,7 @@ Partial Public Class Frm_showproduct
             ' display in DataGridView1.
             DataGridView1.DataSource = objdbole.CSVToDataTable(filepath)
         Catch ex As Exception
-            DataGridView1.DataSource = objdbole.CSVToDataTable(filepath)
+            MessageBox.Show(ex.Message.ToString)
             Exit Sub
         End Try
 
