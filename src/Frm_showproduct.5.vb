@@ -287,7 +287,8 @@ Partial Public Class Frm_showproduct
             End If
             Frm_printProduct.Show()
         Catch ex As Exception
-
+            ErrorInfo.objex = ex
+            ErrorInfo.ShowDialog()
         End Try
 
     End Sub
@@ -368,9 +369,12 @@ Partial Public Class Frm_showproduct
                 ' index, so the order the user dragged to is kept.
                 arr.Add("update 自定义字段对应表 set 字段顺序='" & Me.DataGridView5.Columns(i).DisplayIndex & "',宽度='" & Me.DataGridView5.Columns(i).Width.ToString & "'  where 字段名='" & Me.DataGridView5.Columns(i).Name & "' and 表名='商品资料'")
             Next
-            objdbole.backTrans2(arr)
-            ' The success message appears whatever backTrans2 returns.
-            MessageBox.Show("设置成功!")
+            ' The success message appears only when backTrans2 reports success.
+            If objdbole.backTrans2(arr) Then
+                MessageBox.Show("设置成功!")
+            Else
+                MessageBox.Show("设置失败!")
+            End If
             ChangeColumn("商品资料", Me.DataGridView5)
         Catch ex As Exception
             ErrorInfo.objex = ex
