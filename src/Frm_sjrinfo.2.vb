@@ -259,8 +259,18 @@ Partial Public Class Frm_sjrinfo
                 End If
             Else
                 ' The update is keyed on the record held in objbill, so it can change 客户编码 and
-                ' 单位名称 themselves. Unlike the add branch, no duplicate check on code or name runs
-                ' here first.
+                ' 单位名称 themselves. As in the add branch, a changed code or name may not already be
+                ' used by another record; records that already share one can still be edited.
+                If Txt_khbm.Text.Trim <> objDBOLE.ReturnValue("select 客户编码 from 客户资料 where 客户编号=" & objbill) AndAlso objDBOLE.ReturnValueIsBeing("SELECT *  FROM 客户资料 where 客户编码='" & SqlText(Txt_khbm.Text.Trim) & "' and 客户编号<>" & objbill) Then
+                    MsgBox("客户编码已存在,请检查客户编码！")
+                    Txt_khbm.Focus()
+                    Exit Sub
+                End If
+                If T_s_dwmc.Text.Trim <> objDBOLE.ReturnValue("select 单位名称 from 客户资料 where 客户编号=" & objbill) AndAlso objDBOLE.ReturnValueIsBeing("SELECT *  FROM 客户资料 where 单位名称='" & SqlText(T_s_dwmc.Text.Trim()) & "' and 客户编号<>" & objbill) Then
+                    MsgBox("单位名称已存在,请检查单位名称！")
+                    T_s_dwmc.Focus()
+                    Exit Sub
+                End If
                 rdStr1 = "update  客户资料 set 客户编码='" & SqlText(Txt_khbm.Text.Trim()) & "',税号='" & SqlText(Txt_sh.Text.Trim) & "',类别='" & SqlText(Com_lb.Text.Trim) & "',客户等级='" & SqlText(Com_khdj.Text.Trim) & "',折扣='" & SqlText(Com_zk.Text.Trim) & "',备注='" & SqlText(Txt_bz.Text.Trim) & "', 自定义1='" & SqlText(Txt_zdy1.Text.Trim) & "', 自定义2='" & SqlText(Txt_zdy2.Text.Trim) & "', 自定义3='" & SqlText(Txt_zdy3.Text.Trim) & "', 自定义4='" & SqlText(Txt_zdy4.Text.Trim) & "', 自定义5='" & SqlText(Txt_zdy5.Text.Trim) & "' ,拼音编码='" & SqlText(Txt_pybm.Text.Trim) & "',单位名称='" & SqlText(T_s_dwmc.Text.Trim()) & "', 姓名='" & SqlText(T_s_name.Text.Trim()) & "', 省份='" & SqlText(T_s_sh.Text.Trim) & "', 县市='" & SqlText(T_s_xs.Text.Trim) & "', 区镇='" & SqlText(T_s_qz.Text.Trim) & "', 地址='" & SqlText(T_s_address.Text.Trim()) & "', 手机='" & SqlText(T_s_mobile.Text.Trim()) & "', 电话='" & SqlText(T_s_phone.Text.Trim()) & "', 邮编= '" & SqlText(T_s_zip.Text.Trim()) & "', 国家='" & SqlText(T_s_gj.Text.Trim()) & "',旺旺ID='" & SqlText(Txt_ww.Text.Trim()) & "' ,qq='" & SqlText(Txt_qq.Text.Trim()) & "',电子邮件='" & SqlText(Txt_mail.Text.Trim()) & "',支付宝='" & SqlText(Txt_zfb.Text.Trim()) & "'  where 客户编号=" & objbill
                 If objDBOLE.mycmd(rdStr1) Then
                     MsgBox("更新成功！")
