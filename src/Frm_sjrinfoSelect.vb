@@ -40,7 +40,7 @@ Public Class Frm_sjrinfoSelect
             DataGridView5.DataSource = objdbole.myds(strSQL).Tables(0).DefaultView
             ToolStripLabel8.Text = DataGridView5.RowCount - 1
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -63,10 +63,12 @@ Public Class Frm_sjrinfoSelect
     End Sub
 
     Private Sub ToolStripButton19_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton19.Click
+        If DataGridView5.CurrentRow Is Nothing OrElse DataGridView5.CurrentRow.IsNewRow Then Exit Sub
         System.Diagnostics.Process.Start("iexplore", "http://amos1.taobao.com/msg.ww?v=2&uid=" & DataGridView5.CurrentRow.Cells("旺旺ID").Value.ToString & "&site=cntaobao&s=1")
     End Sub
 
     Private Sub ToolStripButton5_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton5.Click
+        If DataGridView5.CurrentRow Is Nothing OrElse DataGridView5.CurrentRow.IsNewRow Then Exit Sub
         objrowID = DataGridView5.CurrentRow.Cells("地址").Value.ToString
         Me.Close()
     End Sub
