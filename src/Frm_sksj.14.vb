@@ -87,11 +87,12 @@ Partial Public Class Frm_sksj
                     Lab_yfje.Text = IIf(IsDBNull(myrd("应收金额")), "", myrd("应收金额"))
                     txt_sfje.Text = IIf(IsDBNull(myrd("实收金额")), "", myrd("实收金额"))
                     txt_zl.Text = IIf(IsDBNull(myrd("找零金额")), "", myrd("找零金额"))
-                    dtp_shrq.Value = IIf(IsDBNull(myrd("送货日期")), "", myrd("送货日期"))
+                    dtp_shrq.Value = IIf(IsDBNull(myrd("送货日期")), Now, myrd("送货日期"))
                     Com_ywy.Text = IIf(IsDBNull(myrd("业务员")), "", myrd("业务员"))
                     Label35.Text = IIf(IsDBNull(myrd("收款状态")) OrElse myrd("收款状态") = "", "未收款", "已收款")
                     Label33.Text = IIf(IsDBNull(myrd("打印时间")) OrElse myrd("打印时间") = "", "未打印", "已打印")
                 Loop
+                myrd.Close()
                 Dim myJJsql As String = ""
                 myJJsql = " SELECT 商品清单.编号, 商品清单.货号, 收据明细.条码, 商品清单.拼音编码, 商品清单.品名, "
                 myJJsql &= "  收据明细.规格, 收据明细.单位, 商品清单.产地, 商品清单.类别, 收据明细.颜色,收据明细.让利,"
