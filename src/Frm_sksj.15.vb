@@ -63,9 +63,9 @@ Partial Public Class Frm_sksj
                 rowcount()
 
                 Dim rd As OleDb.OleDbDataReader
-                ' 编码 is concatenated without quotes, so it is compared as a number. A failure in
-                ' any of the five assignments stops the rest.
-                rd = objdb.myrd("select 自定义1,自定义2,自定义3,自定义4,自定义5 from 客户资料 where 编码=" & DataGridView1.CurrentRow.Cells("编码").Value)
+                ' The customer is found by the 单位名称 just copied into txt_fkrmc. A failure in any
+                ' of the five assignments stops the rest.
+                rd = objdb.myrd("select 自定义1,自定义2,自定义3,自定义4,自定义5 from 客户资料 where 单位名称='" & Replace(txt_fkrmc.Text, "'", "''") & "'")
                 If rd.Read Then
                     Txt_zdy1.Text = rd("自定义1")
                     Txt_zdy2.Text = rd("自定义2")
@@ -172,6 +172,7 @@ Partial Public Class Frm_sksj
                     pici = IIf(IsDBNull(rd("批次")), "", rd("批次"))
                     jshao = IIf(IsDBNull(rd("重量")), "", rd("重量")) '根据需求添加
                 Else
+                    rd.Close()
                     ToolStripComboBox4.Focus()
                     '在添加商品的时候，如果直接写入基础资料
                     If ToolStripComboBox4.Text.Trim <> "" And Not objdb.ReturnValueIsBeing("SELECT 品名  FROM 商品清单 where 品名='" & Replace(ToolStripComboBox4.Text.Trim, "'", "''") & "'") Then
@@ -237,6 +238,8 @@ Partial Public Class Frm_sksj
                 End If
                 rd.Close()
             Catch ex As Exception
+                MsgBox(ex.Message)
+                Exit Sub
             End Try
 
             '判断是否选择了商品
