@@ -17,9 +17,9 @@ Partial Public Class Frm_sksj
                         Try
                             If Txt_zdy2.Text.Trim <> "" Then
                                 If IsNumeric(Txt_zdy2.Text) Then
-                                    ' The subtraction relies on implicit string-to-number
-                                    ' conversion. Example: paid 100, amount 80 gives 20.
-                                    Txt_zdy3.Text = Txt_zdy2.Text - txt_je.Text
+                                    ' Both are taken as decimals, so the result is exact
+                                    ' currency. Example: paid 100, amount 80 gives 20.
+                                    Txt_zdy3.Text = CDec(Txt_zdy2.Text) - CDec(txt_je.Text)
                                 Else
                                     MsgBox("输入不是数字!")
                                 End If
@@ -442,8 +442,9 @@ Partial Public Class Frm_sksj
     '打印
     Private Sub print(ByVal num As String, ByVal Printname As String)
         If MsgBox("是否要打印明细清单?", MsgBoxStyle.YesNo, "重要提示") = MsgBoxResult.Yes Then
+            Dim readerpro As OleDb.OleDbDataReader = Nothing
+            Dim fileStream As IO.FileStream = Nothing
             Try
-                Dim readerpro As OleDb.OleDbDataReader
                 Dim handle As IntPtr
                 handle = CreateFile(Printname, CType(&HC0000000, Integer), 0, 0, 3, 0, 0) '连接文件
                 If (handle.ToInt32 = -1) Then
@@ -451,7 +452,7 @@ Partial Public Class Frm_sksj
                     Exit Sub
                 End If
 
-                Dim fileStream As IO.FileStream = New IO.FileStream(handle, IO.FileAccess.ReadWrite)
+                fileStream = New IO.FileStream(handle, IO.FileAccess.ReadWrite)
                 Dim reader As IO.StreamReader = New IO.StreamReader(fileStream)
                 Dim writer As IO.StreamWriter = New IO.StreamWriter(fileStream, System.Text.Encoding.Default)
                 Dim i As Integer
@@ -540,6 +541,9 @@ Partial Public Class Frm_sksj
             Catch ex As Exception
                 MsgBox("没有连接打印机！")
                 Exit Sub
+            Finally
+                If readerpro IsNot Nothing Then readerpro.Close()
+                If fileStream IsNot Nothing Then fileStream.Close()
             End Try
 
         End If

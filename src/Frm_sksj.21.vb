@@ -18,11 +18,10 @@ Partial Public Class Frm_sksj
                     Try
                         If Txt_zdy2.Text.Trim <> "" Then
                             If IsNumeric(Txt_zdy2.Text) = True Then
-                                ' Txt_zdy2 and txt_je are subtracted as numbers through implicit
-                                ' conversion, so paid 300 on an amount of 500 gives -200 here. A
-                                ' txt_je that is not numeric throws, and the empty Catch leaves
-                                ' Txt_zdy3 unchanged.
-                                Txt_zdy3.Text = Txt_zdy2.Text - txt_je.Text
+                                ' Txt_zdy2 and txt_je are subtracted as decimals, so paid 300 on
+                                ' an amount of 500 gives -200 here. A txt_je that is not numeric
+                                ' throws, and the empty Catch leaves Txt_zdy3 unchanged.
+                                Txt_zdy3.Text = CDec(Txt_zdy2.Text) - CDec(txt_je.Text)
                             End If
                         Else
                             ' An empty paid box is taken as 0. With an amount of 500, the unpaid
@@ -66,7 +65,7 @@ Partial Public Class Frm_sksj
                 Try
                     If Txt_zdy2.Text.Trim <> "" Then
                         If IsNumeric(Txt_zdy2.Text) = True Then
-                            Txt_zdy3.Text = Txt_zdy2.Text - txt_je.Text
+                            Txt_zdy3.Text = CDec(Txt_zdy2.Text) - CDec(txt_je.Text)
                         Else
                             MsgBox("输入不是数字!")
                         End If
