@@ -19,6 +19,7 @@ Partial Public Class Frm_sksj
     Friend WithEvents Txt_font As System.Windows.Forms.TextBox
     Friend WithEvents Txt_jcname As System.Windows.Forms.TextBox
     Friend WithEvents Com_mb As System.Windows.Forms.ComboBox
+    Private Tst_bzWidth As Integer = 0
 
     Private Sub PictureBox2_Click(sender As Object, e As EventArgs) Handles PictureBox2.Click
         Dim frm As New Frm_systemconfig
@@ -239,6 +240,7 @@ Partial Public Class Frm_sksj
             Tst_je.Width = 60
             Tst_zk.Width = 60
             Tst_zkje.Width = 60
+            If Tst_bzWidth = 0 Then Tst_bzWidth = Tst_bz.Width
             Tst_bz.Width = 80
             Tst_sl1.Width = 60
         ElseIf pvalue = "2" Then
@@ -269,6 +271,7 @@ Partial Public Class Frm_sksj
             Tst_je.Width = 35
             Tst_zk.Width = 35
             Tst_zkje.Width = 35
+            If Tst_bzWidth > 0 Then Tst_bz.Width = Tst_bzWidth
         ElseIf pvalue = "3" Then
 
         ElseIf pvalue = "4" Then
