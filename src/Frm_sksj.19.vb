@@ -430,6 +430,7 @@ Partial Public Class Frm_sksj
     End Sub
 
     Private Sub Cells_KeyDownGG(ByVal sender As Object, ByVal e As System.EventArgs)
+        If DataGridView5.CurrentCell.ColumnIndex <> 2 Then Exit Sub
 
         ListBox1.Visible = False
         Try
