@@ -57,13 +57,14 @@ Partial Public Class Frm_sksj
             Lab_yfje.Text = IIf(IsDBNull(objrd("应收金额")), "", objrd("应收金额"))
             txt_sfje.Text = IIf(IsDBNull(objrd("实收金额")), "", objrd("实收金额"))
             txt_zl.Text = IIf(IsDBNull(objrd("找零金额")), "", objrd("找零金额"))
-            dtp_shrq.Value = IIf(IsDBNull(objrd("送货日期")), "", objrd("送货日期"))
+            If Not IsDBNull(objrd("送货日期")) Then dtp_shrq.Value = objrd("送货日期")
             Com_ywy.Text = IIf(IsDBNull(objrd("业务员")), "", objrd("业务员"))
             ' Any non-empty stored value counts as paid; null or empty shows unpaid.
-            Label35.Text = IIf(IsDBNull(objrd("收款状态")) Or objrd("收款状态") = "", "未收款", "已收款")
-            Label33.Text = IIf(IsDBNull(objrd("打印时间")) Or objrd("打印时间") = "", "未打印", "已打印")
+            Label35.Text = IIf(IsDBNull(objrd("收款状态")) OrElse objrd("收款状态") = "", "未收款", "已收款")
+            Label33.Text = IIf(IsDBNull(objrd("打印时间")) OrElse objrd("打印时间") = "", "未打印", "已打印")
 
         Loop
+        objrd.Close()
 
         '.附加收据明细数据
         sqlstr2 = ""
@@ -144,6 +145,7 @@ Partial Public Class Frm_sksj
     ''' after the insert runs; any error outside the picture step returns False.
     ''' </summary>
     Function InsertTBMXbilltmp(ByVal objstr2 As String, ByVal dj As String, ByVal sl As String, ByVal pm As String, ByVal zk As String, ByVal gg As String, ByVal dw As String, ByVal pz As String) As Boolean
+        Dim objCon As OleDbConnection = Nothing
         Try
             Dim MyStream As Stream
             Dim Bytes() As Byte
@@ -190,7 +192,6 @@ Partial Public Class Frm_sksj
             ColNames = ColNames & ":logo,'" & SqlQuote(pz) & "' ,'" & Now.ToShortDateString & "' ,'' ,'' ,'' ,'' ,'' ,'' ,'' ,'0' ,'' " & " )"
 
             Dim sqlstr As String
-            Dim objCon As OleDbConnection
             sqlstr = objdb.objstr
 
 
@@ -198,9 +199,9 @@ Partial Public Class Frm_sksj
             objCon.Open()
 
             Dim commandStr As String
-            ' String.Format with no arguments still parses braces, so a brace in any inserted
-            ' value raises an error and the function returns False.
-            commandStr = String.Format(ColNames)
+            ' The statement text is used as built, so braces in inserted values are kept as they
+            ' are.
+            commandStr = ColNames
             Dim cmd As New System.Data.OleDb.OleDbCommand(commandStr, objCon)
             ' With no picture bytes, the integer 10 is bound to the image placeholder instead.
             If IsNothing(Bytes) Then
@@ -214,6 +215,8 @@ Partial Public Class Frm_sksj
         Catch ex As Exception
 
             InsertTBMXbilltmp = False
+        Finally
+            If objCon IsNot Nothing Then objCon.Close()
         End Try
 
     End Function
@@ -223,6 +226,7 @@ Partial Public Class Frm_sksj
     ''' DataGridView5; with no current row it returns False.
     ''' </summary>
     Function InsertMXbilltmp(ByVal objstr2 As String) As Boolean
+        Dim objCon As OleDbConnection = Nothing
         Try
             Dim MyStream As Stream
             Dim Bytes() As Byte
@@ -261,7 +265,6 @@ Partial Public Class Frm_sksj
             ColNames = ColNames & ":logo,'" & SqlQuote(DataGridView5.CurrentRow.Cells("备注").Value) & "' ,'" & Now.ToShortDateString & "' ,'" & "" & "' ,'" & "" & "' ,'" & "" & "' ,'" & "" & "' ,'" & "" & "' ,'" & "" & "' ,'" & "0" & "' ,'" & "" & "' " & " )"
             'open connection
             Dim sqlstr As String
-            Dim objCon As OleDbConnection
             sqlstr = objdb.objstr
 
 
@@ -269,7 +272,7 @@ Partial Public Class Frm_sksj
             objCon.Open()
 
             Dim commandStr As String
-            commandStr = String.Format(ColNames)
+            commandStr = ColNames
             'create command object
             Dim cmd As New System.Data.OleDb.OleDbCommand(commandStr, objCon)
             If IsNothing(Bytes) Then
@@ -286,6 +289,8 @@ Partial Public Class Frm_sksj
         Catch ex As Exception
 
             InsertMXbilltmp = False
+        Finally
+            If objCon IsNot Nothing Then objCon.Close()
         End Try
 
     End Function
