@@ -340,7 +340,7 @@ Partial Public Class Frm_sksj
 
         End Try
         '--------------------------------------------------------------------------
-        PictureBox4.Visible = False
+        If Not objpic4show Then PictureBox4.Visible = False
         ' Reset so the next template change needs another mouse click before it loads a preview.
         objpic4show = False
     End Sub
@@ -398,11 +398,12 @@ Partial Public Class Frm_sksj
                 Lab_yfje.Text = IIf(IsDBNull(Da_re("应收金额")) = True, "", Da_re("应收金额"))
                 txt_sfje.Text = IIf(IsDBNull(Da_re("实收金额")) = True, "", Da_re("实收金额"))
                 txt_zl.Text = IIf(IsDBNull(Da_re("找零金额")) = True, "", Da_re("找零金额"))
-                dtp_shrq.Value = IIf(IsDBNull(Da_re("送货日期")) = True, "", Da_re("送货日期"))
+                dtp_shrq.Value = IIf(IsDBNull(Da_re("送货日期")) = True, Now, Da_re("送货日期"))
                 Com_ywy.Text = IIf(IsDBNull(Da_re("业务员")) = True, "", Da_re("业务员"))
-                Me.Label35.Text = IIf(IsDBNull(Da_re("收款状态")) = True Or Da_re("收款状态") = "", "未收款", "已收款")
-                Me.Label33.Text = IIf(IsDBNull(Da_re("打印时间")) = True Or Da_re("打印时间") = "", "未打印", "已打印")
-            End While '不能Da_re.close
+                Me.Label35.Text = If(IsDBNull(Da_re("收款状态")) = True OrElse Da_re("收款状态").ToString = "", "未收款", "已收款")
+                Me.Label33.Text = If(IsDBNull(Da_re("打印时间")) = True OrElse Da_re("打印时间").ToString = "", "未打印", "已打印")
+            End While
+            Da_re.Close()
             '----------------------------------收据明细
             mysql = ""
             mysql = " SELECT 商品清单.编号, 商品清单.货号, 收据明细.条码, 商品清单.拼音编码, 商品清单.品名, "
