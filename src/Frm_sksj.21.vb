@@ -113,10 +113,11 @@ Partial Public Class Frm_sksj
                     objdb.mycmd("update 自定义字段对应表 set 转换后列名='重量',是否显示='1' where 表名='商品资料' and 字段名='重量'")
 
                 End If
-                ' Only the detail grids are refreshed, because only 送货单明细 and 商品资料 rows were
-                ' changed.
+                ' The detail grids and the product list are refreshed, because 送货单明细 and 商品资料 rows
+                ' were changed.
                 ChangeColumn3("送货单明细")
                 ChangeColumn5("送货单明细", DataGridView5)
+                ChangeproductFilde()
 
             Catch ex As Exception
             End Try
@@ -278,9 +279,9 @@ Partial Public Class Frm_sksj
             ' 不含税.
             objdb.mycmd("update 自定义字段对应表 set 转换后列名='含税标',是否显示='1' where 表名='送货单' and 字段名='业务员'")
 
-            ' Items are appended to whatever the combo already holds.
-            Com_ywy.Items.Add("含税") '添加
-            Com_ywy.Items.Add("不含税") '添加
+            ' Items are appended to whatever the combo already holds, once each.
+            If Not Com_ywy.Items.Contains("含税") Then Com_ywy.Items.Add("含税") '添加
+            If Not Com_ywy.Items.Contains("不含税") Then Com_ywy.Items.Add("不含税") '添加
             Com_ywy.Text = "不含税"
             objdb.mycmd("update 自定义字段对应表 set 转换后列名='货号',是否显示='1',字段顺序='0',宽度='100' where 表名='送货单明细' and 字段名='货号'")
             ' 条码 becomes the 税控码 column and is widened to 140 so it can show longer codes.
