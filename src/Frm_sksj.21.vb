@@ -126,8 +126,8 @@ Partial Public Class Frm_sksj
 
     ''' <summary>
     ''' This writes the default labels, visibility, order and widths into 自定义字段对应表, one row per
-    ''' update. An exception stops the remaining statements silently, and the updates already sent
-    ''' are not undone here.
+    ''' update. An exception stops the remaining statements and its message is shown; the updates
+    ''' already sent are not undone here.
     ''' </summary>
     Private Sub 系统默认ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 系统默认ToolStripMenuItem.Click
         Try
@@ -237,6 +237,7 @@ Partial Public Class Frm_sksj
             objdb.mycmd("update 系统配置 set 项值='0' where 编号=" & 32 & "")
             ChangeproductFilde()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -349,6 +350,7 @@ Partial Public Class Frm_sksj
             ChangeproductFilde()
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 End Class

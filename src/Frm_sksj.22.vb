@@ -94,10 +94,11 @@ Partial Public Class Frm_sksj
             objdb.mycmd("update 系统配置 set 项值='1' where 编号=" & 26 & "")
             objdb.mycmd("update 系统配置 set 项值='0' where 编号=" & 29 & "")
             objdb.mycmd("update 系统配置 set 项值='0' where 编号=" & 32 & "")
-            ' If any step throws, the rest of the preset is skipped and no message is shown. The
+            ' If any step throws, the rest of the preset is skipped and the error message is shown. The
             ' updates that already ran are not undone here.
             ChangeproductFilde()
         Catch ex As Exception
+            MessageBox.Show(ex.Message.ToString)
 
         End Try
     End Sub
@@ -222,10 +223,11 @@ Partial Public Class Frm_sksj
             ChangeColumn3("送货单明细")
             ChangeColumn5("送货单明细", DataGridView5)
             ChangeColumn("送货单")
-            ' As in the other preset, if any step throws, the rest is skipped without a message.
+            ' As in the other preset, if any step throws, the rest is skipped and the error message is shown.
             ' Statements that already ran are not undone here.
             ChangeproductFilde()
         Catch ex As Exception
+            MessageBox.Show(ex.Message.ToString)
 
         End Try
     End Sub
