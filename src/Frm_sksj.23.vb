@@ -5,7 +5,7 @@ Partial Public Class Frm_sksj
     ''' Printing preset. Only the labels change; each value is still stored under its 字段名.
     ''' </summary>
     Private Sub 图文印务ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 图文印务ToolStripMenuItem.Click
-        ' If any step throws, the empty Catch ends the handler at that step and reports nothing.
+        ' If any step throws, the Catch ends the handler at that step and shows the error message.
         ' Statements already sent stay applied, so the stored layout can end up partly switched.
         Try
             ' Header rows set only the label and visibility. Their order and width are never
@@ -90,6 +90,7 @@ Partial Public Class Frm_sksj
             ' This runs last, after the option values above are stored.
             ChangeproductFilde()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         End Try
     End Sub
@@ -170,6 +171,7 @@ Partial Public Class Frm_sksj
             objdb.mycmd("update 系统配置 set 项值='0' where 编号=" & 32 & "")
             ChangeproductFilde()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         End Try
     End Sub
@@ -245,6 +247,7 @@ Partial Public Class Frm_sksj
             objdb.mycmd("update 系统配置 set 项值='0' where 编号=" & 32 & "")
             ChangeproductFilde()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         End Try
     End Sub
