@@ -8,7 +8,7 @@ Partial Public Class Frm_sksj
 
     ''' <summary>
     ''' Applies the pharmaceutical preset. Each update runs as its own statement, so if any call
-    ''' here throws, the empty Catch ends the method with no message. Updates already run stay
+    ''' here throws, the Catch ends the method and shows the error message. Updates already run stay
     ''' applied, and the later ones, including the grid calls, are skipped. Running the preset again
     ''' writes the same values, so repeating it after a failure is harmless.
     ''' </summary>
@@ -93,13 +93,14 @@ Partial Public Class Frm_sksj
             objdb.mycmd("update 系统配置 set 项值='0' where 编号=" & 32 & "")
             ChangeproductFilde()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         End Try
     End Sub
     ''' <summary>
     ''' Applies the LED-lighting preset. It writes the same header rows as the pharmaceutical preset
     ''' but hides 记帐人, 出纳 and 会计 and keeps their own captions. The failure handling is the same: the
-    ''' first exception skips all remaining updates, and there is no message.
+    ''' first exception skips all remaining updates, and its message is shown.
     ''' </summary>
     Private Sub 照明LED工业ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 照明LED工业ToolStripMenuItem.Click
 
@@ -166,7 +167,9 @@ Partial Public Class Frm_sksj
             objdb.mycmd("update 系统配置 set 项值='0' where 编号=" & 26 & "")
             objdb.mycmd("update 系统配置 set 项值='0' where 编号=" & 29 & "")
             objdb.mycmd("update 系统配置 set 项值='0' where 编号=" & 32 & "")
+            ChangeproductFilde()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         End Try
     End Sub
@@ -255,6 +258,7 @@ Partial Public Class Frm_sksj
             ChangeproductFilde()
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         End Try
 
