@@ -11,7 +11,7 @@ Partial Public Class Frm_sksj
     ''' rows and all header rows are written, switching from another preset overwrites every column.
     ''' </summary>
     Private Sub 广告制作ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As EventArgs) Handles 广告制作ToolStripMenuItem.Click
-        ' One Try covers every statement and its Catch discards the exception. The first failing
+        ' One Try covers every statement and its Catch shows the error message. The first failing
         ' update therefore skips all later updates and the refresh calls. Rows already written
         ' stay as they are, since no transaction is opened here.
         Try
@@ -100,6 +100,7 @@ Partial Public Class Frm_sksj
             ChangeColumn("送货单")
             ChangeproductFilde()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         End Try
     End Sub
@@ -107,7 +108,7 @@ Partial Public Class Frm_sksj
     ''' <summary>
     ''' Applies the material weaving preset. It uses the same header settings as the advertising
     ''' preset but relabels and reorders the detail columns. The same Try/Catch rule applies: one
-    ''' failure silently skips everything after it.
+    ''' failure skips everything after it and its message is shown.
     ''' </summary>
     Private Sub 物料织造ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As EventArgs) Handles 物料织造ToolStripMenuItem.Click
         Try
@@ -183,13 +184,13 @@ Partial Public Class Frm_sksj
             objdb.mycmd("update 系统配置 set 项值='0' where 编号=" & 32 & "")
             ChangeproductFilde()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
     ''' <summary>
     ''' Applies the mobile devices preset. It uses the same detail widths and hidden columns as the
-    ''' material preset, but a different header sign-off set and column order. Errors are swallowed
+    ''' material preset, but a different header sign-off set and column order. Errors are reported
     ''' the same way.
     ''' </summary>
     Private Sub 手机数码ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As EventArgs) Handles 手机数码ToolStripMenuItem.Click
@@ -264,7 +265,7 @@ Partial Public Class Frm_sksj
             objdb.mycmd("update 系统配置 set 项值='0' where 编号=" & 32 & "")
             ChangeproductFilde()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
