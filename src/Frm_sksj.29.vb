@@ -10,8 +10,8 @@ Partial Public Class Frm_sksj
 
     ''' <summary>
     ''' Holds a reference to a grid row, not a snapshot of its values. It is set by copy and cut and
-    ''' read by paste and insert. It stays Nothing until one of those runs, and then paste and
-    ''' insert throw and do nothing.
+    ''' read by paste and insert. It stays Nothing until one of those runs, and then paste
+    ''' throws and does nothing, and insert does nothing.
     ''' </summary>
     Dim copyrow As DataGridViewRow
     Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
@@ -126,9 +126,9 @@ Partial Public Class Frm_sksj
             End If
             Dim fileCre1 As DateTime = Date.Now
             Dim fileName As String
-            ' Example name: 20240305093015.xml for 09:30:15. "hh" is the 12-hour hour, so no AM/PM
-            ' appears in the name.
-            fileName = fileCre1.ToString("yyyyMMddhhmmss") + ".xml"
+            ' Example name: 20240305093015.xml for 09:30:15. "HH" is the 24-hour hour, so morning
+            ' and afternoon names differ.
+            fileName = fileCre1.ToString("yyyyMMddHHmmss") + ".xml"
             Dim stuff As New System.IO.FileInfo(path + "/" + fileName)
             Dim savepath As String = Me.SaveFileDialog1.FileName.ToString()
             ' Two copies are written: a timestamped archive copy in the XML folder and the file
@@ -310,7 +310,7 @@ Partial Public Class Frm_sksj
             End If
             Dim fileCre1 As DateTime = Date.Now
             Dim fileName As String
-            fileName = fileCre1.ToString("yyyyMMddhhmmss") + ".xml"
+            fileName = fileCre1.ToString("yyyyMMddHHmmss") + ".xml"
             Dim stuff As New System.IO.FileInfo(path + "/" + fileName)
             Dim savepath As String = Me.SaveFileDialog1.FileName.ToString()
             xmldoc.Save(stuff.ToString())
@@ -444,7 +444,7 @@ Partial Public Class Frm_sksj
             ChangeproductFilde()
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -490,6 +490,7 @@ Partial Public Class Frm_sksj
 
     Private Sub 插入行将复制的行插入到当前行前面ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 插入行将复制的行插入到当前行前面ToolStripMenuItem.Click
         Try
+            If copyrow Is Nothing Then Return
             Dim row As DataGridViewRow = New DataGridViewRow()
             DataGridView5.Rows.Insert(DataGridView5.CurrentRow.Index, row)
             For j = 0 To DataGridView5.ColumnCount - 1
