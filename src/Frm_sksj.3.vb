@@ -488,7 +488,7 @@ Partial Public Class Frm_sksj
                         If Not IsDBNull(DataGridView5.CurrentRow.Cells("重量").Value) Or Not IsDBNull(DataGridView5.CurrentRow.Cells("数量").Value) Then
                             ' The '*' rebuild here does not consult config 16. Only the '+'
                             ' rebuild below does.
-                            If DataGridView5.CurrentRow.Cells("规格").Value.Trim.Contains("*") = True Then
+                            If Convert.ToString(DataGridView5.CurrentRow.Cells("规格").Value).Trim.Contains("*") = True Then
                                 Try
                                     Try
 
@@ -549,7 +549,7 @@ Partial Public Class Frm_sksj
                             End If
                             ' A '+' 规格 is rebuilt here with the same parts rule as the '+' branch
                             ' above: 2 to 14 parts, summed, times sl.
-                            If DataGridView5.CurrentRow.Cells("规格").Value.Trim.Contains("+") = True Then
+                            If Convert.ToString(DataGridView5.CurrentRow.Cells("规格").Value).Trim.Contains("+") = True Then
                                 Dim s As String = "0"
                                 s = objdb.ReturnValue("select 项值 from 系统配置 where 编号=16")
                                 If s = 0 Then
@@ -707,7 +707,7 @@ Partial Public Class Frm_sksj
                                     Try
                                         DataGridView5.CurrentRow.Cells("总平方数").Value = CType(DataGridView5.CurrentRow.Cells("数量").Value, Decimal) * CType(DataGridView5.CurrentRow.Cells("平方数").Value, Decimal)
                                         DataGridView5.CurrentRow.Cells("金额").Value = CType(DataGridView5.CurrentRow.Cells("数量").Value, Decimal) * CType(DataGridView5.CurrentRow.Cells("单价").Value, Decimal) * CType(DataGridView5.CurrentRow.Cells("平方数").Value, Decimal)
-                                        DataGridView5.CurrentRow.Cells("加工金额").Value = CType(DataGridView5.CurrentRow.Cells("数量").Value, Decimal) * CType(DataGridView5.CurrentRow.Cells("加工单价").Value, Decimal) * CType(DataGridView5.CurrentRow.Cells("平方数").Value, Decimal)
+                                        DataGridView5.CurrentRow.Cells("加工金额").Value = CType(DataGridView5.CurrentRow.Cells("备注1").Value, Decimal) * CType(DataGridView5.CurrentRow.Cells("加工单价").Value, Decimal)
                                         DataGridView5.CurrentRow.Cells("税额").Value = (CType(DataGridView5.CurrentRow.Cells("金额").Value, Decimal) + CType(DataGridView5.CurrentRow.Cells("加工金额").Value, Decimal) + CType(DataGridView5.CurrentRow.Cells("其它费用").Value, Decimal)) * CType(DataGridView5.CurrentRow.Cells("税率").Value, Decimal) / 100
                                         DataGridView5.CurrentRow.Cells("总金额").Value = CType(DataGridView5.CurrentRow.Cells("金额").Value, Decimal) + CType(DataGridView5.CurrentRow.Cells("加工金额").Value, Decimal) + CType(DataGridView5.CurrentRow.Cells("其它费用").Value, Decimal) + CType(DataGridView5.CurrentRow.Cells("税额").Value, Decimal)
                                         DataGridView5.CurrentRow.Cells("折后金额").Value = DataGridView5.CurrentRow.Cells("总金额").Value * DataGridView5.CurrentRow.Cells("折扣").Value / 100 - CType(DataGridView5.CurrentRow.Cells("让利").Value, Decimal)
@@ -859,14 +859,17 @@ Partial Public Class Frm_sksj
                     If x = 1 Then
                         If Not IsDBNull(DataGridView5.CurrentRow.Cells("单价").Value) Or Not IsDBNull(DataGridView5.CurrentRow.Cells("金额").Value) Then
                             ' Config 12 = 1 solves for 数量: 金额 / (单价 × 平方数). For 120 / (10 × 6), 数量
-                            ' is 2. A zero 单价 or 平方数 throws DivideByZeroException into the error
-                            ' box, and the remaining column checks and rowcount in this call are
-                            ' skipped. 单价 is 0 by default on a new item.
-                            DataGridView5.CurrentRow.Cells("数量").Value = CType(DataGridView5.CurrentRow.Cells("金额").Value, Decimal) / (CType(DataGridView5.CurrentRow.Cells("单价").Value, Decimal) * CType(DataGridView5.CurrentRow.Cells("平方数").Value, Decimal))
-                            DataGridView5.CurrentRow.Cells("加工金额").Value = CType(DataGridView5.CurrentRow.Cells("备注1").Value, Decimal) * CType(DataGridView5.CurrentRow.Cells("加工单价").Value, Decimal)
-                            DataGridView5.CurrentRow.Cells("税额").Value = (CType(DataGridView5.CurrentRow.Cells("金额").Value, Decimal) + CType(DataGridView5.CurrentRow.Cells("加工金额").Value, Decimal) + CType(DataGridView5.CurrentRow.Cells("其它费用").Value, Decimal)) * CType(DataGridView5.CurrentRow.Cells("税率").Value, Decimal) / 100
-                            DataGridView5.CurrentRow.Cells("总金额").Value = CType(DataGridView5.CurrentRow.Cells("金额").Value, Decimal) + CType(DataGridView5.CurrentRow.Cells("加工金额").Value, Decimal) + CType(DataGridView5.CurrentRow.Cells("其它费用").Value, Decimal) + CType(DataGridView5.CurrentRow.Cells("税额").Value, Decimal)
-                            DataGridView5.CurrentRow.Cells("折后金额").Value = DataGridView5.CurrentRow.Cells("总金额").Value * DataGridView5.CurrentRow.Cells("折扣").Value / 100 - CType(DataGridView5.CurrentRow.Cells("让利").Value, Decimal)
+                            ' is 2. A local Try absorbs a zero 单价 or 平方数 (单价 is 0 by default on a
+                            ' new item), so the row keeps its values and rowcount still runs.
+                            Try
+                                DataGridView5.CurrentRow.Cells("数量").Value = CType(DataGridView5.CurrentRow.Cells("金额").Value, Decimal) / (CType(DataGridView5.CurrentRow.Cells("单价").Value, Decimal) * CType(DataGridView5.CurrentRow.Cells("平方数").Value, Decimal))
+                                DataGridView5.CurrentRow.Cells("加工金额").Value = CType(DataGridView5.CurrentRow.Cells("备注1").Value, Decimal) * CType(DataGridView5.CurrentRow.Cells("加工单价").Value, Decimal)
+                                DataGridView5.CurrentRow.Cells("税额").Value = (CType(DataGridView5.CurrentRow.Cells("金额").Value, Decimal) + CType(DataGridView5.CurrentRow.Cells("加工金额").Value, Decimal) + CType(DataGridView5.CurrentRow.Cells("其它费用").Value, Decimal)) * CType(DataGridView5.CurrentRow.Cells("税率").Value, Decimal) / 100
+                                DataGridView5.CurrentRow.Cells("总金额").Value = CType(DataGridView5.CurrentRow.Cells("金额").Value, Decimal) + CType(DataGridView5.CurrentRow.Cells("加工金额").Value, Decimal) + CType(DataGridView5.CurrentRow.Cells("其它费用").Value, Decimal) + CType(DataGridView5.CurrentRow.Cells("税额").Value, Decimal)
+                                DataGridView5.CurrentRow.Cells("折后金额").Value = DataGridView5.CurrentRow.Cells("总金额").Value * DataGridView5.CurrentRow.Cells("折扣").Value / 100 - CType(DataGridView5.CurrentRow.Cells("让利").Value, Decimal)
+                            Catch ex As Exception
+
+                            End Try
                         End If
                     Else
                         If Not IsDBNull(DataGridView5.CurrentRow.Cells("数量").Value) Or Not IsDBNull(DataGridView5.CurrentRow.Cells("金额").Value) Then
@@ -900,11 +903,11 @@ Partial Public Class Frm_sksj
 
                     End If
                 End If
-                ' Editing 加工金额 divides by 数量 × 平方数. If either is zero, the error box appears and
+                ' Editing 加工金额 divides by 备注1. If it is zero, the error box appears and
                 ' the later checks and rowcount in this call are skipped.
                 If DataGridView5.Columns(DataGridView5.CurrentCell.ColumnIndex).Name = "加工金额" Then
                     If Not IsDBNull(DataGridView5.CurrentRow.Cells("备注1").Value) Or Not IsDBNull(DataGridView5.CurrentRow.Cells("加工金额").Value) Then
-                        DataGridView5.CurrentRow.Cells("加工单价").Value = CType(DataGridView5.CurrentRow.Cells("加工金额").Value, Decimal) / (CType(DataGridView5.CurrentRow.Cells("数量").Value, Decimal) * CType(DataGridView5.CurrentRow.Cells("平方数").Value, Decimal))
+                        DataGridView5.CurrentRow.Cells("加工单价").Value = CType(DataGridView5.CurrentRow.Cells("加工金额").Value, Decimal) / CType(DataGridView5.CurrentRow.Cells("备注1").Value, Decimal)
                         DataGridView5.CurrentRow.Cells("加工金额").Value = CType(DataGridView5.CurrentRow.Cells("备注1").Value, Decimal) * CType(DataGridView5.CurrentRow.Cells("加工单价").Value, Decimal)
                         DataGridView5.CurrentRow.Cells("税额").Value = (CType(DataGridView5.CurrentRow.Cells("金额").Value, Decimal) + CType(DataGridView5.CurrentRow.Cells("加工金额").Value, Decimal) + CType(DataGridView5.CurrentRow.Cells("其它费用").Value, Decimal)) * CType(DataGridView5.CurrentRow.Cells("税率").Value, Decimal) / 100
                         DataGridView5.CurrentRow.Cells("总金额").Value = CType(DataGridView5.CurrentRow.Cells("金额").Value, Decimal) + CType(DataGridView5.CurrentRow.Cells("加工金额").Value, Decimal) + CType(DataGridView5.CurrentRow.Cells("其它费用").Value, Decimal) + CType(DataGridView5.CurrentRow.Cells("税额").Value, Decimal)
