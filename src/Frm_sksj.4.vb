@@ -82,6 +82,7 @@ Partial Public Class Frm_sksj
 
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     ''' <summary>
