@@ -476,10 +476,9 @@ Partial Public Class Frm_sksj
                         If Not IsDBNull(DataGridView5.CurrentRow.Cells("重量").Value) Or Not IsDBNull(DataGridView5.CurrentRow.Cells("数量").Value) Then
                             ' Unlike the "+" form below and the 规格 edit above, this "*" form does
                             ' not consult setting 16. If 规格 holds both "*" and "+", both forms run
-                            ' one after the other. An empty 规格 makes the late-bound Trim throw,
-                            ' which lands in the Catch at the end of this branch and shows the
-                            ' error box.
-                            If DataGridView5.CurrentRow.Cells("规格").Value.Trim.Contains("*") = True Then
+                            ' one after the other. An empty 规格 is read as blank text and matches
+                            ' neither form.
+                            If Convert.ToString(DataGridView5.CurrentRow.Cells("规格").Value).Trim.Contains("*") = True Then
                                 Try
                                     Try
                                         Dim hou1 As String
@@ -543,7 +542,7 @@ Partial Public Class Frm_sksj
 
                                 End Try
                             End If
-                            If DataGridView5.CurrentRow.Cells("规格").Value.Trim.Contains("+") = True Then
+                            If Convert.ToString(DataGridView5.CurrentRow.Cells("规格").Value).Trim.Contains("+") = True Then
                                 Dim can As String = "0"
                                 can = objdb.ReturnValue("select 项值 from 系统配置 where 编号=16")
                                 ' Exit Try here leaves the Try that opens the numeric branch, not
@@ -819,15 +818,18 @@ Partial Public Class Frm_sksj
                     ' the Catch at the end of the numeric branch.
                     If CDbl(can) = 1 Then
                         If Not IsDBNull(DataGridView5.CurrentRow.Cells("单价").Value) Or Not IsDBNull(DataGridView5.CurrentRow.Cells("金额").Value) Then
-                            ' There is no local Try here. A zero or blank 单价 or 平方数 throws, the
-                            ' exception reaches the Catch at the end of the numeric branch, the
-                            ' error box is shown and rowcount is skipped. Example: 金额 60, 单价 10
+                            ' A local Try absorbs a zero or blank 单价 or 平方数, so the row keeps its
+                            ' values and rowcount still runs. Example: 金额 60, 单价 10
                             ' and 平方数 1.5 give 数量 4.
-                            DataGridView5.CurrentRow.Cells("数量").Value = CDec(DataGridView5.CurrentRow.Cells("金额").Value) / (CDec(DataGridView5.CurrentRow.Cells("单价").Value) * CDec(DataGridView5.CurrentRow.Cells("平方数").Value))
-                            DataGridView5.CurrentRow.Cells("加工金额").Value = CDec(DataGridView5.CurrentRow.Cells("数量").Value) * CDec(DataGridView5.CurrentRow.Cells("加工单价").Value) * CDec(DataGridView5.CurrentRow.Cells("平方数").Value)
-                            DataGridView5.CurrentRow.Cells("税额").Value = (CDec(DataGridView5.CurrentRow.Cells("金额").Value) + CDec(DataGridView5.CurrentRow.Cells("加工金额").Value) + CDec(DataGridView5.CurrentRow.Cells("其它费用").Value)) * CDec(DataGridView5.CurrentRow.Cells("税率").Value) / 100
-                            DataGridView5.CurrentRow.Cells("总金额").Value = CDec(DataGridView5.CurrentRow.Cells("金额").Value) + CDec(DataGridView5.CurrentRow.Cells("加工金额").Value) + CDec(DataGridView5.CurrentRow.Cells("其它费用").Value) + CDec(DataGridView5.CurrentRow.Cells("税额").Value)
-                            DataGridView5.CurrentRow.Cells("折后金额").Value = (DataGridView5.CurrentRow.Cells("总金额").Value * DataGridView5.CurrentRow.Cells("折扣").Value) / 100 - CDec(DataGridView5.CurrentRow.Cells("让利").Value)
+                            Try
+                                DataGridView5.CurrentRow.Cells("数量").Value = CDec(DataGridView5.CurrentRow.Cells("金额").Value) / (CDec(DataGridView5.CurrentRow.Cells("单价").Value) * CDec(DataGridView5.CurrentRow.Cells("平方数").Value))
+                                DataGridView5.CurrentRow.Cells("加工金额").Value = CDec(DataGridView5.CurrentRow.Cells("数量").Value) * CDec(DataGridView5.CurrentRow.Cells("加工单价").Value) * CDec(DataGridView5.CurrentRow.Cells("平方数").Value)
+                                DataGridView5.CurrentRow.Cells("税额").Value = (CDec(DataGridView5.CurrentRow.Cells("金额").Value) + CDec(DataGridView5.CurrentRow.Cells("加工金额").Value) + CDec(DataGridView5.CurrentRow.Cells("其它费用").Value)) * CDec(DataGridView5.CurrentRow.Cells("税率").Value) / 100
+                                DataGridView5.CurrentRow.Cells("总金额").Value = CDec(DataGridView5.CurrentRow.Cells("金额").Value) + CDec(DataGridView5.CurrentRow.Cells("加工金额").Value) + CDec(DataGridView5.CurrentRow.Cells("其它费用").Value) + CDec(DataGridView5.CurrentRow.Cells("税额").Value)
+                                DataGridView5.CurrentRow.Cells("折后金额").Value = (DataGridView5.CurrentRow.Cells("总金额").Value * DataGridView5.CurrentRow.Cells("折扣").Value) / 100 - CDec(DataGridView5.CurrentRow.Cells("让利").Value)
+                            Catch ex As Exception
+
+                            End Try
                         End If
                     Else
                         If Not IsDBNull(DataGridView5.CurrentRow.Cells("数量").Value) Or Not IsDBNull(DataGridView5.CurrentRow.Cells("金额").Value) Then
