@@ -354,15 +354,21 @@ Partial Class Frm_sksj
                         If Not IsDBNull(Me.DataGridView5.CurrentRow.Cells.Item("单价").Value) Or Not IsDBNull(Me.DataGridView5.CurrentRow.Cells.Item("金额").Value) Then
 
 
-                            ' This step has no inner Try. A zero, empty or Nothing divisor, or a
-                            ' DBNull in either cell, throws out to the error box at the end, and
-                            ' rowcount is skipped. With setting 12 at 1, 金额 300 and 单价 25 give 数量
-                            ' 12. Otherwise 金额 300 and 数量 12 give 单价 25.
-                            Me.DataGridView5.CurrentRow.Cells("数量").Value = CDec(Me.DataGridView5.CurrentRow.Cells("金额").Value) / CDec(Me.DataGridView5.CurrentRow.Cells("单价").Value)
-                            Me.DataGridView5.CurrentRow.Cells("加工金额").Value = CDec(Me.DataGridView5.CurrentRow.Cells("数量").Value) * CDec(Me.DataGridView5.CurrentRow.Cells("加工单价").Value)
-                            Me.DataGridView5.CurrentRow.Cells("税额").Value = (CDec(Me.DataGridView5.CurrentRow.Cells("金额").Value) + CDec(Me.DataGridView5.CurrentRow.Cells("加工金额").Value) + CDec(Me.DataGridView5.CurrentRow.Cells("其它费用").Value)) * CDec(Me.DataGridView5.CurrentRow.Cells("税率").Value) / 100
-                            Me.DataGridView5.CurrentRow.Cells("总金额").Value = CDec(Me.DataGridView5.CurrentRow.Cells("金额").Value) + CDec(Me.DataGridView5.CurrentRow.Cells("加工金额").Value) + CDec(Me.DataGridView5.CurrentRow.Cells("其它费用").Value) + CDec(Me.DataGridView5.CurrentRow.Cells("税额").Value)
-                            Me.DataGridView5.CurrentRow.Cells("折后金额").Value = Me.DataGridView5.CurrentRow.Cells("总金额").Value * Me.DataGridView5.CurrentRow.Cells("折扣").Value / 100 - CDec(Me.DataGridView5.CurrentRow.Cells("让利").Value)
+                            ' With setting 12 at 1 a local Try absorbs a zero, empty or Nothing
+                            ' divisor, or a DBNull in either cell, so the row keeps its values and
+                            ' rowcount still runs. In the 单价 branch below these throw out to the
+                            ' error box at the end, and rowcount is skipped. With setting 12 at 1,
+                            ' 金额 300 and 单价 25 give 数量 12. Otherwise 金额 300 and 数量 12 give 单价 25.
+                            Try
+                                Me.DataGridView5.CurrentRow.Cells("数量").Value = CDec(Me.DataGridView5.CurrentRow.Cells("金额").Value) / CDec(Me.DataGridView5.CurrentRow.Cells("单价").Value)
+                                Me.DataGridView5.CurrentRow.Cells("总平方数").Value = CDec(Me.DataGridView5.CurrentRow.Cells("数量").Value) * CDec(Me.DataGridView5.CurrentRow.Cells("平方数").Value)
+                                Me.DataGridView5.CurrentRow.Cells("加工金额").Value = CDec(Me.DataGridView5.CurrentRow.Cells("数量").Value) * CDec(Me.DataGridView5.CurrentRow.Cells("加工单价").Value)
+                                Me.DataGridView5.CurrentRow.Cells("税额").Value = (CDec(Me.DataGridView5.CurrentRow.Cells("金额").Value) + CDec(Me.DataGridView5.CurrentRow.Cells("加工金额").Value) + CDec(Me.DataGridView5.CurrentRow.Cells("其它费用").Value)) * CDec(Me.DataGridView5.CurrentRow.Cells("税率").Value) / 100
+                                Me.DataGridView5.CurrentRow.Cells("总金额").Value = CDec(Me.DataGridView5.CurrentRow.Cells("金额").Value) + CDec(Me.DataGridView5.CurrentRow.Cells("加工金额").Value) + CDec(Me.DataGridView5.CurrentRow.Cells("其它费用").Value) + CDec(Me.DataGridView5.CurrentRow.Cells("税额").Value)
+                                Me.DataGridView5.CurrentRow.Cells("折后金额").Value = Me.DataGridView5.CurrentRow.Cells("总金额").Value * Me.DataGridView5.CurrentRow.Cells("折扣").Value / 100 - CDec(Me.DataGridView5.CurrentRow.Cells("让利").Value)
+                            Catch ex As Exception
+
+                            End Try
                         End If
                     Else
                         If Not IsDBNull(Me.DataGridView5.CurrentRow.Cells.Item("数量").Value) Or Not IsDBNull(Me.DataGridView5.CurrentRow.Cells.Item("金额").Value) Then
