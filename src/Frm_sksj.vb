@@ -53,6 +53,7 @@ Partial Public Class Frm_sksj
     Dim objpic4show As Boolean
     Private Sub Com_mb_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles Com_mb.DrawItem
         Dim wcom As ComboBox = TryCast(sender, ComboBox)
+        If e.Index < 0 Then Return
         Dim strText As String = wcom.Items(e.Index).ToString()
         Dim thisBrush As Brush = Brushes.Black
 
@@ -129,7 +130,7 @@ Partial Public Class Frm_sksj
     Public Sub jxrow()
         Try
             Dim sql As String = "select * from 商品清单 where 货号 = '" & Replace(selectint, "'", "''") & "'"
-            Dim ord As OleDbDataReader = objdb.myrd(sql)
+            Using ord As OleDbDataReader = objdb.myrd(sql)
             Dim tempsj As String
             If ord.Read Then
                 tempsj = ord("销售价")
@@ -157,6 +158,7 @@ Partial Public Class Frm_sksj
                 Call jxrow2()
             End If
             ord.Close()
+            End Using
         Catch ex As Exception
 
         End Try
@@ -256,10 +258,10 @@ Partial Public Class Frm_sksj
             selectstr += ":logo,'" + Replace(Me.Tst_bz.Text, "'", "''") + "' ,'" + Now.ToShortDateString + "' ,'' ,'' ,'' ,'' ,'' ,'' ,'0' ,''  )"
 
             Dim objstr As String = objdb.objstr
-            Dim conn As New OleDbConnection(objstr)
+            Using conn As New OleDbConnection(objstr)
             conn.Open()
-            Dim insertString As String = String.Format(selectstr)
-            Dim cmd As New OleDbCommand(insertString, conn)
+            Dim insertString As String = selectstr
+            Using cmd As New OleDbCommand(insertString, conn)
 
             ' The buffer stays Nothing when there is no picture or saving it failed, and the value
             ' 10 is bound in place of image bytes.
@@ -269,6 +271,8 @@ Partial Public Class Frm_sksj
                 cmd.Parameters.AddWithValue(":logo", buffer)
             End If
             cmd.ExecuteNonQuery()
+            End Using
+            End Using
             Return True
         Catch ex As Exception
             Return False
@@ -310,7 +314,7 @@ Partial Public Class Frm_sksj
             se = CDec(Tst_se.Text)
             zje = CDec(Tst_zje.Text)
             Try
-                Dim ord As OleDbDataReader = objdb.myrd("select * from 商品清单 where 货号 = '" & Replace(Me.selectint, "'", "''") & "'")
+                Using ord As OleDbDataReader = objdb.myrd("select * from 商品清单 where 货号 = '" & Replace(Me.selectint, "'", "''") & "'")
                 If ord.Read Then
                     pm = IIf(IsDBNull(ord("品名")), "", ord("品名"))
                     dw = IIf(IsDBNull(ord("单位")), "", ord("单位"))
@@ -336,7 +340,7 @@ Partial Public Class Frm_sksj
                                 If hhnum <> "" Then
                                     ' The new row is read back by its number so the grid gets the
                                     ' values as stored.
-                                    Dim ord2 As OleDbDataReader = objdb.myrd("select * from 商品清单 where 货号 = '" & Replace(hhnum, "'", "''") & "'")
+                                    Using ord2 As OleDbDataReader = objdb.myrd("select * from 商品清单 where 货号 = '" & Replace(hhnum, "'", "''") & "'")
                                     If ord2.Read Then
                                         pm = IIf(IsDBNull(ord2("品名")), "", ord2("品名"))
                                         dw = IIf(IsDBNull(ord2("单位")), "", ord2("单位"))
@@ -357,6 +361,7 @@ Partial Public Class Frm_sksj
                                         ResetValues()
                                     End If
                                     ord2.Close()
+                                    End Using
                                 End If
                             End If
                         End If
@@ -370,6 +375,7 @@ Partial Public Class Frm_sksj
                     End If
                 End If
                 ord.Close()
+                End Using
             Catch ex As Exception
 
             End Try

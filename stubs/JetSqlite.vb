@@ -119,6 +119,7 @@ Namespace Jet
 
     ''' <summary>Holds all rows of the result, so no open reader keeps a lock on the file.</summary>
     Public Class DataReader
+        Implements IDisposable
         Private _names As New List(Of String)
         Private ReadOnly _rows As New List(Of Object())
         Private _row As Integer = -1
@@ -142,6 +143,10 @@ Namespace Jet
 
         Public Sub Close()
             If CloseWith IsNot Nothing Then CloseWith.Close()
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Close()
         End Sub
 
         Public Function GetValue(ByVal i As Integer) As Object
