@@ -16,13 +16,16 @@ Public Class Frm_systemconfig
     Private Sub Frm_systemconfig_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
         Dim rd As OleDbDataReader
         rd = objdb.myrd("select * from 系统配置 where 编号=" & ConfigId())
-        ' If several rows match, the last row's values stay shown.
-        While rd.Read
-            Txt_configname.Text = rd.Item("配置项")
-            Txt_configvlaue.Text = rd.Item("项值")
-            Txt_remark.Text = rd.Item("说明")
-        End While
-        rd.Close()
+        Try
+            ' If several rows match, the last row's values stay shown.
+            While rd.Read
+                Txt_configname.Text = rd.Item("配置项").ToString()
+                Txt_configvlaue.Text = rd.Item("项值").ToString()
+                Txt_remark.Text = rd.Item("说明").ToString()
+            End While
+        Finally
+            rd.Close()
+        End Try
     End Sub
 
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
