@@ -104,13 +104,13 @@ Public Class JSBase
 
     Public Function ToHtml(ByVal str As String) As String
 
-        str = str.Replace("&amp;", "&")
-        str = str.Replace("&gt;", ">")
-        str = str.Replace("&lt;", "<")
-
         str = str.Replace("&nbsp;", Convert.ToChar(32).ToString())
         str = str.Replace("<br/>", Convert.ToChar(10).ToString())
         str = str.Replace("　　", Convert.ToChar(9).ToString())
+
+        str = str.Replace("&gt;", ">")
+        str = str.Replace("&lt;", "<")
+        str = str.Replace("&amp;", "&")
 
         Return str
     End Function
