@@ -1,6 +1,6 @@
 ''' <summary>
 ''' 软件帮助视频: starts the chosen help video as MDIexpress's tree does
-''' (DirectoryPath & "\help\" & name & ".exe"); a failure to start it is swallowed there too.
+''' (DirectoryPath & "\help\" & name & ".exe"); a failure to start it is swallowed (the tree shows it).
 ''' </summary>
 Public Class Frm_help
     Private Sub ListBox1_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.DoubleClick, Button1.Click

@@ -93,10 +93,13 @@ Public MustInherit Class TreeShell
             If TreeView1.SelectedNode.Parent.Text = "软件帮助视频" Then
                 Dim path1 As String = My.Application.Info.DirectoryPath
                 ' Each help node maps to an executable named after the node: node text "X" starts
-                ' DirectoryPath & "\help\X.exe". If Process.Start throws, the Exit Sub is skipped,
-                ' the Catch swallows the error, and the node text is then matched against the
-                ' Cases below.
-                System.Diagnostics.Process.Start(path1 & "\help\" & TreeView1.SelectedNode.Text & ".exe")
+                ' DirectoryPath & "\help\X.exe". If Process.Start throws, the error message is
+                ' shown and the Sub exits without matching the Cases below.
+                Try
+                    System.Diagnostics.Process.Start(path1 & "\help\" & TreeView1.SelectedNode.Text & ".exe")
+                Catch ex2 As Exception
+                    MessageBox.Show(ex2.Message)
+                End Try
                 Exit Sub
             End If
         Catch ex As Exception
