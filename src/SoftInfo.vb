@@ -35,6 +35,7 @@ Public Class SoftInfo
             Dim str, s() As String
             mysr = New System.IO.StreamReader(myfrs, System.Text.Encoding.GetEncoding("gb2312"))
             str = mysr.ReadToEnd()
+            mysr.Close()
             s = System.Text.RegularExpressions.Regex.Split(str, "\r\n", System.Text.RegularExpressions.RegexOptions.IgnoreCase)
             Return s.GetValue(objint).ToString
         Catch ex As Exception
@@ -55,7 +56,9 @@ Public Class SoftInfo
             mystrbuilder = mysr.ReadToEnd
             mysr.Close()
             mystrold = SoftInfo.readtext(12)
-            mystrnew = mystrbuilder.ToString.Replace(mystrold, objstrNewPath)
+            Dim mylines() As String = System.Text.RegularExpressions.Regex.Split(mystrbuilder, "\r\n")
+            mylines(12) = objstrNewPath
+            mystrnew = String.Join(vbCrLf, mylines)
             myfwm = New System.IO.StreamWriter(My.Application.Info.DirectoryPath & "\regsoft.txt", False, System.Text.Encoding.GetEncoding("gb2312"))
             myfwm.Write(mystrnew)
             myfwm.Close()
@@ -283,30 +286,31 @@ Partial Public Class PinYin
                 Select Case Integer.Parse(ChineseByte(i)) - 162
                     Case 1  'A-Z
                         mychar = Chr(ChineseByte(i + 1) - 128).ToString
-                        If options & 4 = 4 And Not (Asc(mychar.Chars(0)) >= 97 And Asc(mychar.Chars(0)) <= 122 Or Asc(mychar.Chars(0)) >= 65 And Asc(mychar.Chars(0)) <= 90 Or Asc(mychar.Chars(0)) >= 48 And Asc(mychar.Chars(0)) <= 57) Then
+                        If (options And 4) = 4 And Not (Asc(mychar.Chars(0)) >= 97 And Asc(mychar.Chars(0)) <= 122 Or Asc(mychar.Chars(0)) >= 65 And Asc(mychar.Chars(0)) <= 90 Or Asc(mychar.Chars(0)) >= 48 And Asc(mychar.Chars(0)) <= 57) Then
                             mychar = ""
                         End If
                     Case 0
                         If ChineseByte(i + 1) > 160 Then
                             mychar = LuoMaCode(Integer.Parse(ChineseByte(i + 1)) - 160)
                         Else
-                            If options & 2 = 2 Then
+                            If (options And 2) = 2 Then
                                 mychar = "?"
                             Else
                                 mychar = ""
                             End If
                         End If
                     Case 4
+                        mychar = ""
                     Case Else
                         v = SuoYinCode(Integer.Parse(ChineseByte(i)) - 129, Integer.Parse(ChineseByte(i + 1)) - 64) - 1
                         If v = 0 Then
-                            If options & 2 = 2 Then
+                            If (options And 2) = 2 Then
                                 mychar = "?"
                             Else
                                 mychar = ""
                             End If
                         Else
-                            If options & 1 = 1 Then
+                            If (options And 1) = 1 Then
                                 mychar = PinYinCode(v).ToUpper.Substring(0, 1)
                             Else
                                 mychar = PinYinCode(v).ToUpper()
