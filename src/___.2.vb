@@ -34,19 +34,19 @@ Partial Public Class 收款单
                 xh = TempModifyNum '因为编辑保存的时候又让编号自增了，所以要把编号再设置为原来的
                 str = "UPDATE 收款单主表"
                 str += " SET" + _
-                 " 客户编号 ='" & Txt_providerNum.Text.Trim & "'," + _
-                " 金额 ='" & Txt_金额.Text.Trim & "'," + _
-                " 整单折扣 ='" & Txt_折扣.Text.Trim & "'," + _
-                " 实收金额 ='" & Txt_实收金额.Text.Trim & "'," + _
+                 " 客户编号 ='" & SqlText(Txt_providerNum.Text.Trim) & "'," + _
+                " 金额 ='" & SqlText(Txt_金额.Text.Trim) & "'," + _
+                " 整单折扣 ='" & SqlText(Txt_折扣.Text.Trim) & "'," + _
+                " 实收金额 ='" & SqlText(Txt_实收金额.Text.Trim) & "'," + _
                 " 单据日期 ='" & DateTimePicker1.Value & "'," + _
-                " 备注 ='" & Txt_meno.Text & "'," + _
-                " 收款银行编号 ='" & com_bank.SelectedItem & "', "
-                str += "收款类型 ='" & Com_type.SelectedItem & "'," + _
-                " 收款方式 ='" & Com_mode.SelectedItem & "'," + _
-                " 收款人编号 ='" & Com_Payer.SelectedItem & "'," + _
+                " 备注 ='" & SqlText(Txt_meno.Text) & "'," + _
+                " 收款银行编号 ='" & SqlText(com_bank.SelectedItem) & "', "
+                str += "收款类型 ='" & SqlText(Com_type.SelectedItem) & "'," + _
+                " 收款方式 ='" & SqlText(Com_mode.SelectedItem) & "'," + _
+                " 收款人编号 ='" & SqlText(Com_Payer.SelectedItem) & "'," + _
                 " 按单收款 ='" & isPost & "'," + _
-                " 是否审核 ='1',审核人='" & Tool_handler.Text & "'" + _
-                 " where 编号='" & xh & "'"
+                " 是否审核 ='1',审核人='" & SqlText(Tool_handler.Text) & "'" + _
+                 " where 编号='" & SqlText(xh) & "'"
 
                 str1.Add(str)
 
@@ -62,17 +62,18 @@ Partial Public Class 收款单
                         xh = "收款单-" + rd.GetValue(0).ToString
                     End If
                 End If
+                rd.Close()
 
                 str = "INSERT INTO 收款单主表(编号,客户编号, 金额, 整单折扣, 实收金额, 单据日期, 备注, 收款银行编号, 收款类型, 收款方式, 经手人编号, 收款人编号, 按单收款, 是否审核,审核人)VALUES"
 
-                str += "('" & xh & "','" & Txt_providerNum.Text.Trim & "' ,'" & Txt_金额.Text.Trim & "'  ,'" & Txt_折扣.Text.Trim & "'  , '" & Txt_实收金额.Text.Trim & "' , '" & DateTimePicker1.Value & "' ,'" & Txt_meno.Text.Trim & "'  , '" & com_bank.SelectedItem.ToString & "' ,'" & Com_type.SelectedItem & "'  ,'" & Com_mode.SelectedItem & "'  ,'" & Tool_handler.Text & "'  , '" & Com_Payer.SelectedItem & "' , " & isPost & ",'1','" & Tool_handler.Text & "' )"
+                str += "('" & xh & "','" & SqlText(Txt_providerNum.Text.Trim) & "' ,'" & SqlText(Txt_金额.Text.Trim) & "'  ,'" & SqlText(Txt_折扣.Text.Trim) & "'  , '" & SqlText(Txt_实收金额.Text.Trim) & "' , '" & DateTimePicker1.Value & "' ,'" & SqlText(Txt_meno.Text.Trim) & "'  , '" & SqlText(com_bank.SelectedItem.ToString) & "' ,'" & SqlText(Com_type.SelectedItem) & "'  ,'" & SqlText(Com_mode.SelectedItem) & "'  ,'" & SqlText(Tool_handler.Text) & "'  , '" & SqlText(Com_Payer.SelectedItem) & "' , " & isPost & ",'1','" & SqlText(Tool_handler.Text) & "' )"
                 str1.Add(str)
             End If
 
             If Com_type.SelectedItem.Trim = "应收款" Then
                 For row As Integer = 0 To DataGridView1.Rows.Count - 1
                     If (DataGridView1.Rows(row).Cells(0).Value IsNot Nothing And DataGridView1.Rows(row).Cells(5).Value IsNot Nothing) And (Not IsDBNull(DataGridView1.Rows(row).Cells(0).Value)) And (Not IsDBNull(DataGridView1.Rows(row).Cells(5).Value)) Then
-                        str1.Add("INSERT INTO 收款单明细表(收款单号, 出库单号, 收款金额, 摘要)VALUES ('" & xh & "','" & DataGridView1.Rows(row).Cells(0).Value.ToString.Trim & "','" & DataGridView1.Rows(row).Cells(5).Value.ToString.Trim & "','" & DataGridView1.Rows(row).Cells(6).Value.ToString.Trim & "')")
+                        str1.Add("INSERT INTO 收款单明细表(收款单号, 出库单号, 收款金额, 摘要)VALUES ('" & xh & "','" & SqlText(DataGridView1.Rows(row).Cells(0).Value.ToString.Trim) & "','" & SqlText(DataGridView1.Rows(row).Cells(5).Value.ToString.Trim) & "','" & SqlText(DataGridView1.Rows(row).Cells(6).Value.ToString.Trim) & "')")
                         If CDec(DataGridView1.Rows(row).Cells(3).Value) + CDec(DataGridView1.Rows(row).Cells(5).Value) = CDec(DataGridView1.Rows(row).Cells(2).Value) Then
                             tmp6 = "1"
                         Else
@@ -91,9 +92,9 @@ Partial Public Class 收款单
             myrd1 = objdb.myrd("SELECT 客户编号,来往金额 FROM 应收款汇总 where 客户编号 ='" & Txt_providerNum.Text.Trim & "'")
             Dim sum_leftcolumn As Decimal = 0
             If myrd1.Read Then
-                str1.Add("UPDATE 应收款汇总 SET 来往金额 =来往金额-'" & CDec(Txt_实收金额.Text.Trim) & "' where 客户编号 ='" & Txt_providerNum.Text.Trim & "'")
+                str1.Add("UPDATE 应收款汇总 SET 来往金额 =来往金额-'" & CDec(Txt_金额.Text.Trim) & "' where 客户编号 ='" & Txt_providerNum.Text.Trim & "'")
 
-                str1.Add("insert into   客户往来帐务明细 (  客户编号, 单据日期, 单据号码, 发生类型, 发生方式, 操作员, 上次金额, 发生金额, 结余金额, 备注)values('" & myrd1.GetValue(0).ToString.Trim & "','" & DateTimePicker1.Value & "','" & xh & "','" & Com_type.Text.Trim & "','" & Com_mode.Text.Trim & "','" & 登陆名 & "','" & myrd1.GetValue(1).ToString.Trim & "','" & -CDec(Txt_金额.Text.Trim) & "','" & CDec(myrd1.GetValue(1)) - CDec(Txt_金额.Text.Trim) & "','" & Txt_meno.Text.Trim & "')")
+                str1.Add("insert into   客户往来帐务明细 (  客户编号, 单据日期, 单据号码, 发生类型, 发生方式, 操作员, 上次金额, 发生金额, 结余金额, 备注)values('" & myrd1.GetValue(0).ToString.Trim & "','" & DateTimePicker1.Value & "','" & xh & "','" & Com_type.Text.Trim & "','" & Com_mode.Text.Trim & "','" & 登陆名 & "','" & myrd1.GetValue(1).ToString.Trim & "','" & -CDec(Txt_金额.Text.Trim) & "','" & CDec(myrd1.GetValue(1)) - CDec(Txt_金额.Text.Trim) & "','" & SqlText(Txt_meno.Text.Trim) & "')")
 
                 If Com_type.SelectedItem.Trim = "预收款" Then
                     If myrd1.GetValue(1) < 0 Then
@@ -103,19 +104,19 @@ Partial Public Class 收款单
                         sum_leftcolumn = CDec(Txt_金额.Text.Trim)
 
                     End If
-                    str1.Add("INSERT INTO    预收款明细表 (单号, 生成预收日期, 客户编号, 预收金额,结算方式, 银行, 开单人, 收款人, 备注)values('" & xh & "','" & DateTimePicker1.Value & "','" & myrd1.GetValue(0).ToString.Trim & "','" & Txt_金额.Text.Trim & "','" & Com_mode.Text.Trim & "','" & com_bank.Text.Trim & "','" & 登陆名 & "','" & Com_Payer.Text.Trim & "','" & Txt_meno.Text.Trim & "')")
+                    str1.Add("INSERT INTO    预收款明细表 (单号, 生成预收日期, 客户编号, 预收金额,结算方式, 银行, 开单人, 收款人, 备注)values('" & xh & "','" & DateTimePicker1.Value & "','" & myrd1.GetValue(0).ToString.Trim & "','" & Txt_金额.Text.Trim & "','" & Com_mode.Text.Trim & "','" & com_bank.Text.Trim & "','" & 登陆名 & "','" & Com_Payer.Text.Trim & "','" & SqlText(Txt_meno.Text.Trim) & "')")
                 End If
             Else
                 If Com_type.SelectedItem.Trim = "预收款" Then
-                    str1.Add("INSERT INTO 应收款汇总 (客户编号, 来往金额) VALUES ('" & Txt_providerNum.Text.Trim & "','" & -CDec(Txt_实收金额.Text.Trim) & "')")
-                    str1.Add("insert into   客户往来帐务明细 (  客户编号, 单据日期, 单据号码, 发生类型, 发生方式, 操作员, 上次金额, 发生金额, 结余金额, 备注)values('" & Txt_providerNum.Text.Trim & "','" & DateTimePicker1.Value & "','" & xh & "','" & Com_type.Text.Trim & "','" & Com_mode.Text.Trim & "','" & 登陆名 & "','0','" & -Txt_金额.Text.Trim & "','" & 0 - CDec(Txt_金额.Text.Trim) & "','" & Txt_meno.Text.Trim & "')")
+                    str1.Add("INSERT INTO 应收款汇总 (客户编号, 来往金额) VALUES ('" & Txt_providerNum.Text.Trim & "','" & -CDec(Txt_金额.Text.Trim) & "')")
+                    str1.Add("insert into   客户往来帐务明细 (  客户编号, 单据日期, 单据号码, 发生类型, 发生方式, 操作员, 上次金额, 发生金额, 结余金额, 备注)values('" & Txt_providerNum.Text.Trim & "','" & DateTimePicker1.Value & "','" & xh & "','" & Com_type.Text.Trim & "','" & Com_mode.Text.Trim & "','" & 登陆名 & "','0','" & -Txt_金额.Text.Trim & "','" & 0 - CDec(Txt_金额.Text.Trim) & "','" & SqlText(Txt_meno.Text.Trim) & "')")
                     sum_leftcolumn = CDec(Txt_金额.Text.Trim)
 
-                    str1.Add("INSERT INTO    预收款明细表 (单号, 生成预收日期, 客户编号, 预收金额,结算方式, 银行, 开单人, 收款人, 备注)values('" & xh & "','" & DateTimePicker1.Value & "','" & Txt_providerNum.Text.Trim & "','" & Txt_金额.Text.Trim & "','" & Com_mode.Text.Trim & "','" & com_bank.Text.Trim & "','" & 登陆名 & "','" & Com_Payer.Text.Trim & "','" & Txt_meno.Text.Trim & "')")
+                    str1.Add("INSERT INTO    预收款明细表 (单号, 生成预收日期, 客户编号, 预收金额,结算方式, 银行, 开单人, 收款人, 备注)values('" & xh & "','" & DateTimePicker1.Value & "','" & Txt_providerNum.Text.Trim & "','" & Txt_金额.Text.Trim & "','" & Com_mode.Text.Trim & "','" & com_bank.Text.Trim & "','" & 登陆名 & "','" & Com_Payer.Text.Trim & "','" & SqlText(Txt_meno.Text.Trim) & "')")
                 Else
-                    str1.Add("INSERT INTO 应收款汇总 (客户编号, 来往金额) VALUES ('" & Txt_providerNum.Text.Trim & "','" & CDec(Txt_实收金额.Text.Trim) & "')")
+                    str1.Add("INSERT INTO 应收款汇总 (客户编号, 来往金额) VALUES ('" & Txt_providerNum.Text.Trim & "','" & -CDec(Txt_金额.Text.Trim) & "')")
 
-                    str1.Add("insert into   客户往来帐务明细 (  客户编号, 单据日期, 单据号码, 发生类型, 发生方式, 操作员, 上次金额, 发生金额, 结余金额, 备注)values('" & Txt_providerNum.Text.Trim & "','" & DateTimePicker1.Value & "','" & xh & "','" & Com_type.Text.Trim & "','" & Com_mode.Text.Trim & "','" & 登陆名 & "','0','" & Txt_金额.Text.Trim & "','" & 0 - CDec(Txt_金额.Text.Trim) & "','" & Txt_meno.Text.Trim & "')")
+                    str1.Add("insert into   客户往来帐务明细 (  客户编号, 单据日期, 单据号码, 发生类型, 发生方式, 操作员, 上次金额, 发生金额, 结余金额, 备注)values('" & Txt_providerNum.Text.Trim & "','" & DateTimePicker1.Value & "','" & xh & "','" & Com_type.Text.Trim & "','" & Com_mode.Text.Trim & "','" & 登陆名 & "','0','" & -CDec(Txt_金额.Text.Trim) & "','" & 0 - CDec(Txt_金额.Text.Trim) & "','" & SqlText(Txt_meno.Text.Trim) & "')")
                 End If
             End If
 
@@ -151,7 +152,7 @@ Partial Public Class 收款单
 
             str = "INSERT INTO 帐号变化历史记录"
             str = str & " (相关帐号编号, 上次金额, 发生金额, 结存金额, 单据日期, 单据编号, 经手人, 发生类型, 票据号码, 实时日期, 摘要)"
-            str = str + (" VALUES('" & objdb.ReturnValue("select  银行编号 from 银行  where  银行名称='" & com_bank.SelectedItem & "'") & "', '" & objdb.ReturnValue("select  金额 from 银行  where  银行名称='" & com_bank.SelectedItem & "'") & "','" & Txt_实收金额.Text.Trim & "' , '" & CDec(objdb.ReturnValue("select  金额 from 银行  where  银行名称='" & com_bank.SelectedItem & "'")) + CDec(Txt_实收金额.Text.Trim) & "','" & DateTimePicker1.Value & "' , '" & xh & "','" & Tool_handler.Text & "' ,'" & Com_type.SelectedItem & "' , '','" & Now & "' , '" & Txt_meno.Text.Trim & "')")
+            str = str + (" VALUES('" & objdb.ReturnValue("select  银行编号 from 银行  where  银行名称='" & com_bank.SelectedItem & "'") & "', '" & objdb.ReturnValue("select  金额 from 银行  where  银行名称='" & com_bank.SelectedItem & "'") & "','" & Txt_实收金额.Text.Trim & "' , '" & CDec(objdb.ReturnValue("select  金额 from 银行  where  银行名称='" & com_bank.SelectedItem & "'")) + CDec(Txt_实收金额.Text.Trim) & "','" & DateTimePicker1.Value & "' , '" & xh & "','" & Tool_handler.Text & "' ,'" & Com_type.SelectedItem & "' , '','" & Now & "' , '" & SqlText(Txt_meno.Text.Trim) & "')")
             str1.Add(str)
 
             str1.Add("UPDATE 银行  SET 金额=金额+ '" & CDec(Txt_实收金额.Text.Trim) & "' where 银行名称='" & com_bank.SelectedItem & "'")
