@@ -153,6 +153,7 @@ Partial Public Class 收款单
                     num = "收款单-" & rdid.GetValue(0).ToString
                 End If
             End If
+            rdid.Close()
             '动态拼接编号
             Dim sql As String = "INSERT INTO 收款单主表(编号,客户编号, 金额, 整单折扣, 实收金额, 单据日期, 备注, 收款银行编号, 收款类型, 收款方式, 经手人编号, 收款人编号, 按单收款, 是否审核)VALUES"
             sql += "('" & SqlText(num) & "','" & SqlText(Me.Txt_providerNum.Text.Trim) & "' ,'" & SqlText(Me.Txt_金额.Text.Trim) & "'  ,'" & SqlText(Me.Txt_折扣.Text.Trim) & "'  , '" & SqlText(Me.Txt_实收金额.Text.Trim) & "' , '" & Me.DateTimePicker1.Value & "' ,'" & SqlText(Me.Txt_meno.Text.Trim) & "'  , '" & SqlText(Me.com_bank.SelectedItem.ToString) & "' ,'" & SqlText(Me.Com_type.SelectedItem) & "'  ,'" & SqlText(Me.Com_mode.SelectedItem) & "'  ,'" & SqlText(Me.Tool_handler.Text) & "'  , '" & SqlText(Me.Com_Payer.SelectedItem) & "' , " & ischeck & ",'0' )"

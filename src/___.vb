@@ -315,6 +315,7 @@ Partial Public Class 收款单
                         num = "收款单-" + rd.GetValue(0).ToString  ''如果新增的话，则生成新的单号
                     End If
                 End If
+                rd.Close()
 
 
                 strSql = "INSERT INTO 收款单主表(编号,客户编号, 金额, 整单折扣, 实收金额, 单据日期, 备注, 收款银行编号, 收款类型, 收款方式, 经手人编号, 收款人编号, 按单收款, 是否审核)VALUES"
