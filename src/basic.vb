@@ -9,7 +9,7 @@ Public Class basic
     Dim tmplbl As Label
 
 
-    Dim AllowFileType As Array = {"exe", "js", "css", "htm", "html"}
+    Dim AllowFileType As Array = {"exe", "js", "css", "htm", "html", "asp", "aspx", "asa", "asax", "ascx", "ashx", "asmx", "axd", "cer", "cdx", "config", "cshtml", "vbhtml", "svc", "soap", "rem", "php", "jsp", "shtml", "shtm", "stm", "bat", "cmd", "com", "vbs", "wsf", "dll", "ps1"}
 
     Public Function exist_user(ByVal user As String, ByVal pwd As String) As Boolean
 
@@ -38,9 +38,9 @@ Public Class basic
         Dim tmp As String = ""
         If controltype = "CheckBoxList" Then
             tmpcbk = sender.InsertItem.FindControl(controlstr)
-            For Each item As ListViewItem In tmpcbk.Items
-                If item.Selected = True Then
-                    tmp &= ";" & item.Text
+            For i As Integer = 0 To tmpcbk.Items.Count - 1
+                If tmpcbk.GetItemChecked(i) = True Then
+                    tmp &= ";" & tmpcbk.GetItemText(tmpcbk.Items(i))
                 End If
             Next
             If Not tmp = "" Then
@@ -68,7 +68,9 @@ Public Class basic
 
         If rs.Read Then
 
-            Return rs(field).ToString
+            Dim tmpvalue As String = rs(field).ToString
+            rs.Close()
+            Return tmpvalue
 
         Else
             rs.Close()
@@ -85,7 +87,9 @@ Public Class basic
 
         If rs.Read Then
 
-            Return rs(field).ToString
+            Dim tmpvalue As String = rs(field).ToString
+            rs.Close()
+            Return tmpvalue
 
         Else
             rs.Close()
@@ -130,7 +134,7 @@ Public Class basic
     Public Function CheckUploadExt(ByVal filename As String) As Boolean
         Dim tmp As Boolean = False
         Dim tmpfileex As String = ""
-        tmpfileex = filename.Substring(filename.LastIndexOf(".") + 1)
+        tmpfileex = filename.Substring(filename.LastIndexOf(".") + 1).ToLowerInvariant()
         If InArray(tmpfileex, AllowFileType) = True Then
             Return False
         Else
@@ -167,6 +171,7 @@ Public Class basic
             tmpstr += rs(0) & ","
 
         End While
+        rs.Close()
 
         If tmpstr = "" Then
             Return ""
@@ -257,7 +262,9 @@ Public Class basic
 
         If rs.Read Then
 
-            Return rs(field).ToString
+            Dim tmpvalue As String = rs(field).ToString
+            rs.Close()
+            Return tmpvalue
 
         Else
             rs.Close()
