@@ -539,6 +539,7 @@ Public Class database
             arr1.Add(dr.Item("col_name"))
             arr2.Add(dr.Item("columnsVisable"))
         End While
+        dr.Close()
         myvisableList.Add(arr1)
         myvisableList.Add(arr2)
         Return myvisableList
@@ -563,11 +564,14 @@ Public Class database
         objComm = New SqlCommand(proname, sqlConn)
         objComm.CommandType = CommandType.StoredProcedure
 
-        sqlConn.Open()
-        ' The row count converts to Boolean. Any nonzero count, including -1 under SET NOCOUNT ON,
-        ' gives True. Only 0 gives False.
-        IsOk = objComm.ExecuteNonQuery
-        sqlConn.Close()
+        Try
+            sqlConn.Open()
+            ' The row count converts to Boolean. Any nonzero count, including -1 under SET NOCOUNT ON,
+            ' gives True. Only 0 gives False.
+            IsOk = objComm.ExecuteNonQuery
+        Finally
+            sqlConn.Close()
+        End Try
         Return IsOk
     End Function
 #End Region
