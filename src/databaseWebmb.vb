@@ -64,7 +64,7 @@ Public Class databaseWebmb
         Catch ex As Exception
             If reader IsNot Nothing Then reader.Close()
             myconn.Close()
-            Exit Function
+            Throw
         End Try
     End Function
     Public Function myds(ByVal cmdText As String) As DataSet
@@ -178,7 +178,7 @@ Public Class databaseWebmb
         Catch ex As Exception
             ' i still holds the index of the failing statement, so the message shows its 1-based
             ' number.
-            MessageBox.Show("第 " & (i + 1).ToString & " 行数据报错！" & objarray.Item(i).ToString & ex.Message.ToString)
+            MessageBox.Show("第 " & (i + 1).ToString & " 行数据报错！" & If(i < objarray.Count, objarray.Item(i).ToString, "") & ex.Message.ToString)
             Dim sysex As SqlException
             Try
                 mytrans.Rollback()
@@ -376,6 +376,7 @@ Public Class databaseWebmb
 
 
         dsTree = myds(cmdtext)
+        If dsTree.Tables.Count = 0 Then Exit Sub
         ' Root nodes are the rows whose RowFilterField equals 0. Nodes are appended, so existing
         ' tree nodes are kept.
         AddTree(0, Nothing, RowFilterField, NodeText, NodeID, NodeUrl, objtree)
@@ -468,6 +469,7 @@ Public Class databaseWebmb
         Catch ex As Exception
             Return False
         Finally
+            If reader IsNot Nothing Then reader.Close()
         End Try
     End Function
     Public Function ReturnValue(ByVal str As String) As String
@@ -487,6 +489,7 @@ Public Class databaseWebmb
             End If
         Catch ex As Exception
         Finally
+            reader.Close()
         End Try
     End Function
     Public Function ReturnValueZero(ByVal str As String) As String
@@ -678,7 +681,7 @@ Public Class databaseWebmb
         Catch ex As Exception
             Return Nothing
         Finally
-            reader.Close()
+            If reader IsNot Nothing Then reader.Close()
         End Try
     End Function
     Public Function CreatDrp(ByVal objdrp As ComboBox, ByVal cmdstr As String, ByVal text As String, ByVal value As String) As ComboBox
@@ -705,7 +708,7 @@ Public Class databaseWebmb
         Catch ex As Exception
             Return Nothing
         Finally
-            reader.Close()
+            If reader IsNot Nothing Then reader.Close()
         End Try
     End Function
     Public Function CreatDrpSelectBlankItem(ByVal objdrp As ComboBox, ByVal cmdstr As String, ByVal text As String, ByVal value As String) As ComboBox
@@ -718,12 +721,12 @@ Public Class databaseWebmb
             Loop
             ' The blank item goes last, with value "".
             objdrp.Items.Add(New PrintWin.ComBOBoxItem("", ""))
-            objdrp.SelectedValue = ""
+            objdrp.SelectedIndex = objdrp.Items.Count - 1
             Return objdrp
         Catch ex As Exception
             Return Nothing
         Finally
-            reader.Close()
+            If reader IsNot Nothing Then reader.Close()
         End Try
     End Function
     Public Function CreatDrpSelectBlankItemZero(ByVal objdrp As ComboBox, ByVal cmdstr As String, ByVal text As String, ByVal value As String) As ComboBox
@@ -740,7 +743,7 @@ Public Class databaseWebmb
         Catch ex As Exception
             Return Nothing
         Finally
-            reader.Close()
+            If reader IsNot Nothing Then reader.Close()
         End Try
     End Function
     Public Function CheckPopedom(ByVal 用户 As String, ByVal 权限名称 As String) As Boolean
@@ -793,7 +796,8 @@ Public Class databaseWebmb
             ' Column names come from the first row. A later row with more cells than that row
             ' throws, and the import returns Nothing.
             For j = 0 To Sheet.GetRow(0).LastCellNum - 1
-                dtTable.Columns.Add(CType(Sheet.GetRow(0), HSSFRow).Cells.Item(j).ToString())
+                Dim headCell As HSSFCell = CType(Sheet.GetRow(0), HSSFRow).GetCell(j)
+                dtTable.Columns.Add(If(headCell Is Nothing, "", headCell.ToString()))
             Next
             While rows.MoveNext()
                 Dim row As HSSFRow = rows.Current
