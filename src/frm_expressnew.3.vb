@@ -138,6 +138,7 @@ Partial Public Class frm_expressnew
                     getbilldata(objtobillnum)
                 End If
             End If
+            kp.Dispose()
         Catch ex As Exception
             MsgBox("保存失败！")
             Exit Sub
@@ -152,7 +153,7 @@ Partial Public Class frm_expressnew
         Dim strtmp As String
         Dim strkehu1 As String
         Dim strjjr1 As String
-        Dim oraDa As OleDbDataReader
+        Dim oraDa As OleDbDataReader = Nothing
         Try
             strtmp = "SELECT 快递单编号, 运单号, 寄件人编号, 收件人编号, 订单编号, 买家ID, 采集明细编号, "
             strtmp = strtmp & "出库单编号, 打印时间, 是否打印, 删除标志, 作废标志, 卖家备注, 数量, 内件描述,"
@@ -229,6 +230,9 @@ Partial Public Class frm_expressnew
             ' stay the same in both places.
             Label46.Text = "当前正在编辑单据编号: " & objbilltmp
         Catch ex As Exception
+            If oraDa IsNot Nothing Then oraDa.Close()
+            Label46.Text = "当前正在编辑单据编号: " & objbilltmp
+            MsgBox("读取单据失败！" & ex.Message)
         End Try
     End Sub
 End Class
