@@ -116,7 +116,7 @@ Partial Public Class frm_tbdd
             End If
 
         Catch ex As Exception
-
+            Throw
         End Try
 
 
@@ -145,14 +145,16 @@ Partial Public Class frm_tbdd
                 End If
             End SyncLock
 
-            Dim myHttpWebResponse As HttpWebResponse = CType(myHttpWebRequest.GetResponse(), HttpWebResponse)
-            ' The text is decoded with the machine's ANSI code page, not the charset the response
-            ' declares.
-            Dim myStreamReader As New StreamReader(myHttpWebResponse.GetResponseStream, Encoding.Default)
-            Dim myString As String = myStreamReader.ReadToEnd()
-            Return myString
+            Using myHttpWebResponse As HttpWebResponse = CType(myHttpWebRequest.GetResponse(), HttpWebResponse)
+                ' The text is decoded with the machine's ANSI code page, not the charset the response
+                ' declares.
+                Using myStreamReader As New StreamReader(myHttpWebResponse.GetResponseStream, Encoding.Default)
+                    Dim myString As String = myStreamReader.ReadToEnd()
+                    Return myString
+                End Using
+            End Using
         Catch ex As Exception
-
+            Throw
         End Try
 
     End Function
@@ -170,9 +172,9 @@ Partial Public Class frm_tbdd
                 regexstr = objregex
                 Dim ex As Regex
                 If IgnoreCase Then
-                    ex = New Regex(regexstr)
-                Else
                     ex = New Regex(regexstr, RegexOptions.IgnoreCase)
+                Else
+                    ex = New Regex(regexstr)
                 End If
                 Dim mc As MatchCollection = ex.Matches(TranBody)
                 For Each m As Match In mc
@@ -232,7 +234,10 @@ Partial Public Class frm_tbdd
         ' the focused element.
         e.Cancel = True
         Dim newUrl As String = CType(sender, WebBrowser).Document.ActiveElement.GetAttribute("href")
-        WebBrowser2.Url = New Uri(newUrl)
+        Dim newUri As Uri = Nothing
+        If Uri.TryCreate(newUrl, UriKind.Absolute, newUri) Then
+            WebBrowser2.Url = newUri
+        End If
 
     End Sub
     ''' <summary>
@@ -246,9 +251,9 @@ Partial Public Class frm_tbdd
             Me.WebBrowser1.Document.GetElementById("TPL_username_1").InnerText = Me.Txt_tbzh.Text.Trim()
             SendKeys.SendWait("{Tab}")
 
-            ' SendKeys reads + ^ % ~ ( ) { } as key codes, so a password containing them is typed
-            ' differently.
-            SendKeys.SendWait(Me.Txt_tbmm.Text.Trim)
+            ' SendKeys reads + ^ % ~ ( ) { } [ ] as key codes, so each of them is wrapped in braces
+            ' to be typed literally.
+            SendKeys.SendWait(Regex.Replace(Me.Txt_tbmm.Text.Trim, "[+^%~(){}\[\]]", "{$0}"))
 
             ' The first button element on the page is taken as the submit button.
             Me.WebBrowser1.Document.GetElementsByTagName("button")(0).InvokeMember("click")
