@@ -10,7 +10,7 @@ Public Class sqliteDB
     Public Function gettb(ByVal CmdStr As String) As DataTable    '数据表
         Try
             Dim comm As SQLiteCommand
-            Dim conn As New SQLiteConnection(connectionString)
+            Using conn As New SQLiteConnection(connectionString)
 
             If (conn.State <> ConnectionState.Open) Then
                 conn.Open()
@@ -23,6 +23,7 @@ Public Class sqliteDB
             sda.Fill(ds)
 
             Return ds.Tables(0)
+            End Using
         Catch ex As Exception
             ' Any failure, including a statement that returns no result set, gives Nothing, so
             ' callers must check for Nothing.
@@ -32,7 +33,7 @@ Public Class sqliteDB
     Public Function myds(ByVal CmdStr As String) As DataSet    '数据表
         Try
             Dim comm As SQLiteCommand
-            Dim conn As New SQLiteConnection(connectionString)
+            Using conn As New SQLiteConnection(connectionString)
 
             If (conn.State <> ConnectionState.Open) Then
                 conn.Open()
@@ -45,6 +46,7 @@ Public Class sqliteDB
             sda.Fill(ds)
 
             Return ds
+            End Using
         Catch ex As Exception
             Return Nothing
         End Try
@@ -58,9 +60,10 @@ Public Class sqliteDB
 
             conn.Open()
             ' The connection stays open after return because the returned reader reads through it.
-            Return comm.ExecuteReader()
+            Return comm.ExecuteReader(CommandBehavior.CloseConnection)
         Catch ex As SQLiteException
             ' SQLite errors reach the caller as a plain Exception with only the message.
+            conn.Close()
             Throw New Exception(ex.Message)
         End Try
     End Function
