@@ -115,6 +115,7 @@ Partial Public Class Frm_KDimport
         Catch ex As Exception
 
         End Try
+        Return ""
     End Function
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         ' These locals share names with the combo box fields, so the controls must be reached
@@ -160,7 +161,7 @@ Partial Public Class Frm_KDimport
         ' the later fields keep the previous row's values, and the row is still added.
         For i As Integer = 0 To tempdt.Rows.Count - 1
             Try
-                Com_djbh = setvalue(Me.Com_djbh, Com_djhm, i, tempdt)
+                Com_djbh = setvalue(Me.Com_djbh, Com_djbh, i, tempdt)
                 Com_djhm = setvalue(Me.Com_djhm, Com_djhm, i, tempdt)
                 Com_date = setvalue(Me.Com_date, Com_date, i, tempdt)
                 Com_sffs = setvalue(Me.Com_sffs, Com_sffs, i, tempdt)
@@ -216,11 +217,14 @@ Partial Public Class Frm_KDimport
             ' SelectedRows stay valid while removing.
             For index = Me.DataGridView5.SelectedRows.Count - 1 To 0 Step -1
                 '按照选定行集合的索引顺序进行删除
-                Me.DataGridView5.Rows.RemoveAt(Me.DataGridView5.SelectedRows.Item(index).Index)
+                If Not Me.DataGridView5.SelectedRows.Item(index).IsNewRow Then
+                    Me.DataGridView5.Rows.RemoveAt(Me.DataGridView5.SelectedRows.Item(index).Index)
+                End If
             Next
             ' This message is shown even when no row was selected.
             MsgBox(" 删除成功！")
         Catch ex As Exception
+            MsgBox(ex.Message.ToString)
         End Try
     End Sub
 
