@@ -224,4 +224,14 @@ Public Class CustomerTests
             Assert.Equal(db.Value("select 编号 from 车位号管理 where 车位号='A-01'"), Frm_CheWei.objrowID)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub 没有车位时选择不出错()
+        Using db As New TestDb, f As New Frm_CheWei, m As New Modal()
+            f.Show()
+            f.ToolStripButton5.PerformClick()
+            Assert.Equal({"没有选择记录！"}, m.Messages)
+            Assert.True(f.Visible)
+        End Using
+    End Sub
 End Class
