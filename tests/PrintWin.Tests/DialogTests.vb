@@ -50,6 +50,19 @@ Public Class DialogTests
     End Sub
 
     <Fact>
+    Public Sub SetTableRenamesTheHeaderWithoutDetailLines()
+        Using t As New TestDb, m As New Modal
+            Using f As New Global.PrintWin.Frm_SetTable
+                f.Show()
+                f.TextBox2.Text = ""
+                f.Button2.PerformClick()
+            End Using
+            Assert.Equal({"更新成功!"}, m.Messages)
+            Assert.Equal("制单人", t.Value("select 转换后列名 from 自定义字段对应表 where 表名='送货单' and 字段名='经手人'"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ShowpictureAsViewerTogglesZoomOnClick()
         Using f As New Global.PrintWin.Frm_showpicture
             f.PictureBox1.Image = New Bitmap(8, 8)
