@@ -96,13 +96,12 @@ Public Class Frm_shysqk
 
 
         Try
-            ' When opened for Frm_sksj, the form returns the chosen 编号 through objbill. Setting
-            ' DialogResult closes the modal form once this handler returns, so the later
-            ' assignment is still seen. The shared flag is cleared so the next opening goes to the
-            ' editor. A missing CurrentRow is swallowed.
+            ' When opened for Frm_sksj, the form returns the chosen 编号 through objbill, set
+            ' before DialogResult closes the modal form. The shared flag is cleared so the next
+            ' opening goes to the editor. A missing CurrentRow is swallowed.
             If isfromsksj Then
-                DialogResult = Windows.Forms.DialogResult.OK
                 objbill = DataGridView5.CurrentRow.Cells("编号").Value.ToString
+                DialogResult = Windows.Forms.DialogResult.OK
                 isfromsksj = False
             Else
                 Dim fm As New Frm_sksj
@@ -148,7 +147,7 @@ Public Class Frm_shysqk
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message.ToString)
         End Try
 
     End Sub
@@ -254,14 +253,14 @@ Public Class Frm_shysqk
                         ' culture's short format.
                         objstr = " where " + SqlName(ToolStripComboBox4.Text.Trim()) + " = " + SqlNumber(ToolStripTextBox1.Text.Trim()) + " and  format(单据日期,'yyyy-mm-dd')=#" + DateTimePicker1.Value.ToShortDateString() + "#"
                     Else
-                        objstr = " where " + SqlName(ToolStripComboBox4.Text.Trim()) + " = " + SqlNumber(ToolStripTextBox1.Text.Trim()) + " and 单据日期 >=#" + DateTimePicker1.Value.ToShortDateString() + "# and 单据日期<=#" + DateTimePicker2.Value.ToShortDateString() + "#"
+                        objstr = " where " + SqlName(ToolStripComboBox4.Text.Trim()) + " = " + SqlNumber(ToolStripTextBox1.Text.Trim()) + " and 单据日期 >=#" + DateTimePicker1.Value.ToString("yyyy-MM-dd") + "# and 单据日期<#" + DateTimePicker2.Value.Date.AddDays(1).ToString("yyyy-MM-dd") + "#"
                     End If
                 Else
 
                     If DateTimePicker2.Value.ToShortDateString = DateTimePicker1.Value.ToShortDateString Then
                         objstr = " where " + SqlName(ToolStripComboBox4.Text.Trim()) + " like '%" + SqlText(ToolStripTextBox1.Text.Trim()) + "%' and   format(单据日期,'yyyy-mm-dd')=#" + DateTimePicker1.Value.ToShortDateString() + "#"
                     Else
-                        objstr = " where " + SqlName(ToolStripComboBox4.Text.Trim()) + " like '%" + SqlText(ToolStripTextBox1.Text.Trim()) + "%' and 单据日期 >=#" + DateTimePicker1.Value.ToShortDateString() + "# and 单据日期<=#" + DateTimePicker2.Value.ToShortDateString() + "#"
+                        objstr = " where " + SqlName(ToolStripComboBox4.Text.Trim()) + " like '%" + SqlText(ToolStripTextBox1.Text.Trim()) + "%' and 单据日期 >=#" + DateTimePicker1.Value.ToString("yyyy-MM-dd") + "# and 单据日期<#" + DateTimePicker2.Value.Date.AddDays(1).ToString("yyyy-MM-dd") + "#"
                     End If
                 End If
                 objstr3 = objstr3 + objstr
@@ -279,7 +278,7 @@ Public Class Frm_shysqk
             End If
             rowcount()
         Catch ex As Exception
-
+            MsgBox(ex.Message.ToString)
         End Try
     End Sub
 
