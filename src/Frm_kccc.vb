@@ -68,7 +68,8 @@ Public Class Frm_kccc
             End While
             objdbole.backTrans2(arr)
         Catch ex As Exception
-
+            ErrorInfo.objex = ex
+            ErrorInfo.ShowDialog()
         Finally
             objrd.Close()
         End Try
