@@ -115,6 +115,21 @@ Public Class Frm_kfyshzTests
             Assert.Empty(m.Messages)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub 日期范围含结束日的单据()
+        Using db As New TestDb, m As New Modal, f As New Frm_kfyshz
+            开单("甲", "D1", "A", 10, 10, "D2", "A", 5, 10)
+            f.Show()
+            f.CheckBox1.Checked = True
+            f.DateTimePicker1.Value = #12/1/2026#
+            f.DateTimePicker2.Value = #12/2/2026#
+            f.ToolStripTextBox1.Text = "甲"
+            f.ToolStripButton6.PerformClick()
+            Assert.Equal({"D1", "D2"}, 出库单号(f.DataGridView5))
+            Assert.Empty(m.Messages)
+        End Using
+    End Sub
 End Class
 
 Public Class Frm_kfwlzwmxTests
