@@ -162,6 +162,19 @@ Public Class Frm_kfwlzwmxTests
             Assert.Empty(m.Messages)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub 帐务明细的删除不删同编号的单据()
+        Using db As New TestDb, m As New Modal("Yes"), f As New Frm_kfwlzwmx
+            开单("甲", "D1", "A", 10, 10)
+            db.Db().mycmd("insert into 客户往来帐务明细 (客户编号, 单据号码, 发生金额) values ('K甲', '收款单-1', 100)")
+            f.Show()
+            选中(f.DataGridView5, 0)
+            f.ToolStripButton3.PerformClick()
+            Assert.Equal("1", db.Value("select count(*) from 收款收据"))
+            Assert.Equal("1", db.Value("select count(*) from 收据明细"))
+        End Using
+    End Sub
 End Class
 
 ''' <summary>A bill made and saved in Frm_sksj shows in the lists.</summary>
