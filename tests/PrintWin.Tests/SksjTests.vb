@@ -203,6 +203,23 @@ Public Class SksjTests
             Assert.Equal("60", t.Value("select count(*) from 收款收据"))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub PickingACustomerFillsHisCustomFields()
+        Using t As New TestDb, m As New Modal
+            t.Db().mycmd("insert into 客户资料 (客户编码, 单位名称, 姓名, 手机, 电话, 地址, 自定义1, 自定义2, 自定义3, 自定义4, 自定义5) values ('K001', '李四商行', '李四', '13900000000', '', '示例路2号', '甲', '乙', '丙', '丁', '戊')")
+            Using f As New Global.PrintWin.Frm_sksj
+                f.Show()
+                f.txt_fkrmc.Text = "李四"
+                f.DataGridView1.Rows(0).Selected = True
+                GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.DataGridView1, {EventArgs.Empty})
+                Assert.Equal("李四商行", f.txt_fkrmc.Text)
+                Assert.Equal({"甲", "乙", "丙", "丁", "戊"}, {f.Txt_zdy1.Text, f.Txt_zdy2.Text, f.Txt_zdy3.Text, f.Txt_zdy4.Text, f.Txt_zdy5.Text})
+                f.Hide()
+            End Using
+            Assert.Empty(m.Messages)
+        End Using
+    End Sub
 End Class
 
 ''' <summary>Frm_selectSKbill (查询收据\送货单): the filters and deleting bills.</summary>
