@@ -220,6 +220,39 @@ Public Class SksjTests
             Assert.Empty(m.Messages)
         End Using
     End Sub
+
+    ''' <summary>A bill without 送货日期, 打印时间 and 收款状态 opens through 首张, 查询已开单据 and the bill list.</summary>
+    <Fact>
+    Public Sub ABillWithoutDeliveryDateOrPrintTimeOpens()
+        Using t As New TestDb, m As New Modal
+            AddProducts(t)
+            t.Db().mycmd("insert into 收款收据 (模板名称, 单据号码, 单据日期, 付款类型, 付款人名称, 联系电话, 联系地址, 备注, 摘要, 会计, 出纳, 收款人, 经手人, 复核人, 记帐人, 金额, 自定义1, 自定义2, 自定义3, 自定义4, 自定义5) values ('', 'D1', '2026-01-05', '现金', '王五', '', '', '', '', '', '', '', '', '', '', 12.5, '', '', '', '', '')")
+            t.Db().mycmd("insert into 收据明细 (单据编号, 货号, 数量, 单价, 金额) values (1, 'A01', 5, 2.5, 12.5)")
+            Dim shown = Function(f As Global.PrintWin.Frm_sksj) f.txt_fkrmc.Text & "|" & f.DataGridView5.Rows(0).Cells("货号").Value.ToString & "|" & f.Label35.Text & "|" & f.Label33.Text
+            Using f As New Global.PrintWin.Frm_sksj
+                f.Show()
+                f.ToolStripButton24.PerformClick()
+                Assert.Equal("王五|A01|未收款|未打印", shown(f))
+                f.txt_fkrmc.Text = ""
+                f.DataGridView5.Rows.Clear()
+                m.OnDialog = Sub(d)
+                                 Dim s = CType(d, Global.PrintWin.Frm_selectSKbill)
+                                 s.DataGridView5.CurrentCell = s.DataGridView5.Rows(0).Cells(0)
+                                 s.ToolStripButton1.PerformClick()
+                             End Sub
+                f.ToolStripButton6.PerformClick()
+                Assert.Equal("王五|A01|未收款|未打印", shown(f))
+                f.Hide()
+            End Using
+            Using f As New Global.PrintWin.Frm_sksj
+                f.objtobillnum = "1"
+                f.Show()
+                Assert.Equal("王五|A01|未收款|未打印", shown(f))
+                f.Hide()
+            End Using
+            Assert.Empty(m.Messages)
+        End Using
+    End Sub
 End Class
 
 ''' <summary>Frm_selectSKbill (查询收据\送货单): the filters and deleting bills.</summary>
