@@ -63,7 +63,7 @@ Partial Public Class Frm_sksj
                 End If
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
 

@@ -14,9 +14,9 @@ Partial Public Class Frm_sksj
 #Region "瓷砖样式销货单"
 
     ''' <summary>
-    ''' Fills in a product row once a name is entered in 品名. Any error is silently swallowed and the
-    ''' row is left as far as it got. The order matters: defaults, then amounts, then the item
-    ''' number.
+    ''' Fills in a product row once a name is entered in 品名. An error in the amounts is swallowed;
+    ''' any other error is shown and the row is left as far as it got. The order matters:
+    ''' defaults, then amounts, then the item number.
     ''' </summary>
     Private Sub samehuoHaoNoSamePingFangMiXiShu()
         Try
@@ -70,6 +70,7 @@ Partial Public Class Frm_sksj
                 End If
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     ''' <summary>

@@ -14,7 +14,7 @@ Partial Public Class Frm_sksj
 
     ''' <summary>
     ''' Runs only when the edited cell is in 品名 and holds text. It resets the line's inputs,
-    ''' recomputes the line, then gives it a new 货号. Any exception is swallowed.
+    ''' recomputes the line, then gives it a new 货号. An exception outside the amounts is shown.
     ''' </summary>
     Private Sub samehuoHaoNoSamePingMing()
         Try
@@ -71,7 +71,7 @@ Partial Public Class Frm_sksj
                 End If
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
