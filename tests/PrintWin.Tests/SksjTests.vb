@@ -259,6 +259,11 @@ Public Class SksjTests
         Assert.Equal({5D, 20D}, Calc("update 系统配置 set 项值='1' where 编号 in (16,25,29);update 自定义字段对应表 set 转换后列名='平边单价' where 表名='送货单明细' and 字段名='加工单价';update 自定义字段对应表 set 是否显示='1' where 表名='送货单明细' and 字段名='加工金额'",
                      {"数量", 2, "平方数", 1, "备注1", 4, "加工金额", 20}, "加工金额", "加工单价", "加工金额"))
     End Sub
+
+    <Fact>
+    Public Sub PlainModeAmountTypedBackSolvesTheQuantityAndItsTotalArea()
+        Assert.Equal({12D, 24D}, Calc("", {"数量", 1, "平方数", 2, "单价", 25, "金额", 300}, "金额", "数量", "总平方数"))
+    End Sub
 End Class
 
 ''' <summary>Frm_selectSKbill (查询收据\送货单): the filters and deleting bills.</summary>
