@@ -7,7 +7,7 @@ Partial Public Class Frm_sksj
     ''' 系统配置 item 32.
     ''' </summary>
     Private Sub 钢铁ToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles 钢铁ToolStripMenuItem.Click
-        ' If any call here throws, the empty Catch ends the handler with no message. Statements
+        ' If any call here throws, the Catch ends the handler and shows its message. Statements
         ' already run are not undone here, and the remaining ones, including the grid and product
         ' refreshes, are skipped. The table can then hold a mix of this preset and the previous
         ' one.
@@ -97,8 +97,8 @@ Partial Public Class Frm_sksj
             ' labels and the new options are stored.
             ChangeproductFilde()
 
-        Catch
-
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -177,8 +177,8 @@ Partial Public Class Frm_sksj
             objdb.mycmd("update 系统配置 set 项值='" & 1 & "' where 编号=" & 29 & "")
             ChangeproductFilde()
 
-        Catch
-
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
 
 
@@ -266,8 +266,8 @@ Partial Public Class Frm_sksj
             ' product fields.
             ChangeproductFilde()
 
-        Catch
-
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
 
 

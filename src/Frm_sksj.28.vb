@@ -216,8 +216,9 @@ Partial Public Class Frm_sksj
             objdb.mycmd("update 系统配置 set 项值='0' where 编号=" & 26 & "")
             objdb.mycmd("update 系统配置 set 项值='0' where 编号=" & 29 & "")
             objdb.mycmd("update 系统配置 set 项值='0' where 编号=" & 32 & "")
+            ChangeproductFilde()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     Private Sub 单栏收据_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 单栏收据.Click
@@ -271,7 +272,7 @@ Partial Public Class Frm_sksj
             objdb.mycmd("update 系统配置 set 项值='0' where 编号=" & 34 & "")
             TranFrom()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 #End Region
