@@ -104,6 +104,19 @@ Public Class 收款单Tests
             Assert.False(f.ToolStripButton7.Enabled)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub 备注带撇号的收款单审核记入往来帐()
+        Using db As New TestDb, m As New Modal, f As New 收款单
+            开单("甲", "D1", "A", 10, 10)
+            f.Show()
+            填写(f, "100")
+            f.Txt_meno.Text = "O'Neil 货款"
+            f.ToolStripButton4.PerformClick()
+            Assert.Equal({"审核收款单成功！"}, m.Messages)
+            Assert.Equal("O'Neil 货款|-100", db.Value("select 备注 || '|' || CAST(发生金额 AS INTEGER) from 客户往来帐务明细 where 单据号码='收款单-1'"))
+        End Using
+    End Sub
 End Class
 
 Public Class Frm_shmxTests
