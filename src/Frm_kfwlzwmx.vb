@@ -7,7 +7,7 @@ Imports System.IO
 Public Class Frm_kfwlzwmx
     Inherits System.Windows.Forms.Form
     Private objdbole As New databaseOle
-    Private ledgerView As Object
+    Private ledgerView As DataView
 
     Private Sub Frm_selectSKbill_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim objsql As String

@@ -260,8 +260,7 @@ Partial Public Class Frm_sksj
             Dim objstr As String = objdb.objstr
             Using conn As New OleDbConnection(objstr)
             conn.Open()
-            Dim insertString As String = selectstr
-            Using cmd As New OleDbCommand(insertString, conn)
+            Using cmd As New OleDbCommand(selectstr, conn)
 
             ' The buffer stays Nothing when there is no picture or saving it failed, and the value
             ' 10 is bound in place of image bytes.
