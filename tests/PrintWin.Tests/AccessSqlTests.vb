@@ -10,10 +10,10 @@ Public Class AccessSqlTests
         Using t As New TestDb
             Dim db = t.Db()
             db.mycmd("insert into 客户资料 (单位名称) values ('甲'), ('乙'), ('丙')")
-            ' Frm_sjrinfo.2
+            ' Frm_sjrinfo.RecordEditor
             Assert.Equal("3", db.ReturnValue("select top 1 客户编号 FROM 客户资料 order by 客户编号 desc"))
             Assert.Equal("2", db.ReturnValue("select top 1 max(客户编号) FROM 客户资料 Where 客户编号< " & 3))
-            ' Frm_sksj.19: the two newest lines of this payer and of the others
+            ' Frm_sksj.ProductLookup: the two newest lines of this payer and of the others
             db.mycmd("insert into 商品清单 (货号) values ('A1')")
             db.mycmd("insert into 收款收据 (付款人名称) values ('P'), ('P'), ('P'), ('Q')")
             db.mycmd("insert into 收据明细 (单据编号, 货号, 单价) values (1, 'A1', 1), (2, 'A1', 2), (3, 'A1', 3), (4, 'A1', 4)")
@@ -39,7 +39,7 @@ Public Class AccessSqlTests
             Using t As New TestDb
                 Dim db = t.Db()
                 Dim d As New Date(2026, 3, 5, 14, 30, 0)
-                ' written as Frm_sksj.13 writes 单据日期: DateTimePicker.Value.ToString
+                ' written as Frm_sksj.BillSave writes 单据日期: DateTimePicker.Value.ToString
                 For Each day In {d.AddMonths(-1), d, d.AddDays(1), d.AddDays(10)}
                     db.mycmd("insert into 收款收据 (单据日期, 付款人名称) values ('" & day.ToString & "', 'A')")
                 Next
@@ -96,7 +96,7 @@ Public Class AccessSqlTests
         Using t As New TestDb
             Dim db = t.Db()
             db.mycmd("insert into 客户资料 (单位名称, 省份, 县市, 区镇, 地址) values ('甲公司', '广东省', '深圳市', '南山区', '科技园1号'), ('乙公司', '广东省', '广州市', '', '天河路2号')")
-            ' Frm_sksj.14: the customer pop-up's address
+            ' Frm_sksj.BillCommands: the customer pop-up's address
             Dim rows = db.myds("SELECT 客户编码, 单位名称, 姓名, 手机, 电话, 省份 + 县市 + 区镇 + 地址 AS 地址 FROM 客户资料 where 单位名称 like '%公司%' order by 客户编号").Tables(0).Rows
             Assert.Equal({"广东省深圳市南山区科技园1号", "广东省广州市天河路2号"}, {rows(0)("地址"), rows(1)("地址")})
         End Using

@@ -1,5 +1,5 @@
 ' 收款单's designer (none came with the files), written from the controls its code uses. Buttons: 5 选择收款单,
-' 7 保存 (___.3), 4 审核 (___.2), 9 关闭; 3 (the older 保存 of ___.vb), 11 取消审核 and 12 打印 have no code
+' 7 保存 (收款单.Saving), 4 审核 (收款单.Approval), 9 关闭; 3 (the older 保存 of 收款单.vb), 11 取消审核 and 12 打印 have no code
 ' of their own beyond being enabled and disabled, so they stay hidden.
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Class 收款单
