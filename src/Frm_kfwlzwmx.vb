@@ -7,15 +7,13 @@ Imports System.IO
 Public Class Frm_kfwlzwmx
     Inherits System.Windows.Forms.Form
     Private objdbole As New databaseOle
-    Private ledgerView As DataView
 
     Private Sub Frm_selectSKbill_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim objsql As String
         ' The field list below is built from these column headers, so a column left out here
         ' cannot be chosen as a search field.
         objsql = "SELECT 编号	,客户编号,客户名称,单据日期,单据号码,发生类型,发生方式,操作员,上次金额,发生金额,结余金额,备注  FROM 客户往来帐务明细  "
-        ledgerView = objdbole.myds(objsql).Tables(0).DefaultView
-        DataGridView5.DataSource = ledgerView
+        DataGridView5.DataSource = objdbole.myds(objsql).Tables(0).DefaultView
         rowcount()
 
         ToolStripComboBox4.Items.Clear()
@@ -164,7 +162,7 @@ Public Class Frm_kfwlzwmx
     End Sub
 
     Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
-        If DataGridView5.DataSource Is ledgerView Then
+        If DataGridView5.Columns.Contains("发生金额") Then
             MsgBox("当前显示的是往来帐务明细，不能删除！")
             Exit Sub
         End If
