@@ -157,7 +157,6 @@ Partial Public Class Frm_sksj
 
                 Call jxrow2()
             End If
-            ord.Close()
             End Using
         Catch ex As Exception
 
@@ -359,7 +358,6 @@ Partial Public Class Frm_sksj
 
                                         ResetValues()
                                     End If
-                                    ord2.Close()
                                     End Using
                                 End If
                             End If
@@ -373,7 +371,6 @@ Partial Public Class Frm_sksj
                         Exit Sub
                     End If
                 End If
-                ord.Close()
                 End Using
             Catch ex As Exception
 
