@@ -27,13 +27,13 @@ Partial Public Class Frm_sksj
                     strfktime = Now.ToString
                 End If
                 Dim strSsql As String = "update 收款收据 set " & _
-                                                    " 业务员='" & Com_ywy.Text.Trim & "', 送货日期='" & dtp_shrq.Value.ToShortDateString & "',收款时间='" & strfktime & "',收款状态='" & strzt & "',打印时间='" & strtime & "',打印人='" & strtemp & "',应收金额='" & txt_je.Text & "',实收金额='" & txt_sfje.Text & "',找零金额='" & txt_zl.Text & "', " & _
-                                                    " 模板名称='" & Com_mb.Text & "', " & _
-                                                    "单据号码='" & txt_djhm.Text & "', 单据日期='" & 开单日期DateTimePicker.Value.ToString & "', 付款类型='" & Com_fklx.Text.Trim & "', 付款人名称='" & txt_fkrmc.Text.Trim & "', 联系电话='" & Txt_phone.Text.Trim & "', 联系地址= '" & txt_address.Text.Trim & "', " & _
-                                                    "备注='" & txt_remark.Text & "', 摘要='" & Com_zy.Text.Trim & "', 会计='" & Com_kj.Text & "', 出纳='" & Com_cn.Text & "' , 收款人='" & Com_skr.Text & "', 经手人='" & Com_jsr.Text & "', 复核人='" & Com_fhr.Text & "', 记帐人='" & Com_jzr.Text & "', 金额= '" & txt_je.Text.Trim & "', 自定义1='" & Txt_zdy1.Text & "' , 自定义2='" & Txt_zdy2.Text & "', " & _
-                                                    " 自定义3='" & Txt_zdy3.Text & "' , 自定义4='" & Txt_zdy4.Text & "', 自定义5='" & Txt_zdy5.Text & "',联系人='" & Txt_lxr.Text & "',送货方式='" & Com_shfs.Text & "' " & _
+                                                    " 业务员=?, 送货日期=?,收款时间=?,收款状态=?,打印时间=?,打印人=?,应收金额=?,实收金额=?,找零金额=?, " & _
+                                                    " 模板名称=?, " & _
+                                                    "单据号码=?, 单据日期=?, 付款类型=?, 付款人名称=?, 联系电话=?, 联系地址= ?, " & _
+                                                    "备注=?, 摘要=?, 会计=?, 出纳=? , 收款人=?, 经手人=?, 复核人=?, 记帐人=?, 金额= ?, 自定义1=? , 自定义2=?, " & _
+                                                    " 自定义3=? , 自定义4=?, 自定义5=?,联系人=?,送货方式=? " & _
                                                     " where 编号=" & objbill
-                mysqlList.Add(strSsql)
+                mysqlList.Add(New Object() {strSsql, Com_ywy.Text.Trim, dtp_shrq.Value.ToShortDateString, strfktime, strzt, strtime, strtemp, txt_je.Text, txt_sfje.Text, txt_zl.Text, Com_mb.Text, txt_djhm.Text, 开单日期DateTimePicker.Value.ToString, Com_fklx.Text.Trim, txt_fkrmc.Text.Trim, Txt_phone.Text.Trim, txt_address.Text.Trim, txt_remark.Text, Com_zy.Text.Trim, Com_kj.Text, Com_cn.Text, Com_skr.Text, Com_jsr.Text, Com_fhr.Text, Com_jzr.Text, txt_je.Text.Trim, Txt_zdy1.Text, Txt_zdy2.Text, Txt_zdy3.Text, Txt_zdy4.Text, Txt_zdy5.Text, Txt_lxr.Text, Com_shfs.Text})
                 mysqlList.Add("delete from 收据明细 where 单据编号=" & objbill)
                 For i As Integer = 0 To DataGridView5.RowCount - 1
                     If Not DataGridView5.Rows(i).Cells(0).Value Is Nothing Then
@@ -46,8 +46,8 @@ Partial Public Class Frm_sksj
 
                         strsql = strsql & " (让利,货号, 重量,批次,颜色,条码,数量, 单价, 金额, 折扣, 折后金额, 备注,备注1,备注2,备注3,备注4,单据编号,加工单价,加工金额,其它费用,税率,税额,总金额,单位,规格,平方数,总平方数,备注5,备注6,备注7,备注8,备注9,备注10)"
                         '填入客户资料
-                        strsql = strsql & "  VALUES('" & DataGridView5.Rows(i).Cells("让利").Value.ToString.Trim() & "','" & DataGridView5.Rows(i).Cells("货号").Value.ToString.Trim() & "', '" & DataGridView5.Rows(i).Cells("重量").Value.ToString.Trim() & "','" & DataGridView5.Rows(i).Cells("批次").Value.ToString.Trim() & "','" & DataGridView5.Rows(i).Cells("颜色").Value.ToString.Trim() & "','" & DataGridView5.Rows(i).Cells("条码").Value.ToString.Trim() & "','" & DataGridView5.Rows(i).Cells("数量").Value.ToString.Trim() & "' ,'" & DataGridView5.Rows(i).Cells("单价").Value.ToString.Trim() & "' ,'" & DataGridView5.Rows(i).Cells("金额").Value.ToString.Trim() & "' ,'" & DataGridView5.Rows(i).Cells("折扣").Value.ToString.Trim() & "' ,'" & DataGridView5.Rows(i).Cells("折后金额").Value.ToString.Trim() & "' , '" & DataGridView5.Rows(i).Cells("备注").Value.ToString.Trim() & "', '" & DataGridView5.Rows(i).Cells("备注1").Value.ToString.Trim() & "', '" & DataGridView5.Rows(i).Cells("备注2").Value.ToString.Trim() & "', '" & DataGridView5.Rows(i).Cells("备注3").Value.ToString.Trim() & "', '" & DataGridView5.Rows(i).Cells("备注4").Value.ToString.Trim() & "','" & objbill & "','" & DataGridView5.Rows(i).Cells("加工单价").Value.ToString.Trim() & "','" & DataGridView5.Rows(i).Cells("加工金额").Value.ToString.Trim() & "','" & DataGridView5.Rows(i).Cells("其它费用").Value.ToString.Trim() & "','" & DataGridView5.Rows(i).Cells("税率").Value.ToString.Trim() & "','" & DataGridView5.Rows(i).Cells("税额").Value.ToString.Trim() & "','" & DataGridView5.Rows(i).Cells("总金额").Value.ToString.Trim() & "','" & DataGridView5.Rows(i).Cells("单位").Value.ToString.Trim() & "','" & DataGridView5.Rows(i).Cells("规格").Value.ToString.Trim() & "','" & DataGridView5.Rows(i).Cells("平方数").Value.ToString.Trim() & "','" & DataGridView5.Rows(i).Cells("总平方数").Value.ToString.Trim() & "', '" & DataGridView5.Rows(i).Cells("备注5").Value.ToString.Trim() & "','" & DataGridView5.Rows(i).Cells("备注6").Value.ToString.Trim() & "','" & DataGridView5.Rows(i).Cells("备注7").Value.ToString.Trim() & "','" & DataGridView5.Rows(i).Cells("备注8").Value.ToString.Trim() & "','" & DataGridView5.Rows(i).Cells("备注9").Value.ToString.Trim() & "','" & DataGridView5.Rows(i).Cells("备注10").Value.ToString.Trim() & "')"
-                        mysqlList.Add(strsql)
+                        strsql = strsql & "  VALUES(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)"
+                        mysqlList.Add(New Object() {strsql, DataGridView5.Rows(i).Cells("让利").Value.ToString.Trim(), DataGridView5.Rows(i).Cells("货号").Value.ToString.Trim(), DataGridView5.Rows(i).Cells("重量").Value.ToString.Trim(), DataGridView5.Rows(i).Cells("批次").Value.ToString.Trim(), DataGridView5.Rows(i).Cells("颜色").Value.ToString.Trim(), DataGridView5.Rows(i).Cells("条码").Value.ToString.Trim(), DataGridView5.Rows(i).Cells("数量").Value.ToString.Trim(), DataGridView5.Rows(i).Cells("单价").Value.ToString.Trim(), DataGridView5.Rows(i).Cells("金额").Value.ToString.Trim(), DataGridView5.Rows(i).Cells("折扣").Value.ToString.Trim(), DataGridView5.Rows(i).Cells("折后金额").Value.ToString.Trim(), DataGridView5.Rows(i).Cells("备注").Value.ToString.Trim(), DataGridView5.Rows(i).Cells("备注1").Value.ToString.Trim(), DataGridView5.Rows(i).Cells("备注2").Value.ToString.Trim(), DataGridView5.Rows(i).Cells("备注3").Value.ToString.Trim(), DataGridView5.Rows(i).Cells("备注4").Value.ToString.Trim(), objbill, DataGridView5.Rows(i).Cells("加工单价").Value.ToString.Trim(), DataGridView5.Rows(i).Cells("加工金额").Value.ToString.Trim(), DataGridView5.Rows(i).Cells("其它费用").Value.ToString.Trim(), DataGridView5.Rows(i).Cells("税率").Value.ToString.Trim(), DataGridView5.Rows(i).Cells("税额").Value.ToString.Trim(), DataGridView5.Rows(i).Cells("总金额").Value.ToString.Trim(), DataGridView5.Rows(i).Cells("单位").Value.ToString.Trim(), DataGridView5.Rows(i).Cells("规格").Value.ToString.Trim(), DataGridView5.Rows(i).Cells("平方数").Value.ToString.Trim(), DataGridView5.Rows(i).Cells("总平方数").Value.ToString.Trim(), DataGridView5.Rows(i).Cells("备注5").Value.ToString.Trim(), DataGridView5.Rows(i).Cells("备注6").Value.ToString.Trim(), DataGridView5.Rows(i).Cells("备注7").Value.ToString.Trim(), DataGridView5.Rows(i).Cells("备注8").Value.ToString.Trim(), DataGridView5.Rows(i).Cells("备注9").Value.ToString.Trim(), DataGridView5.Rows(i).Cells("备注10").Value.ToString.Trim()})
                     End If
                 Next
             Catch ex As Exception
@@ -55,7 +55,7 @@ Partial Public Class Frm_sksj
             End Try
             Dim ipHost As IPHostEntry = Dns.GetHostByName(Dns.GetHostName())
             Dim ipAddr As IPAddress = ipHost.AddressList(0)
-            mysqlList.Add("insert into 操作日志 (登陆名,操作内容,操作时间,系统日志,操作模块,备注,IP,操作系统)values('" & DataStr.username & "','修改数据 单据编号:" & txt_djhm.Text.ToString & " 付款人名称:" & txt_fkrmc.Text.ToString & " 金额:" & txt_je.Text.ToString & "','" & Now.ToString() & "','删除','删除','备注','" & ipAddr.ToString & "','" & My.Computer.Info.OSFullName & "')")
+            mysqlList.Add(New Object() {"insert into 操作日志 (登陆名,操作内容,操作时间,系统日志,操作模块,备注,IP,操作系统)values(?,?,?,'删除','删除','备注',?,?)", DataStr.username, "修改数据 单据编号:" & txt_djhm.Text.ToString & " 付款人名称:" & txt_fkrmc.Text.ToString & " 金额:" & txt_je.Text.ToString, Now.ToString(), ipAddr.ToString, My.Computer.Info.OSFullName})
             If objdb.backTrans2(mysqlList) Then
                 Return True '成功
             Else
@@ -230,9 +230,9 @@ Partial Public Class Frm_sksj
 
     Private Sub addclient()
         Dim trns As New TranBase
-        If trns.CheckJJR("SELECT 客户编号, 单位名称  FROM 客户资料 where 单位名称='" & txt_fkrmc.Text.Trim & "'") = False Then
+        If trns.CheckJJR("SELECT 客户编号, 单位名称  FROM 客户资料 where 单位名称=?", txt_fkrmc.Text.Trim) = False Then
             Try
-                If trns.InsertJJR("INSERT INTO 客户资料(客户编码, 单位名称, 姓名, 地址,电话,拼音编码,手机,省份,县市,区镇)VALUES ('" & GetkfNum() & "','" & txt_fkrmc.Text.Trim & "', '" & Txt_lxr.Text.Trim & "','" & txt_address.Text.Trim & "', '" & Txt_phone.Text.Trim & "', '" & databaseOle.PinYinGet(txt_fkrmc.Text) & "','','','','')") = True Then
+                If trns.InsertJJR("INSERT INTO 客户资料(客户编码, 单位名称, 姓名, 地址,电话,拼音编码,手机,省份,县市,区镇)VALUES (?,?,?,?,?,?,'','','','')", GetkfNum(), txt_fkrmc.Text.Trim, Txt_lxr.Text.Trim, txt_address.Text.Trim, Txt_phone.Text.Trim, databaseOle.PinYinGet(txt_fkrmc.Text)) = True Then
                 Else
                 End If
             Catch ex As Exception

@@ -83,8 +83,8 @@ Public Class TranBase
     ''' <param name="cmd">添加sql语句</param>
     ''' <returns>布尔值</returns>
     ''' <remarks>添加经经人信息</remarks>
-    Public Function InsertJJR(ByVal cmd As String) As Boolean
-        If objdbole.mycmd(cmd) = True Then
+    Public Function InsertJJR(ByVal cmd As String, ByVal ParamArray values() As Object) As Boolean
+        If objdbole.mycmd(cmd, values) = True Then
             Return True
         Else
             Return False
@@ -96,9 +96,9 @@ Public Class TranBase
     ''' <param name="cmd">查询经经人的sql语句</param>
     ''' <returns>布尔值</returns>
     ''' <remarks>在添加的时候先判断数据库中是否存在</remarks>
-    Public Function CheckJJR(ByVal cmd As String) As Boolean
+    Public Function CheckJJR(ByVal cmd As String, ByVal ParamArray values() As Object) As Boolean
         Dim rst As OleDbDataReader
-        rst = objdbole.myrd(cmd)
+        rst = objdbole.myrd(cmd, values)
         If rst.Read Then
             Return True
         Else

@@ -73,11 +73,14 @@ Public Class databaseOle
     ''' <param name="cmdtext"></param>
     ''' <returns></returns>
     ''' <remarks></remarks>
-    Public Function mycmd(ByVal cmdtext As String) As Boolean
+    Public Function mycmd(ByVal cmdtext As String, ByVal ParamArray values() As Object) As Boolean
         Dim objConn As OleDbConnection = New OleDbConnection(objstr)
         Dim objCmd As OleDbCommand = New OleDbCommand
         objCmd.Connection = objConn
         objCmd.CommandText = cmdtext
+        For Each v As Object In values
+            objCmd.Parameters.AddWithValue("?", v)
+        Next
         Try
             objConn.Open()
             objCmd.ExecuteNonQuery()
@@ -96,12 +99,15 @@ Public Class databaseOle
     ''' <param name="cmdtext"></param>
     ''' <returns></returns>
     ''' <remarks></remarks>
-    Public Function myrd(ByVal cmdtext As String) As OleDbDataReader
+    Public Function myrd(ByVal cmdtext As String, ByVal ParamArray values() As Object) As OleDbDataReader
         Dim objConn As OleDbConnection = New OleDbConnection(objstr)
         Dim objCmd As New OleDbCommand
         Dim datardr As OleDbDataReader
         objCmd.Connection = objConn
         objCmd.CommandText = cmdtext
+        For Each v As Object In values
+            objCmd.Parameters.AddWithValue("?", v)
+        Next
         Try
             objConn.Open()
             ' CloseConnection ties the connection to the reader. Every caller must close the
@@ -222,7 +228,13 @@ Public Class databaseOle
         Try
             Try
                 For i = 0 To objarray.Count - 1 Step 1
-                    objCmd.CommandText = CStr(objarray(i).ToString)
+                    ' An entry is the SQL text, or an array of the SQL text and the values of its ? in order.
+                    Dim entry() As Object = If(TypeOf objarray(i) Is Object(), objarray(i), New Object() {objarray(i)})
+                    objCmd.CommandText = CStr(entry(0).ToString)
+                    objCmd.Parameters.Clear()
+                    For j As Integer = 1 To entry.Length - 1
+                        objCmd.Parameters.AddWithValue("?", entry(j))
+                    Next
                     objCmd.ExecuteNonQuery()
                 Next
                 objTran.Commit()
@@ -230,7 +242,7 @@ Public Class databaseOle
 
             Catch myex As Exception
                 ' i + 1 is the 1-based position of the failing statement in the list.
-                MessageBox.Show("第 " & (i + 1).ToString & " 行数据报错！" & objarray(i).ToString & myex.Message.ToString)
+                MessageBox.Show("第 " & (i + 1).ToString & " 行数据报错！" & objCmd.CommandText & myex.Message.ToString)
                 Try
                     objTran.Rollback() 'ROLLBACK事务
                 Catch sx As SqlException

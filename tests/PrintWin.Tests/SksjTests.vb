@@ -76,6 +76,36 @@ Public Class SksjTests
         End Using
     End Sub
 
+    ''' <summary>Apostrophes typed into the payer, 备注 and a line's 备注 are saved as typed, by 新增 and by 修改.</summary>
+    <Fact>
+    Public Sub ABillWithApostrophesSavesAndUpdates()
+        Using t As New TestDb, m As New Modal
+            AddProducts(t)
+            Using f As New Global.PrintWin.Frm_sksj
+                f.Show()
+                MakeBill(f, m)
+                f.txt_fkrmc.Text = "O'Neil's"
+                f.txt_remark.Text = "it's"
+                f.ToolStripButton9.PerformClick()
+                m.OnDialog = Sub(d)
+                                 Dim s = CType(d, Global.PrintWin.Frm_selectSKbill)
+                                 s.DataGridView5.CurrentCell = s.DataGridView5.Rows(0).Cells(0)
+                                 s.ToolStripButton1.PerformClick()
+                             End Sub
+                f.ToolStripButton6.PerformClick()
+                f.DataGridView5.Rows(0).Cells("备注").Value = "5'"
+                f.txt_remark.Text = "it's paid"
+                f.ToolStripButton9.PerformClick()
+                f.Hide()
+            End Using
+            Assert.Equal({"新增成功！", "更新成功！"}, m.Messages)
+            Assert.Equal("O'Neil's", t.Value("select 单位名称 from 客户资料"))
+            Assert.Equal("O'Neil's|it's paid", t.Value("select 付款人名称 || '|' || 备注 from 收款收据"))
+            Assert.Equal("5'", t.Value("select group_concat(备注) from 收据明细 where 备注<>''"))
+            Assert.Contains("O'Neil's", t.Value("select 操作内容 from 操作日志 where 操作内容 like '修改数据%'"))
+        End Using
+    End Sub
+
     ''' <summary>Types text into cell c as the user does (the cell in edit mode, its editing box
     ''' filled); the edit ends when the next cell is entered, as with Tab.</summary>
     Friend Shared Sub Type(c As DataGridViewCell, text As String)
