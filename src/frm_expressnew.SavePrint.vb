@@ -76,10 +76,6 @@ Partial Public Class frm_expressnew
         strtmp = objdbole.ReturnValue("SELECT top 1 用户编号  FROM 寄件人 where 地址='" & SqlText(T_j_address.Text.Trim) & "' order by 用户编号 desc ")
         ' This sender id is written to 寄件人编号 below.
         Dim strtmpjjbh As String = strtmp
-        Dim struse As String
-        struse = ""
-        ' The logged-in user is stored as 创建用户编号.
-        struse = DataStr.username
         Dim strkddbh As String = ""
         strkddbh = Com_kdmb.Text
         AddBill()
@@ -87,21 +83,20 @@ Partial Public Class frm_expressnew
         strcmd = ""
         strcmd = strcmd & " update 快递单主表 set "
         strcmd = strcmd & " 运单号='" & SqlText(T_m_ydh.Text.Trim) & "', 寄件人编号='" & SqlText(strtmpjjbh) & "', 收件人编号= '" & SqlText(strtmpjjrbh) & "', " _
-        & "订单编号='" & SqlText(T_m_ddbh.Text.Trim) & "', 买家ID='" & SqlText(T_m_mjid.Text.Trim) & "', 采集明细编号='', " _
-        & "出库单编号='', "
-        ' Now.ToString uses the current culture's date format. 打印时间 and 单据生成时间 each call Now, so
-        ' they can differ slightly. 是否打印 is set to 'true' before the print dialog opens.
-        strcmd = strcmd & " 打印时间='" & Now.ToString & "', 是否打印='true', 删除标志='', 作废标志='', " _
-        & "卖家备注='" & SqlText(T_m_mjbz.Text.Trim) & "', 数量= '" & SqlText(T_m_sl.Text.Trim) & "', 内件描述='" & SqlText(T_m_njms.Text.Trim) & "', 单据生成时间= '" & Now.ToString & "', "
+        & "订单编号='" & SqlText(T_m_ddbh.Text.Trim) & "', 买家ID='" & SqlText(T_m_mjid.Text.Trim) & "', "
+        ' Now.ToString uses the current culture's date format. 是否打印 is set to 'true' before the
+        ' print dialog opens.
+        strcmd = strcmd & " 打印时间='" & Now.ToString & "', 是否打印='true', " _
+        & "卖家备注='" & SqlText(T_m_mjbz.Text.Trim) & "', 数量= '" & SqlText(T_m_sl.Text.Trim) & "', 内件描述='" & SqlText(T_m_njms.Text.Trim) & "', "
         ' Checked concatenates as the text True or False. getbilldata converts that text back to
         ' Boolean when it reloads the bill.
-        strcmd = strcmd & " 创建用户编号='" & SqlText(struse) & "', 快递单模板编号='" & SqlText(strkddbh) & "', 结算方式='" & SqlText(Com_jsfs.Text.Trim) & "', " _
+        strcmd = strcmd & " 快递单模板编号='" & SqlText(strkddbh) & "', 结算方式='" & SqlText(Com_jsfs.Text.Trim) & "', " _
         & "打印商品名称='" & Chk_dyspmc.Checked & "', 打印商品数量='" & Chk_dyspsl.Checked & "', "
         ' The recipient's details are also copied onto the bill row, so the bill keeps its own
         ' copy separate from 客户资料.
         strcmd = strcmd & " 单位名称='" & SqlText(T_s_dwmc.Text.Trim) & "',姓名= '" & SqlText(T_s_name.Text.Trim) & "',省份='" & SqlText(T_s_sh.Text.Trim) & "', 县市='" & SqlText(T_s_xs.Text.Trim) & "', 区镇='" & SqlText(T_s_qz.Text.Trim) & "',地址= '" & SqlText(T_s_address.Text.Trim) & "',手机= '" & SqlText(T_s_mobile.Text.Trim) & "',电话= '" & SqlText(T_s_phone.Text.Trim) & "', " _
         & "邮编='" & SqlText(T_s_zip.Text.Trim) & "', 国家='" & SqlText(T_s_gj.Text.Trim) & "',"
-        strcmd = strcmd & " 打印发件时间='" & Chk_dyfjsj.Checked & "', 打印卖家备注='" & Chk_dymjpz.Checked & "', 打印发件人签名= '" & Chk_dyfjrqm.Checked & "', 买家ID作为收件人单位名称='', "
+        strcmd = strcmd & " 打印发件时间='" & Chk_dyfjsj.Checked & "', 打印卖家备注='" & Chk_dymjpz.Checked & "', 打印发件人签名= '" & Chk_dyfjrqm.Checked & "', "
         strcmd = strcmd & " 买家备注='', 重量='" & SqlText(T_m_zl.Text.Trim) & "', 快递费='" & SqlText(T_m_kdh.Text.Trim) & "', 业务员='" & SqlText(T_m_ywy.Text.Trim) & "', 证件号= '" & SqlText(T_j_zjh.Text.Trim) & "', " _
         & " 保价金额= '" & SqlText(T_m_bjje.Text.Trim) & "', 是否月结= '" & Chb_m_sfyj.Checked & "', "
         strcmd = strcmd & " 月结帐号='" & SqlText(T_m_yjzh.Text.Trim) & "', 体积= '" & SqlText(T_m_tj.Text.Trim) & "', 回单号= '" & SqlText(T_m_hdh.Text.Trim) & "', 签回单='" & Chb_m_qhd.Checked & "', " _
