@@ -97,15 +97,13 @@ Partial Public Class frm_expressnew
         strcmd = strcmd & " 单位名称='" & SqlText(T_s_dwmc.Text.Trim) & "',姓名= '" & SqlText(T_s_name.Text.Trim) & "',省份='" & SqlText(T_s_sh.Text.Trim) & "', 县市='" & SqlText(T_s_xs.Text.Trim) & "', 区镇='" & SqlText(T_s_qz.Text.Trim) & "',地址= '" & SqlText(T_s_address.Text.Trim) & "',手机= '" & SqlText(T_s_mobile.Text.Trim) & "',电话= '" & SqlText(T_s_phone.Text.Trim) & "', " _
         & "邮编='" & SqlText(T_s_zip.Text.Trim) & "', 国家='" & SqlText(T_s_gj.Text.Trim) & "',"
         strcmd = strcmd & " 打印发件时间='" & Chk_dyfjsj.Checked & "', 打印卖家备注='" & Chk_dymjpz.Checked & "', 打印发件人签名= '" & Chk_dyfjrqm.Checked & "', "
-        strcmd = strcmd & " 买家备注='', 重量='" & SqlText(T_m_zl.Text.Trim) & "', 快递费='" & SqlText(T_m_kdh.Text.Trim) & "', 业务员='" & SqlText(T_m_ywy.Text.Trim) & "', 证件号= '" & SqlText(T_j_zjh.Text.Trim) & "', " _
+        strcmd = strcmd & " 重量='" & SqlText(T_m_zl.Text.Trim) & "', 快递费='" & SqlText(T_m_kdh.Text.Trim) & "', 业务员='" & SqlText(T_m_ywy.Text.Trim) & "', 证件号= '" & SqlText(T_j_zjh.Text.Trim) & "', " _
         & " 保价金额= '" & SqlText(T_m_bjje.Text.Trim) & "', 是否月结= '" & Chb_m_sfyj.Checked & "', "
         strcmd = strcmd & " 月结帐号='" & SqlText(T_m_yjzh.Text.Trim) & "', 体积= '" & SqlText(T_m_tj.Text.Trim) & "', 回单号= '" & SqlText(T_m_hdh.Text.Trim) & "', 签回单='" & Chb_m_qhd.Checked & "', " _
         & "是否保价='" & Chb_m_bj.Checked & "', 是否代收货款='" & Chb_m_dshk.Checked & "', " & _
         "代收金额='" & SqlText(T_m_dsje.Text.Trim) & "', 包装费= '" & SqlText(T_m_bzh.Text.Trim) & "', "
         strcmd = strcmd & "  是否文件='" & chb_m_wj.Checked & "', 是否物品='" & chb_m_wp.Checked & "', 是否其它='" & chb_m_qt.Checked & "', 是否加急='" & chb_m_jj.Checked & "', " _
-        & "是否非禁寄品='" & chb_m_fjjp.Checked & "', 是否易碎品='" & chb_m_ycp.Checked & "', 签收短信通知='" & Chk_qsdxtz.Checked & "',"
-        ' Detail row count, quantity and total are always reset to 0 on this save.
-        strcmd = strcmd & " 明细行数='" & 0 & "',明细总数量='" & 0 & "',明细总价钱='" & 0 & "'"
+        & "是否非禁寄品='" & chb_m_fjjp.Checked & "', 是否易碎品='" & chb_m_ycp.Checked & "', 签收短信通知='" & Chk_qsdxtz.Checked & "'"
         ' The bill number comes from Label46 by removing the prefix. The prefix must match the
         ' text set at the end of getbilldata exactly. The value is not quoted, so it is used as a
         ' number.

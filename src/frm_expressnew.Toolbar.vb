@@ -46,11 +46,11 @@ Partial Public Class frm_expressnew
         Return Nothing
     End Function
 
-    ''' <summary>In add mode, the new 快递单主表 row the save then updates: its creation time and user, and
-    ''' empty flags and links, which the save leaves as they are.</summary>
+    ''' <summary>In add mode, the new 快递单主表 row the save then updates: its creation time and user, empty
+    ''' flags, links and buyer remark, and no detail lines, which the save leaves as they are.</summary>
     Private Sub AddBill()
         If Not objAddkd Then Exit Sub
-        Query("insert into 快递单主表 (是否打印, 是否打印发货单, 删除标志, 作废标志, 采集明细编号, 出库单编号, 买家ID作为收件人单位名称, 单据生成时间, 创建用户编号) values ('False', 'False', '', '', '', '', '', ?, ?)", Now.ToString, DataStr.username)
+        Query("insert into 快递单主表 (是否打印, 是否打印发货单, 删除标志, 作废标志, 采集明细编号, 出库单编号, 买家ID作为收件人单位名称, 买家备注, 明细行数, 明细总数量, 明细总价钱, 单据生成时间, 创建用户编号) values ('False', 'False', '', '', '', '', '', '', '0', '0', '0', ?, ?)", Now.ToString, DataStr.username)
         objbill = objdbole.ReturnValue("select max(快递单编号) from 快递单主表")
         objAddkd = False
         Label46.Text = "当前正在编辑单据编号: " & objbill

@@ -134,6 +134,21 @@ Public Class ExpressTests
     End Sub
 
     <Fact>
+    Public Sub 修改快递单保留明细合计和买家备注()
+        Using t As New TestDb, m As New Modal(), f = 快递单(t)
+            f.ToolStripButton28.PerformClick()
+            t.Db().mycmd("update 快递单主表 set 明细行数='2', 明细总数量='5', 明细总价钱='9.5', 买家备注='周末送'")
+            f.DataGridView5.CurrentCell = f.DataGridView5.Rows(0).Cells("运单号")
+            f.ToolStripButton13.PerformClick()
+            f.T_m_ydh.Text = "SF002"
+            f.ToolStripButton28.PerformClick()
+            m.OnDialog = Sub(d) d.Close()
+            f.ToolStripButton12.PerformClick()
+            Assert.Equal("SF002|2|5|9.5|周末送", t.Value("select 运单号||'|'||明细行数||'|'||明细总数量||'|'||明细总价钱||'|'||买家备注 from 快递单主表"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub 收件人不全不保存()
         Using t As New TestDb, m As New Modal(), f = 快递单(t)
             f.T_s_mobile.Text = ""
