@@ -107,6 +107,7 @@ Partial Public Class Frm_KDimport
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         Dim colname As New ArrayList
         colname = getColname()
+        If colname Is Nothing Then Exit Sub
         ' Each box's list is replaced by the sheet headings. Com_djhm is filled twice, which gives
         ' the same list because comAdditem clears first.
         comAdditem(colname, Com_djhm)

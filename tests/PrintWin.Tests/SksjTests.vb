@@ -407,4 +407,15 @@ Public Class KDimportTests
             Assert.Equal("D001张三12.5|D002李四30", String.Join("|", t.Db().myds("select 单据号码, 付款人名称, 金额 from 收款收据 order by 编号").Tables(0).Rows.Cast(Of DataRow).Select(Function(r) String.Concat(r.ItemArray))))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub CancellingTheFileDialogLeavesTheColumnChoices()
+        Using t As New TestDb, m As New Modal, f As New Global.PrintWin.Frm_KDimport
+            f.Show()
+            m.OnDialog = Sub(d) d.Controls.OfType(Of Button).First(Function(b) b.Text = "Cancel").PerformClick()
+            f.Button1.PerformClick()
+            Assert.Equal("", f.Txt_filename.Text)
+        End Using
+    End Sub
+
 End Class
