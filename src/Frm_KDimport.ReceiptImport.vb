@@ -81,7 +81,7 @@ Partial Public Class Frm_KDimport
                     ' gives year + "05" + "0007" in May.
                     str = Now.Year.ToString.Replace("-", "").Replace("/", "") + formatNum(Now.Month.ToString.Replace("-", "").Replace("/", ""), 2) + formatNum((objdb.ReturnMaxValue("select MAX(编号) AS 编号 from 收款收据") + i).ToString, 4)
                 Case "4"
-                    str = formatNum(CDbl(objdb.ReturnMaxValue("select MAX(编号) AS 编号 from 收款收据").ToString) + i, 10)
+                    str = formatNum((objdb.ReturnMaxValue("select MAX(编号) AS 编号 from 收款收据") + i).ToString, 10)
                 Case "5"
                     str = "SH" + formatNum((objdb.ReturnMaxValue("select MAX(编号) AS 编号 from 收款收据") + i).ToString, 8)
                 Case "6"

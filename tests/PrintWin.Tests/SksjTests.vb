@@ -418,4 +418,28 @@ Public Class KDimportTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub NumberMode4GivesTenDigitBillNumbers()
+        Using t As New TestDb, m As New Modal
+            Dim xls = IO.Path.Combine(t.Folder, "单据.xls")
+            Dim sheet As New DataTable
+            sheet.Columns.Add("客户")
+            sheet.Rows.Add("张三")
+            sheet.Rows.Add("李四")
+            Global.PrintWin.ExprotXLS.ExportDataTableToExcel(sheet, xls, "Sheet1")
+            t.Db().mycmd("update 系统配置 set 项值='4' where 编号=1")
+            Using f As New Global.PrintWin.Frm_KDimport
+                f.Show()
+                f.Txt_filename.Text = xls
+                f.Com_djbh.Text = "[系统自动生成]"
+                f.Com_djhm.Text = "[系统自动生成]"
+                f.Com_date.Text = "[当前日期]"
+                f.Com_fkrmc.Text = "[客户]"
+                f.Button4.PerformClick()
+                f.ToolStripButton7.PerformClick()
+            End Using
+            Assert.Equal({"追加数据成功!"}, m.Messages)
+            Assert.Equal("0000000001张三|0000000002李四", String.Join("|", t.Db().myds("select 单据号码, 付款人名称 from 收款收据 order by 编号").Tables(0).Rows.Cast(Of DataRow).Select(Function(r) String.Concat(r.ItemArray))))
+        End Using
+    End Sub
 End Class
