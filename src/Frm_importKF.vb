@@ -154,7 +154,7 @@ Public Class Frm_importKF
 
                         If MzjsStr.Split(";").GetValue(b).Trim <> "" Then
 
-                            If b <> MzjsStr.Split(";").Count - 2 Then
+                            If MzjsStr.Split(";").Skip(b + 1).Any(Function(x) x.Trim <> "") Then
                                 sql = sql + MzjsStr.Split(";").GetValue(b).Trim + ","
                                 If MzjsStr.Split(";").GetValue(b).Trim = "是否默认" Then
                                     If msg.Split(";").GetValue(b).ToString.Trim = "" Then

@@ -169,6 +169,20 @@ Public Class CustomerTests
     End Sub
 
     <Fact>
+    Public Sub 表头不以分号结尾也能导入客户()
+        Using db As New TestDb, f As New Frm_importKF, m As New Modal()
+            f.Show()
+            For Each 表头 In {"客户编码;单位名称;姓名", "客户编码;单位名称;姓名;;"}
+                f.TextBox1.Text = 表头
+                f.RichTextBox1.Text = "K1;甲;张三;;"
+                f.Button2.PerformClick()
+            Next
+            Assert.Equal({"追加数据成功!", "追加数据成功!"}, m.Messages)
+            Assert.Equal("K1|甲|张三,K1|甲|张三", db.Value("select group_concat(客户编码||'|'||单位名称||'|'||姓名) from 客户资料"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub 新增寄件人设为默认()
         Using db As New TestDb, f As New Frm_jjrinfo, m As New Modal()
             Assert.True(db.Db().mycmd("insert into 寄件人 (单位名称,是否默认) values ('旧','1')"))
