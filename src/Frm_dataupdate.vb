@@ -7,6 +7,9 @@ Public Class Frm_dataupdate
     ''' OpenFileDialog1.
     ''' </summary>
     Dim objdbole As New databaseOle
+    ' Holds the clear-and-append delete when that mode is chosen. Each routine starts its statement
+    ' list with it, so the delete is saved in one transaction with the inserts.
+    Dim clearstr As New ArrayList
 #Region "窗体自身事件"
     Private Sub Frm_dataupdate_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
@@ -25,7 +28,7 @@ Public Class Frm_dataupdate
     ''' </summary>
     Private Sub addproduct()
         Try
-            Dim Arraystr As New ArrayList
+            Dim Arraystr As New ArrayList(clearstr)
             ' Every row of the grid (it has no new-row line).
             For i As Integer = 0 To DataGridView1.Rows.Count - 1
                 ' DBNull cells turn into "" through ToString, so empty database fields count as
@@ -247,12 +250,14 @@ Public Class Frm_dataupdate
 
     End Sub
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
+        clearstr.Clear()
         If ToolStripComboBox1.Text = "清除表中原有记录再追加" And ToolStripComboBox4.Text.Trim <> "" And ToolStripComboBox4.Items.Contains(ToolStripComboBox4.Text.Trim) Then
-            ' The delete runs before the chosen routine checks any row. If that routine stops on a
-            ' bad row, finds a missing column, or its save returns False, the table stays empty.
+            ' The delete goes first into the chosen routine's own save, in the same transaction as
+            ' its inserts. If that routine stops on a bad row, finds a missing column, or its save
+            ' returns False, the table keeps its records.
             ' The delete only runs when the text is one of the combo's own items, so typed text
             ' never reaches this statement.
-            objdbole.mycmd("delete from " & ToolStripComboBox4.Text.Trim)
+            clearstr.Add("delete from " & ToolStripComboBox4.Text.Trim)
         End If
         ' Each routine below has its own rule for which rows it skips and which key column it
         ' drops before inserting.
@@ -335,7 +340,7 @@ Public Class Frm_dataupdate
             ' 编号 is removed so its value is not inserted. If the grid has no such column the
             ' lookup returns Nothing, the removal throws, and nothing is saved.
             Me.DataGridView1.Columns.RemoveAt(Me.DataGridView1.Columns.Item("编号").Index)
-            Dim Arraystr As New ArrayList
+            Dim Arraystr As New ArrayList(clearstr)
             For i As Integer = 0 To DataGridView1.Rows.Count - 1
                 ' Rows with a blank 货号 are skipped without a message, unlike the product import,
                 ' which stops at the first bad row.
@@ -377,7 +382,7 @@ Public Class Frm_dataupdate
     Private Sub addsjmain()
 
         Try
-            Dim Arraystr As New ArrayList
+            Dim Arraystr As New ArrayList(clearstr)
             Dim str1 As String
             Dim str2 As String
             For i As Integer = 0 To DataGridView1.Rows.Count - 1
@@ -419,7 +424,7 @@ Public Class Frm_dataupdate
     Private Sub addClient()
         Try
             Me.DataGridView1.Columns.RemoveAt(Me.DataGridView1.Columns.Item("客户编号").Index)
-            Dim Arraystr As New ArrayList
+            Dim Arraystr As New ArrayList(clearstr)
             Dim str1 As String
             Dim str2 As String
             For i As Integer = 0 To DataGridView1.Rows.Count - 1
@@ -460,7 +465,7 @@ Public Class Frm_dataupdate
             ' The logo column is dropped before the inserts, so it is never copied from the
             ' source.
             Me.DataGridView1.Columns.RemoveAt(Me.DataGridView1.Columns.Item("logo").Index)
-            Dim Arraystr As New ArrayList
+            Dim Arraystr As New ArrayList(clearstr)
             Dim str1 As String
             Dim str2 As String
             For i As Integer = 0 To DataGridView1.Rows.Count - 1
@@ -502,7 +507,7 @@ Public Class Frm_dataupdate
             ' Same column drop and blank-default rules as the customer import, with rows keyed on
             ' 单位名称.
             Me.DataGridView1.Columns.RemoveAt(Me.DataGridView1.Columns.Item("用户编号").Index)
-            Dim Arraystr As New ArrayList
+            Dim Arraystr As New ArrayList(clearstr)
             Dim str1 As String
             Dim str2 As String
             For i As Integer = 0 To DataGridView1.Rows.Count - 1
@@ -542,7 +547,7 @@ Public Class Frm_dataupdate
         Try
             ' 用户编号 is dropped, and rows with a blank 用户名 are skipped.
             Me.DataGridView1.Columns.RemoveAt(Me.DataGridView1.Columns.Item("用户编号").Index)
-            Dim Arraystr As New ArrayList
+            Dim Arraystr As New ArrayList(clearstr)
             Dim str1 As String
             Dim str2 As String
             For i As Integer = 0 To DataGridView1.Rows.Count - 1

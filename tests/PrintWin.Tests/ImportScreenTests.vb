@@ -72,6 +72,23 @@ Public Class ImportScreenTests
     End Sub
 
     <Fact>
+    Public Sub DataUpdateKeepsTheOldRecordsWhenTheImportStops()
+        Using old As New TestDb
+            old.Db().mycmd("insert into 商品清单 (货号, 品名) values ('A1', '钢笔'), ('A2', '')")
+            Using t As New TestDb, m As New Modal, f As New Frm_dataupdate
+                t.Db().mycmd("insert into 商品清单 (货号, 品名) values ('B1', '铅笔')")
+                m.OnDialog = Sub(d) Pick(d, old.File)
+                f.Show()
+                f.ToolStripButton13.PerformClick()
+                f.ToolStripComboBox4.SelectedItem = "商品清单"
+                f.ToolStripButton1.PerformClick()
+                Assert.Equal("铅笔", t.Value("select 品名 from 商品清单"))
+                Assert.Equal({"第 2 行数据填写不正确,请检查货号，品名，单位,是否赠品是否填写！"}, m.Messages)
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ImportOpensASpreadsheetAndHandsOverTheTickedRows()
         Using t As New TestDb, m As New Modal
             Dim dt As New DataTable
