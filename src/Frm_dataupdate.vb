@@ -188,7 +188,7 @@ Public Class Frm_dataupdate
         Dim ds As New DataSet
         Try
             ' Fill opens and closes the connection itself. On failure the error is shown and an
-            ' empty DataSet is returned, so Tables.Item(0) in the callers then throws.
+            ' empty DataSet is returned, which has no Tables.Item(0).
             Mycmd.Fill(ds)
         Catch ex As Exception
             MessageBox.Show(ex.Message.ToString)
@@ -278,8 +278,10 @@ Public Class Frm_dataupdate
                 addsjmain()
         End Select
         ' myds reads the picked source file, not the destination. After a save, the grid shows the
-        ' source table again, and rows or columns removed by hand come back.
-        Me.DataGridView1.DataSource = myds("select * from " & ToolStripComboBox4.Text.Trim).Tables.Item(0).DefaultView
+        ' source table again, and rows or columns removed by hand come back. When no table or no
+        ' such table is chosen, myds has shown the error and the grid is left as it is.
+        Dim ds As DataSet = myds("select * from " & ToolStripComboBox4.Text.Trim)
+        If ds.Tables.Count > 0 Then Me.DataGridView1.DataSource = ds.Tables.Item(0).DefaultView
     End Sub
 
     Private Sub ToolStripComboBox4_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripComboBox4.TextChanged

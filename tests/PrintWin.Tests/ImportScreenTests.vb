@@ -89,6 +89,20 @@ Public Class ImportScreenTests
     End Sub
 
     <Fact>
+    Public Sub DataUpdateSaveWithoutATableShowsTheError()
+        Using old As New TestDb
+            old.Db().mycmd("insert into 系统用户 (用户名) values ('甲')")
+            Using t As New TestDb, m As New Modal, f As New Frm_dataupdate
+                m.OnDialog = Sub(d) Pick(d, old.File)
+                f.Show()
+                f.ToolStripButton13.PerformClick()
+                f.ToolStripButton1.PerformClick()
+                Assert.Single(m.Messages)
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ImportOpensASpreadsheetAndHandsOverTheTickedRows()
         Using t As New TestDb, m As New Modal
             Dim dt As New DataTable
