@@ -330,9 +330,9 @@ Public Class Frm_dataupdate
 
     Private Sub ToolStripButton18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton18.Click
         
-        ' Needs a current cell. Later inserts leave the removed column out, so the destination
-        ' fills it with its own default.
-        Me.DataGridView1.Columns.RemoveAt(Me.DataGridView1.CurrentCell.ColumnIndex)
+        ' Removes the current cell's column; without a current cell nothing is removed. Later
+        ' inserts leave the removed column out, so the destination fills it with its own default.
+        If Me.DataGridView1.CurrentCell IsNot Nothing Then Me.DataGridView1.Columns.RemoveAt(Me.DataGridView1.CurrentCell.ColumnIndex)
        
     End Sub
     '收据明细表

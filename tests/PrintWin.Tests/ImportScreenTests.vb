@@ -103,6 +103,15 @@ Public Class ImportScreenTests
     End Sub
 
     <Fact>
+    Public Sub DataUpdateRemoveColumnOnAnEmptyGridDoesNothing()
+        Using t As New TestDb, f As New Frm_dataupdate
+            f.Show()
+            f.ToolStripButton18.PerformClick()
+            Assert.Empty(f.DataGridView1.Columns)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ImportOpensASpreadsheetAndHandsOverTheTickedRows()
         Using t As New TestDb, m As New Modal
             Dim dt As New DataTable
