@@ -5,12 +5,12 @@ Public Class Frm_reports
             ' Overrides the embedded ReportResourceString template with the file at
             ' DataStr.reportPatch.
             Report1.Load(DataStr.reportPatch)
-            Report1.Design()
+            DesignerControl1.Report = Report1
             If Not Report1.IsRunning Then
                 Report1.Show()
             End If
         Catch ex As Exception
-            ' Load, design and show failures all end up here.
+            ' Load, binding and show failures all end up here.
             MessageBox.Show(ex.ToString(), "错误提示", MessageBoxButtons.OK)
         End Try
     End Sub

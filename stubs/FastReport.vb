@@ -3,7 +3,8 @@
 ' become Parameters and its bands say what to print; RegisterData keeps the DataSet; Show renders,
 ' band by band, only the template's texts with [参数] and [表.列] filled in (one line per row of a
 ' DataBand's data source) as plain text into the PreviewControl, or into a window of its own when none
-' is set; Design shows the template text. Only the members the program calls.
+' is set; Design, and a DesignerControl given the report, show the template text. Only the members the
+' program calls.
 Namespace Global.FastReport
 
     <Flags>
@@ -18,7 +19,7 @@ Namespace Global.FastReport
 
         Public Preview As Preview.PreviewControl
         Public ReadOnly Parameters As New List(Of Data.Parameter)
-        Private _xml As System.Xml.Linq.XDocument
+        Friend _xml As System.Xml.Linq.XDocument
         Private _file As String = ""
         Private ReadOnly _data As New Dictionary(Of String, DataSet)
 
@@ -194,6 +195,13 @@ Namespace Global.FastReport
             Implements System.ComponentModel.ISupportInitialize
             Public AskSave As Boolean
             Public LayoutState As String
+
+            ''' <summary>The report designed here: the control shows its template.</summary>
+            Public WriteOnly Property Report As Report
+                Set(value As Report)
+                    Text = If(value._xml?.ToString(), "")
+                End Set
+            End Property
 
             Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
             End Sub

@@ -15,12 +15,11 @@ Public Class PrintTests
                              d.Close()
                          End Sub
             f.Show()
+            Assert.Contains("<DataBand Name=""Data1"" DataSource=""收款收据"">", f.DesignerControl1.Text)
             f.Hide()
         End Using
-        Assert.Equal(2, windows.Count)
-        Assert.StartsWith("报表设计 收款收据.frx:", windows(0))
-        Assert.Contains("<DataBand Name=""Data1"" DataSource=""收款收据"">", windows(0))
-        Assert.StartsWith("预览:收款收据", windows(1))
+        Assert.Equal(1, windows.Count)
+        Assert.StartsWith("预览:收款收据", windows(0))
     End Sub
 
     <Fact>
