@@ -117,6 +117,7 @@ Public Class databaseOle
         Catch myerror As Exception
             If datardr IsNot Nothing Then datardr.Close()
             objConn.Close()
+            Throw
         End Try
     End Function
 

@@ -41,6 +41,15 @@ Public Class DatabaseTests
     End Sub
 
     <Fact>
+    Public Sub AReaderQueryThatFailsRaisesItsError()
+        Using t As New TestDb
+            Dim ex = Record.Exception(Function() t.Db().myrd("select * from 无此表"))
+            Assert.NotNull(ex)
+            Assert.Contains("无此表", ex.Message)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub BackTrans2CommitsAllOrNothing()
         Using t As New TestDb, m As New Modal
             Dim db = t.Db()
