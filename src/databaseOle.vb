@@ -1151,7 +1151,7 @@ Public Class databaseOle
         Catch ex As Exception
             Return False
         Finally
-            rd.Close()
+            If rd IsNot Nothing Then rd.Close()
         End Try
 
     End Function

@@ -81,6 +81,21 @@ Public Class DatabaseTests
     End Sub
 
     <Fact>
+    Public Sub CheckPopedomSaysNoWhenTheDatabaseCannotBeRead()
+        Dim old = DataStr.username
+        Using t As New TestDb, m As New Modal
+            Try
+                DataStr.username = "张三"
+                File.WriteAllText(t.File, "not a database")
+                Assert.False(t.Db().CheckPopedom("张三", "商品资料"))
+                Assert.Empty(m.Messages)
+            Finally
+                DataStr.username = old
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TableExportedAsXlsReadsBack()
         Using t As New TestDb
             Dim db = t.Db()
