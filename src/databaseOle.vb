@@ -709,7 +709,7 @@ Public Class databaseOle
         Catch ex As Exception
             Return False
         Finally
-            dr.Close()
+            If dr IsNot Nothing Then dr.Close()
         End Try
 
     End Function

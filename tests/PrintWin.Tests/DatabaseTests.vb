@@ -50,6 +50,13 @@ Public Class DatabaseTests
     End Sub
 
     <Fact>
+    Public Sub ReturnValueIsBeingSaysNoWhenTheQueryFails()
+        Using t As New TestDb
+            Assert.False(t.Db().ReturnValueIsBeing("select * from 无此表"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub BackTrans2CommitsAllOrNothing()
         Using t As New TestDb, m As New Modal
             Dim db = t.Db()
