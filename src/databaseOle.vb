@@ -929,7 +929,7 @@ Public Class databaseOle
         Catch objex As Exception
             Return Nothing
         Finally
-            rd.Close()
+            If rd IsNot Nothing Then rd.Close()
         End Try
 
     End Function
@@ -974,7 +974,7 @@ Public Class databaseOle
         Catch objex As Exception
             Return Nothing
         Finally
-            rd.Close()
+            If rd IsNot Nothing Then rd.Close()
         End Try
 
     End Function
@@ -1018,7 +1018,7 @@ Public Class databaseOle
         Catch objex As Exception
             Return Nothing
         Finally
-            rd.Close()
+            If rd IsNot Nothing Then rd.Close()
         End Try
 
     End Function
@@ -1052,7 +1052,7 @@ Public Class databaseOle
         Catch objex As Exception
             Return Nothing
         Finally
-            rd.Close()
+            If rd IsNot Nothing Then rd.Close()
         End Try
 
     End Function
@@ -1083,7 +1083,7 @@ Public Class databaseOle
         Catch objex As Exception
             Return Nothing
         Finally
-            rd.Close()
+            If rd IsNot Nothing Then rd.Close()
         End Try
 
     End Function
@@ -1113,7 +1113,7 @@ Public Class databaseOle
         Catch objex As Exception
             Return Nothing
         Finally
-            rd.Close()
+            If rd IsNot Nothing Then rd.Close()
         End Try
 
     End Function

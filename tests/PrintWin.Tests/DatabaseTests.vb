@@ -57,6 +57,20 @@ Public Class DatabaseTests
     End Sub
 
     <Fact>
+    Public Sub ListFillersReturnNothingWhenTheQueryFails()
+        Using t As New TestDb
+            Dim db = t.Db()
+            Dim sql = "select 名称, 编号 from 无此表"
+            Assert.Null(db.CreatDrp(New ComboBox, sql, "名称", "编号"))
+            Assert.Null(db.CreatDrp2(New ToolStripComboBox, sql, "名称", "编号"))
+            Assert.Null(db.CreatLIST(New ListBox, sql, "名称", "编号"))
+            Assert.Null(db.CreatListView(New ListView, sql, "名称", "编号"))
+            Assert.Null(db.CreatDrpSelectBlankItem(New ComboBox, sql, "名称", "编号"))
+            Assert.Null(db.CreatDrpSelectBlankItemZero(New ComboBox, sql, "名称", "编号"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub BackTrans2CommitsAllOrNothing()
         Using t As New TestDb, m As New Modal
             Dim db = t.Db()
