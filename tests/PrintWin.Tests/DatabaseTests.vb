@@ -50,16 +50,10 @@ Public Class DatabaseTests
     End Sub
 
     <Fact>
-    Public Sub ReturnValueIsBeingSaysNoWhenTheQueryFails()
-        Using t As New TestDb
-            Assert.False(t.Db().ReturnValueIsBeing("select * from 无此表"))
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub ListFillersReturnNothingWhenTheQueryFails()
+    Public Sub ReadersReturnNoWhenTheQueryFails()
         Using t As New TestDb
             Dim db = t.Db()
+            Assert.False(db.ReturnValueIsBeing("select * from 无此表"))
             Dim sql = "select 名称, 编号 from 无此表"
             Assert.Null(db.CreatDrp(New ComboBox, sql, "名称", "编号"))
             Assert.Null(db.CreatDrp2(New ToolStripComboBox, sql, "名称", "编号"))

@@ -118,33 +118,18 @@ Public Class ExpressTests
     End Sub
 
     <Fact>
-    Public Sub 修改快递单保留作废标志关联单号和创建信息()
+    Public Sub 修改快递单保留作废标志关联单号创建信息明细合计和买家备注()
         Using t As New TestDb, m As New Modal(), f = 快递单(t)
             f.ToolStripButton28.PerformClick()
             Assert.Equal("admin|", t.Value("select 创建用户编号||'|'||作废标志 from 快递单主表 where 单据生成时间<>''"))
-            t.Db().mycmd("update 快递单主表 set 删除标志='1', 作废标志='1', 采集明细编号='7', 出库单编号='8', 买家ID作为收件人单位名称='True', 单据生成时间='2020-01-01 10:00:00', 创建用户编号='张三'")
+            t.Db().mycmd("update 快递单主表 set 删除标志='1', 作废标志='1', 采集明细编号='7', 出库单编号='8', 买家ID作为收件人单位名称='True', 单据生成时间='2020-01-01 10:00:00', 创建用户编号='张三', 明细行数='2', 明细总数量='5', 明细总价钱='9.5', 买家备注='周末送'")
             f.DataGridView5.CurrentCell = f.DataGridView5.Rows(0).Cells("运单号")
             f.ToolStripButton13.PerformClick()
             f.T_m_ydh.Text = "SF002"
             f.ToolStripButton28.PerformClick()
             m.OnDialog = Sub(d) d.Close()
             f.ToolStripButton12.PerformClick()
-            Assert.Equal("SF002|1|1|7|8|True|2020-01-01 10:00:00|张三", t.Value("select 运单号||'|'||删除标志||'|'||作废标志||'|'||采集明细编号||'|'||出库单编号||'|'||买家ID作为收件人单位名称||'|'||单据生成时间||'|'||创建用户编号 from 快递单主表"))
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub 修改快递单保留明细合计和买家备注()
-        Using t As New TestDb, m As New Modal(), f = 快递单(t)
-            f.ToolStripButton28.PerformClick()
-            t.Db().mycmd("update 快递单主表 set 明细行数='2', 明细总数量='5', 明细总价钱='9.5', 买家备注='周末送'")
-            f.DataGridView5.CurrentCell = f.DataGridView5.Rows(0).Cells("运单号")
-            f.ToolStripButton13.PerformClick()
-            f.T_m_ydh.Text = "SF002"
-            f.ToolStripButton28.PerformClick()
-            m.OnDialog = Sub(d) d.Close()
-            f.ToolStripButton12.PerformClick()
-            Assert.Equal("SF002|2|5|9.5|周末送", t.Value("select 运单号||'|'||明细行数||'|'||明细总数量||'|'||明细总价钱||'|'||买家备注 from 快递单主表"))
+            Assert.Equal("SF002|1|1|7|8|True|2020-01-01 10:00:00|张三|2|5|9.5|周末送", t.Value("select 运单号||'|'||删除标志||'|'||作废标志||'|'||采集明细编号||'|'||出库单编号||'|'||买家ID作为收件人单位名称||'|'||单据生成时间||'|'||创建用户编号||'|'||明细行数||'|'||明细总数量||'|'||明细总价钱||'|'||买家备注 from 快递单主表"))
         End Using
     End Sub
 
