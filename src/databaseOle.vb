@@ -78,9 +78,7 @@ Public Class databaseOle
         Dim objCmd As OleDbCommand = New OleDbCommand
         objCmd.Connection = objConn
         objCmd.CommandText = cmdtext
-        For Each v As Object In values
-            objCmd.Parameters.AddWithValue("?", v)
-        Next
+        AddValues(objCmd, values)
         Try
             objConn.Open()
             objCmd.ExecuteNonQuery()
@@ -92,6 +90,13 @@ Public Class databaseOle
             objConn.Dispose()
         End Try
     End Function
+
+    ''' <summary>Binds the values to the command's ? placeholders, in order.</summary>
+    Private Shared Sub AddValues(ByVal cmd As OleDbCommand, ByVal values As IEnumerable(Of Object))
+        For Each v As Object In values
+            cmd.Parameters.AddWithValue("?", v)
+        Next
+    End Sub
 
     ''' <summary>
     ''' 返回DataReader
@@ -105,9 +110,7 @@ Public Class databaseOle
         Dim datardr As OleDbDataReader
         objCmd.Connection = objConn
         objCmd.CommandText = cmdtext
-        For Each v As Object In values
-            objCmd.Parameters.AddWithValue("?", v)
-        Next
+        AddValues(objCmd, values)
         Try
             objConn.Open()
             ' CloseConnection ties the connection to the reader. Every caller must close the
@@ -233,9 +236,7 @@ Public Class databaseOle
                     Dim entry() As Object = If(TypeOf objarray(i) Is Object(), objarray(i), New Object() {objarray(i)})
                     objCmd.CommandText = CStr(entry(0).ToString)
                     objCmd.Parameters.Clear()
-                    For j As Integer = 1 To entry.Length - 1
-                        objCmd.Parameters.AddWithValue("?", entry(j))
-                    Next
+                    AddValues(objCmd, entry.Skip(1))
                     objCmd.ExecuteNonQuery()
                 Next
                 objTran.Commit()
