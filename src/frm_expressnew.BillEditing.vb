@@ -81,7 +81,7 @@ Partial Public Class frm_expressnew
             Label46.Text = "当前正在编辑单据编号: " + DataGridView5.CurrentRow.Cells("快递单编号").Value.ToString
 
         Catch ex As Exception
-
+            MsgBox("读取单据失败！" & ex.Message)
         End Try
 
     End Sub

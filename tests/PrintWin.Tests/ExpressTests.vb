@@ -130,6 +130,9 @@ Public Class ExpressTests
             m.OnDialog = Sub(d) d.Close()
             f.ToolStripButton12.PerformClick()
             Assert.Equal("SF002|1|1|7|8|True|2020-01-01 10:00:00|张三|2|5|9.5|周末送", t.Value("select 运单号||'|'||删除标志||'|'||作废标志||'|'||采集明细编号||'|'||出库单编号||'|'||买家ID作为收件人单位名称||'|'||单据生成时间||'|'||创建用户编号||'|'||明细行数||'|'||明细总数量||'|'||明细总价钱||'|'||买家备注 from 快递单主表"))
+            t.Db().mycmd("update 快递单主表 set 卖家备注=null")
+            f.ToolStripButton13.PerformClick()
+            Assert.StartsWith("读取单据失败！", m.Messages.Last)
         End Using
     End Sub
 
